@@ -25,22 +25,22 @@ Public Class F_DatovaZostava_StavZariadenia
     ''' five-second timeout, so the screen can freeze for about 20 seconds.
     ''' </summary>
     Private Sub KontrolaIP()
-        If IPAktivna("192.168.1.15") Then
+        If IPAktivna(My.Settings.IPSustruh) Then
             btnSustruh.Appearance.BackColor = Color.FromArgb(0, 192, 0)
         Else
             btnSustruh.Appearance.BackColor = Color.Silver
         End If
-        If IPAktivna("192.168.1.76") Then
+        If IPAktivna(My.Settings.IPZvaracka93) Then
             btnZvaracka93.Appearance.BackColor = Color.FromArgb(0, 192, 0)
         Else
             btnZvaracka93.Appearance.BackColor = Color.Silver
         End If
-        If IPAktivna("192.168.1.78") Then
+        If IPAktivna(My.Settings.IPZvaracka20) Then
             btnZvaracka20.Appearance.BackColor = Color.FromArgb(0, 192, 0)
         Else
             btnZvaracka20.Appearance.BackColor = Color.Silver
         End If
-        If IPAktivna("192.168.1.68") Then
+        If IPAktivna(My.Settings.IPZvaracka21) Then
             btnZvaracka21.Appearance.BackColor = Color.FromArgb(0, 192, 0)
         Else
             btnZvaracka21.Appearance.BackColor = Color.Silver
