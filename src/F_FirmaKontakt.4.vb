@@ -6,7 +6,6 @@ Imports System.IO
 Partial Public Class F_FirmaKontakt
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim _n As Integer = 0
 
     Dim NacitavamData As Boolean = True
     Dim AktualizujemDatum As Boolean = False

@@ -251,7 +251,7 @@ Module M_Rozne
             Return Nothing
         Finally
             SqlClient.SqlConnection.ClearAllPools()
-            FlushMemory()
+            mem.FlushMemory()
         End Try
     End Function
 
@@ -284,7 +284,7 @@ Module M_Rozne
                        ex.ToString & vbNewLine & vbNewLine)
         Finally
             SqlClient.SqlConnection.ClearAllPools()
-            FlushMemory()
+            mem.FlushMemory()
         End Try
     End Sub
 
@@ -314,7 +314,7 @@ Module M_Rozne
                        ex.ToString & vbNewLine & vbNewLine)
         Finally
             SqlClient.SqlConnection.ClearAllPools()
-            FlushMemory()
+            mem.FlushMemory()
         End Try
     End Sub
 

@@ -135,7 +135,7 @@ Module M_Subory
     ''' <summary>
     ''' Returns 1 after the copy, 0 when the dialog is cancelled, and -1 on any failure.
     ''' </summary>
-    Public Function PridatKomplSubor(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, Optional ByVal KodTypSubor = Nothing) As Integer
+    Public Function PridatKomplSubor(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, Optional ByVal KodTypSubor As Object = Nothing) As Integer
         Try
             Dim SuborCesta = VyberSubor()
             If prazdna(SuborCesta) Then Return 0
@@ -170,7 +170,7 @@ Module M_Subory
     ''' <summary>
     ''' Same steps as PridatKomplSubor, but the path comes from a drop instead of a dialog.
     ''' </summary>
-    Public Function PridatKomplSuborDragDrop(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, ByVal Subor As String, Optional ByVal KodTypSubor = Nothing) As Integer
+    Public Function PridatKomplSuborDragDrop(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, ByVal Subor As String, Optional ByVal KodTypSubor As Object = Nothing) As Integer
         Try
             If prazdna(Subor) Then Return 0
             Dim NazovSuboru As String = IO.Path.GetFileName(Subor)
@@ -239,7 +239,7 @@ Module M_Subory
         End Try
     End Sub
 
-    Public Function PridatSuborZazn(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, ByVal NazovSuboru As String, ByVal KodTypSubor) As Integer
+    Public Function PridatSuborZazn(ByVal KodModul As Integer, ByVal KodVyt As Integer, ByVal KodEnt As Integer, ByVal NazovSuboru As String, ByVal KodTypSubor As Object) As Integer
         Try
             Using conn As New SqlClient.SqlConnection(My.Settings.ConnString)
                 Dim cmd As New SqlClient.SqlCommand("NewSuborZazn", conn)
