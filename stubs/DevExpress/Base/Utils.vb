@@ -81,14 +81,60 @@ Namespace DevExpress.Utils
 
     ''' <summary>Colours, font and text layout that a host control applies when it paints.</summary>
     Public Class AppearanceObject
-        Public Property BackColor As Color = Color.Empty
+        Private _backColor As Color = Color.Empty
+        Private _foreColor As Color = Color.Empty
+        Private _font As Font
+
+        ''' <summary>Raised when BackColor, ForeColor or Font change, so that a shown control can follow.</summary>
+        Public Event Changed As EventHandler
+
+        Public Property BackColor As Color
+            Get
+                Return _backColor
+            End Get
+            Set(value As Color)
+                _backColor = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property ForeColor As Color
+            Get
+                Return _foreColor
+            End Get
+            Set(value As Color)
+                _foreColor = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property Font As Font
+            Get
+                Return _font
+            End Get
+            Set(value As Font)
+                _font = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
         Public Property BackColor2 As Color = Color.Empty
-        Public Property ForeColor As Color = Color.Empty
         Public Property ForeColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
-        Public Property Font As Font
         Public ReadOnly Property Options As New AppearanceOptions
         Public ReadOnly Property TextOptions As New TextOptions
+
+        ''' <summary>Sets the colours and font that are given on a control.</summary>
+        Public Sub ApplyTo(c As Control)
+            If Not _backColor.IsEmpty Then
+                Try
+                    c.BackColor = _backColor
+                Catch ex As ArgumentException ' a control that cannot be transparent keeps its colour
+                End Try
+            End If
+            If Not _foreColor.IsEmpty Then c.ForeColor = _foreColor
+            If _font IsNot Nothing Then c.Font = _font
+        End Sub
 
         ''' <summary>The ContentAlignment that TextOptions asks for.</summary>
         Public Function GetContentAlignment(Optional fallback As ContentAlignment = ContentAlignment.MiddleLeft) As ContentAlignment
