@@ -198,9 +198,22 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class CheckedListBoxItem
+        Private _checkState As CheckState = CheckState.Unchecked
+        Friend Owner As CheckedListBoxItemCollection
+
         Public Property Value As Object
         Public Property Description As String = ""
-        Public Property CheckState As CheckState = CheckState.Unchecked
+
+        Public Property CheckState As CheckState
+            Get
+                Return _checkState
+            End Get
+            Set(value As CheckState)
+                If _checkState = value Then Return
+                _checkState = value
+                If Owner IsNot Nothing Then Owner.OnChanged()
+            End Set
+        End Property
 
         Public Sub New()
         End Sub
@@ -216,8 +229,29 @@ Namespace DevExpress.XtraEditors.Controls
         End Function
     End Class
 
+    ''' <summary>The items of a check list; Changed is raised when items or their checks change.</summary>
     Public Class CheckedListBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of CheckedListBoxItem)
+
+        Public Event Changed As EventHandler
+
+        Friend Sub OnChanged()
+            RaiseEvent Changed(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As CheckedListBoxItem)
+            MyBase.InsertItem(index, item)
+            item.Owner = Me
+            OnChanged()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            For Each i In Items
+                i.Owner = Nothing
+            Next
+            MyBase.ClearItems()
+            OnChanged()
+        End Sub
     End Class
 
     Public Class ChangingEventArgs

@@ -1,0 +1,182 @@
+' Stand-in for DevExpress WinForms, written for ObdeBex from the program's own callers.
+Imports System.Globalization
+Imports DevExpress.XtraEditors.Repository
+
+Namespace DevExpress.XtraEditors
+
+    ''' <summary>
+    ''' A date picker: EditValue holds a boxed Date (a text set from code is read as a date), DateTime gives it as a
+    ''' Date; an empty editor shows nothing.
+    ''' </summary>
+    Public Class DateEdit
+        Inherits BaseEdit
+
+        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom}
+        Private updating As Boolean
+
+        Public Sub New()
+            Me.New(New RepositoryItemDateEdit)
+        End Sub
+
+        Protected Friend Sub New(properties As RepositoryItemDateEdit)
+            MyBase.New(properties)
+            HostInner(picker)
+            UpdateDisplay()
+            AddHandler picker.ValueChanged, Sub()
+                                                If Not updating Then EditValue = TakeTime(picker.Value)
+                                            End Sub
+            AddHandler picker.KeyDown, Sub(s, e)
+                                           If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
+                                       End Sub
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
+            Get
+                Return DirectCast(MyBase.Properties, RepositoryItemDateEdit)
+            End Get
+        End Property
+
+        Public Overrides Property EditValue As Object
+            Get
+                Return MyBase.EditValue
+            End Get
+            Set(value As Object)
+                If TypeOf value Is String Then
+                    value = If(String.IsNullOrWhiteSpace(CStr(value)), Nothing, CObj(Convert.ToDateTime(value, CultureInfo.CurrentCulture)))
+                End If
+                MyBase.EditValue = value
+            End Set
+        End Property
+
+        ''' <summary>The value as a Date (Date.MinValue when empty).</summary>
+        Public Property DateTime As Date
+            Get
+                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+            End Get
+            Set(value As Date)
+                EditValue = value
+            End Set
+        End Property
+
+        ''' <summary>A picked day keeps the time of day the value had (a date editor holds midnight).</summary>
+        Private Function TakeTime(picked As Date) As Date
+            Return picked.Date + If(TypeOf EditValue Is Date, CDate(EditValue).TimeOfDay, TimeSpan.Zero)
+        End Function
+
+        Protected Overrides Sub UpdateDisplay()
+            updating = True
+            If TypeOf EditValue Is Date AndAlso CDate(EditValue) >= picker.MinDate AndAlso CDate(EditValue) <= picker.MaxDate Then
+                picker.CustomFormat = Properties.DisplayPattern()
+                picker.Value = CDate(EditValue)
+            Else
+                picker.CustomFormat = " "
+            End If
+            updating = False
+        End Sub
+
+        Protected Overrides Sub ApplyProperties()
+            picker.Enabled = Not Properties.ReadOnly
+            MyBase.ApplyProperties()
+        End Sub
+    End Class
+
+    ''' <summary>A time picker: EditValue holds a boxed Date whose time of day is the value.</summary>
+    Public Class TimeEdit
+        Inherits BaseEdit
+
+        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .ShowUpDown = True}
+        Private updating As Boolean
+
+        Public Sub New()
+            Me.New(New RepositoryItemTimeEdit)
+        End Sub
+
+        Protected Friend Sub New(properties As RepositoryItemTimeEdit)
+            MyBase.New(properties)
+            HostInner(picker)
+            UpdateDisplay()
+            AddHandler picker.ValueChanged, Sub()
+                                                If Not updating Then EditValue = picker.Value
+                                            End Sub
+        End Sub
+
+        Public Shadows ReadOnly Property Properties As RepositoryItemTimeEdit
+            Get
+                Return DirectCast(MyBase.Properties, RepositoryItemTimeEdit)
+            End Get
+        End Property
+
+        Public Property Time As Date
+            Get
+                Return If(TypeOf EditValue Is Date, CDate(EditValue), Date.MinValue)
+            End Get
+            Set(value As Date)
+                EditValue = value
+            End Set
+        End Property
+
+        Protected Overrides Sub UpdateDisplay()
+            updating = True
+            If TypeOf EditValue Is Date AndAlso CDate(EditValue) >= picker.MinDate Then
+                picker.CustomFormat = "HH:mm"
+                picker.Value = CDate(EditValue)
+            ElseIf TypeOf EditValue Is TimeSpan Then
+                picker.CustomFormat = "HH:mm"
+                picker.Value = Date.Today + CType(EditValue, TimeSpan)
+            Else
+                picker.CustomFormat = " "
+            End If
+            updating = False
+        End Sub
+
+        Protected Overrides Sub ApplyProperties()
+            picker.Enabled = Not Properties.ReadOnly
+            MyBase.ApplyProperties()
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.Repository
+
+    Public Class RepositoryItemDateEdit
+        Inherits RepositoryItemButtonEdit
+
+        Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit
+
+        ''' <summary>The date pattern shown: the display format's, else the edit mask's, else the short date.</summary>
+        Public Function DisplayPattern() As String
+            Dim f = DisplayFormat.FormatString
+            If f.StartsWith("{0:") AndAlso f.EndsWith("}") Then f = f.Substring(3, f.Length - 4)
+            If String.IsNullOrEmpty(f) Then f = Mask.EditMask
+            If String.IsNullOrEmpty(f) OrElse f.Length = 1 Then
+                Dim info = CultureInfo.CurrentCulture.DateTimeFormat
+                Return If(f = "D", info.LongDatePattern, If(f = "g" OrElse f = "G", info.ShortDatePattern & " " & info.ShortTimePattern, info.ShortDatePattern))
+            End If
+            Return f
+        End Function
+
+        Public Overrides Function GetDisplayText(value As Object) As String
+            If TypeOf value Is Date Then Return CDate(value).ToString(DisplayPattern(), CultureInfo.CurrentCulture)
+            Return MyBase.GetDisplayText(value)
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Return New DateEdit(Me)
+        End Function
+    End Class
+
+    Public Class RepositoryItemTimeEdit
+        Inherits RepositoryItemButtonEdit
+
+        Public Overrides Function GetDisplayText(value As Object) As String
+            If TypeOf value Is Date Then Return CDate(value).ToString("HH:mm", CultureInfo.CurrentCulture)
+            Return MyBase.GetDisplayText(value)
+        End Function
+
+        Public Overrides Function CreateEditor() As BaseEdit
+            Return New TimeEdit(Me)
+        End Function
+    End Class
+
+End Namespace
