@@ -66,6 +66,7 @@ Namespace DevExpress.XtraBars
 
         Public Property Name As String = ""
         Public Property Id As Integer
+        ''' <summary>Kept for the designer: the status bar lays its items out left to right.</summary>
         Public Property Alignment As BarItemLinkAlignment
         Public Property Manager As BarManager
 
@@ -165,7 +166,6 @@ Namespace DevExpress.XtraBars
             view.Text = _caption
             view.Enabled = _enabled AndAlso (group Is Nothing OrElse group.Enabled)
             view.Available = _visibility <> BarItemVisibility.Never
-            view.Alignment = If(Alignment = BarItemLinkAlignment.Right, ToolStripItemAlignment.Right, ToolStripItemAlignment.Left)
             view.ToolTipText = If(_superTip Is Nothing, Nothing, _superTip.ToString())
             If TypeOf view Is ToolStripMenuItem OrElse _largeGlyph Is Nothing Then
                 view.Image = _glyph
@@ -232,7 +232,8 @@ Namespace DevExpress.XtraBars
         Private _edit As DevExpress.XtraEditors.Repository.RepositoryItem
         Private syncing As Boolean
 
-        Public Property Width As Integer = 100
+        ''' <summary>The editor's width; 0 gives a square one, as a check box needs.</summary>
+        Public Property Width As Integer
 
         Public Event EditValueChanged As EventHandler
 
@@ -292,8 +293,7 @@ Namespace DevExpress.XtraBars
             MyBase.UpdateView(view)
             Dim host = CType(CType(view, ToolStripControlHost).Control, EditHost)
             host.Caption.Text = Caption
-            host.Width = host.Caption.PreferredWidth + Width
-            view.Size = New Size(host.Width, 22)
+            view.Size = host.GetPreferredSize(Size.Empty)
         End Sub
 
         ''' <summary>The control a tool strip hosts for this item: the caption and a live editor.</summary>
@@ -301,7 +301,7 @@ Namespace DevExpress.XtraBars
             Inherits Panel
 
             Private ReadOnly item As BarEditItem
-            Public ReadOnly Caption As New Label With {.Dock = DockStyle.Left, .AutoSize = True, .TextAlign = ContentAlignment.MiddleLeft, .Padding = New Padding(0, 4, 2, 0)}
+            Public ReadOnly Caption As New Label With {.AutoSize = True, .TextAlign = ContentAlignment.MiddleLeft}
             Public Editor As DevExpress.XtraEditors.BaseEdit
 
             Public Sub New(item As BarEditItem)
@@ -310,6 +310,23 @@ Namespace DevExpress.XtraBars
                 Controls.Add(Caption)
                 MakeEditor()
             End Sub
+
+            ''' <summary>The caption at its own width, then the editor at the item's Width.</summary>
+            Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+                Return New Size(Caption.PreferredWidth + 4 + If(Editor Is Nothing, 0, EditorWidth), 22)
+            End Function
+
+            Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+                MyBase.OnLayout(levent)
+                Caption.Location = New Point(0, (Height - Caption.Height) \ 2)
+                If Editor IsNot Nothing Then Editor.Bounds = New Rectangle(Caption.PreferredWidth + 4, 0, EditorWidth, Height)
+            End Sub
+
+            Private ReadOnly Property EditorWidth As Integer
+                Get
+                    Return If(item.Width > 0, item.Width, 22)
+                End Get
+            End Property
 
             Public Sub MakeEditor()
                 If Editor IsNot Nothing Then
@@ -321,7 +338,6 @@ Namespace DevExpress.XtraBars
                 If item._edit Is Nothing Then Return
                 Editor = item._edit.CreateEditor()
                 If Editor Is Nothing Then Return
-                Editor.Dock = DockStyle.Fill
                 item.syncing = True
                 Try
                     Editor.EditValue = item._editValue

@@ -69,7 +69,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 oldTab.Dispose()
             Next
             For Each page In Pages
-                Dim strip As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .AutoSize = False}
+                Dim strip As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden}
                 For Each group In page.Groups
                     If strip.Items.Count > 0 Then strip.Items.Add(New ToolStripSeparator())
                     If group.Text <> "" Then strip.Items.Add(New ToolStripLabel(group.Text) With {.ForeColor = SystemColors.GrayText})
