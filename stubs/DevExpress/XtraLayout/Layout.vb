@@ -73,9 +73,9 @@ Namespace DevExpress.XtraLayout
         Public Property Control As Control
         Public Property TextToControlDistance As Integer = 5
 
-        ''' <summary>Where the caption goes: its own width to the left of the control, centred on it.</summary>
+        ''' <summary>Where the caption goes: left of the control, as wide as TextSize or the text needs.</summary>
         Friend Function CaptionBounds(font As Font) As Rectangle
-            Dim width = If(TextSize.Width > 0, TextSize.Width, TextRenderer.MeasureText(Text, font).Width)
+            Dim width = Math.Max(TextSize.Width, TextRenderer.MeasureText(Text, font).Width)
             Dim bounds = Control.Bounds
             Return New Rectangle(bounds.Left - TextToControlDistance - width, bounds.Top, width, Math.Min(bounds.Height, font.Height + 8))
         End Function
