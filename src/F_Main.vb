@@ -305,6 +305,37 @@ Public Class F_Main
         AddHandler Me.Load, AddressOf form_Load
     End Sub
 
+    ''' <summary>
+    ''' Sets up the window for the logged-in user: rights, saved settings, lookup tables, the
+    ''' reminder check every minute and the daily auto-import time from row KodCisIni=0 of T_Cis_Ini.
+    ''' </summary>
+    Private Sub form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            NastavFormPristup()
+            eUser.Caption = _LoginUser.Meno
+
+            eRTema.Items.AddRange(New Object() {"DevExpress Style", "DevExpress Dark Style", "Darkroom"})
+            eTema.EditValue = My.Settings.user_tema
+            eCopyCell.EditValue = My.Settings.copycell
+            eZalozkyHore.EditValue = My.Settings.ZalozkyHore
+
+            _ParamProg.LoadCis()
+
+            TimerPripomienky.Interval = 60000
+            TimerPripomienky.Enabled = True
+
+            Dim Run = hodn_z_tab_null("T_Cis_Ini", "RunAutoImport", "KodCisIni=0")
+            RunAutoImport = Not prazdna(Run) AndAlso Run = True
+            AutoImportHodina = hodn_z_tab_null("T_Cis_Ini", "AutoImportHodina", "KodCisIni=0")
+            AutoImportMinuta = hodn_z_tab_null("T_Cis_Ini", "AutoImportMinuta", "KodCisIni=0")
+            If prazdna(AutoImportHodina) Then AutoImportHodina = 0
+            If prazdna(AutoImportMinuta) Then AutoImportMinuta = 0
+            Target = Today.AddHours(AutoImportHodina).AddMinutes(AutoImportMinuta)
+        Catch ex As Exception
+            M_Rozne.zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
+        End Try
+    End Sub
+
     Private Sub btnNastavenia_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNastavenia.ItemClick
         OtvorForm("F_Ciselniky", "Nastavenia programu", 1)
     End Sub
@@ -646,6 +677,7 @@ Public Class F_Main
                 frm.StartPosition = FormStartPosition.CenterParent
                 frm.MdiParent = Me
                 frm.Text = TextOkna
+                If T.GetProperty("TypZobr") IsNot Nothing Then CallByName(frm, "TypZobr", CallType.Let, TypZobr)
                 frm.Show()
                 frm = Nothing
 
