@@ -50,7 +50,26 @@ Namespace DevExpress.XtraEditors
 
         Protected Overridable Sub OnEditValueChanged()
             UpdateDisplay()
+            WriteBindings()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>
+        ''' Hands a new value on to the data source of the EditValue bindings at once, so that a value set from code or
+        ''' typed reaches the row before BindingSource.EndEdit (Mono's bindings only write when the control validates).
+        ''' A value that the source already holds (the binding has just shown it) is not written back.
+        ''' </summary>
+        Private Sub WriteBindings()
+            For Each b As Binding In DataBindings
+                If b.PropertyName <> "EditValue" OrElse Not b.IsBinding OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Continue For
+                Dim manager = b.BindingManagerBase
+                If manager Is Nothing OrElse manager.Count = 0 OrElse manager.Position < 0 Then Continue For
+                Dim field = manager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                If field Is Nothing Then Continue For
+                Dim current = field.GetValue(manager.Current)
+                If (IsEmpty(current) AndAlso IsEmpty(_editValue)) OrElse Object.Equals(current, _editValue) Then Continue For
+                b.WriteValue()
+            Next
         End Sub
 
         Protected Shared Function IsEmpty(value As Object) As Boolean

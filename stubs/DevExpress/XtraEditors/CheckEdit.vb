@@ -42,17 +42,15 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub OnEditValueChanged()
+            Dim toggled = Checked <> wasChecked
+            wasChecked = Checked
             MyBase.OnEditValueChanged()
-            If Checked <> wasChecked Then
-                wasChecked = Checked
-                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            End If
+            If toggled Then RaiseEvent CheckedChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub UpdateDisplay()
             updating = True
-            wasChecked = Checked
-            box.Checked = wasChecked
+            box.Checked = Checked
             updating = False
         End Sub
 

@@ -61,6 +61,7 @@ Namespace DevExpress.XtraEditors
                 combo.Items.Add(If(item, ""))
             Next
             updating = False
+            _selectedIndex = Properties.Items.IndexOf(EditValue)
             UpdateDisplay()
         End Sub
 
@@ -80,19 +81,17 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnEditValueChanged()
-            MyBase.OnEditValueChanged()
             Dim index = Properties.Items.IndexOf(EditValue)
-            If index <> _selectedIndex Then
-                _selectedIndex = index
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            End If
+            Dim moved = index <> _selectedIndex
+            _selectedIndex = index
+            MyBase.OnEditValueChanged()
+            If moved Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub UpdateDisplay()
             If typing Then Return
             updating = True
             Dim index = Properties.Items.IndexOf(EditValue)
-            _selectedIndex = index
             If combo.DropDownStyle = ComboBoxStyle.DropDownList Then
                 combo.SelectedIndex = If(index < combo.Items.Count, index, -1)
             Else
@@ -323,6 +322,7 @@ Namespace DevExpress.XtraEditors
                 panel.Controls.Add(button)
             Next
             LayoutButtons()
+            _selectedIndex = IndexOfValue(EditValue)
             UpdateDisplay()
         End Sub
 
@@ -362,19 +362,18 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub OnEditValueChanged()
-            MyBase.OnEditValueChanged()
             Dim index = IndexOfValue(EditValue)
-            If index <> _selectedIndex Then
-                _selectedIndex = index
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            End If
+            Dim moved = index <> _selectedIndex
+            _selectedIndex = index
+            MyBase.OnEditValueChanged()
+            If moved Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub UpdateDisplay()
             updating = True
-            _selectedIndex = IndexOfValue(EditValue)
+            Dim index = IndexOfValue(EditValue)
             For i = 0 To panel.Controls.Count - 1
-                CType(panel.Controls(i), RadioButton).Checked = (i = _selectedIndex)
+                CType(panel.Controls(i), RadioButton).Checked = (i = index)
             Next
             updating = False
         End Sub
@@ -550,7 +549,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub RefreshItems()
             If DataSource Is Nothing Then Return
             Dim rows = GetRows()
-            If Items.Count = rows.Count AndAlso Enumerable.Range(0, rows.Count).All(Function(i) Object.Equals(Items(i).Value, rows(i).Key)) Then Return
+            If Items.Count = rows.Count AndAlso Enumerable.Range(0, rows.Count).All(Function(i) Object.Equals(Items(i).Value, rows(i).Key) AndAlso Items(i).Description = rows(i).Value) Then Return
             Dim checkedValues = Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) i.Value).ToList()
             Items.Clear()
             For Each row In rows
