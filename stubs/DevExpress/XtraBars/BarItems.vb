@@ -167,11 +167,8 @@ Namespace DevExpress.XtraBars
             view.Enabled = _enabled AndAlso (group Is Nothing OrElse group.Enabled)
             view.Available = _visibility <> BarItemVisibility.Never
             view.ToolTipText = If(_superTip Is Nothing, Nothing, _superTip.ToString())
-            If TypeOf view Is ToolStripMenuItem OrElse _largeGlyph Is Nothing Then
-                view.Image = _glyph
-            Else
-                view.Image = _largeGlyph
-            End If
+            If TypeOf view Is ToolStripControlHost Then Return
+            view.Image = If(TypeOf view Is ToolStripMenuItem OrElse _largeGlyph Is Nothing, _glyph, _largeGlyph)
         End Sub
 
         Friend Sub GroupEnabledChanged()
