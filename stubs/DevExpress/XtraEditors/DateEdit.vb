@@ -25,6 +25,9 @@ Namespace DevExpress.XtraEditors
             AddHandler picker.ValueChanged, Sub()
                                                 If Not updating Then EditValue = TakeTime(picker.Value)
                                             End Sub
+            AddHandler picker.CloseUp, Sub()
+                                           If IsEmpty(EditValue) Then EditValue = picker.Value.Date
+                                       End Sub
             AddHandler picker.KeyDown, Sub(s, e)
                                            If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
                                        End Sub
