@@ -22,7 +22,25 @@ Namespace DevExpress.XtraEditors
         Protected Sub New(properties As RepositoryItem)
             _properties = properties
             SetStyle(ControlStyles.Selectable, False)
-            AddHandler properties.PropertiesChanged, Sub() ApplyProperties()
+            Listen(Sub(h) AddHandler properties.PropertiesChanged, h, Sub(h) RemoveHandler properties.PropertiesChanged, h, Sub() ApplyProperties())
+        End Sub
+
+        Private ReadOnly unsubscribe As New List(Of Action)
+
+        ''' <summary>Subscribes to an event of a shared object (a repository item may outlive its editors) until Dispose.</summary>
+        Protected Sub Listen(add As Action(Of EventHandler), remove As Action(Of EventHandler), handler As EventHandler)
+            add(handler)
+            unsubscribe.Add(Sub() remove(handler))
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then
+                For Each undo In unsubscribe
+                    undo()
+                Next
+                unsubscribe.Clear()
+            End If
+            MyBase.Dispose(disposing)
         End Sub
 
         Public Overridable ReadOnly Property Properties As RepositoryItem

@@ -22,7 +22,7 @@ Namespace DevExpress.XtraEditors
         Protected Friend Sub New(properties As RepositoryItemComboBox)
             MyBase.New(properties)
             HostInner(combo)
-            AddHandler properties.Items.Changed, Sub() FillItems()
+            Listen(Sub(h) AddHandler properties.Items.Changed, h, Sub(h) RemoveHandler properties.Items.Changed, h, Sub() FillItems())
             AddHandler combo.SelectedIndexChanged, AddressOf ComboSelected
             AddHandler combo.TextUpdate, AddressOf ComboTyped
             AddHandler combo.MouseWheel, Sub(s, e)
@@ -120,6 +120,7 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly combo As New ComboBox With {.FlatStyle = FlatStyle.Popup}
         Private updating As Boolean
         Private filled As Boolean
+        Private refreshPending As Boolean
 
         Public Sub New()
             Me.New(New RepositoryItemLookUpEdit)
@@ -128,13 +129,22 @@ Namespace DevExpress.XtraEditors
         Protected Friend Sub New(properties As RepositoryItemLookUpEditBase)
             MyBase.New(properties)
             HostInner(combo)
-            AddHandler properties.ListChanged, Sub()
-                                                   filled = False
-                                                   If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf UpdateDisplay))
-                                               End Sub
+            Listen(Sub(h) AddHandler properties.ListChanged, h, Sub(h) RemoveHandler properties.ListChanged, h, AddressOf SourceChanged)
             AddHandler combo.DropDown, Sub() FillItems()
             AddHandler combo.SelectedIndexChanged, AddressOf ComboSelected
             AddHandler combo.Leave, AddressOf ComboLeft
+        End Sub
+
+        ''' <summary>The rows changed: the list is read again once the current messages are done.</summary>
+        Private Sub SourceChanged(sender As Object, e As EventArgs)
+            filled = False
+            If IsHandleCreated AndAlso Not refreshPending Then
+                refreshPending = True
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  refreshPending = False
+                                                  UpdateDisplay()
+                                              End Sub))
+            End If
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
@@ -217,7 +227,7 @@ Namespace DevExpress.XtraEditors
                                         If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
                                     End Sub
             AddHandler list.ItemCheck, Sub(s, e) Properties.Items(e.Index).CheckState = e.NewValue
-            AddHandler properties.Items.Changed, Sub() CheckedItemsChanged()
+            Listen(Sub(h) AddHandler properties.Items.Changed, h, Sub(h) RemoveHandler properties.Items.Changed, h, Sub() CheckedItemsChanged())
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemCheckedComboBoxEdit
@@ -291,8 +301,8 @@ Namespace DevExpress.XtraEditors
         Protected Friend Sub New(properties As RepositoryItemRadioGroup)
             MyBase.New(properties)
             HostInner(panel)
-            AddHandler properties.Items.Changed, Sub() MakeButtons()
-            AddHandler properties.Appearance.Changed, Sub() properties.Appearance.ApplyTo(panel)
+            Listen(Sub(h) AddHandler properties.Items.Changed, h, Sub(h) RemoveHandler properties.Items.Changed, h, Sub() MakeButtons())
+            Listen(Sub(h) AddHandler properties.Appearance.Changed, h, Sub(h) RemoveHandler properties.Appearance.Changed, h, Sub() properties.Appearance.ApplyTo(panel))
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemRadioGroup
