@@ -70,7 +70,6 @@ Namespace DevExpress.Utils
         Public Property UseFont As Boolean
         Public Property UseTextOptions As Boolean
         Public Property UseBorderColor As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
@@ -213,7 +212,6 @@ Namespace DevExpress.Utils.Menu
     Public Class DXMenuItem
         Public Property Caption As String = ""
         Public Property Enabled As Boolean = True
-        Public Property Tag As Object
         Public Event Click As EventHandler
 
         Public Sub New()
