@@ -86,7 +86,11 @@ Namespace DevExpress.XtraEditors
                 If field Is Nothing Then Continue For
                 Dim current = field.GetValue(manager.Current)
                 If (IsEmpty(current) AndAlso IsEmpty(_editValue)) OrElse Object.Equals(current, _editValue) Then Continue For
-                b.WriteValue()
+                Try
+                    b.WriteValue()
+                Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException
+                    ' a value the column cannot take (a number half typed) stays in the editor, as a failed parse does
+                End Try
             Next
         End Sub
 
