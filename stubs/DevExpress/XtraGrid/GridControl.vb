@@ -349,7 +349,7 @@ Namespace DevExpress.XtraGrid
             cells.ClearSelection()
             For Each h In v.GetSelectedRows()
                 Dim r = RowIndexOf(h)
-                If r >= 0 Then cells.Rows(r).Selected = True
+                If r >= 0 AndAlso r < cells.RowCount Then cells.Rows(r).Selected = True
             Next
         End Sub
 
@@ -360,7 +360,7 @@ Namespace DevExpress.XtraGrid
             Try
                 Dim v = View
                 If v IsNot Nothing Then
-                    If cells.RowCount <> If(cells.Columns.Count = 0, 0, FirstDataRow + v.ShownRowCount) Then
+                    If layoutDirty OrElse cells.RowCount <> If(cells.Columns.Count = 0, 0, FirstDataRow + v.ShownRowCount) Then
                         syncing = False
                         SyncNow()
                         Return
@@ -570,7 +570,7 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub OnCurrentCellChanged(sender As Object, e As EventArgs)
-            If syncing OrElse View Is Nothing OrElse cells.CurrentCell Is Nothing Then Return
+            If syncing OrElse cells.Quiet > 0 OrElse View Is Nothing OrElse cells.CurrentCell Is Nothing Then Return
             CloseCellEditor()
             Dim v = View
             Dim h = HandleAt(cells.CurrentCell.RowIndex)
@@ -708,12 +708,32 @@ Namespace DevExpress.XtraGrid
             End Sub
         End Class
 
-        ''' <summary>The inner grid, double-buffered.</summary>
+        ''' <summary>The inner grid, double-buffered; the current cell it picks by itself while it binds is not a focus change.</summary>
         Private NotInheritable Class GridCells
             Inherits DataGridView
 
+            Friend Quiet As Integer
+
             Public Sub New()
                 DoubleBuffered = True
+            End Sub
+
+            Protected Overrides Sub OnHandleCreated(e As EventArgs)
+                Quiet += 1
+                Try
+                    MyBase.OnHandleCreated(e)
+                Finally
+                    Quiet -= 1
+                End Try
+            End Sub
+
+            Protected Overrides Sub OnBindingContextChanged(e As EventArgs)
+                Quiet += 1
+                Try
+                    MyBase.OnBindingContextChanged(e)
+                Finally
+                    Quiet -= 1
+                End Try
             End Sub
         End Class
 

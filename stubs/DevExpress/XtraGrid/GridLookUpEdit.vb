@@ -33,7 +33,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
 
         Private ReadOnly box As New TextBox With {.ReadOnly = True, .BackColor = SystemColors.Window}
-        Private ReadOnly dropButton As New Button With {.Text = ChrW(&H25BC), .Dock = DockStyle.Right, .Width = 20, .FlatStyle = FlatStyle.Flat, .TabStop = False}
+        Private ReadOnly dropButton As New Button With {.Dock = DockStyle.Right, .Width = 18, .TabStop = False}
         Private popup As ToolStripDropDown
         Private popupGrid As GridControl
 
@@ -48,6 +48,7 @@ Namespace DevExpress.XtraEditors
             HostInner(box)
             Controls.Add(dropButton)
             AddHandler dropButton.Click, Sub() ShowPopup()
+            AddHandler dropButton.Paint, Sub(s, e) ControlPaint.DrawComboButton(e.Graphics, dropButton.ClientRectangle, If(dropButton.Enabled, ButtonState.Normal, ButtonState.Inactive))
             AddHandler box.KeyDown, Sub(s, e)
                                         If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
                                     End Sub
