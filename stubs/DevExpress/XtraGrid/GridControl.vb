@@ -319,12 +319,24 @@ Namespace DevExpress.XtraGrid
             cells.Columns.Clear()
             Dim auto = v.OptionsView.ColumnAutoWidth
             cells.AutoSizeColumnsMode = If(auto, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            If v.ColumnPanelRowHeight > 0 Then
+                cells.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+                cells.ColumnHeadersHeight = v.ColumnPanelRowHeight
+            Else
+                cells.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
+            End If
             For Each col In v.VisibleColumns()
                 Dim c As New DataGridViewTextBoxColumn With {
                     .HeaderText = col.GetCaption(), .Tag = col, .Name = If(col.Name, ""),
                     .SortMode = DataGridViewColumnSortMode.Programmatic, .ToolTipText = If(col.ToolTip, "")}
                 c.Width = Math.Max(col.Width, 5)
                 If auto Then c.FillWeight = Math.Max(col.Width, 5)
+                Dim head = col.AppearanceHeader
+                If head.Font IsNot Nothing Then c.HeaderCell.Style.Font = head.Font
+                If head.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap Then c.HeaderCell.Style.WrapMode = DataGridViewTriState.True
+                If head.TextOptions.HAlignment <> DevExpress.Utils.HorzAlignment.Default Then
+                    c.HeaderCell.Style.Alignment = CType([Enum].Parse(GetType(DataGridViewContentAlignment), head.GetContentAlignment().ToString()), DataGridViewContentAlignment)
+                End If
                 If col.SortOrder <> ColumnSortOrder.None Then
                     c.HeaderCell.SortGlyphDirection = If(col.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, SortOrder.Descending)
                 End If

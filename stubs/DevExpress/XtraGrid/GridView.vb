@@ -102,7 +102,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property GroupSummary As New GridGroupSummaryItemCollection
         Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
         Public ReadOnly Property FormatConditions As New StyleFormatConditionCollection
-        Public Property ColumnPanelRowHeight As Integer = -1
+        Private _columnPanelRowHeight As Integer = -1
+
+        ''' <summary>The height of the column headers (-1: as high as the captions need).</summary>
+        Public Property ColumnPanelRowHeight As Integer
+            Get
+                Return _columnPanelRowHeight
+            End Get
+            Set(value As Integer)
+                _columnPanelRowHeight = value
+                OnLayoutChanged()
+            End Set
+        End Property
         Public Property FocusRectStyle As DrawFocusRectStyle = DrawFocusRectStyle.CellFocus
         Public Property PaintStyleName As String = ""
         Public Property GroupPanelText As String = ""
@@ -184,7 +195,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Else
                 newItem = Nothing
             End If
-            If focusedHandle <> GridControl.NewItemRowHandle OrElse newItem Is Nothing Then
+            Dim keepNew = focusedHandle = GridControl.NewItemRowHandle AndAlso ((newItem IsNot Nothing AndAlso focusedItem Is newItem) OrElse (focusedItem Is Nothing AndAlso ShowsNewItemRow))
+            If Not keepNew Then
                 Dim h = If(focusedItem Is Nothing, -1, rows.IndexOf(focusedItem))
                 If h < 0 Then h = If(rows.Count = 0, GridControl.InvalidRowHandle, Math.Min(Math.Max(focusedHandle, 0), rows.Count - 1))
                 focusedHandle = h
@@ -355,13 +367,24 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        ''' <summary>The rows the grid control shows: data rows plus the row being added.</summary>
+        ''' <summary>The rows the grid control shows: data rows plus the row being added (or the empty new item row).</summary>
         Friend ReadOnly Property ShownRowCount As Integer
             Get
                 EnsureRows()
-                Return rows.Count + If(newItem Is Nothing, 0, 1)
+                Return rows.Count + If(newItem IsNot Nothing OrElse ShowsNewItemRow, 1, 0)
             End Get
         End Property
+
+        ''' <summary>Whether an empty row for adding is shown under the rows (typing into it adds a row).</summary>
+        Private ReadOnly Property ShowsNewItemRow As Boolean
+            Get
+                Return OptionsView.NewItemRowPosition <> NewItemRowPosition.None AndAlso OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly
+            End Get
+        End Property
+
+        Private Function IsEmptyNewItemRow(rowHandle As Integer) As Boolean
+            Return rowHandle = GridControl.NewItemRowHandle AndAlso newItem Is Nothing AndAlso ShowsNewItemRow
+        End Function
 
         Public Function IsDataRow(rowHandle As Integer) As Boolean
             EnsureRows()
@@ -432,6 +455,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return
             End If
             If Not Object.Equals(ItemOf(rowHandle), focusedItem) Then Return
+            If IsEmptyNewItemRow(rowHandle) Then AddNewRow()
             SetRowCellValue(rowHandle, column, value)
             rowModified = True
         End Sub
@@ -520,14 +544,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Function FocusRow(rowHandle As Integer, fromManager As Boolean) As Boolean
             EnsureRows()
             Dim item = ItemOf(rowHandle)
-            If item Is Nothing Then Return False
+            If item Is Nothing AndAlso Not IsEmptyNewItemRow(rowHandle) Then Return False
             If item Is focusedItem AndAlso rowHandle = focusedHandle Then Return True
             If Not CommitRow() Then Return False
-            focusedHandle = HandleOf(item)
+            focusedHandle = If(item Is Nothing, rowHandle, HandleOf(item))
             focusedItem = item
             columnErrors.Clear()
             selection.Clear()
-            selection.Add(item)
+            If item IsNot Nothing Then selection.Add(item)
             If Not fromManager Then SyncPosition()
             If GridControl IsNot Nothing Then GridControl.OnFocusChanged()
             Return True
@@ -700,7 +724,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Function CanEdit(rowHandle As Integer, column As GridColumn) As Boolean
             If column Is Nothing Then Return False
             If rowHandle = GridControl.AutoFilterRowHandle Then Return True
-            If ItemOf(rowHandle) Is Nothing OrElse (GridControl IsNot Nothing AndAlso GridControl.PickOnly) Then Return False
+            If (ItemOf(rowHandle) Is Nothing AndAlso Not IsEmptyNewItemRow(rowHandle)) OrElse (GridControl IsNot Nothing AndAlso GridControl.PickOnly) Then Return False
             If Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly Then Return False
             If column.OptionsColumn.ReadOnly OrElse Not column.OptionsColumn.AllowEdit Then Return False
             If column.ColumnEdit IsNot Nothing AndAlso column.ColumnEdit.ReadOnly Then Return False
