@@ -149,6 +149,21 @@ Public Class F_Uzivatelia
 
     Private Sub ZmazatUziv()
         Try
+            If prazdna(gwUzivatelia.GetFocusedRowCellValue(colKodUziv)) Then Exit Sub
+            If DevExpress.XtraEditors.XtraMessageBox.Show("Chcete zmazať užívateľa " & Convert.ToString(gwUzivatelia.GetFocusedRowCellValue(colMeno)) & "? Zmazanie je nevratné.", "Upozornenie", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                Try
+                    Using dbConnection As New SqlClient.SqlConnection(My.Settings.ConnString)
+                        Using dbCommand As New SqlClient.SqlCommand("delete T_Uzivatelia where KodUziv=@KodUziv", dbConnection)
+                            dbCommand.Parameters.AddWithValue("@KodUziv", gwUzivatelia.GetFocusedRowCellValue(colKodUziv))
+                            dbConnection.Open()
+                            dbCommand.ExecuteNonQuery()
+                        End Using
+                    End Using
+                Catch ex As SqlClient.SqlException When ex.Number = 547
+                    DevExpress.XtraEditors.XtraMessageBox.Show("Užívateľa nie je možné zmazať, pretože má naviazané údaje. Môžete ho zneplatniť (Aktív).", "Užívateľa nie je možné zmazať", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End Try
+                filtruj()
+            End If
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
         End Try

@@ -154,6 +154,9 @@ Public Class F_VykonyPoPracMes
     End Sub
 
     Private Sub eCoJeVyluc_Click(sender As System.Object, e As System.EventArgs) Handles eCoJeVyluc.Click
-
+        ' The exclusion rule of "Vylúčiť réžie ...", as F_VykonyPoOperPoSprac applies it.
+        MsgBox("and (SUBSTRING(Prikaz, 3, 3) <> 'REA') AND (SUBSTRING(Prikaz, 3, 3) <> 'ZRA')  AND (SUBSTRING(Prikaz, 3, 3) <> 'ZRJ') AND (Prikaz NOT LIKE 'Réžia%') AND (Prikaz NOT LIKE 'Messer%') AND " &
+               " (Prikaz NOT LIKE '%RÉŽIA%') AND (KodPrac <> 1) AND (KodPrac <> 2) AND (KodPrac <> 29) AND (KodPrac <> 31) AND (KodPrac <> 37) AND (KodPrac <> 38) AND " &
+               " (KodPrac <> 39) AND (KodPrac <> 41) ")
     End Sub
 End Class
