@@ -383,10 +383,9 @@ Namespace DevExpress.XtraCharts
         End Sub
 
         Public Sub ShowPrintPreview()
-            Dim doc As New System.Drawing.Printing.PrintDocument With {.DocumentName = Name}
-            doc.DefaultPageSettings.Landscape = True
+            Dim doc As New DevExpress.XtraPrinting.PageDocument With {.DocumentName = Name, .Landscape = True}
             AddHandler doc.PrintPage, Sub(s, e) Render(e.Graphics, e.MarginBounds)
-            StubPreview.Show(doc, Name)
+            doc.ShowPreview(Name)
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)

@@ -603,7 +603,7 @@ Namespace DevExpress.XtraPivotGrid
         End Sub
 
         Public Sub ShowPrintPreview()
-            StubPreview.Show(DevExpress.XtraPrinting.TablePrinter.CreateDocument(ShownTable(), Name), Name)
+            DevExpress.XtraPrinting.TablePrinter.CreateDocument(ShownTable(), Name).ShowPreview(Name)
         End Sub
 
         ''' <summary>A small window listing the fields: tick to show a field, pick the area it sits in.</summary>

@@ -9,9 +9,8 @@ Namespace DevExpress.XtraPrinting
         Private Sub New()
         End Sub
 
-        Public Shared Function CreateDocument(table As DataTable, title As String) As PrintDocument
-            Dim doc As New PrintDocument With {.DocumentName = title}
-            doc.DefaultPageSettings.Landscape = table.Columns.Count > 6
+        Public Shared Function CreateDocument(table As DataTable, title As String) As PageDocument
+            Dim doc As New PageDocument With {.DocumentName = title, .Landscape = table.Columns.Count > 6}
             Dim nextRow = 0
             AddHandler doc.BeginPrint, Sub() nextRow = 0
             AddHandler doc.PrintPage,
