@@ -76,4 +76,12 @@ Public Class F_OperacieKalk
     Private Sub datum_EditValueChanged(sender As System.Object, e As System.EventArgs)
         Call filtruj()
     End Sub
+
+    Private Sub BT_obnovit_Click(sender As System.Object, e As System.EventArgs) Handles BT_obnovit.Click
+        Call filtruj()
+    End Sub
+
+    Private Sub btnExportXls_Click(sender As System.Object, e As System.EventArgs) Handles btnExportXls.Click
+        ExportPivotXls(PivotGridControl1)
+    End Sub
 End Class

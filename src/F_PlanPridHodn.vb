@@ -68,7 +68,7 @@ Public Class F_PlanPridHodn
         End Try
     End Sub
 
-    Private Sub gwPracPlan_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
+    Private Sub gwPracPlan_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles gwPlanPridHodn.RowUpdated
         uloz()
     End Sub
     ''' <summary>

@@ -164,4 +164,8 @@ Public Class F_PlanUdrzby
         gwPlanUdrzby.ShowPrintPreview()
     End Sub
 
+    Private Sub BT_obnovit_Click(sender As Object, e As EventArgs) Handles BT_obnovit.Click
+        Obnovit()
+    End Sub
+
 End Class

@@ -77,4 +77,12 @@ Public Class F_Pracoviska
         M_XtraGridView.grid_KeyDown(sender, e)
     End Sub
 
+    Private Sub BT_obnovit_Click(sender As Object, e As EventArgs) Handles BT_obnovit.Click
+        filtruj()
+    End Sub
+
+    Private Sub btnExportXls_Click(sender As Object, e As EventArgs) Handles btnExportXls.Click
+        M_XtraGridView.ExportGridToXls(gwPracoviska)
+    End Sub
+
 End Class

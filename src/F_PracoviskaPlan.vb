@@ -72,7 +72,7 @@ Public Class F_PracoviskaPlan
         End Try
     End Sub
 
-    Private Sub gwPracPlan_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs)
+    Private Sub gwPracPlan_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles gwPlanPrac.RowUpdated
         uloz()
     End Sub
 

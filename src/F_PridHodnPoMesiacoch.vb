@@ -151,13 +151,13 @@ Public Class F_PridHodnPoMesiacoch
         filtruj2()
     End Sub
 
-    Private Sub ZmenaStyluGW(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+    Private Sub ZmenaStyluGW(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles gwPridHodnMes.RowStyle, GridView1.RowStyle
         ZmenaStyluAutoFind(sender, e)
     End Sub
-    Private Sub gwPlanVykon_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs)
+    Private Sub gwPlanVykon_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles gwPridHodnMes.PopupMenuShowing, GridView1.PopupMenuShowing
         gridview_PopupMenuShowing(CType(sender, GridView), e)
     End Sub
-    Private Sub grPlanVykon_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub grPlanVykon_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles grPridHodnMes.KeyDown, GridControl1.KeyDown
         grid_KeyDown(CType(sender, DevExpress.XtraGrid.GridControl), e)
     End Sub
 

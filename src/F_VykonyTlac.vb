@@ -136,17 +136,17 @@ Public Class F_VykonyTlac
         filtruj2()
     End Sub
 
-    Private Sub ZmenaStyluGW(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs)
+    Private Sub ZmenaStyluGW(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles gwVykonyMes.RowStyle, GridView1.RowStyle
         ObdeBex.M_XtraGridView.ZmenaStyluAutoFind(sender, e)
     End Sub
 
     '--------------------------------------------------------------------------------
-    Private Sub gwPlanVykon_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs)
+    Private Sub gwPlanVykon_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles gwVykonyMes.PopupMenuShowing, GridView1.PopupMenuShowing
         ObdeBex.M_XtraGridView.gridview_PopupMenuShowing(sender, e)
     End Sub
 
     '--------------------------------------------------------------------------------
-    Private Sub grPlanVykon_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub grPlanVykon_KeyDown(sender As Object, e As KeyEventArgs) Handles grVykonyMes.KeyDown, GridControl1.KeyDown
         ObdeBex.M_XtraGridView.grid_KeyDown(sender, e)
     End Sub
 
