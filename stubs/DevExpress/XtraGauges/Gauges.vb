@@ -354,7 +354,8 @@ Namespace DevExpress.XtraGauges.Win
 
         Public Sub New()
             Gauges = New GaugeCollection(Me)
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
+            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
+            BackColor = Color.Transparent
         End Sub
 
         Public ReadOnly Property Gauges As GaugeCollection

@@ -151,7 +151,7 @@ Namespace DevExpress.XtraPivotGrid
         End Property
 
         Friend Sub Changed()
-            If Owner IsNot Nothing Then Owner.Invalidate(True)
+            If Owner IsNot Nothing Then Owner.RefreshData(True)
         End Sub
 
         Friend ReadOnly Property DisplayCaption As String
@@ -186,7 +186,7 @@ Namespace DevExpress.XtraPivotGrid
         Protected Overrides Sub InsertItem(index As Integer, item As PivotGridField)
             MyBase.InsertItem(index, item)
             item.Owner = owner
-            owner.Invalidate(True)
+            owner.RefreshData(True)
         End Sub
     End Class
 
@@ -228,7 +228,7 @@ Namespace DevExpress.XtraPivotGrid
             End Get
             Set(value As Rectangle)
                 _selection = value
-                owner.Invalidate(False)
+                owner.RefreshData(False)
             End Set
         End Property
     End Class
@@ -347,16 +347,16 @@ Namespace DevExpress.XtraPivotGrid
                 _dataSource = value
                 boundList = TryCast(If(value Is Nothing, Nothing, ListBindingHelper.GetList(value)), IBindingList)
                 If boundList IsNot Nothing Then AddHandler boundList.ListChanged, AddressOf Source_ListChanged
-                Invalidate(True)
+                RefreshData(True)
             End Set
         End Property
 
         Private Sub Source_ListChanged(sender As Object, e As ListChangedEventArgs)
-            Invalidate(True)
+            RefreshData(True)
         End Sub
 
         ''' <summary>Marks the layout stale; it is computed again when next read or painted.</summary>
-        Friend Overloads Sub Invalidate(layoutChanged As Boolean)
+        Friend Sub RefreshData(layoutChanged As Boolean)
             If layoutChanged Then _result = Nothing
             If initializing Then Return
             RaiseEvent DataChanged(Me, EventArgs.Empty)
@@ -629,7 +629,7 @@ Namespace DevExpress.XtraPivotGrid
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             initializing = False
-            Invalidate(True)
+            RefreshData(True)
         End Sub
     End Class
 
