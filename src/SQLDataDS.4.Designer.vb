@@ -6,7 +6,7 @@ Partial Public Class SQLDataDS
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars()
+    Friend Overloads Sub InitVars()
         Me.InitVars(true)
     End Sub
     
