@@ -5120,7 +5120,6 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnTrvání_podprogramu)
             Me.columnProduktivní_sdílení = New Global.System.Data.DataColumn("Produktivní_sdílení", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnProduktivní_sdílení)
-            Me.columnStroj.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5490,7 +5489,6 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnTrvání_podprogramu)
             Me.columnProduktivní_sdílení = New Global.System.Data.DataColumn("Produktivní_sdílení", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnProduktivní_sdílení)
-            Me.columnStroj.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6520,13 +6518,6 @@ Partial Public Class SQLDataDS
             Me.columnKodFirmy.AllowDBNull = false
             Me.columnKodFirmy.ReadOnly = true
             Me.columnKodFirmy.Unique = true
-            Me.columnNazovFirmy.MaxLength = 100
-            Me.columnUlicaCislo.MaxLength = 200
-            Me.columnMesto.MaxLength = 100
-            Me.columnPsc.MaxLength = 10
-            Me.columnIco.MaxLength = 50
-            Me.columnIcDPH.MaxLength = 50
-            Me.columnPoznamka.MaxLength = 200
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6963,7 +6954,6 @@ Partial Public Class SQLDataDS
             Me.columnKodKont.AllowDBNull = false
             Me.columnKodKont.ReadOnly = true
             Me.columnKodKont.Unique = true
-            Me.columnPopis.MaxLength = 200
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -7491,17 +7481,6 @@ Partial Public Class SQLDataDS
             Me.columnKODosoby.AllowDBNull = false
             Me.columnKODosoby.ReadOnly = true
             Me.columnKODosoby.Unique = true
-            Me.columnMeno.MaxLength = 50
-            Me.columnPriezvisko.MaxLength = 50
-            Me.columnPlneMeno.MaxLength = 101
-            Me.columnPlneMenoMF.MaxLength = 101
-            Me.columnFunkcia.MaxLength = 50
-            Me.columnPoznamka.MaxLength = 200
-            Me.columnKODosl.MaxLength = 3
-            Me.columnTelefon.MaxLength = 50
-            Me.columnMobil.MaxLength = 50
-            Me.columnEmail.MaxLength = 50
-            Me.columnSkype.MaxLength = 100
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8399,20 +8378,6 @@ Partial Public Class SQLDataDS
             Me.columnKodObj.AllowDBNull = false
             Me.columnKodObj.ReadOnly = true
             Me.columnKodObj.Unique = true
-            Me.columnCisloZak.MaxLength = 50
-            Me.columnCislo.MaxLength = 50
-            Me.columnSText.MaxLength = 250
-            Me.columnFirma.MaxLength = 255
-            Me.columnPdoklad.MaxLength = 50
-            Me.columnPozn.MaxLength = 2147483647
-            Me.columnPozn2.MaxLength = 2147483647
-            Me.columnCisloZakTPV.MaxLength = 10
-            Me.columnDatumRokMes.MaxLength = 7
-            Me.columnDatumRokTyzd.MaxLength = 8
-            Me.columnDatumRokQ.MaxLength = 7
-            Me.columnMesiac.MaxLength = 6
-            Me.columnOjbDAga.MaxLength = 50
-            Me.columnObjVnaAGA.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9295,13 +9260,6 @@ Partial Public Class SQLDataDS
             Me.columnKodObj.AllowDBNull = false
             Me.columnKodObj.ReadOnly = true
             Me.columnKodObj.Unique = true
-            Me.columnCisloZak.MaxLength = 50
-            Me.columnCislo.MaxLength = 50
-            Me.columnSText.MaxLength = 250
-            Me.columnFirma.MaxLength = 255
-            Me.columnPdoklad.MaxLength = 50
-            Me.columnPozn.MaxLength = 2147483647
-            Me.columnPozn2.MaxLength = 2147483647
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9404,15 +9362,6 @@ Partial Public Class SQLDataDS
             Me.columnTp = New Global.System.Data.DataColumn("Tp", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTp)
             Me.columnKodOper.AllowDBNull = false
-            Me.columnPrikaz.MaxLength = 50
-            Me.columnip.MaxLength = 50
-            Me.columnDop.MaxLength = 50
-            Me.columnStr.MaxLength = 50
-            Me.columnPr.MaxLength = 50
-            Me.columnTym.MaxLength = 50
-            Me.columnNaz.MaxLength = 150
-            Me.columnUkon.MaxLength = 50
-            Me.columnPozn.MaxLength = 2147483647
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -9873,11 +9822,6 @@ Partial Public Class SQLDataDS
             Me.columnKODOdpisOper.AllowDBNull = false
             Me.columnKODOdpisOper.ReadOnly = true
             Me.columnKODOdpisOper.Unique = true
-            Me.columnPrikaz.MaxLength = 50
-            Me.columnIp.MaxLength = 50
-            Me.columnPrac.MaxLength = 50
-            Me.columnKon.MaxLength = 50
-            Me.columnCislo.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -10337,15 +10281,6 @@ Partial Public Class SQLDataDS
             Me.columnKod.AllowDBNull = false
             Me.columnKod.ReadOnly = true
             Me.columnKod.Unique = true
-            Me.columnid_vp.MaxLength = 30
-            Me.columnstav_vp.MaxLength = 1
-            Me.columncislo_polozky.MaxLength = 100
-            Me.columnzkratka_mj.MaxLength = 10
-            Me.columnid_zakazky.MaxLength = 30
-            Me.columnstav_zakazky.MaxLength = 1
-            Me.columnobjednavka.MaxLength = 64
-            Me.columnpopis_zakazky.MaxLength = 1024
-            Me.columnnazev_partnera.MaxLength = 4000
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -11824,18 +11759,7 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnPocetRovnakeIco)
             Me.columnKodPohodaEllavex = New Global.System.Data.DataColumn("KodPohodaEllavex", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKodPohodaEllavex)
-            Me.columnNazovFirmy.MaxLength = 100
             Me.columnKodFirmy.AllowDBNull = false
-            Me.columnUlicaCislo.MaxLength = 200
-            Me.columnMesto.MaxLength = 100
-            Me.columnPsc.MaxLength = 10
-            Me.columnIco.MaxLength = 50
-            Me.columnIcDPH.MaxLength = 50
-            Me.columnStat.MaxLength = 150
-            Me.columnVytMeno.MaxLength = 50
-            Me.columnVytIni.MaxLength = 2
-            Me.columnPoznamka.MaxLength = 200
-            Me.columnZdrojFirmy.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12439,17 +12363,9 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnTypKont)
             Me.columnExistSub = New Global.System.Data.DataColumn("ExistSub", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExistSub)
-            Me.columnPopis.MaxLength = 200
             Me.columnVytMeno.MaxLength = 50
             Me.columnVytIni.MaxLength = 2
-            Me.columnNazovFirmy.MaxLength = 100
-            Me.columnUlicaCisloFirmy.MaxLength = 200
-            Me.columnMestoFirmy.MaxLength = 100
             Me.columnStatFirmy.MaxLength = 150
-            Me.columnMeno.MaxLength = 50
-            Me.columnPriezviskoOsoby.MaxLength = 50
-            Me.columnPlneMenoOsoby.MaxLength = 101
-            Me.columnPlneMenoMFOsoby.MaxLength = 101
             Me.columnKontaktKtoMeno.MaxLength = 50
             Me.columnKontaktKtoIni.MaxLength = 2
             Me.columnTypKont.MaxLength = 50
@@ -14259,13 +14175,6 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnroworder)
             Me.columnDruhObj = New Global.System.Data.DataColumn("DruhObj", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDruhObj)
-            Me.columnCisloZak.MaxLength = 50
-            Me.columnCislo.MaxLength = 50
-            Me.columnSText.MaxLength = 250
-            Me.columnFirma.MaxLength = 255
-            Me.columnPdoklad.MaxLength = 50
-            Me.columnPozn.MaxLength = 2147483647
-            Me.columnPozn2.MaxLength = 2147483647
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -16515,7 +16424,6 @@ Partial Public Class SQLDataDS
             Me.columnUkon.MaxLength = 50
             Me.columnPozn.MaxLength = 2147483647
             Me.columnPr.MaxLength = 50
-            Me.columnNazovPracoviska.MaxLength = 150
             Me.columnPostupNaz.MaxLength = 50
             Me.columnPostupCv.MaxLength = 50
             Me.columnPostupHot.MaxLength = 50
@@ -17061,7 +16969,6 @@ Partial Public Class SQLDataDS
             MyBase.Columns.Add(Me.columnVykonSkut12)
             Me.columnNazovPracoviska = New Global.System.Data.DataColumn("NazovPracoviska", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNazovPracoviska)
-            Me.columnNazovPracoviska.MaxLength = 150
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -17686,11 +17593,6 @@ Partial Public Class SQLDataDS
             Me.columnCisloZAK = New Global.System.Data.DataColumn("CisloZAK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCisloZAK)
             Me.columnKodPohyb.AllowDBNull = false
-            Me.columnCislo.MaxLength = 50
-            Me.columnSText.MaxLength = 250
-            Me.columnUMD.MaxLength = 50
-            Me.columnUD.MaxLength = 50
-            Me.columnCisloZAK.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
