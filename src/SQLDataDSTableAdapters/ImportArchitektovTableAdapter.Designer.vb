@@ -152,10 +152,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[ImportArchitektov] ([F1], [F2], [F3], [F4], [F5], [F6], [F7],"& _ 
-                " [F8], [F9], [F10], [F11], [F12], [F13], [F14], [F15], [F16], [F17], [F18], [F19"& _ 
-                "]) VALUES (@F1, @F2, @F3, @F4, @F5, @F6, @F7, @F8, @F9, @F10, @F11, @F12, @F13, "& _ 
-                "@F14, @F15, @F16, @F17, @F18, @F19)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[ImportArchitektov] ([F1], [F2], [F3], [F4], [F5], [F6], [F7], "& _ 
+                "[F8], [F9], [F10], [F11], [F12], [F13], [F14], [F15], [F16], [F17], [F18], [F19]"& _ 
+                ") VALUES (@F1, @F2, @F3, @F4, @F5, @F6, @F7, @F8, @F9, @F10, @F11, @F12, @F13, @"& _ 
+                "F14, @F15, @F16, @F17, @F18, @F19)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@F1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "F1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@F2", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "F2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -191,8 +191,8 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT F1, F2, F3, F4, F5, F6, F7, F8, F9, F10, F11, F12, F13, F14, F15, F16, F1"& _ 
-                "7, F18, F19 FROM dbo.ImportArchitektov"
+            Me._commandCollection(0).CommandText = "SELECT F1, F2, F3, F4, F5, F6, F7, F8, F9, F10, F11, F12, F13, F14, F15, F16, F17"& _ 
+                ", F18, F19 FROM dbo.ImportArchitektov"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

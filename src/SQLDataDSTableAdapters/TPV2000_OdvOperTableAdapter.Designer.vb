@@ -162,10 +162,10 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT zakid, klic_vp, id_vp, cislo_operace, popis_operace, klic_pracoviste, cis"& _ 
-                "lo_pracoviste, nazev_pracoviste, hod_naklady, mnozstvi_dokoncene, cas_odvodu_hod"& _ 
-                ", cena_oper, klic_pracovnika, jmeno_pracovnika, datum_tran, createdate FROM dbo."& _ 
-                "TPV2000_OdvOper"
+            Me._commandCollection(0).CommandText = "SELECT zakid, klic_vp, id_vp, cislo_operace, popis_operace, klic_pracoviste, cisl"& _ 
+                "o_pracoviste, nazev_pracoviste, hod_naklady, mnozstvi_dokoncene, cas_odvodu_hod,"& _ 
+                " cena_oper, klic_pracovnika, jmeno_pracovnika, datum_tran, createdate FROM dbo.T"& _ 
+                "PV2000_OdvOper"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -157,8 +157,8 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT zakid, klic_vp, id_vp, klic_polozky, cislo_polozky, nazev_polozky, mnozst"& _ 
-                "vi, zkratka_mj, cena_mj, cena, datum_vyd FROM dbo.TPV2000_VydMat"
+            Me._commandCollection(0).CommandText = "SELECT zakid, klic_vp, id_vp, klic_polozky, cislo_polozky, nazev_polozky, mnozstv"& _ 
+                "i, zkratka_mj, cena_mj, cena, datum_vyd FROM dbo.TPV2000_VydMat"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -135,26 +135,26 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Agendy] WHERE (([KodDruhAgendy] = @Original_KodDruhAgen"& _ 
-                "dy) AND ((@IsNull_DruhAgendy = 1 AND [DruhAgendy] IS NULL) OR ([DruhAgendy] = @O"& _ 
-                "riginal_DruhAgendy)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Agendy] WHERE (([KodDruhAgendy] = @Original_KodDruhAgend"& _ 
+                "y) AND ((@IsNull_DruhAgendy = 1 AND [DruhAgendy] IS NULL) OR ([DruhAgendy] = @Or"& _ 
+                "iginal_DruhAgendy)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodDruhAgendy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhAgendy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_DruhAgendy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhAgendy", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DruhAgendy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhAgendy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Agendy] ([DruhAgendy]) VALUES (@DruhAgendy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Ko"& _ 
-                "dDruhAgendy, DruhAgendy FROM T_Cis_Agendy WHERE (KodDruhAgendy = SCOPE_IDENTITY("& _ 
-                "))"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Agendy] ([DruhAgendy]) VALUES (@DruhAgendy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Kod"& _ 
+                "DruhAgendy, DruhAgendy FROM T_Cis_Agendy WHERE (KodDruhAgendy = SCOPE_IDENTITY()"& _ 
+                ")"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DruhAgendy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhAgendy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Agendy] SET [DruhAgendy] = @DruhAgendy WHERE (([KodDruhAgend"& _ 
-                "y] = @Original_KodDruhAgendy) AND ((@IsNull_DruhAgendy = 1 AND [DruhAgendy] IS N"& _ 
-                "ULL) OR ([DruhAgendy] = @Original_DruhAgendy)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhAgendy, DruhAgen"& _ 
-                "dy FROM T_Cis_Agendy WHERE (KodDruhAgendy = @KodDruhAgendy)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Agendy] SET [DruhAgendy] = @DruhAgendy WHERE (([KodDruhAgendy"& _ 
+                "] = @Original_KodDruhAgendy) AND ((@IsNull_DruhAgendy = 1 AND [DruhAgendy] IS NU"& _ 
+                "LL) OR ([DruhAgendy] = @Original_DruhAgendy)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhAgendy, DruhAgend"& _ 
+                "y FROM T_Cis_Agendy WHERE (KodDruhAgendy = @KodDruhAgendy)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DruhAgendy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhAgendy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodDruhAgendy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhAgendy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))

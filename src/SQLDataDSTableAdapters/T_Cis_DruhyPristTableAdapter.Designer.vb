@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_DruhyPrist] WHERE (([KodDruhPrist] = @Original_KodDruhP"& _ 
-                "rist) AND ((@IsNull_Prist = 1 AND [Prist] IS NULL) OR ([Prist] = @Original_Prist"& _ 
-                ")) AND ((@IsNull_PristSkratka = 1 AND [PristSkratka] IS NULL) OR ([PristSkratka]"& _ 
-                " = @Original_PristSkratka)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_DruhyPrist] WHERE (([KodDruhPrist] = @Original_KodDruhPr"& _ 
+                "ist) AND ((@IsNull_Prist = 1 AND [Prist] IS NULL) OR ([Prist] = @Original_Prist)"& _ 
+                ") AND ((@IsNull_PristSkratka = 1 AND [PristSkratka] IS NULL) OR ([PristSkratka] "& _ 
+                "= @Original_PristSkratka)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodDruhPrist", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhPrist", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Prist", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Prist", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,21 +148,21 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PristSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PristSkratka", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_DruhyPrist] ([KodDruhPrist], [Prist], [PristSkratka]) V"& _ 
-                "ALUES (@KodDruhPrist, @Prist, @PristSkratka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhPrist, Prist, Prist"& _ 
-                "Skratka FROM T_Cis_DruhyPrist WHERE (KodDruhPrist = @KodDruhPrist)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_DruhyPrist] ([KodDruhPrist], [Prist], [PristSkratka]) VA"& _ 
+                "LUES (@KodDruhPrist, @Prist, @PristSkratka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhPrist, Prist, PristS"& _ 
+                "kratka FROM T_Cis_DruhyPrist WHERE (KodDruhPrist = @KodDruhPrist)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodDruhPrist", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhPrist", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Prist", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Prist", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PristSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PristSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_DruhyPrist] SET [KodDruhPrist] = @KodDruhPrist, [Prist] = @P"& _ 
-                "rist, [PristSkratka] = @PristSkratka WHERE (([KodDruhPrist] = @Original_KodDruhP"& _ 
-                "rist) AND ((@IsNull_Prist = 1 AND [Prist] IS NULL) OR ([Prist] = @Original_Prist"& _ 
-                ")) AND ((@IsNull_PristSkratka = 1 AND [PristSkratka] IS NULL) OR ([PristSkratka]"& _ 
-                " = @Original_PristSkratka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhPrist, Prist, PristSkratka FROM T_C"& _ 
-                "is_DruhyPrist WHERE (KodDruhPrist = @KodDruhPrist)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_DruhyPrist] SET [KodDruhPrist] = @KodDruhPrist, [Prist] = @Pr"& _ 
+                "ist, [PristSkratka] = @PristSkratka WHERE (([KodDruhPrist] = @Original_KodDruhPr"& _ 
+                "ist) AND ((@IsNull_Prist = 1 AND [Prist] IS NULL) OR ([Prist] = @Original_Prist)"& _ 
+                ") AND ((@IsNull_PristSkratka = 1 AND [PristSkratka] IS NULL) OR ([PristSkratka] "& _ 
+                "= @Original_PristSkratka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhPrist, Prist, PristSkratka FROM T_Ci"& _ 
+                "s_DruhyPrist WHERE (KodDruhPrist = @KodDruhPrist)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodDruhPrist", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhPrist", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Prist", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Prist", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

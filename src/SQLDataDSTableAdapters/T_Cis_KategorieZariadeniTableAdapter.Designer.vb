@@ -136,12 +136,12 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_KategorieZariadeni] WHERE (([kodKategoriaZariadenia] = "& _ 
-                "@Original_kodKategoriaZariadenia) AND ((@IsNull_kategoriaZariadeniaSkratka = 1 A"& _ 
-                "ND [kategoriaZariadeniaSkratka] IS NULL) OR ([kategoriaZariadeniaSkratka] = @Ori"& _ 
-                "ginal_kategoriaZariadeniaSkratka)) AND ((@IsNull_kategoriaZariadenia = 1 AND [ka"& _ 
-                "tegoriaZariadenia] IS NULL) OR ([kategoriaZariadenia] = @Original_kategoriaZaria"& _ 
-                "denia)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_KategorieZariadeni] WHERE (([kodKategoriaZariadenia] = @"& _ 
+                "Original_kodKategoriaZariadenia) AND ((@IsNull_kategoriaZariadeniaSkratka = 1 AN"& _ 
+                "D [kategoriaZariadeniaSkratka] IS NULL) OR ([kategoriaZariadeniaSkratka] = @Orig"& _ 
+                "inal_kategoriaZariadeniaSkratka)) AND ((@IsNull_kategoriaZariadenia = 1 AND [kat"& _ 
+                "egoriaZariadenia] IS NULL) OR ([kategoriaZariadenia] = @Original_kategoriaZariad"& _ 
+                "enia)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_kodKategoriaZariadenia", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kodKategoriaZariadenia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_kategoriaZariadeniaSkratka", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadeniaSkratka", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -150,24 +150,24 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_kategoriaZariadenia", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadenia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_KategorieZariadeni] ([kategoriaZariadeniaSkratka], [kat"& _ 
-                "egoriaZariadenia]) VALUES (@kategoriaZariadeniaSkratka, @kategoriaZariadenia);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
-                "SELECT kodKategoriaZariadenia, kategoriaZariadeniaSkratka, kategoriaZariadenia F"& _ 
-                "ROM T_Cis_KategorieZariadeni WHERE (kodKategoriaZariadenia = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_KategorieZariadeni] ([kategoriaZariadeniaSkratka], [kate"& _ 
+                "goriaZariadenia]) VALUES (@kategoriaZariadeniaSkratka, @kategoriaZariadenia);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"S"& _ 
+                "ELECT kodKategoriaZariadenia, kategoriaZariadeniaSkratka, kategoriaZariadenia FR"& _ 
+                "OM T_Cis_KategorieZariadeni WHERE (kodKategoriaZariadenia = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kategoriaZariadeniaSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadeniaSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kategoriaZariadenia", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadenia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_KategorieZariadeni] SET [kategoriaZariadeniaSkratka] = @kate"& _ 
-                "goriaZariadeniaSkratka, [kategoriaZariadenia] = @kategoriaZariadenia WHERE (([ko"& _ 
-                "dKategoriaZariadenia] = @Original_kodKategoriaZariadenia) AND ((@IsNull_kategori"& _ 
-                "aZariadeniaSkratka = 1 AND [kategoriaZariadeniaSkratka] IS NULL) OR ([kategoriaZ"& _ 
-                "ariadeniaSkratka] = @Original_kategoriaZariadeniaSkratka)) AND ((@IsNull_kategor"& _ 
-                "iaZariadenia = 1 AND [kategoriaZariadenia] IS NULL) OR ([kategoriaZariadenia] = "& _ 
-                "@Original_kategoriaZariadenia)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodKategoriaZariadenia, kategoriaZaria"& _ 
-                "deniaSkratka, kategoriaZariadenia FROM T_Cis_KategorieZariadeni WHERE (kodKatego"& _ 
-                "riaZariadenia = @kodKategoriaZariadenia)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_KategorieZariadeni] SET [kategoriaZariadeniaSkratka] = @kateg"& _ 
+                "oriaZariadeniaSkratka, [kategoriaZariadenia] = @kategoriaZariadenia WHERE (([kod"& _ 
+                "KategoriaZariadenia] = @Original_kodKategoriaZariadenia) AND ((@IsNull_kategoria"& _ 
+                "ZariadeniaSkratka = 1 AND [kategoriaZariadeniaSkratka] IS NULL) OR ([kategoriaZa"& _ 
+                "riadeniaSkratka] = @Original_kategoriaZariadeniaSkratka)) AND ((@IsNull_kategori"& _ 
+                "aZariadenia = 1 AND [kategoriaZariadenia] IS NULL) OR ([kategoriaZariadenia] = @"& _ 
+                "Original_kategoriaZariadenia)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodKategoriaZariadenia, kategoriaZariad"& _ 
+                "eniaSkratka, kategoriaZariadenia FROM T_Cis_KategorieZariadeni WHERE (kodKategor"& _ 
+                "iaZariadenia = @kodKategoriaZariadenia)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kategoriaZariadeniaSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadeniaSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kategoriaZariadenia", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kategoriaZariadenia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -192,8 +192,8 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT kodKategoriaZariadenia, kategoriaZariadeniaSkratka, kategoriaZariadenia F"& _ 
-                "ROM dbo.T_Cis_KategorieZariadeni"
+            Me._commandCollection(0).CommandText = "SELECT kodKategoriaZariadenia, kategoriaZariadeniaSkratka, kategoriaZariadenia FR"& _ 
+                "OM dbo.T_Cis_KategorieZariadeni"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -135,28 +135,28 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_ObjD_ZakOdkial] WHERE (([KodZakOdkial] = @Original_KodZ"& _ 
-                "akOdkial) AND ((@IsNull_ZakOdkial = 1 AND [ZakOdkial] IS NULL) OR ([ZakOdkial] ="& _ 
-                " @Original_ZakOdkial)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_ObjD_ZakOdkial] WHERE (([KodZakOdkial] = @Original_KodZa"& _ 
+                "kOdkial) AND ((@IsNull_ZakOdkial = 1 AND [ZakOdkial] IS NULL) OR ([ZakOdkial] = "& _ 
+                "@Original_ZakOdkial)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodZakOdkial", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZakOdkial", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_ZakOdkial", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZakOdkial", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ZakOdkial", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZakOdkial", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_ObjD_ZakOdkial] ([KodZakOdkial], [ZakOdkial]) VALUES (@"& _ 
-                "KodZakOdkial, @ZakOdkial);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZakOdkial, ZakOdkial FROM T_Cis_ObjD_ZakOd"& _ 
-                "kial WHERE (KodZakOdkial = @KodZakOdkial)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_ObjD_ZakOdkial] ([KodZakOdkial], [ZakOdkial]) VALUES (@K"& _ 
+                "odZakOdkial, @ZakOdkial);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZakOdkial, ZakOdkial FROM T_Cis_ObjD_ZakOdk"& _ 
+                "ial WHERE (KodZakOdkial = @KodZakOdkial)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodZakOdkial", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZakOdkial", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZakOdkial", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZakOdkial", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_ObjD_ZakOdkial] SET [KodZakOdkial] = @KodZakOdkial, [ZakOdki"& _ 
-                "al] = @ZakOdkial WHERE (([KodZakOdkial] = @Original_KodZakOdkial) AND ((@IsNull_"& _ 
-                "ZakOdkial = 1 AND [ZakOdkial] IS NULL) OR ([ZakOdkial] = @Original_ZakOdkial)));"& _ 
-                ""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZakOdkial, ZakOdkial FROM T_Cis_ObjD_ZakOdkial WHERE (KodZakOdkial ="& _ 
-                " @KodZakOdkial)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_ObjD_ZakOdkial] SET [KodZakOdkial] = @KodZakOdkial, [ZakOdkia"& _ 
+                "l] = @ZakOdkial WHERE (([KodZakOdkial] = @Original_KodZakOdkial) AND ((@IsNull_Z"& _ 
+                "akOdkial = 1 AND [ZakOdkial] IS NULL) OR ([ZakOdkial] = @Original_ZakOdkial)));"&Global.Microsoft.VisualBasic.ChrW(13)& _ 
+                ""&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZakOdkial, ZakOdkial FROM T_Cis_ObjD_ZakOdkial WHERE (KodZakOdkial = "& _ 
+                "@KodZakOdkial)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodZakOdkial", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZakOdkial", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZakOdkial", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZakOdkial", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

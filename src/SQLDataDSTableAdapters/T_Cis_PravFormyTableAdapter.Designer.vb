@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_PravFormy] WHERE (([KodPravForma] = @Original_KodPravFo"& _ 
-                "rma) AND ((@IsNull_PravForma = 1 AND [PravForma] IS NULL) OR ([PravForma] = @Ori"& _ 
-                "ginal_PravForma)) AND ((@IsNull_PovinIco = 1 AND [PovinIco] IS NULL) OR ([PovinI"& _ 
-                "co] = @Original_PovinIco)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_PravFormy] WHERE (([KodPravForma] = @Original_KodPravFor"& _ 
+                "ma) AND ((@IsNull_PravForma = 1 AND [PravForma] IS NULL) OR ([PravForma] = @Orig"& _ 
+                "inal_PravForma)) AND ((@IsNull_PovinIco = 1 AND [PovinIco] IS NULL) OR ([PovinIc"& _ 
+                "o] = @Original_PovinIco)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodPravForma", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPravForma", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_PravForma", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PravForma", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,20 +148,20 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PovinIco", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PovinIco", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_PravFormy] ([PravForma], [PovinIco]) VALUES (@PravForma"& _ 
-                ", @PovinIco);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodPravForma, PravForma, PovinIco FROM T_Cis_PravFormy WHE"& _ 
-                "RE (KodPravForma = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_PravFormy] ([PravForma], [PovinIco]) VALUES (@PravForma,"& _ 
+                " @PovinIco);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodPravForma, PravForma, PovinIco FROM T_Cis_PravFormy WHER"& _ 
+                "E (KodPravForma = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PravForma", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PravForma", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PovinIco", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PovinIco", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_PravFormy] SET [PravForma] = @PravForma, [PovinIco] = @Povin"& _ 
-                "Ico WHERE (([KodPravForma] = @Original_KodPravForma) AND ((@IsNull_PravForma = 1"& _ 
-                " AND [PravForma] IS NULL) OR ([PravForma] = @Original_PravForma)) AND ((@IsNull_"& _ 
-                "PovinIco = 1 AND [PovinIco] IS NULL) OR ([PovinIco] = @Original_PovinIco)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SE"& _ 
-                "LECT KodPravForma, PravForma, PovinIco FROM T_Cis_PravFormy WHERE (KodPravForma "& _ 
-                "= @KodPravForma)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_PravFormy] SET [PravForma] = @PravForma, [PovinIco] = @PovinI"& _ 
+                "co WHERE (([KodPravForma] = @Original_KodPravForma) AND ((@IsNull_PravForma = 1 "& _ 
+                "AND [PravForma] IS NULL) OR ([PravForma] = @Original_PravForma)) AND ((@IsNull_P"& _ 
+                "ovinIco = 1 AND [PovinIco] IS NULL) OR ([PovinIco] = @Original_PovinIco)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SEL"& _ 
+                "ECT KodPravForma, PravForma, PovinIco FROM T_Cis_PravFormy WHERE (KodPravForma ="& _ 
+                " @KodPravForma)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PravForma", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PravForma", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PovinIco", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PovinIco", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

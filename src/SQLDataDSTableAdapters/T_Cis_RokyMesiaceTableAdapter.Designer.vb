@@ -135,25 +135,24 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_RokyMesiace] WHERE (([Rok] = @Original_Rok) AND ([Mesia"& _ 
-                "c] = @Original_Mesiac))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_RokyMesiace] WHERE (([Rok] = @Original_Rok) AND ([Mesiac"& _ 
+                "] = @Original_Mesiac))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Rok", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rok", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Mesiac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Mesiac", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_RokyMesiace] ([Rok], [Mesiac]) VALUES (@Rok, @Mesiac);"& _ 
-                "
-SELECT Rok, Mesiac FROM T_Cis_RokyMesiace WHERE (Rok = @Rok AND Mesiac = @Mesia"& _ 
-                "c)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_RokyMesiace] ([Rok], [Mesiac]) VALUES (@Rok, @Mesiac);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "SELECT Rok, Mesiac FROM T_Cis_RokyMesiace WHERE (Rok = @Rok AND Mesiac = @Mesiac"& _ 
+                ")"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rok", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rok", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Mesiac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Mesiac", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_RokyMesiace] SET [Rok] = @Rok, [Mesiac] = @Mesiac WHERE (([R"& _ 
-                "ok] = @Original_Rok) AND ([Mesiac] = @Original_Mesiac));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Rok, Mesiac FRO"& _ 
-                "M T_Cis_RokyMesiace WHERE (Rok = @Rok AND Mesiac = @Mesiac)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_RokyMesiace] SET [Rok] = @Rok, [Mesiac] = @Mesiac WHERE (([Ro"& _ 
+                "k] = @Original_Rok) AND ([Mesiac] = @Original_Mesiac));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Rok, Mesiac FROM"& _ 
+                " T_Cis_RokyMesiace WHERE (Rok = @Rok AND Mesiac = @Mesiac)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Rok", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Rok", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Mesiac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Mesiac", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -135,28 +135,28 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_SpolDruhObjD] WHERE (([KodDruhObjD] = @Original_KodDruh"& _ 
-                "ObjD) AND ((@IsNull_DruhObjDPopis = 1 AND [DruhObjDPopis] IS NULL) OR ([DruhObjD"& _ 
-                "Popis] = @Original_DruhObjDPopis)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_SpolDruhObjD] WHERE (([KodDruhObjD] = @Original_KodDruhO"& _ 
+                "bjD) AND ((@IsNull_DruhObjDPopis = 1 AND [DruhObjDPopis] IS NULL) OR ([DruhObjDP"& _ 
+                "opis] = @Original_DruhObjDPopis)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodDruhObjD", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhObjD", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_DruhObjDPopis", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhObjDPopis", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_DruhObjDPopis", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhObjDPopis", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_SpolDruhObjD] ([KodDruhObjD], [DruhObjDPopis]) VALUES ("& _ 
-                "@KodDruhObjD, @DruhObjDPopis);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhObjD, DruhObjDPopis FROM T_Cis_Spo"& _ 
-                "lDruhObjD WHERE (KodDruhObjD = @KodDruhObjD)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_SpolDruhObjD] ([KodDruhObjD], [DruhObjDPopis]) VALUES (@"& _ 
+                "KodDruhObjD, @DruhObjDPopis);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhObjD, DruhObjDPopis FROM T_Cis_Spol"& _ 
+                "DruhObjD WHERE (KodDruhObjD = @KodDruhObjD)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodDruhObjD", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhObjD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DruhObjDPopis", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhObjDPopis", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_SpolDruhObjD] SET [KodDruhObjD] = @KodDruhObjD, [DruhObjDPop"& _ 
-                "is] = @DruhObjDPopis WHERE (([KodDruhObjD] = @Original_KodDruhObjD) AND ((@IsNul"& _ 
-                "l_DruhObjDPopis = 1 AND [DruhObjDPopis] IS NULL) OR ([DruhObjDPopis] = @Original"& _ 
-                "_DruhObjDPopis)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhObjD, DruhObjDPopis FROM T_Cis_SpolDruhObjD WH"& _ 
-                "ERE (KodDruhObjD = @KodDruhObjD)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_SpolDruhObjD] SET [KodDruhObjD] = @KodDruhObjD, [DruhObjDPopi"& _ 
+                "s] = @DruhObjDPopis WHERE (([KodDruhObjD] = @Original_KodDruhObjD) AND ((@IsNull"& _ 
+                "_DruhObjDPopis = 1 AND [DruhObjDPopis] IS NULL) OR ([DruhObjDPopis] = @Original_"& _ 
+                "DruhObjDPopis)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodDruhObjD, DruhObjDPopis FROM T_Cis_SpolDruhObjD WHE"& _ 
+                "RE (KodDruhObjD = @KodDruhObjD)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodDruhObjD", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodDruhObjD", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DruhObjDPopis", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "DruhObjDPopis", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Spolocnosti] WHERE (([KodSpol] = @Original_KodSpol) AND"& _ 
-                " ((@IsNull_SpolSkratka = 1 AND [SpolSkratka] IS NULL) OR ([SpolSkratka] = @Origi"& _ 
-                "nal_SpolSkratka)) AND ((@IsNull_SpolCelyNazov = 1 AND [SpolCelyNazov] IS NULL) O"& _ 
-                "R ([SpolCelyNazov] = @Original_SpolCelyNazov)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Spolocnosti] WHERE (([KodSpol] = @Original_KodSpol) AND "& _ 
+                "((@IsNull_SpolSkratka = 1 AND [SpolSkratka] IS NULL) OR ([SpolSkratka] = @Origin"& _ 
+                "al_SpolSkratka)) AND ((@IsNull_SpolCelyNazov = 1 AND [SpolCelyNazov] IS NULL) OR"& _ 
+                " ([SpolCelyNazov] = @Original_SpolCelyNazov)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodSpol", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodSpol", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_SpolSkratka", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SpolSkratka", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,21 +148,21 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_SpolCelyNazov", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SpolCelyNazov", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Spolocnosti] ([KodSpol], [SpolSkratka], [SpolCelyNazov]"& _ 
-                ") VALUES (@KodSpol, @SpolSkratka, @SpolCelyNazov);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodSpol, SpolSkratka,"& _ 
-                " SpolCelyNazov FROM T_Cis_Spolocnosti WHERE (KodSpol = @KodSpol)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Spolocnosti] ([KodSpol], [SpolSkratka], [SpolCelyNazov])"& _ 
+                " VALUES (@KodSpol, @SpolSkratka, @SpolCelyNazov);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodSpol, SpolSkratka, "& _ 
+                "SpolCelyNazov FROM T_Cis_Spolocnosti WHERE (KodSpol = @KodSpol)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodSpol", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodSpol", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SpolSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SpolSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SpolCelyNazov", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SpolCelyNazov", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Spolocnosti] SET [KodSpol] = @KodSpol, [SpolSkratka] = @Spol"& _ 
-                "Skratka, [SpolCelyNazov] = @SpolCelyNazov WHERE (([KodSpol] = @Original_KodSpol)"& _ 
-                " AND ((@IsNull_SpolSkratka = 1 AND [SpolSkratka] IS NULL) OR ([SpolSkratka] = @O"& _ 
-                "riginal_SpolSkratka)) AND ((@IsNull_SpolCelyNazov = 1 AND [SpolCelyNazov] IS NUL"& _ 
-                "L) OR ([SpolCelyNazov] = @Original_SpolCelyNazov)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodSpol, SpolSkratk"& _ 
-                "a, SpolCelyNazov FROM T_Cis_Spolocnosti WHERE (KodSpol = @KodSpol)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Spolocnosti] SET [KodSpol] = @KodSpol, [SpolSkratka] = @SpolS"& _ 
+                "kratka, [SpolCelyNazov] = @SpolCelyNazov WHERE (([KodSpol] = @Original_KodSpol) "& _ 
+                "AND ((@IsNull_SpolSkratka = 1 AND [SpolSkratka] IS NULL) OR ([SpolSkratka] = @Or"& _ 
+                "iginal_SpolSkratka)) AND ((@IsNull_SpolCelyNazov = 1 AND [SpolCelyNazov] IS NULL"& _ 
+                ") OR ([SpolCelyNazov] = @Original_SpolCelyNazov)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodSpol, SpolSkratka"& _ 
+                ", SpolCelyNazov FROM T_Cis_Spolocnosti WHERE (KodSpol = @KodSpol)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodSpol", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodSpol", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@SpolSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "SpolSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -136,9 +136,9 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Staty] WHERE (([KodStat] = @Original_KodStat) AND ((@Is"& _ 
-                "Null_Stat = 1 AND [Stat] IS NULL) OR ([Stat] = @Original_Stat)) AND ((@IsNull_Ko"& _ 
-                "dPohoda = 1 AND [KodPohoda] IS NULL) OR ([KodPohoda] = @Original_KodPohoda)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Staty] WHERE (([KodStat] = @Original_KodStat) AND ((@IsN"& _ 
+                "ull_Stat = 1 AND [Stat] IS NULL) OR ([Stat] = @Original_Stat)) AND ((@IsNull_Kod"& _ 
+                "Pohoda = 1 AND [KodPohoda] IS NULL) OR ([KodPohoda] = @Original_KodPohoda)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodStat", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodStat", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Stat", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Stat", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -147,19 +147,19 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodPohoda", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPohoda", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Staty] ([Stat], [KodPohoda]) VALUES (@Stat, @KodPohoda)"& _ 
-                ";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodStat, Stat, KodPohoda FROM T_Cis_Staty WHERE (KodStat = SCOPE_IDENT"& _ 
-                "ITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Staty] ([Stat], [KodPohoda]) VALUES (@Stat, @KodPohoda);"& _ 
+                ""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodStat, Stat, KodPohoda FROM T_Cis_Staty WHERE (KodStat = SCOPE_IDENTI"& _ 
+                "TY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Stat", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Stat", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodPohoda", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPohoda", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Staty] SET [Stat] = @Stat, [KodPohoda] = @KodPohoda WHERE (("& _ 
-                "[KodStat] = @Original_KodStat) AND ((@IsNull_Stat = 1 AND [Stat] IS NULL) OR ([S"& _ 
-                "tat] = @Original_Stat)) AND ((@IsNull_KodPohoda = 1 AND [KodPohoda] IS NULL) OR "& _ 
-                "([KodPohoda] = @Original_KodPohoda)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodStat, Stat, KodPohoda FROM T_C"& _ 
-                "is_Staty WHERE (KodStat = @KodStat)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Staty] SET [Stat] = @Stat, [KodPohoda] = @KodPohoda WHERE ((["& _ 
+                "KodStat] = @Original_KodStat) AND ((@IsNull_Stat = 1 AND [Stat] IS NULL) OR ([St"& _ 
+                "at] = @Original_Stat)) AND ((@IsNull_KodPohoda = 1 AND [KodPohoda] IS NULL) OR ("& _ 
+                "[KodPohoda] = @Original_KodPohoda)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodStat, Stat, KodPohoda FROM T_Ci"& _ 
+                "s_Staty WHERE (KodStat = @KodStat)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Stat", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Stat", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodPohoda", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPohoda", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

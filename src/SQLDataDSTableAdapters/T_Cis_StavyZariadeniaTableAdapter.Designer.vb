@@ -136,11 +136,11 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_StavyZariadenia] WHERE (([kodStavZariadenia] = @Origina"& _ 
-                "l_kodStavZariadenia) AND ((@IsNull_stavZariadeniaSkratka = 1 AND [stavZariadenia"& _ 
-                "Skratka] IS NULL) OR ([stavZariadeniaSkratka] = @Original_stavZariadeniaSkratka)"& _ 
-                ") AND ((@IsNull_stavZariadenia = 1 AND [stavZariadenia] IS NULL) OR ([stavZariad"& _ 
-                "enia] = @Original_stavZariadenia)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_StavyZariadenia] WHERE (([kodStavZariadenia] = @Original"& _ 
+                "_kodStavZariadenia) AND ((@IsNull_stavZariadeniaSkratka = 1 AND [stavZariadeniaS"& _ 
+                "kratka] IS NULL) OR ([stavZariadeniaSkratka] = @Original_stavZariadeniaSkratka))"& _ 
+                " AND ((@IsNull_stavZariadenia = 1 AND [stavZariadenia] IS NULL) OR ([stavZariade"& _ 
+                "nia] = @Original_stavZariadenia)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_kodStavZariadenia", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kodStavZariadenia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_stavZariadeniaSkratka", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "stavZariadeniaSkratka", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -149,24 +149,24 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_stavZariadenia", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "stavZariadenia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_StavyZariadenia] ([kodStavZariadenia], [stavZariadeniaS"& _ 
-                "kratka], [stavZariadenia]) VALUES (@kodStavZariadenia, @stavZariadeniaSkratka, @"& _ 
-                "stavZariadenia);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadeni"& _ 
-                "a FROM T_Cis_StavyZariadenia WHERE (kodStavZariadenia = @kodStavZariadenia)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_StavyZariadenia] ([kodStavZariadenia], [stavZariadeniaSk"& _ 
+                "ratka], [stavZariadenia]) VALUES (@kodStavZariadenia, @stavZariadeniaSkratka, @s"& _ 
+                "tavZariadenia);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadenia"& _ 
+                " FROM T_Cis_StavyZariadenia WHERE (kodStavZariadenia = @kodStavZariadenia)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kodStavZariadenia", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kodStavZariadenia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@stavZariadeniaSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "stavZariadeniaSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@stavZariadenia", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "stavZariadenia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_StavyZariadenia] SET [kodStavZariadenia] = @kodStavZariadeni"& _ 
-                "a, [stavZariadeniaSkratka] = @stavZariadeniaSkratka, [stavZariadenia] = @stavZar"& _ 
-                "iadenia WHERE (([kodStavZariadenia] = @Original_kodStavZariadenia) AND ((@IsNull"& _ 
-                "_stavZariadeniaSkratka = 1 AND [stavZariadeniaSkratka] IS NULL) OR ([stavZariade"& _ 
-                "niaSkratka] = @Original_stavZariadeniaSkratka)) AND ((@IsNull_stavZariadenia = 1"& _ 
-                " AND [stavZariadenia] IS NULL) OR ([stavZariadenia] = @Original_stavZariadenia))"& _ 
-                ");"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadenia FROM T_Cis_S"& _ 
-                "tavyZariadenia WHERE (kodStavZariadenia = @kodStavZariadenia)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_StavyZariadenia] SET [kodStavZariadenia] = @kodStavZariadenia"& _ 
+                ", [stavZariadeniaSkratka] = @stavZariadeniaSkratka, [stavZariadenia] = @stavZari"& _ 
+                "adenia WHERE (([kodStavZariadenia] = @Original_kodStavZariadenia) AND ((@IsNull_"& _ 
+                "stavZariadeniaSkratka = 1 AND [stavZariadeniaSkratka] IS NULL) OR ([stavZariaden"& _ 
+                "iaSkratka] = @Original_stavZariadeniaSkratka)) AND ((@IsNull_stavZariadenia = 1 "& _ 
+                "AND [stavZariadenia] IS NULL) OR ([stavZariadenia] = @Original_stavZariadenia)))"& _ 
+                ";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadenia FROM T_Cis_St"& _ 
+                "avyZariadenia WHERE (kodStavZariadenia = @kodStavZariadenia)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@kodStavZariadenia", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "kodStavZariadenia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@stavZariadeniaSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "stavZariadeniaSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -191,8 +191,8 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadenia FROM dbo.T_Cis_S"& _ 
-                "tavyZariadenia"
+            Me._commandCollection(0).CommandText = "SELECT kodStavZariadenia, stavZariadeniaSkratka, stavZariadenia FROM dbo.T_Cis_St"& _ 
+                "avyZariadenia"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

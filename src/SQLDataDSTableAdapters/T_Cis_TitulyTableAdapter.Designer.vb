@@ -136,9 +136,9 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Tituly] WHERE (([KodTitul] = @Original_KodTitul) AND (("& _ 
-                "@IsNull_Titul = 1 AND [Titul] IS NULL) OR ([Titul] = @Original_Titul)) AND ((@Is"& _ 
-                "Null_PredZa = 1 AND [PredZa] IS NULL) OR ([PredZa] = @Original_PredZa)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Tituly] WHERE (([KodTitul] = @Original_KodTitul) AND ((@"& _ 
+                "IsNull_Titul = 1 AND [Titul] IS NULL) OR ([Titul] = @Original_Titul)) AND ((@IsN"& _ 
+                "ull_PredZa = 1 AND [PredZa] IS NULL) OR ([PredZa] = @Original_PredZa)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTitul", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTitul", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Titul", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Titul", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -147,19 +147,19 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_PredZa", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PredZa", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Tituly] ([Titul], [PredZa]) VALUES (@Titul, @PredZa);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&""& _ 
-                "SELECT KodTitul, Titul, PredZa FROM T_Cis_Tituly WHERE (KodTitul = SCOPE_IDENTIT"& _ 
-                "Y())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_Tituly] ([Titul], [PredZa]) VALUES (@Titul, @PredZa);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"S"& _ 
+                "ELECT KodTitul, Titul, PredZa FROM T_Cis_Tituly WHERE (KodTitul = SCOPE_IDENTITY"& _ 
+                "())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Titul", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Titul", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PredZa", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PredZa", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Tituly] SET [Titul] = @Titul, [PredZa] = @PredZa WHERE (([Ko"& _ 
-                "dTitul] = @Original_KodTitul) AND ((@IsNull_Titul = 1 AND [Titul] IS NULL) OR (["& _ 
-                "Titul] = @Original_Titul)) AND ((@IsNull_PredZa = 1 AND [PredZa] IS NULL) OR ([P"& _ 
-                "redZa] = @Original_PredZa)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTitul, Titul, PredZa FROM T_Cis_Tituly "& _ 
-                "WHERE (KodTitul = @KodTitul)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_Tituly] SET [Titul] = @Titul, [PredZa] = @PredZa WHERE (([Kod"& _ 
+                "Titul] = @Original_KodTitul) AND ((@IsNull_Titul = 1 AND [Titul] IS NULL) OR ([T"& _ 
+                "itul] = @Original_Titul)) AND ((@IsNull_PredZa = 1 AND [PredZa] IS NULL) OR ([Pr"& _ 
+                "edZa] = @Original_PredZa)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTitul, Titul, PredZa FROM T_Cis_Tituly W"& _ 
+                "HERE (KodTitul = @KodTitul)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Titul", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Titul", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PredZa", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "PredZa", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -135,26 +135,25 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypObj] WHERE (([KodTypObj] = @Original_KodTypObj) AND "& _ 
-                "((@IsNull_TypObj = 1 AND [TypObj] IS NULL) OR ([TypObj] = @Original_TypObj)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypObj] WHERE (([KodTypObj] = @Original_KodTypObj) AND ("& _ 
+                "(@IsNull_TypObj = 1 AND [TypObj] IS NULL) OR ([TypObj] = @Original_TypObj)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypObj", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypObj", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_TypObj", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypObj", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TypObj", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypObj", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypObj] ([KodTypObj], [TypObj]) VALUES (@KodTypObj, @Ty"& _ 
-                "pObj);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypObj, TypObj FROM T_Cis_TypObj WHERE (KodTypObj = @KodTypObj"& _ 
-                ")"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypObj] ([KodTypObj], [TypObj]) VALUES (@KodTypObj, @Typ"& _ 
+                "Obj);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypObj, TypObj FROM T_Cis_TypObj WHERE (KodTypObj = @KodTypObj)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodTypObj", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypObj", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypObj", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypObj", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypObj] SET [KodTypObj] = @KodTypObj, [TypObj] = @TypObj WHE"& _ 
-                "RE (([KodTypObj] = @Original_KodTypObj) AND ((@IsNull_TypObj = 1 AND [TypObj] IS"& _ 
-                " NULL) OR ([TypObj] = @Original_TypObj)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypObj, TypObj FROM T_Cis_"& _ 
-                "TypObj WHERE (KodTypObj = @KodTypObj)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypObj] SET [KodTypObj] = @KodTypObj, [TypObj] = @TypObj WHER"& _ 
+                "E (([KodTypObj] = @Original_KodTypObj) AND ((@IsNull_TypObj = 1 AND [TypObj] IS "& _ 
+                "NULL) OR ([TypObj] = @Original_TypObj)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypObj, TypObj FROM T_Cis_T"& _ 
+                "ypObj WHERE (KodTypObj = @KodTypObj)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodTypObj", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypObj", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypObj", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypObj", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypSubor] WHERE (([KodTypSub] = @Original_KodTypSub) AN"& _ 
-                "D ((@IsNull_TypSubSkratka = 1 AND [TypSubSkratka] IS NULL) OR ([TypSubSkratka] ="& _ 
-                " @Original_TypSubSkratka)) AND ((@IsNull_TypSub = 1 AND [TypSub] IS NULL) OR ([T"& _ 
-                "ypSub] = @Original_TypSub)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypSubor] WHERE (([KodTypSub] = @Original_KodTypSub) AND"& _ 
+                " ((@IsNull_TypSubSkratka = 1 AND [TypSubSkratka] IS NULL) OR ([TypSubSkratka] = "& _ 
+                "@Original_TypSubSkratka)) AND ((@IsNull_TypSub = 1 AND [TypSub] IS NULL) OR ([Ty"& _ 
+                "pSub] = @Original_TypSub)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypSub", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypSub", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_TypSubSkratka", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSubSkratka", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,20 +148,20 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TypSub", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSub", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypSubor] ([TypSubSkratka], [TypSub]) VALUES (@TypSubSk"& _ 
-                "ratka, @TypSub);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypSub, TypSubSkratka, TypSub FROM T_Cis_TypSubor WH"& _ 
-                "ERE (KodTypSub = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypSubor] ([TypSubSkratka], [TypSub]) VALUES (@TypSubSkr"& _ 
+                "atka, @TypSub);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypSub, TypSubSkratka, TypSub FROM T_Cis_TypSubor WHE"& _ 
+                "RE (KodTypSub = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypSubSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSubSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypSub", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSub", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypSubor] SET [TypSubSkratka] = @TypSubSkratka, [TypSub] = @"& _ 
-                "TypSub WHERE (([KodTypSub] = @Original_KodTypSub) AND ((@IsNull_TypSubSkratka = "& _ 
-                "1 AND [TypSubSkratka] IS NULL) OR ([TypSubSkratka] = @Original_TypSubSkratka)) A"& _ 
-                "ND ((@IsNull_TypSub = 1 AND [TypSub] IS NULL) OR ([TypSub] = @Original_TypSub)))"& _ 
-                ";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypSub, TypSubSkratka, TypSub FROM T_Cis_TypSubor WHERE (KodTypSub "& _ 
-                "= @KodTypSub)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypSubor] SET [TypSubSkratka] = @TypSubSkratka, [TypSub] = @T"& _ 
+                "ypSub WHERE (([KodTypSub] = @Original_KodTypSub) AND ((@IsNull_TypSubSkratka = 1"& _ 
+                " AND [TypSubSkratka] IS NULL) OR ([TypSubSkratka] = @Original_TypSubSkratka)) AN"& _ 
+                "D ((@IsNull_TypSub = 1 AND [TypSub] IS NULL) OR ([TypSub] = @Original_TypSub)));"& _ 
+                ""&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypSub, TypSubSkratka, TypSub FROM T_Cis_TypSubor WHERE (KodTypSub ="& _ 
+                " @KodTypSub)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypSubSkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSubSkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypSub", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypSub", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

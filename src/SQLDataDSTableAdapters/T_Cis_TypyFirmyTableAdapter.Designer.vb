@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypyFirmy] WHERE (([KodTypFirmy] = @Original_KodTypFirm"& _ 
-                "y) AND ((@IsNull_TypFirmy = 1 AND [TypFirmy] IS NULL) OR ([TypFirmy] = @Original"& _ 
-                "_TypFirmy)) AND ((@IsNull_TypFirmySkratka = 1 AND [TypFirmySkratka] IS NULL) OR "& _ 
-                "([TypFirmySkratka] = @Original_TypFirmySkratka)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypyFirmy] WHERE (([KodTypFirmy] = @Original_KodTypFirmy"& _ 
+                ") AND ((@IsNull_TypFirmy = 1 AND [TypFirmy] IS NULL) OR ([TypFirmy] = @Original_"& _ 
+                "TypFirmy)) AND ((@IsNull_TypFirmySkratka = 1 AND [TypFirmySkratka] IS NULL) OR ("& _ 
+                "[TypFirmySkratka] = @Original_TypFirmySkratka)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_TypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmy", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,20 +148,20 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TypFirmySkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmySkratka", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypyFirmy] ([TypFirmy], [TypFirmySkratka]) VALUES (@Typ"& _ 
-                "Firmy, @TypFirmySkratka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypFirmy, TypFirmy, TypFirmySkratka FROM T_"& _ 
-                "Cis_TypyFirmy WHERE (KodTypFirmy = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypyFirmy] ([TypFirmy], [TypFirmySkratka]) VALUES (@TypF"& _ 
+                "irmy, @TypFirmySkratka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypFirmy, TypFirmy, TypFirmySkratka FROM T_C"& _ 
+                "is_TypyFirmy WHERE (KodTypFirmy = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypFirmy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypFirmySkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmySkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypyFirmy] SET [TypFirmy] = @TypFirmy, [TypFirmySkratka] = @"& _ 
-                "TypFirmySkratka WHERE (([KodTypFirmy] = @Original_KodTypFirmy) AND ((@IsNull_Typ"& _ 
-                "Firmy = 1 AND [TypFirmy] IS NULL) OR ([TypFirmy] = @Original_TypFirmy)) AND ((@I"& _ 
-                "sNull_TypFirmySkratka = 1 AND [TypFirmySkratka] IS NULL) OR ([TypFirmySkratka] ="& _ 
-                " @Original_TypFirmySkratka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypFirmy, TypFirmy, TypFirmySkratka FR"& _ 
-                "OM T_Cis_TypyFirmy WHERE (KodTypFirmy = @KodTypFirmy)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypyFirmy] SET [TypFirmy] = @TypFirmy, [TypFirmySkratka] = @T"& _ 
+                "ypFirmySkratka WHERE (([KodTypFirmy] = @Original_KodTypFirmy) AND ((@IsNull_TypF"& _ 
+                "irmy = 1 AND [TypFirmy] IS NULL) OR ([TypFirmy] = @Original_TypFirmy)) AND ((@Is"& _ 
+                "Null_TypFirmySkratka = 1 AND [TypFirmySkratka] IS NULL) OR ([TypFirmySkratka] = "& _ 
+                "@Original_TypFirmySkratka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypFirmy, TypFirmy, TypFirmySkratka FRO"& _ 
+                "M T_Cis_TypyFirmy WHERE (KodTypFirmy = @KodTypFirmy)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypFirmy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypFirmySkratka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypFirmySkratka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

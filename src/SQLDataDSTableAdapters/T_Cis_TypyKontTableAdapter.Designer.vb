@@ -135,25 +135,25 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypyKont] WHERE (([KodTypKont] = @Original_KodTypKont) "& _ 
-                "AND ((@IsNull_TypKont = 1 AND [TypKont] IS NULL) OR ([TypKont] = @Original_TypKo"& _ 
-                "nt)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_TypyKont] WHERE (([KodTypKont] = @Original_KodTypKont) A"& _ 
+                "ND ((@IsNull_TypKont = 1 AND [TypKont] IS NULL) OR ([TypKont] = @Original_TypKon"& _ 
+                "t)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypKont", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypKont", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_TypKont", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypKont", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_TypKont", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypKont", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypyKont] ([TypKont]) VALUES (@TypKont);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTyp"& _ 
-                "Kont, TypKont FROM T_Cis_TypyKont WHERE (KodTypKont = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_TypyKont] ([TypKont]) VALUES (@TypKont);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypK"& _ 
+                "ont, TypKont FROM T_Cis_TypyKont WHERE (KodTypKont = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypKont", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypKont", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypyKont] SET [TypKont] = @TypKont WHERE (([KodTypKont] = @O"& _ 
-                "riginal_KodTypKont) AND ((@IsNull_TypKont = 1 AND [TypKont] IS NULL) OR ([TypKon"& _ 
-                "t] = @Original_TypKont)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypKont, TypKont FROM T_Cis_TypyKont WHERE"& _ 
-                " (KodTypKont = @KodTypKont)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_TypyKont] SET [TypKont] = @TypKont WHERE (([KodTypKont] = @Or"& _ 
+                "iginal_KodTypKont) AND ((@IsNull_TypKont = 1 AND [TypKont] IS NULL) OR ([TypKont"& _ 
+                "] = @Original_TypKont)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodTypKont, TypKont FROM T_Cis_TypyKont WHERE "& _ 
+                "(KodTypKont = @KodTypKont)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@TypKont", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "TypKont", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypKont", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypKont", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))

@@ -135,27 +135,27 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_VznikFirmy] WHERE (([KodVznikFirmy] = @Original_KodVzni"& _ 
-                "kFirmy) AND ((@IsNull_Vznik = 1 AND [Vznik] IS NULL) OR ([Vznik] = @Original_Vzn"& _ 
-                "ik)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_VznikFirmy] WHERE (([KodVznikFirmy] = @Original_KodVznik"& _ 
+                "Firmy) AND ((@IsNull_Vznik = 1 AND [Vznik] IS NULL) OR ([Vznik] = @Original_Vzni"& _ 
+                "k)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodVznikFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodVznikFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Vznik", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Vznik", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Vznik", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Vznik", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_VznikFirmy] ([KodVznikFirmy], [Vznik]) VALUES (@KodVzni"& _ 
-                "kFirmy, @Vznik);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodVznikFirmy, Vznik FROM T_Cis_VznikFirmy WHERE (KodVz"& _ 
-                "nikFirmy = @KodVznikFirmy)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_VznikFirmy] ([KodVznikFirmy], [Vznik]) VALUES (@KodVznik"& _ 
+                "Firmy, @Vznik);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodVznikFirmy, Vznik FROM T_Cis_VznikFirmy WHERE (KodVzn"& _ 
+                "ikFirmy = @KodVznikFirmy)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodVznikFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodVznikFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Vznik", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Vznik", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_VznikFirmy] SET [KodVznikFirmy] = @KodVznikFirmy, [Vznik] = "& _ 
-                "@Vznik WHERE (([KodVznikFirmy] = @Original_KodVznikFirmy) AND ((@IsNull_Vznik = "& _ 
-                "1 AND [Vznik] IS NULL) OR ([Vznik] = @Original_Vznik)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodVznikFirmy, "& _ 
-                "Vznik FROM T_Cis_VznikFirmy WHERE (KodVznikFirmy = @KodVznikFirmy)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_VznikFirmy] SET [KodVznikFirmy] = @KodVznikFirmy, [Vznik] = @"& _ 
+                "Vznik WHERE (([KodVznikFirmy] = @Original_KodVznikFirmy) AND ((@IsNull_Vznik = 1"& _ 
+                " AND [Vznik] IS NULL) OR ([Vznik] = @Original_Vznik)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodVznikFirmy, V"& _ 
+                "znik FROM T_Cis_VznikFirmy WHERE (KodVznikFirmy = @KodVznikFirmy)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodVznikFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodVznikFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Vznik", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Vznik", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -135,28 +135,28 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_ZdrojeFirmy] WHERE (([KodZdrojFirmy] = @Original_KodZdr"& _ 
-                "ojFirmy) AND ((@IsNull_ZdrojFirmy = 1 AND [ZdrojFirmy] IS NULL) OR ([ZdrojFirmy]"& _ 
-                " = @Original_ZdrojFirmy)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_ZdrojeFirmy] WHERE (([KodZdrojFirmy] = @Original_KodZdro"& _ 
+                "jFirmy) AND ((@IsNull_ZdrojFirmy = 1 AND [ZdrojFirmy] IS NULL) OR ([ZdrojFirmy] "& _ 
+                "= @Original_ZdrojFirmy)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodZdrojFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZdrojFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_ZdrojFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZdrojFirmy", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ZdrojFirmy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZdrojFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_ZdrojeFirmy] ([KodZdrojFirmy], [ZdrojFirmy]) VALUES (@K"& _ 
-                "odZdrojFirmy, @ZdrojFirmy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZdrojFirmy, ZdrojFirmy FROM T_Cis_ZdrojeF"& _ 
-                "irmy WHERE (KodZdrojFirmy = @KodZdrojFirmy)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Cis_ZdrojeFirmy] ([KodZdrojFirmy], [ZdrojFirmy]) VALUES (@Ko"& _ 
+                "dZdrojFirmy, @ZdrojFirmy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZdrojFirmy, ZdrojFirmy FROM T_Cis_ZdrojeFi"& _ 
+                "rmy WHERE (KodZdrojFirmy = @KodZdrojFirmy)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodZdrojFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZdrojFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZdrojFirmy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZdrojFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_ZdrojeFirmy] SET [KodZdrojFirmy] = @KodZdrojFirmy, [ZdrojFir"& _ 
-                "my] = @ZdrojFirmy WHERE (([KodZdrojFirmy] = @Original_KodZdrojFirmy) AND ((@IsNu"& _ 
-                "ll_ZdrojFirmy = 1 AND [ZdrojFirmy] IS NULL) OR ([ZdrojFirmy] = @Original_ZdrojFi"& _ 
-                "rmy)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZdrojFirmy, ZdrojFirmy FROM T_Cis_ZdrojeFirmy WHERE (KodZdroj"& _ 
-                "Firmy = @KodZdrojFirmy)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Cis_ZdrojeFirmy] SET [KodZdrojFirmy] = @KodZdrojFirmy, [ZdrojFirm"& _ 
+                "y] = @ZdrojFirmy WHERE (([KodZdrojFirmy] = @Original_KodZdrojFirmy) AND ((@IsNul"& _ 
+                "l_ZdrojFirmy = 1 AND [ZdrojFirmy] IS NULL) OR ([ZdrojFirmy] = @Original_ZdrojFir"& _ 
+                "my)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodZdrojFirmy, ZdrojFirmy FROM T_Cis_ZdrojeFirmy WHERE (KodZdrojF"& _ 
+                "irmy = @KodZdrojFirmy)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodZdrojFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodZdrojFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZdrojFirmy", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZdrojFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Firmy_TypFirmy] WHERE (([KodAdrTypFirmy] = @Original_KodAdr"& _ 
-                "TypFirmy) AND ((@IsNull_KodFirmy = 1 AND [KodFirmy] IS NULL) OR ([KodFirmy] = @O"& _ 
-                "riginal_KodFirmy)) AND ((@IsNull_KodTypFirmy = 1 AND [KodTypFirmy] IS NULL) OR ("& _ 
-                "[KodTypFirmy] = @Original_KodTypFirmy)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Firmy_TypFirmy] WHERE (([KodAdrTypFirmy] = @Original_KodAdrT"& _ 
+                "ypFirmy) AND ((@IsNull_KodFirmy = 1 AND [KodFirmy] IS NULL) OR ([KodFirmy] = @Or"& _ 
+                "iginal_KodFirmy)) AND ((@IsNull_KodTypFirmy = 1 AND [KodTypFirmy] IS NULL) OR (["& _ 
+                "KodTypFirmy] = @Original_KodTypFirmy)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodAdrTypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodAdrTypFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_KodFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodFirmy", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,20 +148,20 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodTypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypFirmy", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Firmy_TypFirmy] ([KodFirmy], [KodTypFirmy]) VALUES (@KodFir"& _ 
-                "my, @KodTypFirmy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodAdrTypFirmy, KodFirmy, KodTypFirmy FROM T_Firmy_Ty"& _ 
-                "pFirmy WHERE (KodAdrTypFirmy = SCOPE_IDENTITY())"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Firmy_TypFirmy] ([KodFirmy], [KodTypFirmy]) VALUES (@KodFirm"& _ 
+                "y, @KodTypFirmy);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodAdrTypFirmy, KodFirmy, KodTypFirmy FROM T_Firmy_Typ"& _ 
+                "Firmy WHERE (KodAdrTypFirmy = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodTypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Firmy_TypFirmy] SET [KodFirmy] = @KodFirmy, [KodTypFirmy] = @Kod"& _ 
-                "TypFirmy WHERE (([KodAdrTypFirmy] = @Original_KodAdrTypFirmy) AND ((@IsNull_KodF"& _ 
-                "irmy = 1 AND [KodFirmy] IS NULL) OR ([KodFirmy] = @Original_KodFirmy)) AND ((@Is"& _ 
-                "Null_KodTypFirmy = 1 AND [KodTypFirmy] IS NULL) OR ([KodTypFirmy] = @Original_Ko"& _ 
-                "dTypFirmy)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodAdrTypFirmy, KodFirmy, KodTypFirmy FROM T_Firmy_TypFirm"& _ 
-                "y WHERE (KodAdrTypFirmy = @KodAdrTypFirmy)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Firmy_TypFirmy] SET [KodFirmy] = @KodFirmy, [KodTypFirmy] = @KodT"& _ 
+                "ypFirmy WHERE (([KodAdrTypFirmy] = @Original_KodAdrTypFirmy) AND ((@IsNull_KodFi"& _ 
+                "rmy = 1 AND [KodFirmy] IS NULL) OR ([KodFirmy] = @Original_KodFirmy)) AND ((@IsN"& _ 
+                "ull_KodTypFirmy = 1 AND [KodTypFirmy] IS NULL) OR ([KodTypFirmy] = @Original_Kod"& _ 
+                "TypFirmy)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodAdrTypFirmy, KodFirmy, KodTypFirmy FROM T_Firmy_TypFirmy"& _ 
+                " WHERE (KodAdrTypFirmy = @KodAdrTypFirmy)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodTypFirmy", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodTypFirmy", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

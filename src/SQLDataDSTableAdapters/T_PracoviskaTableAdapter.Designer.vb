@@ -136,10 +136,10 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Pracoviska] WHERE (([KodPrac] = @Original_KodPrac) AND ((@I"& _ 
-                "sNull_CisloPracKalk = 1 AND [CisloPracKalk] IS NULL) OR ([CisloPracKalk] = @Orig"& _ 
-                "inal_CisloPracKalk)) AND ((@IsNull_NazovPracoviska = 1 AND [NazovPracoviska] IS "& _ 
-                "NULL) OR ([NazovPracoviska] = @Original_NazovPracoviska)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Pracoviska] WHERE (([KodPrac] = @Original_KodPrac) AND ((@Is"& _ 
+                "Null_CisloPracKalk = 1 AND [CisloPracKalk] IS NULL) OR ([CisloPracKalk] = @Origi"& _ 
+                "nal_CisloPracKalk)) AND ((@IsNull_NazovPracoviska = 1 AND [NazovPracoviska] IS N"& _ 
+                "ULL) OR ([NazovPracoviska] = @Original_NazovPracoviska)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_KodPrac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPrac", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_CisloPracKalk", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CisloPracKalk", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
@@ -148,22 +148,22 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_NazovPracoviska", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NazovPracoviska", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Pracoviska] ([KodPrac], [CisloPracKalk], [NazovPracoviska])"& _ 
-                " VALUES (@KodPrac, @CisloPracKalk, @NazovPracoviska);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodPrac, CisloPrac"& _ 
-                "Kalk, NazovPracoviska FROM T_Pracoviska WHERE (KodPrac = @KodPrac)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_Pracoviska] ([KodPrac], [CisloPracKalk], [NazovPracoviska]) "& _ 
+                "VALUES (@KodPrac, @CisloPracKalk, @NazovPracoviska);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT KodPrac, CisloPracK"& _ 
+                "alk, NazovPracoviska FROM T_Pracoviska WHERE (KodPrac = @KodPrac)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodPrac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPrac", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CisloPracKalk", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CisloPracKalk", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@NazovPracoviska", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "NazovPracoviska", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Pracoviska] SET [KodPrac] = @KodPrac, [CisloPracKalk] = @CisloPr"& _ 
-                "acKalk, [NazovPracoviska] = @NazovPracoviska WHERE (([KodPrac] = @Original_KodPr"& _ 
-                "ac) AND ((@IsNull_CisloPracKalk = 1 AND [CisloPracKalk] IS NULL) OR ([CisloPracK"& _ 
-                "alk] = @Original_CisloPracKalk)) AND ((@IsNull_NazovPracoviska = 1 AND [NazovPra"& _ 
-                "coviska] IS NULL) OR ([NazovPracoviska] = @Original_NazovPracoviska)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT "& _ 
-                "KodPrac, CisloPracKalk, NazovPracoviska FROM T_Pracoviska WHERE (KodPrac = @KodP"& _ 
-                "rac)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_Pracoviska] SET [KodPrac] = @KodPrac, [CisloPracKalk] = @CisloPra"& _ 
+                "cKalk, [NazovPracoviska] = @NazovPracoviska WHERE (([KodPrac] = @Original_KodPra"& _ 
+                "c) AND ((@IsNull_CisloPracKalk = 1 AND [CisloPracKalk] IS NULL) OR ([CisloPracKa"& _ 
+                "lk] = @Original_CisloPracKalk)) AND ((@IsNull_NazovPracoviska = 1 AND [NazovPrac"& _ 
+                "oviska] IS NULL) OR ([NazovPracoviska] = @Original_NazovPracoviska)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT K"& _ 
+                "odPrac, CisloPracKalk, NazovPracoviska FROM T_Pracoviska WHERE (KodPrac = @KodPr"& _ 
+                "ac)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@KodPrac", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "KodPrac", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CisloPracKalk", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "CisloPracKalk", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

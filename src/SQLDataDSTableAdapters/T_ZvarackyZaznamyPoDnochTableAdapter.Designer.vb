@@ -135,27 +135,27 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_ZvarackyZaznamyPoDnoch] WHERE (([Datum] = @Original_Datum) "& _ 
-                "AND ((@IsNull_Zvaracka = 1 AND [Zvaracka] IS NULL) OR ([Zvaracka] = @Original_Zv"& _ 
-                "aracka)))"
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_ZvarackyZaznamyPoDnoch] WHERE (([Datum] = @Original_Datum) A"& _ 
+                "ND ((@IsNull_Zvaracka = 1 AND [Zvaracka] IS NULL) OR ([Zvaracka] = @Original_Zva"& _ 
+                "racka)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Datum", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Datum", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IsNull_Zvaracka", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Zvaracka", Global.System.Data.DataRowVersion.Original, true, Nothing, "", "", ""))
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Zvaracka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Zvaracka", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_ZvarackyZaznamyPoDnoch] ([Datum], [Zvaracka]) VALUES (@Datu"& _ 
-                "m, @Zvaracka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Datum, Zvaracka FROM T_ZvarackyZaznamyPoDnoch WHERE (Datu"& _ 
-                "m = @Datum)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[T_ZvarackyZaznamyPoDnoch] ([Datum], [Zvaracka]) VALUES (@Datum"& _ 
+                ", @Zvaracka);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Datum, Zvaracka FROM T_ZvarackyZaznamyPoDnoch WHERE (Datum"& _ 
+                " = @Datum)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Datum", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Zvaracka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Zvaracka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_ZvarackyZaznamyPoDnoch] SET [Datum] = @Datum, [Zvaracka] = @Zvar"& _ 
-                "acka WHERE (([Datum] = @Original_Datum) AND ((@IsNull_Zvaracka = 1 AND [Zvaracka"& _ 
-                "] IS NULL) OR ([Zvaracka] = @Original_Zvaracka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Datum, Zvaracka FROM "& _ 
-                "T_ZvarackyZaznamyPoDnoch WHERE (Datum = @Datum)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[T_ZvarackyZaznamyPoDnoch] SET [Datum] = @Datum, [Zvaracka] = @Zvara"& _ 
+                "cka WHERE (([Datum] = @Original_Datum) AND ((@IsNull_Zvaracka = 1 AND [Zvaracka]"& _ 
+                " IS NULL) OR ([Zvaracka] = @Original_Zvaracka)));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Datum, Zvaracka FROM T"& _ 
+                "_ZvarackyZaznamyPoDnoch WHERE (Datum = @Datum)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Datum", Global.System.Data.SqlDbType.DateTime, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Zvaracka", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Zvaracka", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -163,9 +163,9 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KodSubor, KodModul, KodKontakt, KodFirmy, Popis, Cesta, NazovSuboru, Vyt,"& _ 
-                " DatVyt, VytMeno, VytIni, ModulSkratka, Modul, SuborFull, KodTypSubor, TypSubSkr"& _ 
-                "atka, TypSub FROM dbo.V_Subory"
+            Me._commandCollection(0).CommandText = "SELECT KodSubor, KodModul, KodKontakt, KodFirmy, Popis, Cesta, NazovSuboru, Vyt, "& _ 
+                "DatVyt, VytMeno, VytIni, ModulSkratka, Modul, SuborFull, KodTypSubor, TypSubSkra"& _ 
+                "tka, TypSub FROM dbo.V_Subory"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

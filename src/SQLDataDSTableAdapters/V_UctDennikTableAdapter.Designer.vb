@@ -157,8 +157,8 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KodPohyb, Spolocnost, ID, Datum, DatZdPln, Cislo, SText, UMD, UD, Kc, Cis"& _ 
-                "loZAK FROM dbo.V_UctDennik"
+            Me._commandCollection(0).CommandText = "SELECT KodPohyb, Spolocnost, ID, Datum, DatZdPln, Cislo, SText, UMD, UD, Kc, Cisl"& _ 
+                "oZAK FROM dbo.V_UctDennik"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

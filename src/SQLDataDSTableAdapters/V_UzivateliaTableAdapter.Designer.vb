@@ -174,11 +174,11 @@ Namespace SQLDataDSTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT KodUziv, Aktiv, Login, Meno, Inicialy, Tel, Mobil, Email, FunkciaSK, Funk"& _ 
-                "ciaEn, Vyt, DatVyt, PristProgram, Admin, Heslo, PristVyroba, PristTrzby, PristOb"& _ 
-                "j, PristUctDennik, PristVyrobaText, PristVyrobaSkratka, PristTrzbyText, PristTrz"& _ 
-                "bySkratka, PristObjText, PristObjSkratka, PristUctDennikText, PristUctDennikSkra"& _ 
-                "tka, AutoImport FROM dbo.V_Uzivatelia"
+            Me._commandCollection(0).CommandText = "SELECT KodUziv, Aktiv, Login, Meno, Inicialy, Tel, Mobil, Email, FunkciaSK, Funkc"& _ 
+                "iaEn, Vyt, DatVyt, PristProgram, Admin, Heslo, PristVyroba, PristTrzby, PristObj"& _ 
+                ", PristUctDennik, PristVyrobaText, PristVyrobaSkratka, PristTrzbyText, PristTrzb"& _ 
+                "ySkratka, PristObjText, PristObjSkratka, PristUctDennikText, PristUctDennikSkrat"& _ 
+                "ka, AutoImport FROM dbo.V_Uzivatelia"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
