@@ -29,6 +29,9 @@ Public Class Engine
     Private functionError As SqlError
 
     Private Shared ReadOnly Parsed As New Dictionary(Of String, TSqlFragment)
+    Private ReadOnly functionTypes As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>Types of the views' computed columns, by column name.</summary>
+    Private ReadOnly viewHints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(folder As String)
         Me.folder = folder
@@ -62,7 +65,7 @@ Public Class Engine
         If isNew Then
             Try
                 Run("PRAGMA journal_mode = WAL")
-                Run("CREATE TABLE __proc (name TEXT PRIMARY KEY COLLATE NOCASE, kind TEXT, body TEXT, needs TEXT, seq INTEGER)")
+                Run("CREATE TABLE __proc (name TEXT PRIMARY KEY COLLATE NOCASE, kind TEXT, body TEXT, needs TEXT, seq INTEGER, hints TEXT)")
                 If script IsNot Nothing Then
                     Console.WriteLine("Creating catalog " & catalog & " from " & script)
                     Dim saved = Out
@@ -84,7 +87,8 @@ Public Class Engine
 
     ''' <summary>Registers the functions and creates the views (as TEMP views, so they may read attached catalogs).</summary>
     Private Sub LoadObjects()
-        For Each row In Rows("SELECT name, kind, body, needs FROM __proc ORDER BY seq")
+        For Each row In Rows("SELECT name, kind, body, needs, hints FROM __proc ORDER BY seq")
+            AddHints(If(IsNull(row(4)), "", CStr(row(4))))
             For Each need In CStr(If(IsNull(row(3)), "", row(3))).Split({","c}, StringSplitOptions.RemoveEmptyEntries)
                 Attach(need)
             Next
@@ -92,6 +96,18 @@ Public Class Engine
             If CStr(row(1)) = "F" Then RegisterFunction(CStr(row(0)), CStr(row(2)))
         Next
     End Sub
+
+    Private Sub AddHints(text As String)
+        For Each pair In text.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim kv = pair.Split("="c)
+            viewHints(kv(0)) = SqlType.Parse(kv(1))
+        Next
+    End Sub
+
+    Public Function FunctionType(name As String) As SqlType
+        Dim t As SqlType = Nothing
+        Return If(functionTypes.TryGetValue(name, t), t, Nothing)
+    End Function
 
     ''' <summary>Attaches another catalog for a three-part name; returns its schema name.</summary>
     Public Function Attach(catalog As String) As String
@@ -321,7 +337,9 @@ Public Class Engine
             Dim sql = "CREATE TEMP VIEW " & Translator.Quote(name) & cols & " AS " & tr.Query(v.SelectStatement.QueryExpression, top IsNot Nothing AndAlso top.Percent)
             Run("DROP VIEW IF EXISTS temp." & Translator.Quote(name))
             Run(sql)
-            Define(name, "V", sql, String.Join(",", attached))
+            Dim hints = String.Join(";", tr.Hints.Select(Function(h) h.Key & "=" & h.Value.ToString()))
+            AddHints(hints)
+            Define(name, "V", sql, String.Join(",", attached), hints)
         ElseIf TypeOf st Is FunctionStatementBody Then
             Dim f = DirectCast(st, FunctionStatementBody)
             Dim body = text.Substring(f.StartOffset, f.FragmentLength)
@@ -380,6 +398,13 @@ Public Class Engine
             Return
         End If
         If Out Is Nothing Then sc.RowCount = result.Count : Return
+        For i = 0 To types.Count - 1
+            Dim h As SqlType = Nothing
+            If types(i) Is Nothing AndAlso spec IsNot Nothing AndAlso spec.SelectElements.All(Function(e) TypeOf e Is SelectScalarExpression) Then
+                types(i) = tr.StaticType(DirectCast(spec.SelectElements(i), SelectScalarExpression).Expression)
+            End If
+            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse viewHints.TryGetValue(names(i), h)) Then types(i) = h
+        Next
         Dim wire = WireTypes(types, result)
         Out.Columns(names, wire)
         For Each row In result
@@ -426,11 +451,11 @@ Public Class Engine
 
     ' ---- definitions ----
 
-    Private Sub Define(name As String, kind As String, body As String, needs As String)
+    Private Sub Define(name As String, kind As String, body As String, needs As String, Optional hints As String = "")
         Using cmd = db.CreateCommand()
-            cmd.CommandText = "INSERT OR REPLACE INTO main.__proc (name, kind, body, needs, seq) VALUES ($n, $k, $b, $d, (SELECT ifnull(max(seq), 0) + 1 FROM main.__proc))"
+            cmd.CommandText = "INSERT OR REPLACE INTO main.__proc (name, kind, body, needs, seq, hints) VALUES ($n, $k, $b, $d, (SELECT ifnull(max(seq), 0) + 1 FROM main.__proc), $h)"
             cmd.Parameters.AddWithValue("$n", name) : cmd.Parameters.AddWithValue("$k", kind)
-            cmd.Parameters.AddWithValue("$b", body) : cmd.Parameters.AddWithValue("$d", needs)
+            cmd.Parameters.AddWithValue("$b", body) : cmd.Parameters.AddWithValue("$d", needs) : cmd.Parameters.AddWithValue("$h", hints)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -456,6 +481,8 @@ Public Class Engine
 
     ''' <summary>A scalar function becomes a SQLite function that runs its body.</summary>
     Private Sub RegisterFunction(name As String, body As String)
+        Dim returns = TryCast(DirectCast(ParseBody(body), FunctionStatementBody).ReturnType, ScalarFunctionReturnType)
+        If returns IsNot Nothing Then functionTypes(name) = SqlType.FromDataType(returns.DataType)
         db.CreateFunction(Of Object)(name, Function(args As Object())
                                                Return Guard(Function()
                                                                 Dim f = DirectCast(ParseBody(body), FunctionStatementBody)

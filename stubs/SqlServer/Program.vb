@@ -166,21 +166,21 @@ Public Class Session
     End Function
 
     Private Sub Rpc(r As TdsReader)
-        r.SkipAllHeaders()
-        Dim nameLength = r.UShort2()
-        Dim name = If(nameLength = &HFFFF, If(r.UShort2() = 10, "sp_executesql", "?"), r.Text(nameLength))
-        r.UShort2()
+        Dim name As String = Nothing, status As Integer = 0
         Dim names As New List(Of String), raw As New List(Of String), types As New List(Of TdsType), values As New List(Of Object), isOut As New List(Of Boolean)
-        While Not r.AtEnd AndAlso r.Data(r.Pos) <> &H80 AndAlso r.Data(r.Pos) <> &HFF
-            Dim n = r.Text(r.Byte1())
-            Dim flags = r.Byte1()
-            Dim t = TdsType.Read(r)
-            names.Add(Translator.VarName(n)) : raw.Add(If(n.StartsWith("@"), n, "@" & n)) : types.Add(t) : values.Add(t.ReadValue(r)) : isOut.Add((flags And 1) <> 0)
-        End While
-        name = name.Trim().Split("."c).Last().Trim("["c, "]"c)
-        Dim status As Integer = 0
         Dim args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Answer(&HFE, Sub()
+                         r.SkipAllHeaders()
+                         Dim nameLength = r.UShort2()
+                         name = If(nameLength = &HFFFF, If(r.UShort2() = 10, "sp_executesql", "?"), r.Text(nameLength))
+                         r.UShort2()
+                         While Not r.AtEnd AndAlso r.Data(r.Pos) <> &H80 AndAlso r.Data(r.Pos) <> &HFF
+                             Dim n = r.Text(r.Byte1())
+                             Dim flags = r.Byte1()
+                             Dim t = TdsType.Read(r)
+                             names.Add(Translator.VarName(n)) : raw.Add(If(n.StartsWith("@"), n, "@" & n)) : types.Add(t) : values.Add(t.ReadValue(r)) : isOut.Add((flags And 1) <> 0)
+                         End While
+                         name = name.Trim().Split("."c).Last().Trim("["c, "]"c)
                          If name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
                              Dim sc As New Scope()
                              For i = 2 To names.Count - 1

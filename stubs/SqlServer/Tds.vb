@@ -14,6 +14,7 @@ Public Class TdsType
     Public Const TIMEN As Byte = &H29, DATETIME2N As Byte = &H2A, DATETIMEOFFSETN As Byte = &H2B, GUIDN As Byte = &H24
     Public Const NVARCHAR As Byte = &HE7, NCHAR As Byte = &HEF, VARCHAR As Byte = &HA7, CHARTYPE As Byte = &HAF
     Public Const VARBINARY As Byte = &HA5, BINARY As Byte = &HAD, NULLTYPE As Byte = &H1F
+    Public Const NTEXT As Byte = &H63, TEXT As Byte = &H23, IMAGE As Byte = &H22
 
     Public Shared ReadOnly Collation As Byte() = {&H1B, &H4, &HD0, &H0, &H0}  ' Slovak_CI_AS, code page 1250
     Public Shared ReadOnly CodePage As Encoding = GetCodePage()
@@ -108,6 +109,10 @@ Public Class TdsType
                 r.Bytes(5)
                 Return New TdsType(code, size)
             Case VARBINARY, BINARY : Return New TdsType(code, r.UShort2())
+            Case NTEXT, TEXT, IMAGE
+                Dim t As New TdsType(code, CInt(r.UInt4() And &H7FFFFFFF))
+                If code <> IMAGE Then r.Bytes(5)
+                Return t
             Case Else : Throw New NotSupportedException("TDS type 0x" & code.ToString("X2"))
         End Select
     End Function
@@ -127,6 +132,10 @@ Public Class TdsType
             Return Decode(ms.ToArray())
         End If
         Select Case Code
+            Case NTEXT, TEXT, IMAGE
+                Dim n = r.UInt4()
+                If n = &HFFFFFFFFUI Then Return DBNull.Value
+                Return Decode(r.Bytes(CInt(n)))
             Case NVARCHAR, NCHAR, VARCHAR, CHARTYPE, VARBINARY, BINARY
                 Dim n = r.UShort2()
                 If n = &HFFFF Then Return DBNull.Value
@@ -167,8 +176,8 @@ Public Class TdsType
 
     Private Function Decode(b As Byte()) As Object
         Select Case Code
-            Case VARBINARY, BINARY : Return b
-            Case VARCHAR, CHARTYPE : Return CodePage.GetString(b)
+            Case VARBINARY, BINARY, IMAGE : Return b
+            Case VARCHAR, CHARTYPE, TEXT : Return CodePage.GetString(b)
             Case Else : Return Encoding.Unicode.GetString(b)
         End Select
     End Function

@@ -6,6 +6,8 @@ Public Class Translator
     Private ReadOnly engine As Engine
     ''' <summary>Variables (lower case, without @) that the translated text uses as parameters.</summary>
     Public ReadOnly Used As New HashSet(Of String)
+    ''' <summary>Types of the named result columns whose type SQLite cannot know (CAST, CONVERT, functions).</summary>
+    Public ReadOnly Hints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(engine As Engine)
         Me.engine = engine
@@ -81,6 +83,8 @@ Public Class Translator
         ElseIf TypeOf e Is SelectScalarExpression Then
             Dim s = DirectCast(e, SelectScalarExpression)
             Dim name = s.ColumnName?.Value
+            Dim t = StaticType(s.Expression)
+            If name IsNot Nothing AndAlso t IsNot Nothing Then Hints(name) = t
             Return Expr(s.Expression) & If(name Is Nothing, "", " AS " & Quote(name))
         ElseIf TypeOf e Is SelectSetVariable Then
             Return Expr(DirectCast(e, SelectSetVariable).Expression)
@@ -217,6 +221,19 @@ Public Class Translator
             Return If(DirectCast(e, ParameterlessCall).ParameterlessCallType = ParameterlessCallType.CurrentTimestamp, "getdate()", "'dbo'")
         End If
         Throw Unsupported(e)
+    End Function
+
+    Public Function StaticType(e As ScalarExpression) As SqlType
+        If TypeOf e Is ParenthesisExpression Then Return StaticType(DirectCast(e, ParenthesisExpression).Expression)
+        If TypeOf e Is CastCall Then Return SqlType.FromDataType(DirectCast(e, CastCall).DataType)
+        If TypeOf e Is ConvertCall Then Return SqlType.FromDataType(DirectCast(e, ConvertCall).DataType)
+        Dim f = TryCast(e, FunctionCall)
+        If f Is Nothing Then Return Nothing
+        If f.CallTarget IsNot Nothing Then Return engine.FunctionType(f.FunctionName.Value)
+        Select Case f.FunctionName.Value.ToLowerInvariant()
+            Case "getdate", "dateadd" : Return New SqlType("datetime")
+        End Select
+        Return Nothing
     End Function
 
     Private Function Func(f As FunctionCall) As String
