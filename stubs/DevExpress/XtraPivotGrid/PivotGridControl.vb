@@ -325,6 +325,7 @@ Namespace DevExpress.XtraPivotGrid
             grid.AllowUserToDeleteRows = False
             grid.RowHeadersVisible = False
             grid.VirtualMode = True
+            grid.BackgroundColor = SystemColors.Window
             grid.SelectionMode = DataGridViewSelectionMode.CellSelect
             AddHandler grid.CellValueNeeded, AddressOf Grid_CellValueNeeded
             AddHandler grid.CellFormatting, AddressOf Grid_CellFormatting
@@ -455,8 +456,9 @@ Namespace DevExpress.XtraPivotGrid
             Dim items As New List(Of Object)
             If TypeOf list Is IEnumerable Then items.AddRange(CType(list, IEnumerable).Cast(Of Object)())
             Dim props = If(list Is Nothing, New PropertyDescriptorCollection(Nothing), ListBindingHelper.GetListItemProperties(list))
+            Dim descriptors = Fields.ToDictionary(Function(f) f, Function(f) props.Find(f.FieldName, True))
             Dim getter = Function(f As PivotGridField, item As Object) As Object
-                             Dim pd = props.Find(f.FieldName, True)
+                             Dim pd = descriptors(f)
                              Return If(pd Is Nothing, Nothing, pd.GetValue(item))
                          End Function
 
@@ -476,13 +478,14 @@ Namespace DevExpress.XtraPivotGrid
                 Dim rk = If(rv.Length = 0, Nothing, KeyOf(rv)), ck = If(cv.Length = 0, Nothing, KeyOf(cv))
                 If rk IsNot Nothing AndAlso Not rowMap.ContainsKey(rk) Then rowMap(rk) = rv
                 If ck IsNot Nothing AndAlso Not colMap.ContainsKey(ck) Then colMap(ck) = cv
+                Dim dv = r.DataFields.Select(Function(f) getter(f, item)).ToArray()
                 For Each cellKey In {rk & ChrW(30) & ck, rk & ChrW(30), ChrW(30) & ck, CStr(ChrW(30))}.Distinct()
                     If Not sums.ContainsKey(cellKey) Then
                         sums(cellKey) = New Decimal?(nd - 1) {}
                         counts(cellKey) = New Integer(nd - 1) {}
                     End If
                     For d = 0 To nd - 1
-                        Dim v = getter(r.DataFields(d), item)
+                        Dim v = dv(d)
                         If v Is Nothing OrElse TypeOf v Is DBNull Then Continue For
                         counts(cellKey)(d) += 1
                         If TypeOf v Is String OrElse TypeOf v Is Date Then numeric(d) = False : Continue For
@@ -497,8 +500,19 @@ Namespace DevExpress.XtraPivotGrid
                                 If Not numeric(d) Then Return counts(key)(d)
                                 Return sums(key)(d)
                             End Function
-            r.RowKeys = SortKeys(rowMap.Values.ToList(), r.RowFields, Function(vals, sortField) cellValue(KeyOf(vals), Nothing, r.DataFields.IndexOf(sortField)))
-            r.ColumnKeys = SortKeys(colMap.Values.ToList(), r.ColumnFields, Function(vals, sortField) cellValue(Nothing, KeyOf(vals), r.DataFields.IndexOf(sortField)))
+            ' the total of a data field over all rows (or columns) whose first values are the given ones
+            Dim totals As New Dictionary(Of String, Decimal)
+            Dim prefixTotal = Function(keys As IEnumerable(Of Object()), isRow As Boolean, vals As Object(), sortField As PivotGridField) As Object
+                                  Dim memo = If(isRow, "R", "C") & r.DataFields.IndexOf(sortField) & ChrW(29) & KeyOf(vals)
+                                  If Not totals.ContainsKey(memo) Then
+                                      totals(memo) = keys.Where(Function(k) KeyOf(k.Take(vals.Length)) = KeyOf(vals)).
+                                          Select(Function(k) If(isRow, cellValue(KeyOf(k), Nothing, r.DataFields.IndexOf(sortField)), cellValue(Nothing, KeyOf(k), r.DataFields.IndexOf(sortField)))).
+                                          Where(Function(v) v IsNot Nothing).Sum(Function(v) Convert.ToDecimal(v, CultureInfo.InvariantCulture))
+                                  End If
+                                  Return totals(memo)
+                              End Function
+            r.RowKeys = SortKeys(rowMap.Values.ToList(), r.RowFields, Function(vals, sortField) prefixTotal(rowMap.Values, True, vals, sortField))
+            r.ColumnKeys = SortKeys(colMap.Values.ToList(), r.ColumnFields, Function(vals, sortField) prefixTotal(colMap.Values, False, vals, sortField))
             r.RowTexts = r.RowKeys.Select(Function(k) HeaderTexts(k, r.RowFields)).ToList()
             r.ColumnTexts = r.ColumnKeys.Select(Function(k) HeaderTexts(k, r.ColumnFields)).ToList()
 
