@@ -667,7 +667,7 @@ CREATE TABLE dbo.T_VykVyrMesPrac (
     PlanVyk decimal(18,2) NULL,
     SkutHod decimal(18,2) NULL,
     SkutVyk decimal(18,2) NULL,
-    PercVyk AS (CASE WHEN PlanVyk <> 0 THEN SkutVyk / PlanVyk * 100 END),
+    PercVyk AS (CASE WHEN PlanVyk <> 0 THEN 100.0 * SkutVyk / PlanVyk END),
     KritVyk AS (ISNULL(SkutVyk, 0) - ISNULL(PlanVyk, 0)),
     KritHod AS (ISNULL(SkutHod, 0) - ISNULL(PlanHod, 0))
 )
@@ -782,20 +782,6 @@ BEGIN
     IF EXISTS (SELECT * FROM dbo.T_Firmy_TypFirmy WHERE KodFirmy = @KodFirmy AND KodTypFirmy = @KodTypFirmy)
         SET @Exist = 1
     RETURN @Exist
-END
-GO
-
--- The firm's types as one text, in the order of their names.
-CREATE FUNCTION dbo.FirmaTypyFirmyText (@KodFirmy int)
-RETURNS nvarchar(1000)
-AS
-BEGIN
-    DECLARE @Text nvarchar(1000)
-    SELECT @Text = ISNULL(@Text + ', ', '') + t.TypFirmy
-    FROM dbo.T_Firmy_TypFirmy ft INNER JOIN dbo.T_Cis_TypyFirmy t ON t.KodTypFirmy = ft.KodTypFirmy
-    WHERE ft.KodFirmy = @KodFirmy
-    ORDER BY t.TypFirmy
-    RETURN @Text
 END
 GO
 
@@ -915,7 +901,8 @@ AS
 SELECT f.NazovFirmy, f.KodPravForma, f.KodFirmy, f.UlicaCislo, f.Mesto, f.KodStat, f.Psc, f.Ico, f.IcDPH, f.Www, f.DatVyt, s.Stat,
     u.Meno AS VytMeno, u.Inicialy AS VytIni, f.KodVyt, f.Poznamka, z.ZdrojFirmy, f.KodZdrojFirmy, f.KodVymazal, f.VymazaneDna, f.Vymazane,
     f.KodPohodaJoch, f.KodPohodaAga, f.KodPohodaAga AS KodPohodaZalteza, f.KodPohodaEllavex, f.Vznik, v.Vznik AS VznikText, ft.KodTypFirmy,
-    dbo.FirmaTypyFirmyText(f.KodFirmy) AS TypyFirmyText,
+    (SELECT STRING_AGG(t.TypFirmy, ', ') WITHIN GROUP (ORDER BY t.TypFirmy)
+     FROM dbo.T_Firmy_TypFirmy x INNER JOIN dbo.T_Cis_TypyFirmy t ON t.KodTypFirmy = x.KodTypFirmy WHERE x.KodFirmy = f.KodFirmy) AS TypyFirmyText,
     (SELECT MAX(k.Datum) FROM dbo.T_Firmy_Kontakty k WHERE k.KodFirmy = f.KodFirmy) AS DatPoslKont,
     CAST(CASE WHEN EXISTS (SELECT * FROM dbo.T_Subory sb WHERE sb.KodFirmy = f.KodFirmy) THEN 1 ELSE 0 END AS bit) AS ExistSub,
     (SELECT COUNT(*) FROM dbo.T_Firmy f2 WHERE f2.NazovFirmy = f.NazovFirmy) AS PocetRovnakyNazov,
@@ -926,6 +913,21 @@ FROM dbo.T_Firmy f
     LEFT JOIN dbo.T_Uzivatelia u ON u.KodUziv = f.KodVyt
     LEFT JOIN dbo.T_Cis_ZdrojeFirmy z ON z.KodZdrojFirmy = f.KodZdrojFirmy
     LEFT JOIN dbo.T_Cis_VznikFirmy v ON v.KodVznikFirmy = f.Vznik
+GO
+
+CREATE VIEW dbo.V_Firmy_Osoby
+AS
+SELECT o.KODosoby, o.KODfirmy, o.KodTitulPred, o.KodTitulZa, o.Priezvisko, o.Meno, o.PlneMeno, o.PlneMenoMF, o.Funkcia, o.Poznamka, o.KODosl,
+    o.Telefon, o.Mobil, o.Email, o.Skype, o.Vymazane, o.VymazaneDna, o.DatVyt, o.KodVyt, o.KodVymazal, uv.Meno AS VymazalMeno,
+    uv.Inicialy AS VymazalIni, u.Meno AS VytMeno, u.Inicialy AS VytIni, f.NazovFirmy, f.UlicaCislo, f.Mesto, f.Psc, f.Ico, f.IcDPH, s.Stat,
+    f.KodStat, tz.Titul AS TitulZaText, tp.Titul AS TitulPredText
+FROM dbo.T_Firmy_Osoby o
+    LEFT JOIN dbo.T_Firmy f ON f.KodFirmy = o.KODfirmy
+    LEFT JOIN dbo.T_Cis_Staty s ON s.KodStat = f.KodStat
+    LEFT JOIN dbo.T_Uzivatelia u ON u.KodUziv = o.KodVyt
+    LEFT JOIN dbo.T_Uzivatelia uv ON uv.KodUziv = o.KodVymazal
+    LEFT JOIN dbo.T_Cis_Tituly tp ON tp.KodTitul = o.KodTitulPred
+    LEFT JOIN dbo.T_Cis_Tituly tz ON tz.KodTitul = o.KodTitulZa
 GO
 
 CREATE VIEW dbo.V_Firmy_Kontakty
@@ -1177,7 +1179,7 @@ GO
 CREATE VIEW dbo.V_VykVyrMes
 AS
 SELECT Rok, Mesiac, SUM(PlanHod) AS PlanHod, SUM(PlanVyk) AS PlanVyk, SUM(SkutHod) AS SkutHod, SUM(SkutVyk) AS SkutVyk,
-    SUM(KritVyk) AS KritVyk, SUM(KritHod) AS KritHod, CASE WHEN SUM(PlanVyk) <> 0 THEN SUM(SkutVyk) / SUM(PlanVyk) * 100 END AS PercVyk
+    SUM(KritVyk) AS KritVyk, SUM(KritHod) AS KritHod, CASE WHEN SUM(PlanVyk) <> 0 THEN 100.0 * SUM(SkutVyk) / SUM(PlanVyk) END AS PercVyk
 FROM dbo.T_VykVyrMesPrac
 GROUP BY Rok, Mesiac
 GO
@@ -1202,7 +1204,7 @@ GO
 
 CREATE VIEW dbo.V_VykVyrMes_Kumul_Dopl
 AS
-SELECT Rok, Mesiac, PlanHod, PlanVyk, SkutHod, SkutVyk, CASE WHEN PlanVyk <> 0 THEN SkutVyk / PlanVyk * 100 END AS PercVyk,
+SELECT Rok, Mesiac, PlanHod, PlanVyk, SkutHod, SkutVyk, CASE WHEN PlanVyk <> 0 THEN 100.0 * SkutVyk / PlanVyk END AS PercVyk,
     SkutVyk - PlanVyk AS KritVyk, SkutHod - PlanHod AS KritHod
 FROM dbo.V_VykVyrMes_Kumul
 GO
@@ -1259,11 +1261,11 @@ SELECT z.Kod, z.CasZvarania, z.StartovaciCas, z.RealnyPrud, z.RealneNapatie, z.R
     CAST(YEAR(z.StartovaciCas) AS nvarchar(4)) + '-' + CASE WHEN MONTH(z.StartovaciCas) < 10 THEN '0' ELSE '' END
         + CAST(MONTH(z.StartovaciCas) AS nvarchar(2)) + '-' + CASE WHEN DAY(z.StartovaciCas) < 10 THEN '0' ELSE '' END
         + CAST(DAY(z.StartovaciCas) AS nvarchar(2)) AS datum,
-    z.RealnaEnergia / 3600 AS Spotreba_kW_hod, z.PocetChyb16711, z.PocetChyb16712, z.CasZvarania / 60 AS CasZvaraniaMin,
-    z.CasZvarania / 3600 AS CasZvaraniaHod, z.PocetChyb99999, z.DobaChoduStroja, z.DobaChoduStroja / 60 AS DobaChoduStrojaMin,
-    z.DobaChoduStroja / 3600 AS DobaChoduStrojaHod, z.VypnutieNormal, z.VypnutieChyba, z.PocetChyb11124, z.PocetChyb11216, z.PocetChyb382,
-    z.DobaVChybe, z.DobaVUdrzbe, z.DobaVChybe / 60 AS DobaVChybeMin, z.DobaVChybe / 3600 AS DobaVChybeHod, z.DobaVUdrzbe / 60 AS DobaVUdrzbeMin,
-    z.DobaVUdrzbe / 3600 AS DobaVUdrzbeHod, z.ChybaPrerusenieUzivatelom
+    z.RealnaEnergia / 3600.0 AS Spotreba_kW_hod, z.PocetChyb16711, z.PocetChyb16712, z.CasZvarania / 60.0 AS CasZvaraniaMin,
+    z.CasZvarania / 3600.0 AS CasZvaraniaHod, z.PocetChyb99999, z.DobaChoduStroja, z.DobaChoduStroja / 60.0 AS DobaChoduStrojaMin,
+    z.DobaChoduStroja / 3600.0 AS DobaChoduStrojaHod, z.VypnutieNormal, z.VypnutieChyba, z.PocetChyb11124, z.PocetChyb11216, z.PocetChyb382,
+    z.DobaVChybe, z.DobaVUdrzbe, z.DobaVChybe / 60.0 AS DobaVChybeMin, z.DobaVChybe / 3600.0 AS DobaVChybeHod, z.DobaVUdrzbe / 60.0 AS DobaVUdrzbeMin,
+    z.DobaVUdrzbe / 3600.0 AS DobaVUdrzbeHod, z.ChybaPrerusenieUzivatelom
 FROM dbo.T_ZvarackyZaznamy z
 GO
 
