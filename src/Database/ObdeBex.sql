@@ -601,7 +601,7 @@ GO
 
 CREATE TABLE dbo.T_Kalk_Pracoviska (
     KodPracovisko int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    pr nvarchar(50) NULL,
+    pr nvarchar(50) NULL UNIQUE,
     nazov nvarchar(50) NULL,
     por decimal(18,0) NULL,
     tp decimal(18,0) NULL
@@ -610,7 +610,7 @@ GO
 
 CREATE TABLE dbo.T_Pracoviska (
     KodPrac int NOT NULL PRIMARY KEY,
-    CisloPracKalk nvarchar(50) NULL,
+    CisloPracKalk nvarchar(50) NULL REFERENCES dbo.T_Kalk_Pracoviska (pr),
     NazovPracoviska nvarchar(150) NULL
 )
 GO
