@@ -1451,7 +1451,9 @@ INSERT INTO dbo.T_Uzivatelia (Aktiv, Login, Meno, Inicialy, PristProgram, Admin,
 VALUES (1, N'admin', N'Administrátor', N'AD', 1, 1, N'admin', 2, 2, 2, 2, 1, GETDATE())
 GO
 
-INSERT INTO dbo.T_Cis_Ini (KodCisIni, BeziImport, RunAutoImport, AutoImportHodina, AutoImportMinuta) VALUES (0, 0, 0, 22, 0)
+-- The automatic imports read this year and the last one.
+INSERT INTO dbo.T_Cis_Ini (KodCisIni, AutoImportRok1, AutoImportRok2, BeziImport, RunAutoImport, AutoImportHodina, AutoImportMinuta)
+VALUES (0, CAST(YEAR(GETDATE()) AS nvarchar(4)), CAST(YEAR(GETDATE()) - 1 AS nvarchar(4)), 0, 0, 22, 0)
 GO
 
 INSERT INTO dbo.T_CasAktualizacie (KodAkt) VALUES (0)
