@@ -71,7 +71,7 @@ Public Module Ui
         Dim shown As New List(Of String)
         Dim pending As New Queue(Of String)(answers)
         Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) AndAlso pending.Count > 0 Then
