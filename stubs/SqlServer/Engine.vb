@@ -326,7 +326,14 @@ Public Class Engine
         ElseIf TypeOf st Is ExecuteStatement Then
             ExecStatement(DirectCast(st, ExecuteStatement), sc)
         ElseIf TypeOf st Is CreateTableStatement Then
-            Run(CreateTable(DirectCast(st, CreateTableStatement), tr))
+            Dim ct = DirectCast(st, CreateTableStatement)
+            Run(CreateTable(ct, tr))
+            ' an identity column is SQLite's INTEGER key; its declared type is kept as a hint
+            Dim hints = String.Join(";", ct.Definition.ColumnDefinitions.Where(Function(c) c.IdentityOptions IsNot Nothing).Select(Function(c) c.ColumnIdentifier.Value & "=" & SqlType.FromDataType(c.DataType).ToString()))
+            If hints <> "" AndAlso Not ct.SchemaObjectName.BaseIdentifier.Value.StartsWith("#") Then
+                AddHints(hints)
+                Define(ct.SchemaObjectName.BaseIdentifier.Value, "T", "", "", hints)
+            End If
         ElseIf TypeOf st Is AlterTableAddTableElementStatement Then
             AlterAdd(DirectCast(st, AlterTableAddTableElementStatement), tr)
         ElseIf TypeOf st Is ViewStatementBody Then
