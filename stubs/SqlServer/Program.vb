@@ -37,6 +37,7 @@ Public Class Session
 
     Public Sub New(client As TcpClient, folder As String)
         Me.client = client
+        client.NoDelay = True
         stream = client.GetStream()
         engine = New Engine(folder) With {.Out = w}
     End Sub

@@ -443,8 +443,10 @@ Public Class TdsWriter
         Do
             Dim n = Math.Min(4096 - 8, data.Length - pos)
             Dim last = pos + n >= data.Length
-            Dim header As Byte() = {4, CByte(If(last, 1, 0)), CByte((n + 8) >> 8), CByte((n + 8) And &HFF), 0, 51, CByte(id And &HFF), 0}
-            s.Write(header, 0, 8) : s.Write(data, pos, n)
+            Dim packet As Byte() = {4, CByte(If(last, 1, 0)), CByte((n + 8) >> 8), CByte((n + 8) And &HFF), 0, 51, CByte(id And &HFF), 0}
+            Array.Resize(packet, n + 8)
+            Array.Copy(data, pos, packet, 8, n)
+            s.Write(packet, 0, packet.Length)
             pos += n : id += 1
             If last Then Exit Do
         Loop
