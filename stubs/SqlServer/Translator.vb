@@ -131,6 +131,7 @@ Public Class Translator
     ''' <summary>An expression with the case-insensitive collation, for comparing and sorting.</summary>
     Private Function Collated(e As ScalarExpression) As String
         Dim s = Expr(e)
+        If TypeOf e Is Literal Then Return s
         If TypeOf e Is ColumnReferenceExpression OrElse TypeOf e Is VariableReference Then Return s & " COLLATE CI"
         Return "(" & s & ") COLLATE CI"
     End Function

@@ -102,7 +102,7 @@ Public Module Values
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
         If TypeOf v Is Decimal Then Return CDbl(v)
         If TypeOf v Is DateTime Then Return DateText(CDate(v))
-        If TypeOf v Is String Then Return NormalizeText(CStr(v))
+        If TypeOf v Is String AndAlso DateLiteral.IsMatch(CStr(v)) Then Return DateText(ToDate(v))
         Return v
     End Function
 
