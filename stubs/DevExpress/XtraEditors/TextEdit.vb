@@ -103,6 +103,12 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property UseOptimizedRendering As Boolean
+
+        ' Mono keeps a text box that was docked while single-line at one line's height.
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            TextBox.Bounds = ClientRectangle
+        End Sub
     End Class
 
     Public Class HyperLinkEdit
