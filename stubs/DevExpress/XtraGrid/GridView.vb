@@ -764,6 +764,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Public Sub BestFitColumns()
+            EnsureRows()
             For Each c In Columns.Where(Function(x) x.Visible).ToList()
                 BestFitColumn(c)
             Next
@@ -889,8 +890,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For i = 0 To cols.Count - 1
                 Dim t = FieldType(cols(i).FieldName)
                 If t IsNot Nothing Then t = If(Nullable.GetUnderlyingType(t), t)
-                Dim keep = t IsNot Nothing AndAlso (t Is GetType(Date) OrElse (t.IsPrimitive AndAlso t IsNot GetType(Boolean) AndAlso t IsNot GetType(Char)) OrElse t Is GetType(Decimal)) AndAlso
-                    (cols(i).ColumnEdit Is Nothing OrElse cols(i).ColumnEdit.GetDisplayText(1) = "1")
+                Dim edit = cols(i).ColumnEdit
+                Dim keep = t IsNot Nothing AndAlso (t Is GetType(Date) OrElse (t.IsPrimitive AndAlso t IsNot GetType(Char)) OrElse t Is GetType(Decimal)) AndAlso
+                    (edit Is Nothing OrElse (TypeOf edit Is DevExpress.XtraEditors.Repository.RepositoryItemTextEdit AndAlso TypeOf edit IsNot DevExpress.XtraEditors.Repository.RepositoryItemListSource))
                 typed.Add(keep)
                 table.Columns.Add(New DataColumn("c" & i, If(keep, t, GetType(String))) With {.Caption = cols(i).GetCaption()})
             Next
@@ -942,6 +944,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             MyBase.OnPrintPage(e)
             Dim g = e.Graphics
             Dim area = e.MarginBounds
+            If area.Width < 100 OrElse area.Height < 100 Then area = New Rectangle(50, 50, 727, 1000)
             Using font As New Font("Arial", 8), bold As New Font("Arial", 8, FontStyle.Bold), titleFont As New Font("Arial", 12, FontStyle.Bold)
                 Dim y As Single = area.Top
                 g.DrawString(title, titleFont, Brushes.Black, area.Left, y)
@@ -954,7 +957,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Next
                 y += h
                 g.DrawLine(Pens.Black, area.Left, y, area.Right, y)
-                While nextRow < table.Rows.Count AndAlso y + h <= area.Bottom
+                Dim first = nextRow
+                While nextRow < table.Rows.Count AndAlso (y + h <= area.Bottom OrElse nextRow = first)
                     For i = 0 To table.Columns.Count - 1
                         Dim v = table.Rows(nextRow)(i)
                         Dim text = If(TypeOf v Is IFormattable AndAlso TypeOf v IsNot Date, CType(v, IFormattable).ToString("n2", CultureInfo.CurrentCulture), GridView.PlainText(v))
