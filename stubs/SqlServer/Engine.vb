@@ -670,6 +670,23 @@ Public Class Engine
         End Using
     End Function
 
+    ''' <summary>The declared types of a table's columns (computed columns left out), in their order.</summary>
+    Public Function ColumnTypes(n As SchemaObjectName) As Dictionary(Of String, SqlType)
+        Dim cat = n.DatabaseIdentifier?.Value
+        Dim schema = If(n.BaseIdentifier.Value.StartsWith("#"), "temp", If(String.IsNullOrEmpty(cat) OrElse cat.Equals(Catalog, StringComparison.OrdinalIgnoreCase), "main", Attach(cat)))
+        Dim types As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+        Using cmd = db.CreateCommand()
+            cmd.CommandText = "SELECT name, type FROM pragma_table_info($t, $s)"
+            cmd.Parameters.AddWithValue("$t", n.BaseIdentifier.Value) : cmd.Parameters.AddWithValue("$s", schema)
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    types(r.GetString(0)) = SqlType.Parse(r.GetString(1))
+                End While
+            End Using
+        End Using
+        Return types
+    End Function
+
     Public Function ObjectId(name As String) As Object
         Using cmd = db.CreateCommand()
             cmd.CommandText = "SELECT rowid FROM sqlite_master WHERE name = $n COLLATE NOCASE UNION ALL SELECT rowid + 100000 FROM main.__proc WHERE name = $n"

@@ -307,15 +307,27 @@ Public Class Translator
 
     ' ---- data changes ----
 
+    ''' <summary>A value written into a column takes the column's type, as SQL Server converts it (a date loses its time, a decimal rounds).</summary>
+    Private Shared Function Typed(types As Dictionary(Of String, SqlType), col As String, v As String) As String
+        Dim t As SqlType = Nothing
+        If Not types.TryGetValue(col, t) OrElse t Is Nothing OrElse t.IsText() OrElse TdsType.FromSql(t).Code = TdsType.VARBINARY Then Return v
+        Return "tsql_cast(" & v & ", '" & t.ToString() & "')"
+    End Function
+
     Public Function Insert(s As InsertSpecification) As String
         Dim target = TableRef(s.Target)
-        Dim cols = If(s.Columns.Count = 0, "", " (" & String.Join(", ", s.Columns.Select(Function(c) Quote(c.MultiPartIdentifier.Identifiers.Last().Value))) & ")")
+        Dim types = engine.ColumnTypes(DirectCast(s.Target, NamedTableReference).SchemaObject)
+        Dim names = If(s.Columns.Count = 0, types.Keys.ToList(), s.Columns.Select(Function(c) c.MultiPartIdentifier.Identifiers.Last().Value).ToList())
+        Dim cols = " (" & String.Join(", ", names.Select(Function(c) Quote(c))) & ")"
         If TypeOf s.InsertSource Is ValuesInsertSource Then
             Dim v = DirectCast(s.InsertSource, ValuesInsertSource)
             If v.IsDefaultValues Then Return "INSERT INTO " & target & " DEFAULT VALUES"
-            Return "INSERT INTO " & target & cols & " VALUES " & String.Join(", ", v.RowValues.Select(Function(r) "(" & String.Join(", ", r.ColumnValues.Select(Function(x) Expr(x))) & ")"))
+            Return "INSERT INTO " & target & cols & " VALUES " & String.Join(", ", v.RowValues.Select(
+                Function(r) "(" & String.Join(", ", r.ColumnValues.Select(Function(x, i) Typed(types, names(i), Expr(x)))) & ")"))
         ElseIf TypeOf s.InsertSource Is SelectInsertSource Then
-            Return "INSERT INTO " & target & cols & " " & Query(DirectCast(s.InsertSource, SelectInsertSource).Select)
+            Dim src = String.Join(", ", names.Select(Function(c, i) Quote("c" & i)))
+            Return "WITH __src(" & src & ") AS (" & Query(DirectCast(s.InsertSource, SelectInsertSource).Select) & ") INSERT INTO " & target & cols &
+                " SELECT " & String.Join(", ", names.Select(Function(c, i) Typed(types, c, Quote("c" & i)))) & " FROM __src"
         End If
         Throw Unsupported(s.InsertSource)
     End Function
@@ -326,6 +338,7 @@ Public Class Translator
         Dim where = If(s.WhereClause Is Nothing, Nothing, Bool(s.WhereClause.SearchCondition))
         Dim fromText As String = Nothing
         Dim targetText = TableRef(target)
+        Dim real = target.SchemaObject
         If s.FromClause IsNot Nothing Then
             Dim refs = s.FromClause.TableReferences.ToList()
             Dim tname = target.SchemaObject.BaseIdentifier.Value
@@ -333,6 +346,7 @@ Public Class Translator
                 Dim rest As TableReference = Nothing, cond As String = Nothing, found As NamedTableReference = Nothing
                 If Strip(refs(i), tname, rest, cond, found) Then
                     targetText = Table(found.SchemaObject) & If(found.Alias Is Nothing, "", " AS " & Quote(found.Alias.Value))
+                    real = found.SchemaObject
                     If rest Is Nothing Then refs.RemoveAt(i) Else refs(i) = rest
                     If cond IsNot Nothing Then where = If(where Is Nothing, cond, "(" & cond & ") AND (" & where & ")")
                     Exit For
@@ -340,7 +354,8 @@ Public Class Translator
             Next
             If refs.Count > 0 Then fromText = From(refs)
         End If
-        Return "UPDATE " & targetText & " SET " & String.Join(", ", s.SetClauses.Select(Function(c) SetClause(c))) &
+        Dim types = engine.ColumnTypes(real)
+        Return "UPDATE " & targetText & " SET " & String.Join(", ", s.SetClauses.Select(Function(c) SetClause(c, types))) &
             If(fromText Is Nothing, "", " FROM " & fromText) & If(where Is Nothing, "", " WHERE " & where)
     End Function
 
@@ -369,16 +384,17 @@ Public Class Translator
         Return True
     End Function
 
-    Private Function SetClause(c As SetClause) As String
+    Private Function SetClause(c As SetClause, types As Dictionary(Of String, SqlType)) As String
         Dim a = TryCast(c, AssignmentSetClause)
         If a Is Nothing OrElse a.Column Is Nothing Then Throw Unsupported(c)
-        Dim col = Quote(a.Column.MultiPartIdentifier.Identifiers.Last().Value)
+        Dim name = a.Column.MultiPartIdentifier.Identifiers.Last().Value
+        Dim col = Quote(name)
         Dim v = Expr(a.NewValue)
         Select Case a.AssignmentKind
             Case AssignmentKind.AddEquals : v = "tsql_add(" & col & ", " & v & ")"
             Case AssignmentKind.SubtractEquals : v = "(" & col & " - " & v & ")"
         End Select
-        Return col & " = " & v
+        Return col & " = " & Typed(types, name, v)
     End Function
 
     Public Function Delete(s As DeleteSpecification) As String
