@@ -214,6 +214,7 @@ Namespace DevExpress.XtraCharts
         Private ReadOnly _series As SeriesCollection
         Private dirty As Boolean = True
         Private building As Boolean
+        Private raising As Boolean
         Private initializing As Boolean
         Private refreshQueued As Boolean
 
@@ -257,6 +258,7 @@ Namespace DevExpress.XtraCharts
                 Return _dataSource
             End Get
             Set(value As Object)
+                If value Is _dataSource Then Return
                 If boundList IsNot Nothing Then RemoveHandler boundList.ListChanged, AddressOf Source_Changed
                 If boundPivot IsNot Nothing Then RemoveHandler boundPivot.DataChanged, AddressOf Source_Changed
                 _dataSource = value
@@ -286,7 +288,7 @@ Namespace DevExpress.XtraCharts
 
         ''' <summary>Makes the series and their points again from the data when it changed, then raises BoundDataChanged.</summary>
         Private Sub EnsureData()
-            If Not dirty OrElse building OrElse initializing OrElse IsDisposed Then Return
+            If Not dirty OrElse building OrElse raising OrElse initializing OrElse IsDisposed Then Return
             building = True
             dirty = False
             Try
@@ -318,7 +320,12 @@ Namespace DevExpress.XtraCharts
                 building = False
             End Try
             Invalidate()
-            RaiseEvent BoundDataChanged(Me, EventArgs.Empty)
+            raising = True
+            Try
+                RaiseEvent BoundDataChanged(Me, EventArgs.Empty)
+            Finally
+                raising = False
+            End Try
         End Sub
 
         Private Shared Sub FillPoints(s As Global.DevExpress.XtraCharts.Series, items As List(Of Object), props As PropertyDescriptorCollection)
@@ -408,14 +415,20 @@ Namespace DevExpress.XtraCharts
             Dim values = _series.SelectMany(Function(s) s.Points.Select(Function(p) p.Value)).ToList()
             Dim maxV = If(values.Count = 0, 1.0, Math.Max(0, values.Max())), minV = If(values.Count = 0, 0.0, Math.Min(0, values.Min()))
             If maxV = minV Then maxV = minV + 1
+            ' round the range out to a step of 1, 2 or 5 times a power of ten
+            Dim raw = (maxV - minV) / 5, power = Math.Pow(10, Math.Floor(Math.Log10(raw)))
+            Dim tickStep = power * If(raw / power <= 1, 1, If(raw / power <= 2, 2, If(raw / power <= 5, 5, 10)))
+            minV = Math.Floor(minV / tickStep) * tickStep
+            maxV = Math.Ceiling(maxV / tickStep) * tickStep
+            Dim ticks = CInt(Math.Round((maxV - minV) / tickStep))
             Dim legendWidth = If(_series.Count = 0, 0, CInt(Math.Min(bounds.Width * 0.3, _series.Max(Function(s) g.MeasureString(s.Title, font).Width) + 30)))
             Dim plot = New Rectangle(bounds.Left + 80, bounds.Top + 10, Math.Max(10, bounds.Width - 100 - legendWidth), Math.Max(10, bounds.Height - 60))
             Dim yOf = Function(v As Double) CSng(plot.Bottom - (v - minV) / (maxV - minV) * plot.Height)
 
-            ' axes with five value ticks
+            ' axes with the value ticks
             Using pen As New Pen(Color.Gray)
-                For i = 0 To 5
-                    Dim v = minV + (maxV - minV) * i / 5
+                For i = 0 To ticks
+                    Dim v = minV + tickStep * i
                     Dim y = yOf(v)
                     g.DrawLine(Pens.Gainsboro, plot.Left, y, plot.Right, y)
                     Dim text = xy.AxisY.Label.NumericOptions.FormatValue(v)

@@ -344,6 +344,7 @@ Namespace DevExpress.XtraPivotGrid
                 Return _dataSource
             End Get
             Set(value As Object)
+                If value Is _dataSource Then Return
                 If boundList IsNot Nothing Then RemoveHandler boundList.ListChanged, AddressOf Source_ListChanged
                 _dataSource = value
                 boundList = TryCast(If(value Is Nothing, Nothing, ListBindingHelper.GetList(value)), IBindingList)
@@ -418,7 +419,7 @@ Namespace DevExpress.XtraPivotGrid
         Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             Dim r = Result
             Dim headerCount = Math.Max(1, r.RowFields.Count)
-            Dim total = e.RowIndex >= r.RowKeys.Count OrElse (e.ColumnIndex >= headerCount AndAlso r.IsGrandTotalColumn(e.ColumnIndex - headerCount))
+            Dim total = e.RowIndex >= r.RowKeys.Count OrElse (e.ColumnIndex >= headerCount AndAlso r.ColumnFields.Count > 0 AndAlso r.IsGrandTotalColumn(e.ColumnIndex - headerCount))
             If Not total Then Return
             Dim app = If(e.ColumnIndex < headerCount, Appearance.FieldValueGrandTotal, Appearance.GrandTotalCell)
             If app.BackColor <> Color.Empty Then e.CellStyle.BackColor = app.BackColor
