@@ -15,11 +15,9 @@ Module mLookUpEdit
                                    ByVal columns As String(), ByVal allowNull As Boolean, ByVal nullText As String,
                                    ByVal columnWidth As Integer, ByVal showHeader As Boolean)
         Try
+            ' The view takes the sort as written, "[col] DESC" included.
             Dim bs As New BindingSource
-            bs.DataSource = ds
-            bs.DataMember = tableName
-            If Not prazdna(filter) Then bs.Filter = filter
-            If Not prazdna(sort) Then bs.Sort = sort
+            bs.DataSource = New DataView(ds.Tables(tableName), filter, sort, DataViewRowState.CurrentRows)
 
             edit.Properties.DataSource = bs
             edit.Properties.ValueMember = valueMember
