@@ -35,9 +35,9 @@ Public Class SqlType
         Return t
     End Function
 
-    ''' <summary>Parses a declared type as SQLite keeps it ("nvarchar(50)", "decimal(18,2)").</summary>
+    ''' <summary>Parses a declared type: "decimal(18,2)" or, as SQLite keeps it, "decimal_18_2".</summary>
     Public Shared Function Parse(text As String) As SqlType
-        Dim m = Regex.Match(If(text, ""), "^\s*([a-zA-Z0-9_]+)\s*(?:\(\s*(-?\w+)\s*(?:,\s*(\d+)\s*)?\))?")
+        Dim m = Regex.Match(If(text, ""), "^\s*(sql_variant|[a-zA-Z][a-zA-Z0-9]*)\s*(?:[_(]\s*(max|-?\d+)\s*(?:[_,]\s*(\d+)\s*)?\)?)?", RegexOptions.IgnoreCase)
         If Not m.Success Then Return Nothing
         Dim t As New SqlType(m.Groups(1).Value)
         If m.Groups(2).Success Then
@@ -52,9 +52,10 @@ Public Class SqlType
         Return Name.Contains("char") OrElse Name = "text" OrElse Name = "ntext" OrElse Name = "sysname" OrElse Name = "xml"
     End Function
 
+    ''' <summary>The declared type as SQLite keeps it: without parentheses, which SQLite's reader would drop.</summary>
     Public Overrides Function ToString() As String
-        If Name = "decimal" OrElse Name = "numeric" Then Return Name & "(" & If(Precision = 0, 18, Precision) & "," & Scale & ")"
-        If Length <> 0 Then Return Name & "(" & Length.ToString() & ")"
+        If Name = "decimal" OrElse Name = "numeric" Then Return Name & "_" & If(Precision = 0, 18, Precision) & "_" & Scale
+        If Length <> 0 Then Return Name & "_" & If(Length = -1, "max", Length.ToString())
         Return Name
     End Function
 End Class
