@@ -1157,7 +1157,7 @@ Partial Class F_Firma
         '
         Me.LayoutControlItem13.Control = Me.DatVytTextEdit
         Me.LayoutControlItem13.Name = "LayoutControlItem13"
-        Me.LayoutControlItem13.Text = "Dátum vytvorenia"
+        Me.LayoutControlItem13.Text = "Dátum vytv."
         Me.LayoutControlItem13.TextSize = New System.Drawing.Size(100, 13)
         '
         'LayoutControlItem14

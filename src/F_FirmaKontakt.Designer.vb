@@ -295,7 +295,7 @@ Partial Class F_FirmaKontakt
         Me.PopisPanel.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PopisPanel.Location = New System.Drawing.Point(125, 160)
         Me.PopisPanel.Name = "PopisPanel"
-        Me.PopisPanel.Size = New System.Drawing.Size(600, 250)
+        Me.PopisPanel.Size = New System.Drawing.Size(600, 220)
         Me.PopisPanel.TabIndex = 6
         '
         'PopisToolStrip
@@ -362,7 +362,7 @@ Partial Class F_FirmaKontakt
         'PripominatCheckEdit
         '
         Me.PripominatCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.T_Firmy_KontaktyBindingSource, "Pripominat", True))
-        Me.PripominatCheckEdit.Location = New System.Drawing.Point(125, 420)
+        Me.PripominatCheckEdit.Location = New System.Drawing.Point(125, 430)
         Me.PripominatCheckEdit.Name = "PripominatCheckEdit"
         Me.PripominatCheckEdit.Properties.Caption = "Pripomínať"
         Me.PripominatCheckEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -372,7 +372,7 @@ Partial Class F_FirmaKontakt
         '
         'PredstihComboBoxEdit
         '
-        Me.PredstihComboBoxEdit.Location = New System.Drawing.Point(380, 420)
+        Me.PredstihComboBoxEdit.Location = New System.Drawing.Point(380, 430)
         Me.PredstihComboBoxEdit.Name = "PredstihComboBoxEdit"
         Me.PredstihComboBoxEdit.Properties.Items.AddRange(New Object() {"1 hodinu vopred", "2 hodiny vopred", "4 hodiny vopred", "1 deň vopred"})
         Me.PredstihComboBoxEdit.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
@@ -384,7 +384,7 @@ Partial Class F_FirmaKontakt
         'KontaktKtoGridLookUpEdit
         '
         Me.KontaktKtoGridLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.T_Firmy_KontaktyBindingSource, "KontaktKto", True))
-        Me.KontaktKtoGridLookUpEdit.Location = New System.Drawing.Point(125, 446)
+        Me.KontaktKtoGridLookUpEdit.Location = New System.Drawing.Point(125, 456)
         Me.KontaktKtoGridLookUpEdit.Name = "KontaktKtoGridLookUpEdit"
         Me.KontaktKtoGridLookUpEdit.Properties.NullText = ""
         Me.KontaktKtoGridLookUpEdit.Properties.View = Me.KontaktKtoGridLookUpEditView
@@ -396,7 +396,7 @@ Partial Class F_FirmaKontakt
         'UkonceneCheckEdit
         '
         Me.UkonceneCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.T_Firmy_KontaktyBindingSource, "Ukoncene", True))
-        Me.UkonceneCheckEdit.Location = New System.Drawing.Point(125, 472)
+        Me.UkonceneCheckEdit.Location = New System.Drawing.Point(125, 482)
         Me.UkonceneCheckEdit.Name = "UkonceneCheckEdit"
         Me.UkonceneCheckEdit.Properties.Caption = "Ukončené"
         Me.UkonceneCheckEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -407,7 +407,7 @@ Partial Class F_FirmaKontakt
         'KodVytGridLookUpEdit
         '
         Me.KodVytGridLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.T_Firmy_KontaktyBindingSource, "KodVyt", True))
-        Me.KodVytGridLookUpEdit.Location = New System.Drawing.Point(125, 498)
+        Me.KodVytGridLookUpEdit.Location = New System.Drawing.Point(125, 508)
         Me.KodVytGridLookUpEdit.Name = "KodVytGridLookUpEdit"
         Me.KodVytGridLookUpEdit.Properties.NullText = ""
         Me.KodVytGridLookUpEdit.Properties.View = Me.KodVytGridLookUpEditView
@@ -420,7 +420,7 @@ Partial Class F_FirmaKontakt
         'DatVytTextEdit
         '
         Me.DatVytTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.T_Firmy_KontaktyBindingSource, "DatVyt", True))
-        Me.DatVytTextEdit.Location = New System.Drawing.Point(445, 498)
+        Me.DatVytTextEdit.Location = New System.Drawing.Point(445, 508)
         Me.DatVytTextEdit.Name = "DatVytTextEdit"
         Me.DatVytTextEdit.Properties.ReadOnly = True
         Me.DatVytTextEdit.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -733,7 +733,7 @@ Partial Class F_FirmaKontakt
         '
         Me.LayoutControlItem14.Control = Me.DatVytTextEdit
         Me.LayoutControlItem14.Name = "LayoutControlItem14"
-        Me.LayoutControlItem14.Text = "Dátum vytvorenia"
+        Me.LayoutControlItem14.Text = "Dátum vytv."
         Me.LayoutControlItem14.TextSize = New System.Drawing.Size(100, 13)
         '
         'BT_ok
