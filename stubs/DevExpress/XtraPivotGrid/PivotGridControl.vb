@@ -329,6 +329,7 @@ Namespace DevExpress.XtraPivotGrid
             grid.SelectionMode = DataGridViewSelectionMode.CellSelect
             AddHandler grid.CellValueNeeded, AddressOf Grid_CellValueNeeded
             AddHandler grid.CellFormatting, AddressOf Grid_CellFormatting
+            AddHandler grid.SelectionChanged, AddressOf Grid_SelectionChanged
             Controls.Add(grid)
         End Sub
 
@@ -414,6 +415,16 @@ Namespace DevExpress.XtraPivotGrid
             ElseIf e.ColumnIndex - headerCount < r.ColumnCount Then
                 e.Value = r.CellText(e.RowIndex, e.ColumnIndex - headerCount)
             End If
+        End Sub
+
+        ''' <summary>Cells the user selects become Cells.Selection, so a bound chart shows them.</summary>
+        Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs)
+            If Not grid.Focused Then Return
+            Dim headerCount = Math.Max(1, Result.RowFields.Count)
+            Dim picked = grid.SelectedCells.Cast(Of DataGridViewCell)().Where(Function(c) c.ColumnIndex >= headerCount).ToList()
+            If picked.Count = 0 Then Return
+            Dim left = picked.Min(Function(c) c.ColumnIndex) - headerCount, top = picked.Min(Function(c) c.RowIndex)
+            Cells.Selection = New Rectangle(left, top, picked.Max(Function(c) c.ColumnIndex) - headerCount - left + 1, picked.Max(Function(c) c.RowIndex) - top + 1)
         End Sub
 
         Private Sub Grid_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
