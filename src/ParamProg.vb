@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Číselníky programu. DSCis holds the lookup tables that M_Roletky and mLookUpEdit bind by table
 ''' name. F_Main.form_Load fills it after login, LoadTypSub reloads the file types after they change.
@@ -36,8 +34,8 @@ Public Class ParamProg
     ''' A table already in DSCis is cleared and filled again, so pickers bound to it show the new rows.
     ''' </summary>
     Private Sub LoadTab(ByVal Tab As String, ByVal SQLstr As String)
-        Using conn As New SqlConnection(My.Settings.ConnString)
-            Dim da As New SqlDataAdapter(SQLstr, conn)
+        Using conn As New SqlClient.SqlConnection(My.Settings.ConnString)
+            Dim da As New SqlClient.SqlDataAdapter(SQLstr, conn)
             If _DSCis.Tables.Contains(Tab) Then _DSCis.Tables(Tab).Clear()
             da.Fill(_DSCis, Tab)
         End Using

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Karta zariadenia, opened from fZariadenia. n = 1 adds a new device, otherwise the row whose key
 ''' is in kodZariadenia is loaded. After a save the list in fZariadenia is reloaded on this device.
@@ -17,12 +15,12 @@ Public Class fZariadenie
 
     Private Sub fZariadenie_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            T_ZariadeniaTableAdapter.Connection = New SqlConnection(My.Settings.ConnString)
+            T_ZariadeniaTableAdapter.Connection = New SqlClient.SqlConnection(My.Settings.ConnString)
             mLookUpEdit.ConfigureLookUpEdit(eKategoria, F_Main.ParamProg.DSCis, "T_Cis_KategorieZariadeni", "kodKategoriaZariadenia", "kategoriaZariadenia", Nothing, "[kategoriaZariadenia]", Nothing, True, "", 20, False)
             mLookUpEdit.ConfigureLookUpEdit(eStav, F_Main.ParamProg.DSCis, "T_Cis_StavyZariadenia", "kodStavZariadenia", "stavZariadenia", Nothing, "[stavZariadenia]", Nothing, True, "", 20, False)
 
-            Using Connection As New SqlConnection(My.Settings.ConnString)
-                Dim adapter As New SqlDataAdapter("SELECT * from T_Firmy ", Connection)
+            Using Connection As New SqlClient.SqlConnection(My.Settings.ConnString)
+                Dim adapter As New SqlClient.SqlDataAdapter("SELECT * from T_Firmy ", Connection)
                 adapter.Fill(SQLDataDS, "T_Firmy")
             End Using
             M_Roletky.GridLookUpFirmy(SQLDataDS, eZakaznik, gwZakaznik, 0)
@@ -40,8 +38,8 @@ Public Class fZariadenie
             T_ZariadeniaBindingSource.Current("datVyt") = M_Rozne.datetime_server()
             Me.Text = "Nové zariadenie"
         Else
-            Using Connection As New SqlConnection(My.Settings.ConnString)
-                Dim adapter As New SqlDataAdapter("SELECT * from T_Zariadenia where kodZariadenia = @kodZariadenia", Connection)
+            Using Connection As New SqlClient.SqlConnection(My.Settings.ConnString)
+                Dim adapter As New SqlClient.SqlDataAdapter("SELECT * from T_Zariadenia where kodZariadenia = @kodZariadenia", Connection)
                 adapter.SelectCommand.Parameters.AddWithValue("@kodZariadenia", kodZariadenia)
                 adapter.Fill(SQLDataDS, "T_Zariadenia")
             End Using

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Binds a LookUpEdit to one named table of a loaded DataSet through its own BindingSource, as the
 ''' routines of M_Roletky do, with the choices passed in. Errors go to zobr_chybu.
@@ -36,7 +34,7 @@ Module mLookUpEdit
             edit.Properties.ShowHeader = showHeader
             edit.Properties.ShowFooter = False
         Catch ex As Exception
-            zobr_chybu(MethodBase.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
+            zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
         End Try
     End Sub
 
