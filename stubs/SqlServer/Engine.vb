@@ -9,7 +9,6 @@ Public Class Scope
     Public ReadOnly Types As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
     Public RowCount As Long
     Public ReturnValue As Object = 0L
-    Public NoCount As Boolean
 
     Public Sub SetVar(name As String, value As Object)
         Dim t As SqlType = Nothing
@@ -160,11 +159,7 @@ Public Class Engine
         If tr IsNot Nothing Then
             For Each n In tr.Used
                 Dim v As Object = Nothing
-                If n = "rowcount" Then
-                    v = sc.RowCount
-                ElseIf n = "trancount" Then
-                    v = CLng(TranCount)
-                ElseIf Not sc.Values.TryGetValue(n, v) Then
+                If Not sc.Values.TryGetValue(n, v) Then
                     Throw New SqlError(137, "Must declare the scalar variable ""@" & n & """.", 15)
                 End If
                 cmd.Parameters.AddWithValue("@" & n, If(v, DBNull.Value))
@@ -277,7 +272,7 @@ Public Class Engine
 
     Private Sub Done(curCmd As Integer, count As Long, sc As Scope)
         sc.RowCount = count
-        If Out IsNot Nothing Then Out.Done(doneToken, If(sc.NoCount, 0, TdsWriter.DoneCount), curCmd, count)
+        If Out IsNot Nothing Then Out.Done(doneToken, TdsWriter.DoneCount, curCmd, count)
     End Sub
 
     ''' <summary>Runs one statement; True when it was RETURN.</summary>
@@ -301,7 +296,6 @@ Public Class Engine
             Dim s = DirectCast(st, SetVariableStatement)
             Dim n = Translator.VarName(s.Variable.Name)
             Dim v = Eval(s.Expression, sc)
-            If s.AssignmentKind = AssignmentKind.AddEquals Then v = Values.Add(sc.Values(n), v)
             sc.SetVar(n, v)
         ElseIf TypeOf st Is IfStatement Then
             Dim s = DirectCast(st, IfStatement)
@@ -310,11 +304,6 @@ Public Class Engine
             ElseIf s.ElseStatement IsNot Nothing Then
                 Return Exec(s.ElseStatement, sc, text)
             End If
-        ElseIf TypeOf st Is WhileStatement Then
-            Dim s = DirectCast(st, WhileStatement)
-            While Test(s.Predicate, sc)
-                If Exec(s.Statement, sc, text) Then Return True
-            End While
         ElseIf TypeOf st Is BeginEndBlockStatement Then
             For Each inner In DirectCast(st, BeginEndBlockStatement).StatementList.Statements
                 If Exec(inner, sc, text) Then Return True
@@ -323,14 +312,12 @@ Public Class Engine
             Dim e = DirectCast(st, ReturnStatement).Expression
             sc.ReturnValue = If(e Is Nothing, 0L, Eval(e, sc))
             Return True
-        ElseIf TypeOf st Is ExecuteStatement Then
-            ExecStatement(DirectCast(st, ExecuteStatement), sc)
         ElseIf TypeOf st Is CreateTableStatement Then
             Dim ct = DirectCast(st, CreateTableStatement)
             Run(CreateTable(ct, tr))
             ' an identity column is SQLite's INTEGER key; its declared type is kept as a hint
             Dim hints = String.Join(";", ct.Definition.ColumnDefinitions.Where(Function(c) c.IdentityOptions IsNot Nothing).Select(Function(c) c.ColumnIdentifier.Value & "=" & SqlType.FromDataType(c.DataType).ToString()))
-            If hints <> "" AndAlso Not ct.SchemaObjectName.BaseIdentifier.Value.StartsWith("#") Then
+            If hints <> "" Then
                 AddHints(hints)
                 Define(ct.SchemaObjectName.BaseIdentifier.Value, "T", "", "", hints)
             End If
@@ -355,33 +342,6 @@ Public Class Engine
         ElseIf TypeOf st Is ProcedureStatementBody Then
             Dim p = DirectCast(st, ProcedureStatementBody)
             Define(p.ProcedureReference.Name.BaseIdentifier.Value, "P", text.Substring(p.StartOffset, p.FragmentLength), "")
-        ElseIf TypeOf st Is DropObjectsStatement Then
-            For Each o In DirectCast(st, DropObjectsStatement).Objects
-                If TypeOf st Is DropTableStatement Then
-                    Run("DROP TABLE IF EXISTS " & tr.Table(o))
-                Else
-                    Run("DROP VIEW IF EXISTS temp." & Translator.Quote(o.BaseIdentifier.Value))
-                    Run("DELETE FROM __proc WHERE name = '" & o.BaseIdentifier.Value.Replace("'", "''") & "'")
-                End If
-            Next
-        ElseIf TypeOf st Is CreateIndexStatement Then
-            Dim c = DirectCast(st, CreateIndexStatement)
-            Run("CREATE " & If(c.Unique, "UNIQUE ", "") & "INDEX " & Translator.Quote(c.OnName.BaseIdentifier.Value & "_" & c.Name.Value) & " ON " & tr.Table(c.OnName) &
-                " (" & String.Join(", ", c.Columns.Select(Function(x) Translator.Quote(x.Column.MultiPartIdentifier.Identifiers.Last().Value))) & ")")
-        ElseIf TypeOf st Is TruncateTableStatement Then
-            Run("DELETE FROM " & tr.Table(DirectCast(st, TruncateTableStatement).TableName))
-        ElseIf TypeOf st Is BeginTransactionStatement Then
-            Begin()
-        ElseIf TypeOf st Is CommitTransactionStatement Then
-            Commit()
-        ElseIf TypeOf st Is RollbackTransactionStatement Then
-            Rollback()
-        ElseIf TypeOf st Is PredicateSetStatement Then
-            Dim p = DirectCast(st, PredicateSetStatement)
-            If p.Options.HasFlag(SetOptions.NoCount) Then sc.NoCount = p.IsOn
-        ElseIf TypeOf st Is SetIdentityInsertStatement OrElse TypeOf st Is UseStatement OrElse TypeOf st Is PrintStatement OrElse
-               TypeOf st Is SetTransactionIsolationLevelStatement OrElse TypeOf st Is AlterTableConstraintModificationStatement Then
-            ' nothing to do on SQLite
         Else
             Throw Translator.Unsupported(st)
         End If
@@ -548,28 +508,6 @@ Public Class Engine
         Return CInt(ToNumber(If(IsNull(sc.ReturnValue), 0L, sc.ReturnValue)))
     End Function
 
-    Private Sub ExecStatement(s As ExecuteStatement, sc As Scope)
-        Dim p = TryCast(s.ExecuteSpecification.ExecutableEntity, ExecutableProcedureReference)
-        If p Is Nothing OrElse p.ProcedureReference.ProcedureReference Is Nothing Then Throw Translator.Unsupported(s)
-        Dim name = p.ProcedureReference.ProcedureReference.Name.BaseIdentifier.Value
-        Dim body = Definition(name, "P")
-        If body Is Nothing Then Throw New SqlError(2812, "Could not find stored procedure '" & name & "'.")
-        Dim def = DirectCast(ParseBody(body), ProcedureStatementBody)
-        Dim args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-        Dim outs As New Dictionary(Of String, String)
-        For i = 0 To p.Parameters.Count - 1
-            Dim a = p.Parameters(i)
-            Dim n = If(a.Variable IsNot Nothing, Translator.VarName(a.Variable.Name), Translator.VarName(def.Parameters(i).VariableName.Value))
-            args(n) = Eval(a.ParameterValue, sc)
-            If a.IsOutput Then outs(n) = Translator.VarName(DirectCast(a.ParameterValue, VariableReference).Name)
-        Next
-        Dim status = CallProc(name, args, outs.Keys)
-        For Each o In outs
-            sc.SetVar(o.Value, args(o.Key))
-        Next
-        If s.ExecuteSpecification.Variable IsNot Nothing Then sc.SetVar(Translator.VarName(s.ExecuteSpecification.Variable.Name), CLng(status))
-    End Sub
-
     ' ---- tables ----
 
     Private Function ColumnSql(c As ColumnDefinition, tr As Translator, asKey As Boolean) As String
@@ -615,37 +553,13 @@ Public Class Engine
         Dim identity = d.ColumnDefinitions.Any(Function(c) c.IdentityOptions IsNot Nothing)
         Dim parts = d.ColumnDefinitions.Select(Function(c) ColumnSql(c, tr, Not identity)).ToList()
         parts.AddRange(d.TableConstraints.Select(Function(k) ConstraintSql(k, tr, identity)).Where(Function(s) s IsNot Nothing))
-        Dim name = ct.SchemaObjectName.BaseIdentifier.Value
-        Return "CREATE " & If(name.StartsWith("#"), "TEMP ", "") & "TABLE " & tr.Table(ct.SchemaObjectName) & " (" & String.Join(", ", parts) & ")"
+        Return "CREATE TABLE " & tr.Table(ct.SchemaObjectName) & " (" & String.Join(", ", parts) & ")"
     End Function
 
-    ''' <summary>ALTER TABLE ADD: columns are added; a later foreign key or unique key is written into the table's schema.</summary>
+    ''' <summary>ALTER TABLE ADD of columns.</summary>
     Private Sub AlterAdd(a As AlterTableAddTableElementStatement, tr As Translator)
-        Dim table = tr.Table(a.SchemaObjectName)
         For Each c In a.Definition.ColumnDefinitions
-            Run("ALTER TABLE " & table & " ADD COLUMN " & ColumnSql(c, tr, False))
-        Next
-        For Each k In a.Definition.TableConstraints
-            Dim u = TryCast(k, UniqueConstraintDefinition)
-            If u IsNot Nothing Then
-                Run("CREATE UNIQUE INDEX IF NOT EXISTS " & Translator.Quote(a.SchemaObjectName.BaseIdentifier.Value & "_" & If(u.ConstraintIdentifier?.Value, "key")) & " ON " & table &
-                    " (" & String.Join(", ", u.Columns.Select(Function(c) Translator.Quote(c.Column.MultiPartIdentifier.Identifiers.Last().Value))) & ")")
-                Continue For
-            End If
-            Dim clause = ConstraintSql(k, tr, False)
-            If clause Is Nothing Then Continue For
-            Dim name = a.SchemaObjectName.BaseIdentifier.Value
-            Dim sql = CStr(Rows("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = '" & name.Replace("'", "''") & "' COLLATE NOCASE")(0)(0))
-            sql = sql.Substring(0, sql.LastIndexOf(")"c)) & ", " & clause & ")"
-            Dim version = CLng(Rows("PRAGMA schema_version")(0)(0))
-            Run("PRAGMA writable_schema = ON")
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = "UPDATE sqlite_master SET sql = $s WHERE type = 'table' AND name = $n COLLATE NOCASE"
-                cmd.Parameters.AddWithValue("$s", sql) : cmd.Parameters.AddWithValue("$n", name)
-                cmd.ExecuteNonQuery()
-            End Using
-            Run("PRAGMA schema_version = " & (version + 1))
-            Run("PRAGMA writable_schema = OFF")
+            Run("ALTER TABLE " & tr.Table(a.SchemaObjectName) & " ADD COLUMN " & ColumnSql(c, tr, False))
         Next
     End Sub
 
@@ -673,7 +587,7 @@ Public Class Engine
     ''' <summary>The declared types of a table's columns (computed columns left out), in their order.</summary>
     Public Function ColumnTypes(n As SchemaObjectName) As Dictionary(Of String, SqlType)
         Dim cat = n.DatabaseIdentifier?.Value
-        Dim schema = If(n.BaseIdentifier.Value.StartsWith("#"), "temp", If(String.IsNullOrEmpty(cat) OrElse cat.Equals(Catalog, StringComparison.OrdinalIgnoreCase), "main", Attach(cat)))
+        Dim schema = If(String.IsNullOrEmpty(cat) OrElse cat.Equals(Catalog, StringComparison.OrdinalIgnoreCase), "main", Attach(cat))
         Dim types As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
         Using cmd = db.CreateCommand()
             cmd.CommandText = "SELECT name, type FROM pragma_table_info($t, $s)"
@@ -687,11 +601,4 @@ Public Class Engine
         Return types
     End Function
 
-    Public Function ObjectId(name As String) As Object
-        Using cmd = db.CreateCommand()
-            cmd.CommandText = "SELECT rowid FROM sqlite_master WHERE name = $n COLLATE NOCASE UNION ALL SELECT rowid + 100000 FROM main.__proc WHERE name = $n"
-            cmd.Parameters.AddWithValue("$n", BaseName(name))
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 End Class

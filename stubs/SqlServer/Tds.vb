@@ -11,7 +11,7 @@ Public Class TdsType
 
     Public Const INTN As Byte = &H26, BITN As Byte = &H68, DECIMALN As Byte = &H6A, NUMERICN As Byte = &H6C
     Public Const MONEYN As Byte = &H6E, FLTN As Byte = &H6D, DATETIMN As Byte = &H6F, DATEN As Byte = &H28
-    Public Const TIMEN As Byte = &H29, DATETIME2N As Byte = &H2A, DATETIMEOFFSETN As Byte = &H2B, GUIDN As Byte = &H24
+    Public Const TIMEN As Byte = &H29, DATETIME2N As Byte = &H2A, DATETIMEOFFSETN As Byte = &H2B
     Public Const NVARCHAR As Byte = &HE7, NCHAR As Byte = &HEF, VARCHAR As Byte = &HA7, CHARTYPE As Byte = &HAF
     Public Const VARBINARY As Byte = &HA5, BINARY As Byte = &HAD, NULLTYPE As Byte = &H1F
     Public Const NTEXT As Byte = &H63, TEXT As Byte = &H23, IMAGE As Byte = &H22
@@ -51,23 +51,6 @@ Public Class TdsType
         End Select
     End Function
 
-    ''' <summary>The SQL type that the engine converts values to for this wire type.</summary>
-    Public Function ToSql() As SqlType
-        Select Case Code
-            Case INTN : Return New SqlType(If(Size = 8, "bigint", If(Size = 2, "smallint", If(Size = 1, "tinyint", "int"))))
-            Case BITN : Return New SqlType("bit")
-            Case DECIMALN, NUMERICN : Return New SqlType("decimal", 0, Precision, Scale)
-            Case MONEYN : Return New SqlType("money")
-            Case FLTN : Return New SqlType("float")
-            Case DATETIMN : Return New SqlType("datetime")
-            Case DATEN : Return New SqlType("date")
-            Case TIMEN : Return New SqlType("time")
-            Case DATETIME2N, DATETIMEOFFSETN : Return New SqlType("datetime2")
-            Case VARBINARY, BINARY : Return New SqlType("varbinary", -1)
-            Case Else : Return New SqlType("nvarchar", -1)
-        End Select
-    End Function
-
     Public ReadOnly Property IsPlp As Boolean
         Get
             Return Size = &HFFFF AndAlso (Code = NVARCHAR OrElse Code = VARCHAR OrElse Code = VARBINARY)
@@ -96,7 +79,7 @@ Public Class TdsType
             Case &H3D : Return New TdsType(DATETIMN, 8)
             Case &H3A : Return New TdsType(DATETIMN, 4)
             Case NULLTYPE : Return New TdsType(NULLTYPE, 0)
-            Case INTN, BITN, MONEYN, FLTN, DATETIMN, GUIDN : Return New TdsType(code, r.Byte1())
+            Case INTN, BITN, MONEYN, FLTN, DATETIMN : Return New TdsType(code, r.Byte1())
             Case DECIMALN, NUMERICN, &H37, &H3F
                 Dim size = r.Byte1(), p = r.Byte1(), s = r.Byte1()
                 Return New TdsType(DECIMALN, size, p, s)
@@ -169,7 +152,6 @@ Public Class TdsType
             Case DATETIME2N, DATETIMEOFFSETN
                 Dim tl = TimeBytes(Scale)
                 Return DateTime.MinValue.AddDays(Int3(b, tl)).Add(Time(b, 0, tl))
-            Case GUIDN : Return New Guid(b).ToString()
         End Select
         Return DBNull.Value
     End Function
@@ -197,7 +179,7 @@ Public Class TdsType
     Public Sub WriteInfo(w As TdsWriter)
         w.Byte1(Code)
         Select Case Code
-            Case INTN, BITN, MONEYN, FLTN, DATETIMN, GUIDN : w.Byte1(CByte(Size))
+            Case INTN, BITN, MONEYN, FLTN, DATETIMN : w.Byte1(CByte(Size))
             Case DECIMALN, NUMERICN : w.Byte1(17) : w.Byte1(Precision) : w.Byte1(Scale)
             Case TIMEN, DATETIME2N, DATETIMEOFFSETN : w.Byte1(Scale)
             Case NVARCHAR, NCHAR, VARCHAR, CHARTYPE : w.UShort2(Size) : w.Raw(Collation)
@@ -273,8 +255,6 @@ Public Class TdsType
                 Next
                 If Code <> TIMEN Then WriteInt3(w, (d.Date - DateTime.MinValue).Days)
                 If Code = DATETIMEOFFSETN Then w.UShort2(0)
-            Case GUIDN
-                w.Byte1(16) : w.Raw(Guid.Parse(Values.ToText(value)).ToByteArray())
         End Select
     End Sub
 
@@ -425,11 +405,6 @@ Public Class TdsWriter
             Return buf.Length
         End Get
     End Property
-
-    Public Sub Truncate(length As Long)
-        buf.SetLength(length)
-        If lastDone >= length Then lastDone = -1
-    End Sub
 
     ''' <summary>Sends the collected tokens as tabular-result packets (type 4) and clears the buffer.</summary>
     Public Sub Send(s As Stream)

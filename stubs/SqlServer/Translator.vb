@@ -37,8 +37,8 @@ Public Class Translator
             Return Spec(DirectCast(q, QuerySpecification), q.OrderByClause, noLimit)
         ElseIf TypeOf q Is BinaryQueryExpression Then
             Dim b = DirectCast(q, BinaryQueryExpression)
-            Dim op = If(b.BinaryQueryExpressionType = BinaryQueryExpressionType.Union, "UNION", If(b.BinaryQueryExpressionType = BinaryQueryExpressionType.Except, "EXCEPT", "INTERSECT"))
-            sql = Member(b.FirstQueryExpression) & " " & op & If(b.All, " ALL ", " ") & Member(b.SecondQueryExpression)
+            If b.BinaryQueryExpressionType <> BinaryQueryExpressionType.Union Then Throw Unsupported(q)
+            sql = Member(b.FirstQueryExpression) & " UNION" & If(b.All, " ALL ", " ") & Member(b.SecondQueryExpression)
         ElseIf TypeOf q Is QueryParenthesisExpression Then
             sql = Query(DirectCast(q, QueryParenthesisExpression).QueryExpression)
         Else
@@ -106,7 +106,6 @@ Public Class Translator
             Return TableRef(j.FirstTableReference) & " " & kind & " " & TableRef(j.SecondTableReference) & " ON " & Bool(j.SearchCondition)
         ElseIf TypeOf r Is UnqualifiedJoin Then
             Dim j = DirectCast(r, UnqualifiedJoin)
-            If j.UnqualifiedJoinType <> UnqualifiedJoinType.CrossJoin Then Throw Unsupported(r)
             Return TableRef(j.FirstTableReference) & " CROSS JOIN " & TableRef(j.SecondTableReference)
         ElseIf TypeOf r Is QueryDerivedTable Then
             Dim d = DirectCast(r, QueryDerivedTable)
@@ -120,8 +119,6 @@ Public Class Translator
     Private Shared Function JoinKind(t As QualifiedJoinType) As String
         Select Case t
             Case QualifiedJoinType.LeftOuter : Return "LEFT JOIN"
-            Case QualifiedJoinType.RightOuter : Return "RIGHT JOIN"
-            Case QualifiedJoinType.FullOuter : Return "FULL JOIN"
             Case Else : Return "JOIN"
         End Select
     End Function
@@ -150,23 +147,12 @@ Public Class Translator
             Return "'" & s.Replace("'", "''") & "'"
         ElseIf TypeOf e Is NullLiteral Then
             Return "NULL"
-        ElseIf TypeOf e Is MoneyLiteral Then
-            Return DirectCast(e, Literal).Value.TrimStart("$"c)
-        ElseIf TypeOf e Is BinaryLiteral Then
-            Dim v = DirectCast(e, Literal).Value
-            Return "X'" & v.Substring(2) & If(v.Length Mod 2 = 1, "0", "") & "'"
         ElseIf TypeOf e Is Literal Then
             Return DirectCast(e, Literal).Value
         ElseIf TypeOf e Is VariableReference Then
             Dim n = VarName(DirectCast(e, VariableReference).Name)
             Used.Add(n)
             Return "@" & n
-        ElseIf TypeOf e Is GlobalVariableExpression Then
-            Dim n = DirectCast(e, GlobalVariableExpression).Name.ToLowerInvariant()
-            If n = "@@identity" Then Return "last_insert_rowid()"
-            If n = "@@error" Then Return "0"
-            Used.Add(n.TrimStart("@"c))
-            Return "@" & n.TrimStart("@"c)
         ElseIf TypeOf e Is BinaryExpression Then
             Dim b = DirectCast(e, BinaryExpression)
             Dim l = Expr(b.FirstExpression), r = Expr(b.SecondExpression)
@@ -176,13 +162,11 @@ Public Class Translator
                 Case BinaryExpressionType.Multiply : Return "(" & l & " * " & r & ")"
                 Case BinaryExpressionType.Divide : Return "(" & l & " / " & r & ")"
                 Case BinaryExpressionType.Modulo : Return "(" & l & " % " & r & ")"
-                Case BinaryExpressionType.BitwiseAnd : Return "(" & l & " & " & r & ")"
-                Case BinaryExpressionType.BitwiseOr : Return "(" & l & " | " & r & ")"
             End Select
         ElseIf TypeOf e Is UnaryExpression Then
             Dim u = DirectCast(e, UnaryExpression)
             Dim x = Expr(u.Expression)
-            Return If(u.UnaryExpressionType = UnaryExpressionType.Negative, "(-" & x & ")", If(u.UnaryExpressionType = UnaryExpressionType.BitwiseNot, "(~" & x & ")", x))
+            Return If(u.UnaryExpressionType = UnaryExpressionType.Negative, "(-" & x & ")", x)
         ElseIf TypeOf e Is ParenthesisExpression Then
             Return "(" & Expr(DirectCast(e, ParenthesisExpression).Expression) & ")"
         ElseIf TypeOf e Is FunctionCall Then
@@ -193,9 +177,6 @@ Public Class Translator
             Return "tsql_right(" & String.Join(", ", DirectCast(e, RightFunctionCall).Parameters.Select(Function(p) Expr(p))) & ")"
         ElseIf TypeOf e Is CastCall Then
             Dim c = DirectCast(e, CastCall)
-            Return "tsql_cast(" & Expr(c.Parameter) & ", '" & SqlType.FromDataType(c.DataType).ToString() & "')"
-        ElseIf TypeOf e Is TryCastCall Then
-            Dim c = DirectCast(e, TryCastCall)
             Return "tsql_cast(" & Expr(c.Parameter) & ", '" & SqlType.FromDataType(c.DataType).ToString() & "')"
         ElseIf TypeOf e Is ConvertCall Then
             Dim c = DirectCast(e, ConvertCall)
@@ -208,18 +189,8 @@ Public Class Translator
             Dim c = DirectCast(e, SimpleCaseExpression)
             Return "CASE " & Collated(c.InputExpression) & String.Concat(c.WhenClauses.Select(Function(w) " WHEN " & Expr(w.WhenExpression) & " THEN " & Expr(w.ThenExpression))) &
                 If(c.ElseExpression Is Nothing, "", " ELSE " & Expr(c.ElseExpression)) & " END"
-        ElseIf TypeOf e Is IIfCall Then
-            Dim c = DirectCast(e, IIfCall)
-            Return "CASE WHEN " & Bool(c.Predicate) & " THEN " & Expr(c.ThenExpression) & " ELSE " & Expr(c.ElseExpression) & " END"
-        ElseIf TypeOf e Is CoalesceExpression Then
-            Return "coalesce(" & String.Join(", ", DirectCast(e, CoalesceExpression).Expressions.Select(Function(p) Expr(p))) & ")"
-        ElseIf TypeOf e Is NullIfExpression Then
-            Dim n = DirectCast(e, NullIfExpression)
-            Return "nullif(" & Expr(n.FirstExpression) & ", " & Expr(n.SecondExpression) & ")"
         ElseIf TypeOf e Is ScalarSubquery Then
             Return "(" & Query(DirectCast(e, ScalarSubquery).QueryExpression) & ")"
-        ElseIf TypeOf e Is ParameterlessCall Then
-            Return If(DirectCast(e, ParameterlessCall).ParameterlessCallType = ParameterlessCallType.CurrentTimestamp, "getdate()", "'dbo'")
         End If
         Throw Unsupported(e)
     End Function
@@ -242,25 +213,17 @@ Public Class Translator
         Dim args = f.Parameters.Select(Function(p) Expr(p)).ToList()
         If f.CallTarget IsNot Nothing Then Return Quote(name) & "(" & String.Join(", ", args) & ")"
         Select Case name
-            Case "dateadd", "datediff", "datepart", "datename"
+            Case "dateadd", "datediff"
                 Dim part = f.Parameters(0)
                 args(0) = "'" & If(TypeOf part Is Literal, DirectCast(part, Literal).Value, TryCast(part, ColumnReferenceExpression)?.MultiPartIdentifier.Identifiers(0).Value) & "'"
             Case "isnull" : name = "ifnull"
             Case "len" : name = "tsql_len"
             Case "substring" : name = "substr"
-            Case "getutcdate", "sysdatetime" : name = "getdate"
-            Case "scope_identity", "ident_current" : Return "last_insert_rowid()"
-            Case "count", "count_big"
-                name = "count"
+            Case "scope_identity" : Return "last_insert_rowid()"
+            Case "count"
                 If f.UniqueRowFilter = UniqueRowFilter.Distinct Then Return "count(DISTINCT " & args(0) & ")"
         End Select
-        Dim s = name & "(" & String.Join(", ", args) & ")"
-        If f.OverClause IsNot Nothing Then
-            Dim o = f.OverClause
-            s &= " OVER (" & If(o.Partitions.Count > 0, "PARTITION BY " & String.Join(", ", o.Partitions.Select(Function(p) Expr(p))), "") &
-                If(o.OrderByClause Is Nothing, "", OrderBy(o.OrderByClause)) & ")"
-        End If
-        Return s
+        Return name & "(" & String.Join(", ", args) & ")"
     End Function
 
     Public Function Bool(b As BooleanExpression) As String
@@ -289,8 +252,7 @@ Public Class Translator
             Return Expr(n.Expression) & If(n.IsNot, " IS NOT NULL", " IS NULL")
         ElseIf TypeOf b Is LikePredicate Then
             Dim l = DirectCast(b, LikePredicate)
-            Return Expr(l.FirstExpression) & If(l.NotDefined, " NOT LIKE ", " LIKE ") & Expr(l.SecondExpression) &
-                If(l.EscapeExpression Is Nothing, "", " ESCAPE " & Expr(l.EscapeExpression))
+            Return Expr(l.FirstExpression) & If(l.NotDefined, " NOT LIKE ", " LIKE ") & Expr(l.SecondExpression)
         ElseIf TypeOf b Is InPredicate Then
             Dim i = DirectCast(b, InPredicate)
             Return Collated(i.Expression) & If(i.NotDefined, " NOT IN (", " IN (") &
@@ -390,19 +352,12 @@ Public Class Translator
         Dim name = a.Column.MultiPartIdentifier.Identifiers.Last().Value
         Dim col = Quote(name)
         Dim v = Expr(a.NewValue)
-        Select Case a.AssignmentKind
-            Case AssignmentKind.AddEquals : v = "tsql_add(" & col & ", " & v & ")"
-            Case AssignmentKind.SubtractEquals : v = "(" & col & " - " & v & ")"
-        End Select
         Return col & " = " & Typed(types, name, v)
     End Function
 
     Public Function Delete(s As DeleteSpecification) As String
-        Dim target = TableRef(s.Target)
-        Dim where = If(s.WhereClause Is Nothing, "", " WHERE " & Bool(s.WhereClause.SearchCondition))
-        If s.FromClause Is Nothing Then Return "DELETE FROM " & target & where
-        Dim name = DirectCast(s.Target, NamedTableReference).SchemaObject.BaseIdentifier.Value
-        Return "DELETE FROM " & target & " WHERE rowid IN (SELECT " & Quote(name) & ".rowid FROM " & From(s.FromClause.TableReferences) & where & ")"
+        If s.FromClause IsNot Nothing Then Throw Unsupported(s.FromClause)
+        Return "DELETE FROM " & TableRef(s.Target) & If(s.WhereClause Is Nothing, "", " WHERE " & Bool(s.WhereClause.SearchCondition))
     End Function
 
     Public Shared Function Unsupported(f As TSqlFragment) As SqlError

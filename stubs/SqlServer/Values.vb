@@ -194,22 +194,6 @@ Public Module Values
         Throw New SqlError(155, "'" & CStr(p) & "' is not a recognized datepart option.")
     End Function
 
-    Private Function DatePart(p As String, d As DateTime) As Long
-        Select Case p
-            Case "year" : Return d.Year
-            Case "quarter" : Return (d.Month + 2) \ 3
-            Case "month" : Return d.Month
-            Case "dayofyear" : Return d.DayOfYear
-            Case "day" : Return d.Day
-            Case "week" : Return Inv.Calendar.GetWeekOfYear(d, CalendarWeekRule.FirstDay, DayOfWeek.Sunday)
-            Case "weekday" : Return CInt(d.DayOfWeek) + 1
-            Case "hour" : Return d.Hour
-            Case "minute" : Return d.Minute
-            Case "second" : Return d.Second
-            Case Else : Return d.Millisecond
-        End Select
-    End Function
-
     Private Function DateAdd(p As String, n As Long, d As DateTime) As DateTime
         Select Case p
             Case "year" : Return d.AddYears(CInt(n))
@@ -293,7 +277,7 @@ Public Module Values
     ''' <summary>Registers the collation CI and the T-SQL built-ins on a SQLite connection.</summary>
     Public Sub Register(c As SqliteConnection, engine As Engine)
         c.CreateCollation("CI", Function(x As String, y As String) String.Compare(x.TrimEnd(), y.TrimEnd(), Inv, CompareOptions.IgnoreCase))
-        Dim passNull As New HashSet(Of String) From {"tsql_add", "getdate", "object_id", "newid", "dateadd", "datediff", "datepart", "col_length"}
+        Dim passNull As New HashSet(Of String) From {"tsql_add", "getdate", "dateadd", "datediff", "col_length"}
         Dim reg = Sub(name As String, deterministic As Boolean, f As Func(Of Object(), Object))
                       c.CreateFunction(Of Object)(name, Function(a As Object())
                                                            If a.Length > 0 AndAlso IsNull(a(0)) AndAlso Not passNull.Contains(name) Then Return DBNull.Value
@@ -319,7 +303,6 @@ Public Module Values
         reg("year", True, Function(a) CLng(ToDate(a(0)).Year))
         reg("month", True, Function(a) CLng(ToDate(a(0)).Month))
         reg("day", True, Function(a) CLng(ToDate(a(0)).Day))
-        reg("datepart", True, Function(a) If(IsNull(a(1)), DBNull.Value, CObj(DatePart(Part(a(0)), ToDate(a(1))))))
         reg("dateadd", True, Function(a) If(IsNull(a(1)) OrElse IsNull(a(2)), DBNull.Value, CObj(DateText(DateAdd(Part(a(0)), CLng(Math.Truncate(CDbl(ToNumber(a(1))))), ToDate(a(2)))))))
         reg("datediff", True, Function(a) If(IsNull(a(1)) OrElse IsNull(a(2)), DBNull.Value, CObj(DateDiff(Part(a(0)), ToDate(a(1)), ToDate(a(2))))))
         reg("tsql_len", True, Function(a) CLng(ToText(a(0)).TrimEnd(" "c).Length))
@@ -331,23 +314,6 @@ Public Module Values
                                     Dim s = ToText(a(0)), n = Math.Max(0, Math.Min(CInt(ToNumber(a(1))), s.Length))
                                     Return s.Substring(s.Length - n)
                                 End Function)
-        reg("charindex", True, Function(a)
-                                   If IsNull(a(1)) Then Return DBNull.Value
-                                   Dim start = If(a.Length > 2 AndAlso Not IsNull(a(2)), Math.Max(1, CInt(ToNumber(a(2)))), 1)
-                                   Dim s = ToText(a(1))
-                                   If start > s.Length Then Return 0L
-                                   Return CLng(s.IndexOf(ToText(a(0)), start - 1, StringComparison.InvariantCultureIgnoreCase) + 1)
-                               End Function)
-        reg("upper", True, Function(a) ToText(a(0)).ToUpperInvariant())
-        reg("lower", True, Function(a) ToText(a(0)).ToLowerInvariant())
-        reg("floor", True, Function(a) Math.Floor(CDbl(ToNumber(a(0)))))
-        reg("ceiling", True, Function(a) Math.Ceiling(CDbl(ToNumber(a(0)))))
-        reg("isnumeric", True, Function(a)
-                                   Dim d As Double
-                                   Return If(Double.TryParse(ToText(a(0)), NumberStyles.Float, Inv, d), 1L, 0L)
-                               End Function)
-        reg("newid", False, Function(a) Guid.NewGuid().ToString().ToUpperInvariant())
         reg("col_length", False, Function(a) engine.ColLength(ToText(a(0)), ToText(a(1))))
-        reg("object_id", False, Function(a) If(IsNull(a(0)), Nothing, engine.ObjectId(ToText(a(0)))))
     End Sub
 End Module
