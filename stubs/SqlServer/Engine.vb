@@ -7,7 +7,6 @@
 Public Class Scope
     Public ReadOnly Values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
     Public ReadOnly Types As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
-    Public RowCount As Long
     Public ReturnValue As Object = 0L
 
     Public Sub SetVar(name As String, value As Object)
@@ -29,8 +28,8 @@ Public Class Engine
 
     Private Shared ReadOnly Parsed As New Dictionary(Of String, TSqlFragment)
     Private ReadOnly functionTypes As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
-    ''' <summary>Types of the views' computed columns, by column name.</summary>
-    Private ReadOnly viewHints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>Types that SQLite cannot report (views' computed columns, bigint identity columns), by column name.</summary>
+    Private ReadOnly columnHints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(folder As String)
         Me.folder = folder
@@ -99,7 +98,7 @@ Public Class Engine
     Private Sub AddHints(text As String)
         For Each pair In text.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim kv = pair.Split("="c)
-            viewHints(kv(0)) = SqlType.Parse(kv(1))
+            columnHints(kv(0)) = SqlType.Parse(kv(1))
         Next
     End Sub
 
@@ -270,8 +269,7 @@ Public Class Engine
         Next
     End Sub
 
-    Private Sub Done(curCmd As Integer, count As Long, sc As Scope)
-        sc.RowCount = count
+    Private Sub Done(curCmd As Integer, count As Long)
         If Out IsNot Nothing Then Out.Done(doneToken, TdsWriter.DoneCount, curCmd, count)
     End Sub
 
@@ -281,11 +279,11 @@ Public Class Engine
         If TypeOf st Is SelectStatement Then
             DoSelect(DirectCast(st, SelectStatement), sc)
         ElseIf TypeOf st Is InsertStatement Then
-            Done(&HC3, Run(tr.Insert(DirectCast(st, InsertStatement).InsertSpecification), tr, sc), sc)
+            Done(&HC3, Run(tr.Insert(DirectCast(st, InsertStatement).InsertSpecification), tr, sc))
         ElseIf TypeOf st Is UpdateStatement Then
-            Done(&HC5, Run(tr.Update(DirectCast(st, UpdateStatement).UpdateSpecification), tr, sc), sc)
+            Done(&HC5, Run(tr.Update(DirectCast(st, UpdateStatement).UpdateSpecification), tr, sc))
         ElseIf TypeOf st Is DeleteStatement Then
-            Done(&HC4, Run(tr.Delete(DirectCast(st, DeleteStatement).DeleteSpecification), tr, sc), sc)
+            Done(&HC4, Run(tr.Delete(DirectCast(st, DeleteStatement).DeleteSpecification), tr, sc))
         ElseIf TypeOf st Is DeclareVariableStatement Then
             For Each d In DirectCast(st, DeclareVariableStatement).Declarations
                 Dim n = Translator.VarName(d.VariableName.Value)
@@ -361,23 +359,22 @@ Public Class Engine
                     sc.SetVar(Translator.VarName(DirectCast(spec.SelectElements(i), SelectSetVariable).Variable.Name), result.Last()(i))
                 Next
             End If
-            sc.RowCount = result.Count
             Return
         End If
-        If Out Is Nothing Then sc.RowCount = result.Count : Return
+        If Out Is Nothing Then Return
         For i = 0 To types.Count - 1
             Dim h As SqlType = Nothing
             If types(i) Is Nothing AndAlso spec IsNot Nothing AndAlso spec.SelectElements.All(Function(e) TypeOf e Is SelectScalarExpression) Then
                 types(i) = tr.StaticType(DirectCast(spec.SelectElements(i), SelectScalarExpression).Expression)
             End If
-            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse viewHints.TryGetValue(names(i), h)) Then types(i) = h
+            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse columnHints.TryGetValue(names(i), h)) Then types(i) = h
         Next
         Dim wire = WireTypes(types, result)
         Out.Columns(names, wire)
         For Each row In result
             Out.Row(row, wire)
         Next
-        Done(&HC1, result.Count, sc)
+        Done(&HC1, result.Count)
     End Sub
 
     ''' <summary>Wire types from the declared column types, or from the values where a column is computed.</summary>
