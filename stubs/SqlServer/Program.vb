@@ -1,9 +1,6 @@
 ' Stand-in for Microsoft SQL Server, written for ObdeBex: listens on 127.0.0.1 and answers the TDS requests
 ' of System.Data.SqlClient (PRELOGIN, LOGIN7, SQL batches, RPC, transaction requests, attention).
 ' Start: dotnet SqlServer.dll --port <port> --data <folder>
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
     ''' <summary>One request at a time over all sessions, so that SQLite sees one writer.</summary>

@@ -1,6 +1,5 @@
 ' Stand-in for Microsoft SQL Server, written for ObdeBex: the TDS 7.4 wire format (types, values and tokens)
 ' that System.Data.SqlClient reads and writes.
-Imports System.Numerics
 
 ''' <summary>A column or parameter type as it goes over the wire.</summary>
 Public Class TdsType

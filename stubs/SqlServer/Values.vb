@@ -1,8 +1,6 @@
 ' Stand-in for Microsoft SQL Server, written for ObdeBex: SQL types, value conversions and the T-SQL built-in
 ' functions, registered on each SQLite connection. Values inside SQLite are Long, Double, String or Byte();
 ' dates are kept as text 'yyyy-MM-dd HH:mm:ss.fff' so that they compare and round-trip.
-Imports System.Globalization
-Imports System.Text.RegularExpressions
 
 ''' <summary>A declared T-SQL type such as nvarchar(50) or decimal(18, 2).</summary>
 Public Class SqlType
