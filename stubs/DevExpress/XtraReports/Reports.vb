@@ -142,7 +142,7 @@ Namespace DevExpress.XtraReports.UI
                     inner = New RectangleF(r.X + Padding.Left * 100 / Padding.Dpi, r.Y + Padding.Top * 100 / Padding.Dpi,
                         r.Width - (Padding.Left + Padding.Right) * 100 / Padding.Dpi, r.Height - (Padding.Top + Padding.Bottom) * 100 / Padding.Dpi)
                 End If
-                Using sf As New StringFormat
+                Using sf As New StringFormat(StringFormatFlags.LineLimit)
                     sf.Alignment = If(Alignment = TextAlignment.TopLeft, StringAlignment.Near, If(Alignment = TextAlignment.MiddleRight, StringAlignment.Far, StringAlignment.Center))
                     sf.LineAlignment = If(Alignment = TextAlignment.MiddleCenter OrElse Alignment = TextAlignment.MiddleRight, StringAlignment.Center, StringAlignment.Near)
                     g.DrawString(Text, If(Font, Control.DefaultFont), Brushes.Black, inner, sf)
