@@ -5,7 +5,7 @@ Public Class SessionTests
     <Fact>
     Public Sub Login_OpensMainWindowForTheUser()
         Ui.Run(Sub()
-                   Dim login As New F_login()
+                   Dim login = ObdeBex.My.MyProject.Forms.F_login
                    login.Show()
                    login.T_server.EditValue = Ui.Server
                    login.T_databaza.EditValue = "ObdeBex"

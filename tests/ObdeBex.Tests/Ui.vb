@@ -38,6 +38,8 @@ Public Module Ui
 
     Private Sub Start()
         _thread = New Thread(Sub()
+                                 ' The program is written for a Slovak Windows (dates such as "31.12." & year).
+                                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
                                  ObdeBex.My.MySettings.Default.ConnString = ConnString
                                  ObdeBex.My.MySettings.Default.server = Server
                                  ObdeBex.My.MySettings.Default.databaza = "ObdeBex"
@@ -97,11 +99,11 @@ Public Module Ui
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    ''' <summary>The main window of a session logged in as the seeded administrator (F_Main ends the program when it closes, so it stays open).</summary>
+    ''' <summary>The main window of a session logged in as the seeded administrator (through the program's default F_login instance, which the record forms read the user from; F_Main ends the program when it closes, so it stays open).</summary>
     Public Function Main() As ObdeBex.F_Main
         Dim m = OpenForm(Of ObdeBex.F_Main)()
         If m Is Nothing Then
-            Dim login As New ObdeBex.F_login()
+            Dim login = ObdeBex.My.MyProject.Forms.F_login
             login.Show()
             login.T_server.EditValue = Server
             login.T_databaza.EditValue = "ObdeBex"
