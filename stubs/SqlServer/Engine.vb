@@ -514,6 +514,8 @@ Public Class Engine
         Dim t = SqlType.FromDataType(c.DataType)
         Dim sb As New StringBuilder(name & " " & t.ToString())
         If t.IsText() Then sb.Append(" COLLATE CI")
+        ' REAL affinity keeps whole decimals as floating point, so that dividing them does not truncate
+        If TdsType.FromSql(t).Code = TdsType.DECIMALN OrElse TdsType.FromSql(t).Code = TdsType.MONEYN Then sb.Append(" real")
         For Each k In c.Constraints
             If TypeOf k Is NullableConstraintDefinition AndAlso Not DirectCast(k, NullableConstraintDefinition).Nullable Then sb.Append(" NOT NULL")
             If TypeOf k Is UniqueConstraintDefinition Then sb.Append(If(DirectCast(k, UniqueConstraintDefinition).IsPrimaryKey AndAlso asKey, " PRIMARY KEY", " UNIQUE"))

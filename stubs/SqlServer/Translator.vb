@@ -239,7 +239,11 @@ Public Class Translator
                 Case BooleanComparisonType.LessThanOrEqualTo, BooleanComparisonType.NotGreaterThan : op = "<="
                 Case Else : Throw Unsupported(b)
             End Select
-            Return Collated(c.FirstExpression) & " " & op & " " & Expr(c.SecondExpression)
+            ' A column gives SQLite the type to compare in; two expressions compare as SQL Server converts them.
+            If TypeOf c.FirstExpression Is ColumnReferenceExpression OrElse TypeOf c.SecondExpression Is ColumnReferenceExpression Then
+                Return Collated(c.FirstExpression) & " " & op & " " & Expr(c.SecondExpression)
+            End If
+            Return "tsql_cmp(" & Expr(c.FirstExpression) & ", " & Expr(c.SecondExpression) & ") " & op & " 0"
         ElseIf TypeOf b Is BooleanBinaryExpression Then
             Dim x = DirectCast(b, BooleanBinaryExpression)
             Return "(" & Bool(x.FirstExpression) & If(x.BinaryExpressionType = BooleanBinaryExpressionType.And, " AND ", " OR ") & Bool(x.SecondExpression) & ")"

@@ -235,6 +235,17 @@ Public Module Values
         Return CDbl(x) + CDbl(y)
     End Function
 
+    ''' <summary>Compares as SQL Server does: text with text case-insensitively, otherwise as numbers.</summary>
+    Public Function Compare(a As Object, b As Object) As Object
+        If IsNull(a) OrElse IsNull(b) Then Return DBNull.Value
+        If TypeOf a Is String AndAlso TypeOf b Is String Then
+            Return CLng(Math.Sign(String.Compare(CStr(a).TrimEnd(), CStr(b).TrimEnd(), Inv, CompareOptions.IgnoreCase)))
+        End If
+        Dim x = ToNumber(a), y = ToNumber(b)
+        If TypeOf x Is Long AndAlso TypeOf y Is Long Then Return CLng(CLng(x).CompareTo(CLng(y)))
+        Return CLng(CDbl(x).CompareTo(CDbl(y)))
+    End Function
+
     Private ReadOnly LikeCache As New System.Collections.Concurrent.ConcurrentDictionary(Of String, Regex)
 
     ''' <summary>LIKE as SQL Server does it: case-insensitive, with % _ [..] and an optional escape.</summary>
@@ -285,6 +296,7 @@ Public Module Values
                   End Sub
         reg("like", True, Function(a) If(IsNull(a(1)), DBNull.Value, CObj(If(IsLike(ToText(a(0)), ToText(a(1)), If(ToText(Arg(a, 2)), "")), 1L, 0L))))
         reg("tsql_add", True, Function(a) Add(a(0), a(1)))
+        reg("tsql_cmp", True, Function(a) Compare(a(0), a(1)))
         reg("tsql_cast", True, Function(a)
                                    Dim t = SqlType.Parse(CStr(a(1)))
                                    If a.Length > 2 AndAlso Not IsNull(a(2)) AndAlso t.IsText() AndAlso IsDateText(a(0)) Then
