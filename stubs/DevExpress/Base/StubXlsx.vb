@@ -30,15 +30,13 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public NotInheritable Class StubPreview
+    Friend NotInheritable Class StubPreview
         Private Sub New()
         End Sub
 
-        ''' <summary>Shows the document in a non-modal print preview window.</summary>
-        Public Shared Sub Show(document As System.Drawing.Printing.PrintDocument, Optional title As String = Nothing)
-            Dim dlg As New PrintPreviewDialog With {.Document = document, .Text = If(title, document.DocumentName), .WindowState = FormWindowState.Maximized}
-            AddHandler dlg.FormClosed, Sub() dlg.Dispose()
-            dlg.Show()
+        ''' <summary>Shows the document's pages in a non-modal preview window (Mono's PrintPreviewDialog needs an installed printer).</summary>
+        Public Shared Sub Show(document As DevExpress.XtraPrinting.PageDocument, Optional title As String = Nothing)
+            document.ShowPreview(title)
         End Sub
     End Class
 

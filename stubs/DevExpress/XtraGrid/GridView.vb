@@ -923,7 +923,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     ''' <summary>Prints a table page by page: a title, the header row and the rows, columns scaled to the page width.</summary>
     Friend Class GridPrintDocument
-        Inherits System.Drawing.Printing.PrintDocument
+        Inherits DevExpress.XtraPrinting.PageDocument
 
         Private ReadOnly table As DataTable
         Private ReadOnly title As String
