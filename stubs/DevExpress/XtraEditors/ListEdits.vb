@@ -25,6 +25,8 @@ Namespace DevExpress.XtraEditors
             Listen(Sub(h) AddHandler properties.Items.Changed, h, Sub(h) RemoveHandler properties.Items.Changed, h, Sub() FillItems())
             AddHandler combo.SelectedIndexChanged, AddressOf ComboSelected
             AddHandler combo.TextUpdate, AddressOf ComboTyped
+            ' DisableTextEditor: the user only picks from the list.
+            AddHandler combo.KeyPress, Sub(s, e) e.Handled = Properties.TextEditStyle <> TextEditStyles.Standard
             AddHandler combo.MouseWheel, Sub(s, e)
                                              If Not Properties.AllowMouseWheel Then CType(e, HandledMouseEventArgs).Handled = True
                                          End Sub
@@ -92,17 +94,13 @@ Namespace DevExpress.XtraEditors
             If typing Then Return
             updating = True
             Dim index = Properties.Items.IndexOf(EditValue)
-            If combo.DropDownStyle = ComboBoxStyle.DropDownList Then
-                combo.SelectedIndex = If(index < combo.Items.Count, index, -1)
-            Else
-                combo.SelectedIndex = -1
-                combo.Text = Properties.GetDisplayText(EditValue)
-            End If
+            ' A value that is not one of the items (a year set as a number) is still shown as text.
+            combo.SelectedIndex = If(index < combo.Items.Count, index, -1)
+            If combo.SelectedIndex < 0 Then combo.Text = Properties.GetDisplayText(EditValue)
             updating = False
         End Sub
 
         Protected Overrides Sub ApplyProperties()
-            combo.DropDownStyle = If(Properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
             combo.Enabled = Not Properties.ReadOnly
             If Properties.DropDownRows > 0 Then combo.MaxDropDownItems = Properties.DropDownRows
             Properties.Appearance.ApplyTo(combo)
