@@ -72,6 +72,8 @@ End Class
 Public Module Values
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
     Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
+    ''' <summary>Text compares as the announced collation Slovak_CI_AS does.</summary>
+    Private ReadOnly Slovak As CompareInfo = CultureInfo.GetCultureInfo("sk-SK").CompareInfo
     Private ReadOnly DateLiteral As New Regex("^\s*\d{4}([-/.])\d{1,2}\1\d{1,2}(?:[ T]+\d{1,2}:\d{2}(?::\d{2}(?:\.\d{1,7})?)?)?\s*$")
     Private ReadOnly TimeLiteral As New Regex("^\s*\d{1,2}:\d{2}(?::\d{2}(?:\.\d{1,7})?)?\s*$")
     Private ReadOnly CanonicalDate As New Regex("^\d{4}-\d{2}-\d{2} \d{2}:\d{2}:\d{2}\.\d{3}$")
@@ -239,7 +241,7 @@ Public Module Values
     Public Function Compare(a As Object, b As Object) As Object
         If IsNull(a) OrElse IsNull(b) Then Return DBNull.Value
         If TypeOf a Is String AndAlso TypeOf b Is String Then
-            Return CLng(Math.Sign(String.Compare(CStr(a).TrimEnd(), CStr(b).TrimEnd(), Inv, CompareOptions.IgnoreCase)))
+            Return CLng(Math.Sign(Slovak.Compare(CStr(a).TrimEnd(), CStr(b).TrimEnd(), CompareOptions.IgnoreCase)))
         End If
         Dim x = ToNumber(a), y = ToNumber(b)
         If TypeOf x Is Long AndAlso TypeOf y Is Long Then Return CLng(CLng(x).CompareTo(CLng(y)))
@@ -285,7 +287,7 @@ Public Module Values
 
     ''' <summary>Registers the collation CI and the T-SQL built-ins on a SQLite connection.</summary>
     Public Sub Register(c As SqliteConnection, engine As Engine)
-        c.CreateCollation("CI", Function(x As String, y As String) String.Compare(x.TrimEnd(), y.TrimEnd(), Inv, CompareOptions.IgnoreCase))
+        c.CreateCollation("CI", Function(x As String, y As String) Slovak.Compare(x.TrimEnd(), y.TrimEnd(), CompareOptions.IgnoreCase))
         Dim passNull As New HashSet(Of String) From {"tsql_add", "getdate", "dateadd", "datediff", "col_length"}
         Dim reg = Sub(name As String, deterministic As Boolean, f As Func(Of Object(), Object))
                       c.CreateFunction(Of Object)(name, Function(a As Object())
