@@ -283,7 +283,9 @@ Public Class Translator
     Public Function Insert(s As InsertSpecification) As String
         Dim target = TableRef(s.Target)
         Dim types = engine.ColumnTypes(DirectCast(s.Target, NamedTableReference).SchemaObject)
-        Dim names = If(s.Columns.Count = 0, types.Keys.ToList(), s.Columns.Select(Function(c) c.MultiPartIdentifier.Identifiers.Last().Value).ToList())
+        ' without a column list, every column but the identity (SQLite's INTEGER key) takes a value
+        Dim names = If(s.Columns.Count = 0, types.Where(Function(t) t.Value?.Name <> "integer").Select(Function(t) t.Key).ToList(),
+                       s.Columns.Select(Function(c) c.MultiPartIdentifier.Identifiers.Last().Value).ToList())
         Dim cols = " (" & String.Join(", ", names.Select(Function(c) Quote(c))) & ")"
         If TypeOf s.InsertSource Is ValuesInsertSource Then
             Dim v = DirectCast(s.InsertSource, ValuesInsertSource)
