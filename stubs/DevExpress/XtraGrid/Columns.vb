@@ -87,7 +87,6 @@ Namespace DevExpress.XtraGrid.Columns
 
         Public Property Name As String = ""
         Public Property ToolTip As String = ""
-        Public Property Tag As Object
         Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property AppearanceCell As New AppearanceObject
         Public ReadOnly Property DisplayFormat As New FormatInfo

@@ -124,7 +124,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits MouseEventArgs
 
         Public ReadOnly Property RowHandle As Integer
-        Public Property Handled As Boolean
 
         Public Sub New(e As MouseEventArgs, rowHandle As Integer)
             MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
@@ -146,11 +145,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits EventArgs
 
         Public ReadOnly Property MenuType As GridMenuType
-        Public Property Menu As Menu.GridViewMenu
+        Public Property Menu As Global.DevExpress.XtraGrid.Menu.GridViewMenu
         Public ReadOnly Property HitInfo As GridHitInfo
         Public Property Allow As Boolean = True
 
-        Public Sub New(menuType As GridMenuType, menu As Menu.GridViewMenu, hitInfo As GridHitInfo)
+        Public Sub New(menuType As GridMenuType, menu As Global.DevExpress.XtraGrid.Menu.GridViewMenu, hitInfo As GridHitInfo)
             Me.MenuType = menuType
             Me.Menu = menu
             Me.HitInfo = hitInfo
@@ -161,10 +160,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits EventArgs
 
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Info As Drawing.FooterCellInfoArgs
+        Public ReadOnly Property Info As Global.DevExpress.XtraGrid.Drawing.FooterCellInfoArgs
         Public Property Handled As Boolean
 
-        Public Sub New(column As GridColumn, info As Drawing.FooterCellInfoArgs)
+        Public Sub New(column As GridColumn, info As Global.DevExpress.XtraGrid.Drawing.FooterCellInfoArgs)
             Me.Column = column
             Me.Info = info
         End Sub
@@ -232,11 +231,6 @@ Namespace DevExpress.XtraGrid.Menu
     ''' <summary>A grid context menu: its items are shown in a WinForms context menu after PopupMenuShowing.</summary>
     Public Class GridViewMenu
         Public ReadOnly Property Items As New List(Of DXMenuItem)
-        Public ReadOnly Property View As Views.Grid.GridView
-
-        Public Sub New(view As Views.Grid.GridView)
-            Me.View = view
-        End Sub
 
         Friend Sub Show(control As Control, location As Point)
             Dim strip As New ContextMenuStrip
@@ -256,18 +250,13 @@ Namespace DevExpress.XtraGrid.Menu
 
         Public ReadOnly Property Column As GridColumn
 
-        Public Sub New(view As Views.Grid.GridView, column As GridColumn)
-            MyBase.New(view)
+        Public Sub New(column As GridColumn)
             Me.Column = column
         End Sub
     End Class
 
     Public Class GridViewGroupPanelMenu
         Inherits GridViewMenu
-
-        Public Sub New(view As Views.Grid.GridView)
-            MyBase.New(view)
-        End Sub
     End Class
 
 End Namespace

@@ -19,7 +19,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend InitCount As Integer
 
         Public Property Name As String = ""
-        Public Property Tag As Object
 
         Public Property GridControl As GridControl
             Get
@@ -395,10 +394,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return rowHandle = GridControl.AutoFilterRowHandle
         End Function
 
-        Public Function IsNewItemRow(rowHandle As Integer) As Boolean
-            Return rowHandle = GridControl.NewItemRowHandle
-        End Function
-
         Public Function GetDataRow(rowHandle As Integer) As DataRow
             Dim drv = TryCast(ItemOf(rowHandle), DataRowView)
             Return If(drv Is Nothing, Nothing, drv.Row)
@@ -616,17 +611,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If GridControl IsNot Nothing Then GridControl.OnSelectionChanged()
         End Sub
 
-        Public Sub UnselectRow(rowHandle As Integer)
-            selection.Remove(ItemOf(rowHandle))
-            If GridControl IsNot Nothing Then GridControl.OnSelectionChanged()
-        End Sub
-
         Public Sub ClearSelection()
             selection.Clear()
             If GridControl IsNot Nothing Then GridControl.OnSelectionChanged()
         End Sub
 
-        Public Function IsRowSelected(rowHandle As Integer) As Boolean
+        Friend Function IsRowSelected(rowHandle As Integer) As Boolean
             Dim item = ItemOf(rowHandle)
             Return item IsNot Nothing AndAlso (selection.Contains(item) OrElse (Not OptionsSelection.MultiSelect AndAlso item Is focusedItem))
         End Function
@@ -835,7 +825,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Function CreateColumnMenu(column As GridColumn) As GridViewColumnMenu
-            Dim menu As New GridViewColumnMenu(Me, column)
+            Dim menu As New GridViewColumnMenu(column)
             Dim add = Sub(caption As String, action As Action) menu.Items.Add(New Global.DevExpress.Utils.Menu.DXMenuItem(caption, Sub(s, a) action()))
             add("Sort Ascending", Sub() SortBy(column, ColumnSortOrder.Ascending))
             add("Sort Descending", Sub() SortBy(column, ColumnSortOrder.Descending))
