@@ -446,7 +446,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub SetCellFromEditor(rowHandle As Integer, column As GridColumn, value As Object)
             If rowHandle = GridControl.AutoFilterRowHandle Then
                 AutoFilterTexts(column) = Convert.ToString(value)
-                RefreshData()
+                If column.FilterInfo.IsEmpty Then RefreshData() Else column.FilterInfo = Nothing
                 Return
             End If
             If Not Object.Equals(ItemOf(rowHandle), focusedItem) Then Return
@@ -458,8 +458,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         ''' <summary>The text a cell shows: the column's editor or display format applied to the value.</summary>
         Public Function GetRowCellDisplayText(rowHandle As Integer, column As GridColumn) As String
             If rowHandle = GridControl.AutoFilterRowHandle Then
+                If column Is Nothing Then Return ""
                 Dim text As String = Nothing
-                Return If(column IsNot Nothing AndAlso AutoFilterTexts.TryGetValue(column, text), text, "")
+                If AutoFilterTexts.TryGetValue(column, text) AndAlso Not String.IsNullOrEmpty(text) Then Return text
+                Return If(column.FilterInfo.ByValue, PlainText(column.FilterInfo.Value), If(column.FilterInfo.FilterString, ""))
             End If
             Return GetCellText(ItemOf(rowHandle), column)
         End Function
