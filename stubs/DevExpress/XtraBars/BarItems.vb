@@ -279,7 +279,12 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Protected Overrides Function MakeView(inMenu As Boolean) As ToolStripItem
-            Return New ToolStripControlHost(New EditHost(Me)) With {.AutoSize = False}
+            Dim host As New EditHost(Me)
+            host.View = New ToolStripControlHost(host) With {.AutoSize = False}
+            ' Mono's host disposes its control from the finalizer too, which lays out a tool strip whose
+            ' images are already gone when the program ends; the strip disposes it in time instead.
+            GC.SuppressFinalize(host.View)
+            Return host.View
         End Function
 
         Protected Overrides Function ClicksOnView() As Boolean
@@ -300,6 +305,7 @@ Namespace DevExpress.XtraBars
             Private ReadOnly item As BarEditItem
             Public ReadOnly Caption As New Label With {.AutoSize = True, .TextAlign = ContentAlignment.MiddleLeft}
             Public Editor As DevExpress.XtraEditors.BaseEdit
+            Public View As ToolStripControlHost
 
             Public Sub New(item As BarEditItem)
                 Me.item = item
@@ -310,8 +316,15 @@ Namespace DevExpress.XtraBars
 
             ''' <summary>The caption at its own width, then the editor at the item's Width.</summary>
             Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+                If Disposing OrElse IsDisposed Then Return Size
                 Return New Size(Caption.PreferredWidth + 4 + If(Editor Is Nothing, 0, EditorWidth), 22)
             End Function
+
+            ''' <summary>The tool strip gives the host its font, so the caption's width is known only then.</summary>
+            Protected Overrides Sub OnFontChanged(e As EventArgs)
+                MyBase.OnFontChanged(e)
+                If View IsNot Nothing Then View.Size = GetPreferredSize(Size.Empty)
+            End Sub
 
             Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
                 MyBase.OnLayout(levent)
@@ -321,7 +334,7 @@ Namespace DevExpress.XtraBars
 
             Private ReadOnly Property EditorWidth As Integer
                 Get
-                    Return If(item.Width > 0, item.Width, 22)
+                    Return If(item.Width > 0, item.Width, 16)
                 End Get
             End Property
 
