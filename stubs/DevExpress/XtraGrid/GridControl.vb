@@ -358,10 +358,16 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub SyncSelection(v As GridView)
-            cells.ClearSelection()
+            Dim wanted As New HashSet(Of Integer)
             For Each h In v.GetSelectedRows()
                 Dim r = RowIndexOf(h)
-                If r >= 0 AndAlso r < cells.RowCount Then cells.Rows(r).Selected = True
+                If r >= 0 AndAlso r < cells.RowCount Then wanted.Add(r)
+            Next
+            For Each row In cells.SelectedRows.Cast(Of DataGridViewRow)().ToList()
+                If Not wanted.Remove(row.Index) Then row.Selected = False
+            Next
+            For Each r In wanted
+                cells.Rows(r).Selected = True
             Next
         End Sub
 

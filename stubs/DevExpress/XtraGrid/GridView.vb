@@ -70,6 +70,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private syncingPosition As Boolean
         Private ReadOnly columnErrors As New Dictionary(Of GridColumn, String)
         Private _focusedColumn As GridColumn
+        Private summariesDirty As Boolean = True
         Friend ReadOnly AutoFilterTexts As New Dictionary(Of GridColumn, String)
 
         Public Event RowStyle(sender As Object, e As RowStyleEventArgs)
@@ -88,6 +89,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Columns = New GridColumnCollection(Me)
             OptionsView = New GridOptionsView(Me)
             OptionsSelection = New GridOptionsSelection(Me)
+            GroupSummary.View = Me
         End Sub
 
         Public ReadOnly Property Columns As GridColumnCollection
@@ -851,14 +853,22 @@ Namespace DevExpress.XtraGrid.Views.Grid
             column.SortOrder = order
         End Sub
 
+        ''' <summary>The totals are computed again when next read.</summary>
         Friend Sub UpdateSummaries()
+            summariesDirty = True
+        End Sub
+
+        Friend Sub EnsureSummaries()
+            EnsureRows()
+            If Not summariesDirty Then Return
+            summariesDirty = False
             For Each c In Columns
                 For Each s In c.Summary
-                    If s.SummaryType <> SummaryItemType.Custom Then s.SummaryValue = ComputeSummary(s, c.FieldName)
+                    If s.SummaryType <> SummaryItemType.Custom Then s.SetComputedValue(ComputeSummary(s, c.FieldName))
                 Next
             Next
             For Each s In GroupSummary
-                If s.SummaryType <> SummaryItemType.Custom Then s.SummaryValue = ComputeSummary(s, "")
+                If s.SummaryType <> SummaryItemType.Custom Then s.SetComputedValue(ComputeSummary(s, ""))
             Next
         End Sub
 

@@ -12,7 +12,30 @@ Namespace DevExpress.XtraGrid
         Public Property FieldName As String = ""
         Public Property DisplayFormat As String = ""
         Public Property Tag As Object
+        Friend Owner As Object
+        Private _summaryValue As Object
+
+        ''' <summary>The total over the view's shown rows (brought up to date when read).</summary>
         Public Property SummaryValue As Object
+            Get
+                Dim view As Views.Grid.GridView = Nothing
+                If TypeOf Owner Is GridColumnSummaryItemCollection Then
+                    Dim col = DirectCast(Owner, GridColumnSummaryItemCollection).Column
+                    If col IsNot Nothing Then view = col.View
+                ElseIf TypeOf Owner Is GridGroupSummaryItemCollection Then
+                    view = DirectCast(Owner, GridGroupSummaryItemCollection).View
+                End If
+                If view IsNot Nothing Then view.EnsureSummaries()
+                Return _summaryValue
+            End Get
+            Set(value As Object)
+                _summaryValue = value
+            End Set
+        End Property
+
+        Friend Sub SetComputedValue(value As Object)
+            _summaryValue = value
+        End Sub
 
         Public Sub New()
         End Sub
@@ -53,11 +76,12 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>The footer text: DisplayFormat applied to SummaryValue.</summary>
         Public Function GetDisplayText() As String
-            If SummaryValue Is Nothing Then Return ""
-            If String.IsNullOrEmpty(DisplayFormat) Then Return Convert.ToString(SummaryValue, CultureInfo.CurrentCulture)
-            If DisplayFormat.Contains("{") Then Return String.Format(CultureInfo.CurrentCulture, DisplayFormat, SummaryValue)
-            Dim f = TryCast(SummaryValue, IFormattable)
-            Return If(f Is Nothing, Convert.ToString(SummaryValue, CultureInfo.CurrentCulture), f.ToString(DisplayFormat, CultureInfo.CurrentCulture))
+            Dim value = SummaryValue
+            If value Is Nothing Then Return ""
+            If String.IsNullOrEmpty(DisplayFormat) Then Return Convert.ToString(value, CultureInfo.CurrentCulture)
+            If DisplayFormat.Contains("{") Then Return String.Format(CultureInfo.CurrentCulture, DisplayFormat, value)
+            Dim f = TryCast(value, IFormattable)
+            Return If(f Is Nothing, Convert.ToString(value, CultureInfo.CurrentCulture), f.ToString(DisplayFormat, CultureInfo.CurrentCulture))
         End Function
     End Class
 
@@ -97,15 +121,27 @@ Namespace DevExpress.XtraGrid
                 Add(i)
             Next
         End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As GridSummaryItem)
+            item.Owner = Me
+            MyBase.InsertItem(index, item)
+        End Sub
     End Class
 
     Public Class GridGroupSummaryItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of GridSummaryItem)
 
+        Friend View As Views.Grid.GridView
+
         Public Sub AddRange(items As GridSummaryItem())
             For Each i In items
                 Add(i)
             Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As GridSummaryItem)
+            item.Owner = Me
+            MyBase.InsertItem(index, item)
         End Sub
     End Class
 
