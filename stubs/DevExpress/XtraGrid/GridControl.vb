@@ -203,6 +203,12 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
+        ''' <summary>The view stops listening to the data source with the control gone.</summary>
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso View IsNot Nothing AndAlso View.GridControl Is Me Then View.ReleaseData()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
             cells.Focus()
@@ -284,7 +290,7 @@ Namespace DevExpress.XtraGrid
         Friend Sub SyncNow()
             syncPending = False
             Dim v = View
-            If syncing OrElse InitCount > 0 Then Return
+            If syncing OrElse InitCount > 0 OrElse IsDisposed Then Return
             CloseCellEditor()
             syncing = True
             Try

@@ -124,6 +124,7 @@ Namespace DevExpress.XtraEditors
             popupGrid = Nothing
             g.MainView = Nothing
             view.GridControl = Nothing
+            view.ReleaseData()
             BeginInvoke(New MethodInvoker(Sub() p.Dispose()))
         End Sub
     End Class

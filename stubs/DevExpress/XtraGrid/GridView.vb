@@ -134,6 +134,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If GridControl IsNot Nothing Then GridControl.OnColumnChanged(Nothing, True)
         End Sub
 
+        Friend Sub ReleaseData()
+            Attach(Nothing)
+            dirty = True
+        End Sub
+
         Private Sub Attach(newManager As CurrencyManager)
             If manager Is newManager Then Return
             If manager IsNot Nothing Then
