@@ -99,9 +99,9 @@ Public Class F_DatovaZostava_PocetnostVyroby
             field.visible = False
         Next
 
-        ' _typ 0 adds shift under day, 1 is day, 2 is month, 3 is year and 4 is week. Any other
+        ' _typ 5 ("Po zmenách") adds shift under day, 1 is day, 2 is month, 3 is year and 4 is week. Any other
         ' value adds no row fields.
-        If _typ = 0 Then
+        If _typ = 5 Then
             Rok.Area = PivotArea.RowArea
             Rok.Visible = True
             Mesiac.Area = PivotArea.RowArea
