@@ -229,7 +229,7 @@ Namespace DevExpress.XtraBars
         Private _edit As DevExpress.XtraEditors.Repository.RepositoryItem
         Private syncing As Boolean
 
-        ''' <summary>The editor's width; 0 gives a square one, as a check box needs.</summary>
+        ''' <summary>The editor's width; 0 gives one just wide enough for a check box.</summary>
         Public Property Width As Integer
 
         Public Event EditValueChanged As EventHandler
