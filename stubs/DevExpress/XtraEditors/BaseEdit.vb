@@ -69,7 +69,7 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Sub OnEditValueChanged()
             UpdateDisplay()
             WriteBindings()
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            If Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>

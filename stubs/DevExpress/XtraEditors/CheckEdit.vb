@@ -45,7 +45,7 @@ Namespace DevExpress.XtraEditors
             Dim toggled = Checked <> wasChecked
             wasChecked = Checked
             MyBase.OnEditValueChanged()
-            If toggled Then RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            If toggled AndAlso Not Properties.IsLoading Then RaiseEvent CheckedChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub UpdateDisplay()

@@ -14,6 +14,13 @@ Namespace DevExpress.XtraEditors.Repository
         Private _nullText As String = ""
         Private initializing As Integer
 
+        ''' <summary>True between BeginInit and EndInit: the designer's values raise no change events.</summary>
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return initializing > 0
+            End Get
+        End Property
+
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
         Public ReadOnly Property DisplayFormat As New DevExpress.Utils.FormatInfo
