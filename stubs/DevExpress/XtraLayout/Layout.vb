@@ -73,11 +73,12 @@ Namespace DevExpress.XtraLayout
         Public Property Control As Control
         Public Property TextToControlDistance As Integer = 5
 
-        ''' <summary>Where the caption goes: left of the control, as wide as TextSize or the text needs.</summary>
+        ''' <summary>Where the caption goes: left of the control, as wide as TextSize or the text needs, but not off the panel.</summary>
         Friend Function CaptionBounds(font As Font) As Rectangle
             Dim width = Math.Max(TextSize.Width, TextRenderer.MeasureText(Text, font).Width)
             Dim bounds = Control.Bounds
-            Return New Rectangle(bounds.Left - TextToControlDistance - width, bounds.Top, width, Math.Min(bounds.Height, font.Height + 8))
+            Dim left = Math.Max(2, bounds.Left - TextToControlDistance - width)
+            Return New Rectangle(left, bounds.Top, bounds.Left - TextToControlDistance - left, Math.Min(bounds.Height, font.Height + 8))
         End Function
     End Class
 
