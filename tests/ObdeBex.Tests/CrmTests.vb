@@ -1,0 +1,394 @@
+Imports ObdeBex
+
+''' <summary>
+''' The CRM part: firms, their persons, contacts with reminders, and the stored files of firms and
+''' contacts, driven through the forms as F_Main opens them.
+''' </summary>
+Public Class CrmTests
+
+#Region "Helpers"
+    ''' <summary>Marks each test's rows, so tests that share the database see only their own.</summary>
+    Private Shared Function Znacka(job As String) As String
+        Return job & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    Private Shared Function NovaFirma(nazov As String, Optional ico As String = Nothing, Optional vymazane As Boolean = False) As Integer
+        Ui.Sql("insert into T_Firmy (NazovFirmy, Ico, Mesto, Vymazane) values (@p0, @p1, N'Žilina', @p2)", nazov, ico, vymazane)
+        Return CInt(Ui.Sql("select max(KodFirmy) from T_Firmy where NazovFirmy = @p0", nazov))
+    End Function
+
+    Private Shared Function NovyKontakt(kodFirmy As Integer, popis As String, Optional pripomenut As Date? = Nothing, Optional ukoncene As Boolean = False) As Integer
+        Ui.Sql("insert into T_Firmy_Kontakty (KodFirmy, Popis, Datum, KodVyt, Ukoncene, Pripominat, DatCasPripom, KontaktKto) values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p3)",
+               kodFirmy, popis, Today, Admin(), ukoncene, pripomenut.HasValue, If(pripomenut.HasValue, CObj(pripomenut.Value), Nothing))
+        Return CInt(Ui.Sql("select max(KodKont) from T_Firmy_Kontakty where Popis = @p0", popis))
+    End Function
+
+    Private Shared Function Admin() As Integer
+        Return CInt(Ui.Sql("select KodUziv from T_Uzivatelia where Login = N'admin'"))
+    End Function
+
+    ''' <summary>Clicks a bar item (ribbon or popup menu), which raises its ItemClick as on screen.</summary>
+    Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
+        Assert.True(item.Enabled, item.Caption)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
+    End Sub
+
+    ''' <summary>Opens a form through its ribbon item and returns it (a new copy: any earlier copy is closed first).</summary>
+    Private Shared Function Otvor(Of T As Form)(item As Func(Of F_Main, DevExpress.XtraBars.BarItem)) As T
+        Dim main = Ui.Main()
+        For Each old In Application.OpenForms.OfType(Of T)().ToList()
+            old.Close()
+        Next
+        Klik(item(main))
+        Ui.Pump(50)
+        Dim f = Ui.OpenForm(Of T)()
+        Assert.NotNull(f)
+        Assert.Same(main, f.MdiParent)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Runs the action; each modal window it opens is answered in turn: a text clicks the message box
+    ''' button of that text, an Action(Of Form) works the form as a user would. An error window
+    ''' (F_InfoOkno) is closed and its text lands in chyby. Returns the texts of the message boxes.
+    ''' </summary>
+    Private Shared Function Obsluz(chyby As List(Of String), action As Action, answers As Object()) As List(Of String)
+        hlbka += 1
+        Dim moja = hlbka
+        Dim shown As New List(Of String)
+        Dim pending As New Queue(Of Object)(answers)
+        Dim seen As New HashSet(Of Form)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 30}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If f.IsDisposed OrElse Not f.Visible OrElse Not f.Modal OrElse seen.Contains(f) Then Continue For
+                    Dim info = TryCast(f, F_InfoOkno)
+                    If info IsNot Nothing Then
+                        If moja <> hlbka Then Continue For
+                        seen.Add(f)
+                        chyby.Add(info.InfoText)
+                        f.Close()
+                        Continue For
+                    End If
+                    If pending.Count = 0 Then Continue For
+                    Dim work = TryCast(pending.Peek(), Action(Of Form))
+                    If work IsNot Nothing Then
+                        seen.Add(f)
+                        pending.Dequeue()
+                        Dim target = f
+                        f.BeginInvoke(Sub() work(target))
+                        Continue For
+                    End If
+                    Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = CStr(pending.Peek()))
+                    If button Is Nothing Then Continue For
+                    seen.Add(f)
+                    pending.Dequeue()
+                    shown.Add(String.Join(vbLf, Ui.AllControls(f).Select(Function(c) c.Text)))
+                    button.PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+            Ui.Pump(50)
+        Finally
+            timer.Stop()
+            hlbka -= 1
+        End Try
+        Assert.True(pending.Count = 0, "Not asked: " & String.Join(", ", pending))
+        Return shown
+    End Function
+
+    ''' <summary>The nesting of Obsluz: the innermost one takes the error windows.</summary>
+    Private Shared hlbka As Integer
+
+    ''' <summary>As Obsluz, and no error window may open.</summary>
+    Private Shared Function Obsluz(action As Action, ParamArray answers As Object()) As List(Of String)
+        Dim chyby As New List(Of String)
+        Dim shown = Obsluz(chyby, action, answers)
+        Assert.True(chyby.Count = 0, String.Join(vbLf, chyby))
+        Return shown
+    End Function
+
+    ''' <summary>Runs the test's steps on the UI thread; an error window anywhere fails the test.</summary>
+    Private Shared Sub Spusti(test As Action)
+        Ui.Run(Sub() Obsluz(test))
+    End Sub
+
+    Private Shared Function Formular(Of T As Form)(work As Action(Of T)) As Action(Of Form)
+        Return Sub(f) work(DirectCast(f, T))
+    End Function
+#End Region
+
+#Region "Firms list (J06, J07)"
+    ' J06: the firm list filters by text and by "active only".
+    <Fact>
+    Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
+        Dim z = Znacka("J06")
+        Dim aktivna = NovaFirma(z & " Alfa")
+        Dim neaktivna = NovaFirma(z & " Beta", vymazane:=True)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Obsluz(Sub()
+                              f.EC_fulltext.EditValue = z
+                              f.eIbaPlatne.Checked = False
+                              f.BT_obnovit.PerformClick()
+                          End Sub)
+                   Assert.Equal(2, f.gwFirmy.RowCount)
+                   Obsluz(Sub() f.eIbaPlatne.Checked = True)
+                   Assert.Equal(1, f.gwFirmy.RowCount)
+                   Assert.Equal(aktivna, CInt(f.gwFirmy.GetRowCellValue(0, f.colKodFirmy)))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J07: deactivate, activate again, and delete a firm from the list's menu.
+    <Fact>
+    Public Sub FirmList_DeactivateActivateDelete_ChangesTheFirm()
+        Dim z = Znacka("J07")
+        Dim kod = NovaFirma(z)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Obsluz(Sub()
+                              f.eIbaPlatne.Checked = False
+                              f.EC_fulltext.EditValue = z
+                              f.BT_obnovit.PerformClick()
+                          End Sub)
+                   f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
+                   Obsluz(Sub() Klik(f.btmZneplatnitFirmu), "Yes")
+                   Assert.True(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
+                   f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
+                   Obsluz(Sub() Klik(f.btmZplatnitFirmu), "Yes")
+                   Assert.False(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
+                   f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
+                   Obsluz(Sub() Klik(f.btmZmazatFirmu), "Yes")
+                   Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
+                   Assert.Equal(0, f.gwFirmy.RowCount)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J07: a firm that still has contacts cannot be deleted (error 547); the list offers to deactivate it instead.
+    <Theory>
+    <InlineData("Yes", True)>
+    <InlineData("No", False)>
+    Public Sub FirmList_DeleteFirmWithContacts_OffersDeactivation(answer As String, deactivated As Boolean)
+        Dim z = Znacka("J07c")
+        Dim kod = NovaFirma(z)
+        NovyKontakt(kod, z)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Obsluz(Sub()
+                              f.eIbaPlatne.Checked = False
+                              f.EC_fulltext.EditValue = z
+                              f.BT_obnovit.PerformClick()
+                          End Sub)
+                   f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
+                   Dim shown = Obsluz(Sub() Klik(f.btmZmazatFirmu), "Yes", answer)
+                   Assert.Contains("nie je možné natrvalo zmazať", shown(1))
+                   Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
+                   Assert.Equal(deactivated, CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
+                   f.Close()
+               End Sub)
+    End Sub
+#End Region
+
+#Region "Import from the accounting program (J08)"
+    Private Const RokImportu As String = "2091"
+
+    ''' <summary>Points the import year at the two accounting databases, runs the test, and puts the settings back.</summary>
+    Private Shared Sub SImportom(test As Action)
+        Dim rok = Ui.Sql("select AutoImportRok1 from T_Cis_Ini where KodCisIni = 0")
+        For spol = 1 To 2
+            Ui.Sql("insert into T_Cis_PripRet (Spol, Rok, PripRetazec, Aktual, Import) values (@p0, @p1, @p2, 0, 1)", spol, CInt(RokImportu),
+                   Ui.ConnString.Replace("Initial Catalog=ObdeBex", "Initial Catalog=Pohoda" & spol))
+        Next
+        Ui.Sql("update T_Cis_Ini set AutoImportRok1 = @p0 where KodCisIni = 0", RokImportu)
+        Try
+            test()
+        Finally
+            Ui.Sql("update T_Cis_Ini set AutoImportRok1 = @p0, BeziImport = 0, KtoImport = null, KedyImport = null, PCImport = null where KodCisIni = 0", rok)
+            Ui.Sql("delete from T_Cis_PripRet where Rok = @p0", CInt(RokImportu))
+        End Try
+    End Sub
+
+    Private Shared Function AdresarPohody(spol As Integer, firma As String, ico As String) As Integer
+        Ui.Sql("insert into Pohoda" & spol & ".dbo.AD (Firma, ICO, Ulice, Obec, RefZeme, PSC) values (@p0, @p1, N'Hlavná 1', N'Trnava', 1, N'91701')", firma, ico)
+        Return CInt(Ui.Sql("select max(ID) from Pohoda" & spol & ".dbo.AD where Firma = @p0", firma))
+    End Function
+
+    ' J08: the import adds the accounting program's new partners, marks a firm it matches by IČO and
+    ' name, and a second run adds nothing.
+    <Fact>
+    Public Sub ImportFirms_FromBothCompanies_AddsNewAndLinksExisting()
+        Dim z = Znacka("J08")
+        Dim existujuca = NovaFirma(z & " Beta", "J08" & z.Substring(4))
+        SImportom(Sub()
+                      Dim idAlfa = AdresarPohody(1, z & " Alfa", "11" & z.Substring(4))
+                      Dim idBeta = AdresarPohody(2, z & " Beta", "J08" & z.Substring(4))
+                      Spusti(Sub()
+                                 Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                                 Obsluz(Sub() f.btnImportPohoda.PerformClick())
+                                 Obsluz(Sub() f.btnImportPohoda.PerformClick())
+                                 f.Close()
+                             End Sub)
+                      Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where NazovFirmy = @p0", z & " Alfa")))
+                      Assert.Equal(idAlfa, CInt(Ui.Sql("select KodPohodaJoch from T_Firmy where NazovFirmy = @p0", z & " Alfa")))
+                      Assert.Equal("Slovensko", Ui.Sql("select s.Stat from T_Firmy f join T_Cis_Staty s on s.KodStat = f.KodStat where f.NazovFirmy = @p0", z & " Alfa"))
+                      Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where NazovFirmy = @p0", z & " Beta")))
+                      Assert.Equal(idBeta, CInt(Ui.Sql("select KodPohodaAga from T_Firmy where KodFirmy = @p0", existujuca)))
+                      Assert.False(CBool(Ui.Sql("select BeziImport from T_Cis_Ini where KodCisIni = 0")))
+                  End Sub)
+    End Sub
+
+    ' J08: while another import holds the lock, the import asks first; No leaves the lock and imports
+    ' nothing, Yes takes the lock over, imports, and frees it.
+    <Theory>
+    <InlineData("No", False)>
+    <InlineData("Yes", True)>
+    Public Sub ImportFirms_WhileLocked_AsksBeforeTakingOver(answer As String, imported As Boolean)
+        Dim z = Znacka("J08L")
+        SImportom(Sub()
+                      AdresarPohody(1, z, Nothing)
+                      Ui.Sql("update T_Cis_Ini set BeziImport = 1, KtoImport = @p0, KedyImport = getdate(), PCImport = N'iný' where KodCisIni = 0", Admin())
+                      Spusti(Sub()
+                                 Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                                 Dim shown = Obsluz(Sub() f.btnImportPohoda.PerformClick(), answer)
+                                 Assert.Contains("Už beží nejaký import", shown(0))
+                                 f.Close()
+                             End Sub)
+                      Assert.Equal(If(imported, 1, 0), CInt(Ui.Sql("select count(*) from T_Firmy where NazovFirmy = @p0", z)))
+                      Assert.Equal(Not imported, CBool(Ui.Sql("select BeziImport from T_Cis_Ini where KodCisIni = 0")))
+                  End Sub)
+    End Sub
+#End Region
+
+#Region "The firm (J09)"
+    ''' <summary>The firm list showing only this test's firms.</summary>
+    Private Shared Function ZoznamFiriem(z As String) As F_FirmyZoznam
+        Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+        Obsluz(Sub()
+                   f.eIbaPlatne.Checked = False
+                   f.EC_fulltext.EditValue = z
+                   f.BT_obnovit.PerformClick()
+               End Sub)
+        Return f
+    End Function
+
+    ''' <summary>Opens the firm from the list with "Zobraziť" (a separate window).</summary>
+    Private Shared Function OtvorFirmu(zoznam As F_FirmyZoznam, kod As Integer) As F_Firma
+        zoznam.gwFirmy.FocusedRowHandle = zoznam.gwFirmy.LocateByValue("KodFirmy", kod)
+        Obsluz(Sub() zoznam.B_zobrazit.PerformClick())
+        Dim firma = Ui.OpenForm(Of F_Firma)()
+        Assert.Equal(kod, firma.Kodfirmy)
+        Return firma
+    End Function
+
+    ' J09: a new firm with a person is saved from the list's "Pridať"; the list then shows it.
+    <Fact>
+    Public Sub Firm_CreateWithPerson_SavesFirmAndPerson()
+        Dim z = Znacka("J09")
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Obsluz(Sub() zoznam.B_pridat.PerformClick(),
+                          Formular(Of F_Firma)(Sub(f)
+                                                   f.NazovFirmyTextEdit.EditValue = z
+                                                   f.IcoTextEdit.EditValue = "J09"
+                                                   f.gwOsoby.AddNewRow()
+                                                   f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Nováková")
+                                                   f.gwOsoby.SetFocusedRowCellValue("Meno", "Jana")
+                                                   f.BT_ok.PerformClick()
+                                                   Assert.False(f.Visible)
+                                               End Sub))
+                   Dim kod = CInt(Ui.Sql("select KodFirmy from T_Firmy where NazovFirmy = @p0", z))
+                   Assert.Equal("J09", Ui.Sql("select Ico from T_Firmy where KodFirmy = @p0", kod))
+                   Assert.Equal("Jana Nováková", Ui.Sql("select PlneMeno from T_Firmy_Osoby where KODfirmy = @p0", kod))
+                   Assert.Equal(kod, CInt(zoznam.gwFirmy.GetFocusedRowCellValue(zoznam.colKodFirmy)))
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J09: an existing firm opened from the list is edited and saved.
+    <Fact>
+    Public Sub Firm_EditExisting_SavesChange()
+        Dim z = Znacka("J09e")
+        Dim kod = NovaFirma(z)
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Dim f = OtvorFirmu(zoznam, kod)
+                   Assert.Equal(z, f.NazovFirmyTextEdit.EditValue)
+                   f.MestoTextEdit.EditValue = "Martin"
+                   Obsluz(Sub() f.BT_ok.PerformClick())
+                   Assert.False(f.Visible)
+                   Assert.Equal("Martin", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J09: without a name the firm is not saved; the form stays open and says what is missing.
+    <Fact>
+    Public Sub Firm_EmptyName_IsNotSaved()
+        Dim z = Znacka("J09n")
+        Dim kod = NovaFirma(z)
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Dim f = OtvorFirmu(zoznam, kod)
+                   f.NazovFirmyTextEdit.EditValue = Nothing
+                   f.MestoTextEdit.EditValue = "Martin"
+                   Dim shown = Obsluz(Sub() f.BT_ok.PerformClick(), "OK")
+                   Assert.Contains("doplnte povinné údaje", shown(0))
+                   Assert.True(f.Visible)
+                   Obsluz(Sub() f.BT_storno.PerformClick(), "Yes")
+                   Assert.Equal(z, Ui.Sql("select NazovFirmy from T_Firmy where KodFirmy = @p0", kod))
+                   Assert.Equal("Žilina", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J09: a person row without a surname is not accepted: the grid keeps it focused until it has one.
+    <Fact>
+    Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
+        Dim z = Znacka("J09o")
+        Dim kod = NovaFirma(z)
+        Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Priezvisko) values (@p0, N'Prvá')", kod)
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Dim f = OtvorFirmu(zoznam, kod)
+                   f.gwOsoby.AddNewRow()
+                   f.gwOsoby.SetFocusedRowCellValue("Meno", "Bez")
+                   Dim novy = f.gwOsoby.FocusedRowHandle
+                   f.gwOsoby.FocusedRowHandle = 0
+                   Assert.Equal(novy, f.gwOsoby.FocusedRowHandle)
+                   f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Priezvisková")
+                   f.gwOsoby.FocusedRowHandle = 0
+                   Assert.Equal(0, f.gwOsoby.FocusedRowHandle)
+                   Obsluz(Sub() f.BT_ok.PerformClick())
+                   Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J09: a firm changed by someone else since it was opened is not overwritten: the save fails
+    ' with an error and the other change stays.
+    <Fact>
+    Public Sub Firm_ChangedMeanwhile_SaveIsRefused()
+        Dim z = Znacka("J09c")
+        Dim kod = NovaFirma(z)
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Dim f = OtvorFirmu(zoznam, kod)
+                   Ui.Sql("update T_Firmy set Mesto = N'Poprad' where KodFirmy = @p0", kod)
+                   f.MestoTextEdit.EditValue = "Martin"
+                   Dim chyby As New List(Of String)
+                   Obsluz(chyby, Sub() f.BT_ok.PerformClick(), {})
+                   Assert.Contains("Concurrency", chyby.Single())
+                   Assert.True(f.Visible)
+                   Assert.Equal("Poprad", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
+                   Obsluz(Sub() f.BT_storno.PerformClick(), "Yes")
+                   zoznam.Close()
+               End Sub)
+    End Sub
+#End Region
+
+End Class
