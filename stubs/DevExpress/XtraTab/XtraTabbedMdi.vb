@@ -23,12 +23,6 @@ Namespace DevExpress.XtraTabbedMdi
             Header.Text = child.Text
             Header.Tag = Me
         End Sub
-
-        Public ReadOnly Property Text As String
-            Get
-                Return MdiChild.Text
-            End Get
-        End Property
     End Class
 
     Public Class XtraMdiTabPageCollection
