@@ -109,6 +109,7 @@ Public Class Session
             work()
             If w.Length = 0 Then w.Done(doneToken, 0, 0, 0)
         Catch ex As SqlError
+            Console.WriteLine("Error " & ex.Number & ": " & ex.Message)
             w.Message(True, ex.Number, 1, ex.Severity, ex.Message)
             w.Done(doneToken, TdsWriter.DoneError, 0, 0)
         Catch ex As Exception
