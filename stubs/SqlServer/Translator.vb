@@ -1,6 +1,7 @@
 ' Stand-in for Microsoft SQL Server, written for ObdeBex: turns the T-SQL syntax tree (ScriptDom) of one
-' statement into SQLite SQL. Text comparisons get the case-insensitive collation CI, '+' becomes tsql_add,
-' dates and 'True'/'False' literals take the stored form, TOP becomes LIMIT, dbo. and brackets go away.
+' statement into SQLite SQL. Comparisons with a column get the case-insensitive collation CI, other comparisons
+' go through tsql_cmp, '+' becomes tsql_add, dates and 'True'/'False' literals take the stored form, written values
+' take their column's type, TOP becomes LIMIT, dbo. and brackets go away.
 
 Public Class Translator
     Private ReadOnly engine As Engine
