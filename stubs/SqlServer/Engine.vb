@@ -370,10 +370,13 @@ Public Class Engine
             If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse columnHints.TryGetValue(names(i), h)) Then types(i) = h
         Next
         Dim wire = WireTypes(types, result)
-        Out.Columns(names, wire)
+        ' the rows are written aside first, so that a value that does not convert leaves no half row behind
+        Dim part As New TdsWriter()
+        part.Columns(names, wire)
         For Each row In result
-            Out.Row(row, wire)
+            part.Row(row, wire)
         Next
+        Out.Raw(part.Bytes())
         Done(&HC1, result.Count)
     End Sub
 

@@ -399,6 +399,10 @@ Public Class TdsWriter
         Next
     End Sub
 
+    Public Function Bytes() As Byte()
+        Return buf.ToArray()
+    End Function
+
     Public ReadOnly Property Length As Long
         Get
             Return buf.Length
