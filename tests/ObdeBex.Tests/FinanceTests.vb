@@ -286,4 +286,245 @@ Public Class FinanceTests
     End Sub
 #End Region
 
+#Region "Revenue (J32-J34)"
+    ' J32: the invoices source lists the period's sent invoices, not the cancelled, advance or
+    ' intercompany ones; "Vylúč Fa" marks an invoice excluded, the refresh hides it unless
+    ' "Zobr. vylúčené" is on, "Zruš vylúčenie" takes it back.
+    <Fact>
+    Public Sub InvoicesSource_ExcludeAndInclude_MarksTheInvoice()
+        Dim z = Znacka("J32")
+        Dim a = Faktura(z & "a", 1, #3/1/2066#, 100)
+        Dim b = Faktura(z & "b", 2, #4/1/2066#, 200, agenda:=2)
+        Faktura(z & "c", 1, #4/2/2066#, 300, storno:=#4/3/2066#)
+        Faktura(z & "d", 1, #4/4/2066#, 400, agenda:=8)
+        Faktura(z & "e", 1, #4/5/2066#, 500, refAD:=2)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
+                   Obdobie(f.eOd, f.eDo, 2066)
+                   Assert.Equal(2, f.gwFa.RowCount)
+                   f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
+                   Obsluz(Sub() Klik(f.BarButtonItem1))
+                   Assert.True(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
+                   Assert.True(CBool(f.gwFa.GetFocusedRowCellValue(f.colVylucitZFa)))
+                   Obsluz(Sub() Klik(f.BarButtonItem3))
+                   Assert.Equal({b}, Enumerable.Range(0, f.gwFa.RowCount).Select(Function(i) CLng(f.gwFa.GetRowCellValue(i, "KodFa"))).ToArray())
+                   Obsluz(Sub() f.eZobrVyl.Checked = True)
+                   f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
+                   Obsluz(Sub() Klik(f.BarButtonItem2))
+                   Assert.False(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
+                   Obsluz(Sub() f.vpVsetky.Checked = True)
+                   Assert.Equal(5, f.gwFa.RowCount)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J32/J33: an invoice excluded in the invoices source leaves the revenue sums, and comes back when included.
+    <Fact>
+    Public Sub Revenue_ExcludedInvoice_LeavesTheSumsUntilIncluded()
+        Dim z = Znacka("J33v")
+        Dim a = Faktura(z & "a", 1, #9/1/2067#, 100)
+        Faktura(z & "b", 1, #9/2/2067#, 250)
+        Spusti(Sub()
+                   Dim trzby = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Obdobie(trzby.eOd, trzby.eDo, 2067)
+                   Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
+                   Dim fa = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
+                   Obdobie(fa.eOd, fa.eDo, 2067)
+                   fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
+                   Obsluz(Sub() Klik(fa.BarButtonItem1))
+                   Obsluz(Sub() trzby.BT_obnovit.PerformClick())
+                   Suma(250D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
+                   Suma(250D, Bunka(trzby.grTrzby, "Spolu", "Spolu"))
+                   Obsluz(Sub() fa.eZobrVyl.Checked = True)
+                   fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
+                   Obsluz(Sub() Klik(fa.BarButtonItem2))
+                   Obsluz(Sub() trzby.BT_obnovit.PerformClick())
+                   Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
+                   fa.Close()
+                   trzby.Close()
+               End Sub)
+    End Sub
+
+    ' J33: revenue by period sums the invoices per month and company with totals; the chart holds
+    ' the same sums, and Export writes the pivot to an .xlsx file.
+    <Fact>
+    Public Sub RevenueByPeriod_PivotChartAndExport_HoldTheInvoiceSums()
+        Dim z = Znacka("J33")
+        Faktura(z & "a", 1, #1/2/2068#, 100)
+        Faktura(z & "b", 1, #1/20/2068#, 200, agenda:=11)
+        Faktura(z & "c", 2, #2/10/2068#, 400, agenda:=3)
+        Faktura(z & "d", 2, #2/11/2068#, 999, agenda:=9)
+        Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), z.Replace(" ", "_") & ".xlsx")
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Assert.Equal(1, f.TypZobr)
+                   Obdobie(f.eOd, f.eDo, 2068)
+                   Suma(300D, Bunka(f.grTrzby, "2068-01", "Alfa"))
+                   Suma(400D, Bunka(f.grTrzby, "2068-02", "Beta"))
+                   Assert.Null(Bunka(f.grTrzby, "2068-02", "Alfa"))
+                   Suma(400D, Bunka(f.grTrzby, "2068-02", "Spolu"))
+                   Suma(300D, Bunka(f.grTrzby, "Spolu", "Alfa"))
+                   Suma(700D, Bunka(f.grTrzby, "Spolu", "Spolu"))
+                   Ui.Pump(50)
+                   Suma(300D, Bod(f.ChartControl1, "Alfa", "2068-01"))
+                   Suma(400D, Bod(f.ChartControl1, "Beta", "2068-02"))
+                   Assert.Null(Bod(f.ChartControl1, "Spolu", "2068-01"))
+                   Try
+                       Obsluz(Sub() f.btnExportXls.PerformClick(), subor)
+                   Catch ex As ComponentModel.Win32Exception
+                       ' the file is written; this machine has no program to open .xlsx files with
+                   End Try
+                   f.Close()
+               End Sub)
+        Dim riadky = MiniExcelLibs.MiniExcel.Query(subor).Cast(Of IDictionary(Of String, Object)).ToList()
+        Assert.Equal({"Alfa", "Beta", "Spolu"}, riadky(0).Values.Skip(1).Select(Function(v) CStr(v)).ToArray())
+        Dim januar = riadky.Single(Function(r) CStr(r("A")) = "2068-01")
+        Assert.Equal(300D, CDec(januar("B")))
+        Assert.Equal(700D, CDec(riadky.Last()("D")))
+        IO.File.Delete(subor)
+    End Sub
+
+    ' J33: switching the period (week, month, quarter, year) regroups the same invoices.
+    <Theory>
+    <InlineData(1, "2074-W01", 100, 4)>
+    <InlineData(2, "2075-01", 300, 3)>
+    <InlineData(3, "2076-Q1", 700, 2)>
+    <InlineData(4, "2077", 1500, 1)>
+    Public Sub RevenueByPeriod_SwitchPeriod_RegroupsTheSameInvoices(vyber As Integer, riadok As String, sucet As Integer, riadkov As Integer)
+        Dim z = Znacka("J33o"), rok = 2073 + vyber
+        Faktura(z & "a", 1, New Date(rok, 1, 2), 100)
+        Faktura(z & "b", 1, New Date(rok, 1, 20), 200)
+        Faktura(z & "c", 1, New Date(rok, 2, 10), 400)
+        Faktura(z & "d", 1, New Date(rok, 5, 5), 800)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Obdobie(f.eOd, f.eDo, rok)
+                   Obsluz(Sub() f.eVybObdobia.EditValue = CShort(vyber))
+                   Suma(sucet, Bunka(f.grTrzby, riadok, "Alfa"))
+                   Assert.Equal(riadkov + 1, Tabulka(f.grTrzby).Rows.Count)
+                   Suma(1500D, Bunka(f.grTrzby, "Spolu", "Spolu"))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J34: revenue compared by years: each year's column sums that year's counted invoices per month.
+    <Fact>
+    Public Sub RevenueCompareYears_SumsEachYearByMonth()
+        Dim z = Znacka("J34")
+        Faktura(z & "a", 1, #6/1/2070#, 120)
+        Faktura(z & "b", 2, #6/30/2070#, 80)
+        Faktura(z & "c", 1, #6/15/2071#, 500)
+        Faktura(z & "d", 1, #6/16/2071#, 50, agenda:=8)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_TrzbyPorPoRokoch)(Function(m) m.btnTrzbyPorPoRokoch)
+                   Suma(200D, Bunka(f.grTrzby, "06-jún", "2070"))
+                   Suma(500D, Bunka(f.grTrzby, "06-jún", "2071"))
+                   f.Close()
+               End Sub)
+    End Sub
+#End Region
+
+#Region "Accounting journal and added value (J35-J37)"
+    Private Shared Sub Pohyb(spol As Integer, datum As Date, md As String, dal As String, suma As Decimal, Optional refAD As Integer = 100, Optional text As String = Nothing)
+        Ui.Sql("insert into T_UctDennik (Spolocnost, Datum, DatZdPln, UMD, UD, Kc, RefAD, SText) values (@p0, @p1, @p1, @p2, @p3, @p4, @p5, @p6)", spol, datum, md, dal, suma, refAD, text)
+    End Sub
+
+    ' J35: the journal source lists the period's entries, the last day's to its end, and the
+    ' intercompany ones only when asked.
+    <Fact>
+    Public Sub JournalSource_Period_ListsTheEntries()
+        Dim z = Znacka("J35")
+        Pohyb(1, #1/1/2072#, "311000", "602000", 100, text:=z)
+        Pohyb(2, #12/31/2072 3:00:00 PM#, "501000", "321000", 40, text:=z)
+        Pohyb(1, #6/1/2072#, "311000", "602000", 900, refAD:=2, text:=z)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_UctDennik_Zdroj)(Function(m) m.btnUctDenZdroj)
+                   Obdobie(f.eOd, f.eDo, 2072)
+                   Assert.Equal(2, f.gwUctDennik.RowCount)
+                   Assert.Equal(140D, Enumerable.Range(0, 2).Sum(Function(i) CDec(f.gwUctDennik.GetRowCellValue(i, f.colKc))))
+                   Obsluz(Sub() f.eMedziSpol.Checked = True)
+                   Assert.Equal(3, f.gwUctDennik.RowCount)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J36: "Vytvoriť plán" adds only the year's missing months (zero plans), keeps the months
+    ' already planned, and an edited plan is saved.
+    <Fact>
+    Public Sub AddedValuePlan_CreateAndEdit_AddsOnlyMissingMonths()
+        Ui.Sql("delete from T_PridHodnPlan where Rok = 2013")
+        Ui.Sql("insert into T_PridHodnPlan (Rok, Mesiac, PlanVynosy, PlanMatNakl) values (2013, 1, 500, 100), (2013, 7, 700, 200)")
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
+                   Obsluz(Sub() f.vpRok.EditValue = "2013")
+                   Assert.Equal(2, f.gwPlanPridHodn.RowCount)
+                   Obsluz(Sub() f.btnVytvAktPlan.PerformClick())
+                   Assert.Equal(12, CInt(Ui.Sql("select count(*) from T_PridHodnPlan where Rok = 2013")))
+                   Assert.Equal(12, CInt(Ui.Sql("select count(distinct Mesiac) from T_PridHodnPlan where Rok = 2013")))
+                   Assert.Equal(500D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 1")))
+                   Assert.Equal(0D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 2")))
+                   Obsluz(Sub() f.BT_obnovit.PerformClick())
+                   Assert.Equal(12, f.gwPlanPridHodn.RowCount)
+                   Obsluz(Sub() f.btnVytvAktPlan.PerformClick())
+                   Assert.Equal(12, CInt(Ui.Sql("select count(*) from T_PridHodnPlan where Rok = 2013")))
+                   f.gwPlanPridHodn.FocusedRowHandle = Riadok(f.gwPlanPridHodn, "Mesiac", 3)
+                   f.gwPlanPridHodn.SetFocusedRowCellValue(f.colPlanVynosy, 1234)
+                   Obsluz(Sub() f.btnUlozit.PerformClick())
+                   Assert.Equal(1234D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 3")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J36: without a year no plan is made; the user is told to choose one.
+    <Fact>
+    Public Sub AddedValuePlan_NoYear_AddsNothing()
+        Dim pred = CInt(Ui.Sql("select count(*) from T_PridHodnPlan"))
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
+                   Obsluz(Sub() f.vpRok.EditValue = Nothing)
+                   Dim shown = Obsluz(Sub() f.btnVytvAktPlan.PerformClick(), "OK")
+                   Assert.Contains("Vyberte rok.", shown(0))
+                   f.Close()
+               End Sub)
+        Assert.Equal(pred, CInt(Ui.Sql("select count(*) from T_PridHodnPlan")))
+    End Sub
+
+    ' J37: actual added value (revenues less material from the journal, intercompany entries left
+    ' out) beside the plan, month by month and cumulated; a zero plan leaves the percentage empty,
+    ' and the months after the chosen one show no actual values.
+    <Fact>
+    Public Sub AddedValueByMonth_ActualVsPlan_PerMonthAndCumulated()
+        Ui.Sql("delete from T_PridHodnPlan where Rok = 2014")
+        Ui.Sql("insert into T_PridHodnPlan (Rok, Mesiac, PlanVynosy, PlanMatNakl) values (2014, 1, 1000, 400), (2014, 2, 500, 500), (2014, 3, 100, 0)")
+        Pohyb(1, #1/10/2014#, "311000", "602000", 900)
+        Pohyb(2, #1/11/2014#, "501000", "321000", 300)
+        Pohyb(1, #1/12/2014#, "311000", "602000", 5000, refAD:=2)
+        Pohyb(1, #2/3/2014#, "311000", "602000", 50)
+        Pohyb(1, #3/3/2014#, "311000", "602000", 70)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_PridHodnPoMesiacoch)(Function(m) m.btnPridanaHodnota)
+                   Obsluz(Sub()
+                              f.vpRok.EditValue = "2014"
+                              f.vpMesiac.EditValue = "2"
+                          End Sub)
+                   Dim gw = f.gwPridHodnMes
+                   Dim jan = Riadok(gw, "Mesiac", 1), feb = Riadok(gw, "Mesiac", 2), mar = Riadok(gw, "Mesiac", 3)
+                   Assert.Equal(600D, CDec(gw.GetRowCellValue(jan, f.colSkutPridHodn)))
+                   Assert.Equal(100D, CDec(gw.GetRowCellValue(jan, f.colPridHodnPerc)))
+                   Assert.Equal(50D, CDec(gw.GetRowCellValue(feb, f.colSkutPridHodn)))
+                   Assert.True(IsDBNull(gw.GetRowCellValue(feb, f.colPridHodnPerc)))
+                   Assert.Equal("", gw.GetRowCellDisplayText(feb, f.colPridHodnPerc))
+                   Assert.True(IsDBNull(gw.GetRowCellValue(mar, f.colSkutPridHodn)))
+                   Assert.Equal(100D, CDec(gw.GetRowCellValue(mar, f.colPlanVynosy)))
+                   Dim kum = f.GridView1
+                   Assert.Equal(650D, CDec(kum.GetRowCellValue(Riadok(kum, "Mesiac", 2), "SkutPridHodn")))
+                   Assert.Equal(600D, CDec(kum.GetRowCellValue(Riadok(kum, "Mesiac", 2), "PlanPridHodn")))
+                   Ui.Pump(50)
+                   Dim skut = f.ChartControl1.Series.Cast(Of DevExpress.XtraCharts.Series).Single(Function(s) s.ValueDataMembersSerializable = "SkutPridHodn")
+                   Assert.Equal({600.0, 50.0}, skut.Points.Select(Function(p) p.Value).ToArray())
+                   f.Close()
+               End Sub)
+    End Sub
+#End Region
+
 End Class
