@@ -39,8 +39,7 @@ Public Class CrmTests
         For Each old In Application.OpenForms.OfType(Of T)().ToList()
             old.Close()
         Next
-        Klik(item(main))
-        Ui.Pump(50)
+        Obsluz(Sub() Klik(item(main)))
         Dim f = Ui.OpenForm(Of T)()
         Assert.NotNull(f)
         Assert.Same(main, f.MdiParent)
@@ -387,6 +386,227 @@ Public Class CrmTests
                    Assert.Equal("Poprad", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
                    Obsluz(Sub() f.BT_storno.PerformClick(), "Yes")
                    zoznam.Close()
+               End Sub)
+    End Sub
+#End Region
+
+#Region "Files (J10, J15, J16)"
+    ''' <summary>Points the stored files' root folder at a new folder, runs the test, and puts the setting back.</summary>
+    Private Shared Sub SoSubormi(test As Action(Of String))
+        Dim root = IO.Path.Combine(IO.Path.GetTempPath(), "obdebex-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(root)
+        Dim povodny = Ui.Sql("select RootAdresar from T_Cis_Ini where KodCisIni = 0")
+        Ui.Sql("update T_Cis_Ini set RootAdresar = @p0 where KodCisIni = 0", root)
+        Try
+            test(root)
+        Finally
+            Ui.Sql("update T_Cis_Ini set RootAdresar = @p0 where KodCisIni = 0", povodny)
+            IO.Directory.Delete(root, True)
+        End Try
+    End Sub
+
+    Private Shared Function CestaSuboru(kodSubor As Integer) As String
+        Return CStr(Ui.Sql("select SuborFull from V_Subory where KodSubor = @p0", kodSubor)).Replace("\", "/")
+    End Function
+
+    ' J10: a file dropped on the firm's files is copied into the firm's folder and recorded; deleting
+    ' it removes both.
+    <Fact>
+    Public Sub FirmFiles_DropAndDelete_StoresAndRemovesTheFile()
+        Dim z = Znacka("J10")
+        Dim kod = NovaFirma(z)
+        SoSubormi(Sub(root)
+                      Dim zdroj = IO.Path.Combine(root, z.Replace(" ", "_") & ".txt")
+                      IO.File.WriteAllText(zdroj, "obsah")
+                      Spusti(Sub()
+                                 Dim zoznam = ZoznamFiriem(z)
+                                 Dim f = OtvorFirmu(zoznam, kod)
+                                 Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {zdroj}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                                 GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grSubory, {drop})
+                                 Assert.Equal(1, f.gwSubory.RowCount)
+                                 Dim kodSubor = CInt(Ui.Sql("select KodSubor from T_Subory where KodFirmy = @p0", kod))
+                                 Dim ulozeny = CestaSuboru(kodSubor)
+                                 Assert.StartsWith(root & "/Firmy/" & Today.Year & "/" & kod & "/", ulozeny)
+                                 Assert.Equal("obsah", IO.File.ReadAllText(ulozeny))
+                                 f.gwSubory.FocusedRowHandle = 0
+                                 Obsluz(Sub() f.btnZmazatSub.PerformClick(), "Yes")
+                                 Assert.False(IO.File.Exists(ulozeny))
+                                 Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Subory where KodFirmy = @p0", kod)))
+                                 Assert.Equal(0, f.gwSubory.RowCount)
+                                 f.Close()
+                                 zoznam.Close()
+                             End Sub)
+                  End Sub)
+    End Sub
+
+    Private Shared Function NovySubor(kodFirmy As Integer, popis As String) As Integer
+        Ui.Sql("insert into T_Subory (KodModul, KodFirmy, Popis, NazovSuboru, Vyt, DatVyt) values (1, @p0, @p1, N'a.txt', @p2, getdate())", kodFirmy, popis, Admin())
+        Return CInt(Ui.Sql("select max(KodSubor) from T_Subory where Popis = @p0", popis))
+    End Function
+
+    ' J15: the list of all stored files searches in their descriptions and names.
+    <Fact>
+    Public Sub FilesList_Search_ShowsMatchingFiles()
+        Dim z = Znacka("J15")
+        Dim kod = NovaFirma(z)
+        Dim hladany = NovySubor(kod, z & " zmluva")
+        NovySubor(kod, "J15 iný")
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_Subory)(Function(m) m.btmSubory)
+                   f.vpFulltext.EditValue = z
+                   f.BT_obnovit.PerformClick()
+                   Assert.Equal(1, f.gwSubory.RowCount)
+                   Assert.Equal(hladany, CInt(f.gwSubory.GetRowCellValue(0, "KodSubor")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J16: a file record opened from the files list is edited and saved; the list shows the change.
+    <Fact>
+    Public Sub FileRecord_EditDescription_SavesAndRefreshesList()
+        Dim z = Znacka("J16")
+        Dim kodSubor = NovySubor(NovaFirma(z), z)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_Subory)(Function(m) m.btmSubory)
+                   f.vpFulltext.EditValue = z
+                   f.BT_obnovit.PerformClick()
+                   f.gwSubory.FocusedRowHandle = 0
+                   f.btnZobrZaznSub.PerformClick()
+                   Dim zaznam = Ui.OpenForm(Of F_Subor)()
+                   Assert.Equal(kodSubor, CInt(zaznam.KODSubor))
+                   zaznam.PopisTextEdit.EditValue = z & " nový popis"
+                   zaznam.BTOk.PerformClick()
+                   Assert.False(zaznam.Visible)
+                   Assert.Equal(z & " nový popis", Ui.Sql("select Popis from T_Subory where KodSubor = @p0", kodSubor))
+                   Assert.Equal(z & " nový popis", f.gwSubory.GetRowCellValue(0, "Popis"))
+                   f.Close()
+               End Sub)
+    End Sub
+#End Region
+
+#Region "Persons and contacts (J11-J14)"
+    ' J14: the persons list shows the firms' persons; "Zobraziť" opens the person's firm.
+    <Fact>
+    Public Sub PersonsList_ShowFirm_OpensThePersonsFirm()
+        Dim z = Znacka("J14")
+        Dim kod = NovaFirma(z)
+        Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Meno, Priezvisko) values (@p0, N'Peter', @p1)", kod, z)
+        Dim osoba = CInt(Ui.Sql("select KODosoby from T_Firmy_Osoby where Priezvisko = @p0", z))
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FirmyOsobyZoznam)(Function(m) m.btnOsoby)
+                   Dim riadok = f.gwOsoby.LocateByValue("KODosoby", osoba)
+                   Assert.Equal(z, f.gwOsoby.GetRowCellValue(riadok, "NazovFirmy"))
+                   f.gwOsoby.FocusedRowHandle = riadok
+                   f.B_zobrazit.PerformClick()
+                   Dim firma = Ui.OpenForm(Of F_Firma)()
+                   Assert.Equal(kod, firma.Kodfirmy)
+                   Assert.Equal(z, firma.gwOsoby.GetRowCellValue(0, "Priezvisko"))
+                   firma.Close()
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J11: the contacts list filters by firm and by state (finished or not).
+    <Fact>
+    Public Sub ContactsList_FilterByFirmAndState_ShowsMatchingContacts()
+        Dim z = Znacka("J11")
+        Dim kod = NovaFirma(z)
+        NovyKontakt(kod, z & " otvorený")
+        Dim ukonceny = NovyKontakt(kod, z & " ukončený", ukoncene:=True)
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   f.vpNazovFirmy.EditValue = z
+                   f.BT_obnovit.PerformClick()
+                   Assert.Equal(2, f.gwKontakty.RowCount)
+                   f.vpStav.EditValue = 2
+                   Assert.Equal(1, f.gwKontakty.RowCount)
+                   Assert.Equal(ukonceny, CInt(f.gwKontakty.GetRowCellValue(0, "KodKont")))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J12: a new contact with a time and a reminder two hours ahead is saved with its reminder time.
+    <Fact>
+    Public Sub Contact_NewWithReminder_SavesReminderTime()
+        Dim z = Znacka("J12")
+        Dim kod = NovaFirma(z)
+        Dim den = Today.AddDays(3)
+        Spusti(Sub()
+                   Dim zoznam = Otvor(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   Obsluz(Sub() zoznam.B_pridat.PerformClick(),
+                          Formular(Of F_FirmaKontakt)(Sub(f)
+                                                          f.eKodFirmy.EditValue = kod
+                                                          f.DatumDateEdit.EditValue = den
+                                                          f.CasKontaktuTimeEdit.EditValue = den.AddHours(10)
+                                                          f.PripominatCheckEdit.Checked = True
+                                                          f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
+                                                          f.MiestoTextEdit.EditValue = "Košice"
+                                                          f.PopisRichTextBox.Text = z
+                                                          f.BT_ok.PerformClick()
+                                                          Assert.False(f.Visible)
+                                                      End Sub))
+                   Dim kont = CInt(Ui.Sql("select KodKont from T_Firmy_Kontakty where Popis = @p0", z))
+                   Assert.Equal(kod, CInt(Ui.Sql("select KodFirmy from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.True(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Equal(den.AddHours(8), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Equal(Admin(), CInt(Ui.Sql("select KontaktKto from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Contains(z, CStr(Ui.Sql("select PopisRtf from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Equal(kont, CInt(zoznam.gwKontakty.GetFocusedRowCellValue("KodKont")))
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J12: a contact reopened from its firm shows its time and lead, and an edit is saved.
+    <Fact>
+    Public Sub Contact_EditFromFirm_KeepsTimeAndSavesChange()
+        Dim z = Znacka("J12e")
+        Dim kod = NovaFirma(z)
+        Dim den = Today.AddDays(5)
+        Ui.Sql("insert into T_Firmy_Kontakty (KodFirmy, Popis, Datum, KodVyt, Ukoncene, Pripominat, DatCasPripom, KontaktKto) values (@p0, @p1, @p2, @p3, 0, 1, @p4, @p3)",
+               kod, z, den.AddHours(10), Admin(), den.AddHours(9))
+        Spusti(Sub()
+                   Dim zoznam = ZoznamFiriem(z)
+                   Dim firma = OtvorFirmu(zoznam, kod)
+                   firma.gwKontakty.FocusedRowHandle = 0
+                   Obsluz(Sub() firma.btnZobrKont.PerformClick(),
+                          Formular(Of F_FirmaKontakt)(Sub(f)
+                                                          Assert.Equal(TimeSpan.FromHours(10), CDate(f.CasKontaktuTimeEdit.EditValue).TimeOfDay)
+                                                          Assert.Equal("1 hodinu vopred", f.PredstihComboBoxEdit.EditValue)
+                                                          f.MiestoTextEdit.EditValue = "Prešov"
+                                                          f.BT_ok.PerformClick()
+                                                      End Sub))
+                   Assert.Equal("Prešov", Ui.Sql("select Miesto from T_Firmy_Kontakty where KodFirmy = @p0", kod))
+                   firma.Close()
+                   zoznam.Close()
+               End Sub)
+    End Sub
+
+    ' J13: the reminder window lists the user's due contacts; "Odložiť 1 hod." moves one an hour on,
+    ' "Hotovo" finishes another.
+    <Fact>
+    Public Sub Reminders_SnoozeAndDone_UpdateTheContacts()
+        Dim z = Znacka("J13")
+        Dim kod = NovaFirma(z)
+        Dim odlozit = NovyKontakt(kod, z & " a", Now.AddMinutes(-5))
+        Dim hotovo = NovyKontakt(kod, z & " b", Now.AddMinutes(-5))
+        Spusti(Sub()
+                   Dim okno As New F_Pripomienka(Ui.Main())
+                   okno.Show()
+                   Dim grid = Ui.AllControls(okno).OfType(Of DevExpress.XtraGrid.GridControl)().Single()
+                   Dim gw = DirectCast(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                   Dim tlacidlo = Function(text As String) Ui.AllControls(okno).OfType(Of DevExpress.XtraEditors.SimpleButton)().Single(Function(b) b.Text = text)
+                   gw.FocusedRowHandle = gw.LocateByValue("KodKont", odlozit)
+                   tlacidlo("Odložiť 1 hod.").PerformClick()
+                   Dim termin = CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodKont = @p0", odlozit))
+                   Assert.InRange(termin, Now.AddMinutes(55), Now.AddMinutes(65))
+                   gw.FocusedRowHandle = gw.LocateByValue("KodKont", hotovo)
+                   tlacidlo("Hotovo").PerformClick()
+                   Assert.True(CBool(Ui.Sql("select Ukoncene from T_Firmy_Kontakty where KodKont = @p0", hotovo)))
+                   Assert.False(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", hotovo)))
+                   If Not okno.IsDisposed Then
+                       Assert.True(gw.LocateByValue("KodKont", odlozit) < 0 AndAlso gw.LocateByValue("KodKont", hotovo) < 0)
+                       okno.Close()
+                   End If
                End Sub)
     End Sub
 #End Region
