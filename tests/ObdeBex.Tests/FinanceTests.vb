@@ -12,9 +12,10 @@ Public Class FinanceTests
 
     ''' <summary>An invoice of company spol (1 Alfa, 2 Beta) for the partner refAD; returns its KodFa.</summary>
     Private Shared Function Faktura(cislo As String, spol As Integer, datum As Date, suma As Decimal, Optional agenda As Integer = 1,
-                                    Optional refAD As Integer = 100, Optional zakazka As String = Nothing, Optional storno As Date? = Nothing) As Long
-        Ui.Sql("insert into T_Fa (Cislo, Spol, Agenda, Datum, DatZdPln, Kc0, KcDPH1, RefAD, Firma, CisloZak, DatStorn, VylucitZFa) values (@p0, @p1, @p2, @p3, @p3, @p4, @p5, @p6, @p0, @p7, @p8, 0)",
-               cislo, spol, agenda, datum, suma, suma / 5, refAD, zakazka, If(storno.HasValue, CObj(storno.Value), Nothing))
+                                    Optional refAD As Integer = 100, Optional zakazka As String = Nothing, Optional storno As Date? = Nothing,
+                                    Optional firma As String = Nothing) As Long
+        Ui.Sql("insert into T_Fa (Cislo, Spol, Agenda, Datum, DatZdPln, Kc0, KcDPH1, RefAD, Firma, CisloZak, DatStorn, VylucitZFa) values (@p0, @p1, @p2, @p3, @p3, @p4, @p5, @p6, @p7, @p8, @p9, 0)",
+               cislo, spol, agenda, datum, suma, suma / 5, refAD, If(firma, cislo), zakazka, If(storno.HasValue, CObj(storno.Value), Nothing))
         Return CLng(Ui.Sql("select max(KodFa) from T_Fa where Cislo = @p0", cislo))
     End Function
 
@@ -403,6 +404,28 @@ Public Class FinanceTests
                    Suma(sucet, Bunka(f.grTrzby, riadok, "Alfa"))
                    Assert.Equal(riadkov + 1, Tabulka(f.grTrzby).Rows.Count)
                    Suma(1500D, Bunka(f.grTrzby, "Spolu", "Spolu"))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ' J33: revenue by customer (TypZobr 2) and by type (TypZobr 3): the rows are the customers or
+    ' the invoice types, the largest sum first, the columns the years.
+    <Theory>
+    <InlineData(2, 2078, "J33 Veľká", "J33 Malá")>
+    <InlineData(3, 2079, "Služby", "Výrobky")>
+    Public Sub RevenueByCustomerOrType_RowsLargestFirst(typZobr As Integer, rok As Integer, prvy As String, druhy As String)
+        Dim z = Znacka("J33t")
+        Faktura(z & "a", 1, New Date(rok, 3, 1), 300, agenda:=1, firma:="J33 Malá")
+        Faktura(z & "b", 2, New Date(rok, 4, 1), 100, agenda:=1, firma:="J33 Malá")
+        Faktura(z & "c", 1, New Date(rok, 5, 1), 700, agenda:=2, firma:="J33 Veľká")
+        Spusti(Sub()
+                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) If(typZobr = 2, m.BarButtonItem2, m.btnTrzbyPoDruhoch))
+                   Assert.Equal(typZobr, f.TypZobr)
+                   Obdobie(f.eOd, f.eDo, rok)
+                   Assert.Equal({prvy, druhy, "Spolu"}, Tabulka(f.grTrzby).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+                   Suma(700D, Bunka(f.grTrzby, prvy, rok.ToString()))
+                   Suma(400D, Bunka(f.grTrzby, druhy, rok.ToString()))
+                   Suma(1100D, Bunka(f.grTrzby, "Spolu", "Spolu"))
                    f.Close()
                End Sub)
     End Sub
