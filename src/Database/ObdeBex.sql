@@ -1106,7 +1106,7 @@ SELECT o.CisloZak, o.Cislo, o.SText, o.Datum, o.DatOd, o.DatDo, o.DatDod, o.RefA
      WHERE f.Spol = o.Spol AND f.CisloZak = o.CisloZak AND ((f.Agenda >= 1 AND f.Agenda <= 7) OR (f.Agenda >= 10 AND f.Agenda <= 12))) AS FaSpoluBezDPH,
     (SELECT MAX(f.DatZdPln) FROM dbo.T_Fa f
      WHERE f.Spol = o.Spol AND f.CisloZak = o.CisloZak AND ((f.Agenda >= 1 AND f.Agenda <= 7) OR (f.Agenda >= 10 AND f.Agenda <= 12))) AS DatDodFakt,
-    o.VPrMJ, o.VPrHMZ,
+    o.VPrMJ, o.VPrHMZ, o.ObjVnaAGA AS ObjVnaZALTEZA, o.OjbDAga AS OjbDZalteza,
     (SELECT CASE WHEN SUM(x.cas_odvodu_hod) <> 0 THEN SUM(x.cas_odvodu_hod) END FROM dbo.T_TPV2000_OdvOper_Full x
      WHERE x.id_zakazky = o.CisloZakTPV) AS HodinyOper,
     o.ID, o.KodObj,
