@@ -248,7 +248,8 @@ Public Class FinanceTests
 
     ' J31: the margin table takes the invoices of each order less its production costs, and the
     ' average hourly rate over the production hours; an order with no hours has no rate (no
-    ' division by zero). Zobraziť opens the order's detail with its invoices and profit.
+    ' division by zero); the related orders of the other company show. Zobraziť opens the
+    ' order's detail with its invoices and profit.
     <Fact>
     Public Sub IncomingOrdersTable_MarginAndRate_AndDetail()
         Dim z = Znacka("J31")
@@ -260,6 +261,7 @@ Public Class FinanceTests
         Faktura(z & "fb", 1, #3/2/2012#, 300, zakazka:=zakB)
         Odvod(zakA, 200, 20)
         Odvod(zakB, 100, 0)
+        Ui.Sql("update T_Obj set ObjVnaAGA = @p0, OjbDAga = @p1 where KodObj = @p2", z & "v", z & "d", objA)
         Spusti(Sub()
                    Dim f = Otvor(Of F_ObjD_Vyh_Tabulka)(Function(m) m.btmObjDVyhTabulka)
                    Obsluz(Sub()
@@ -273,6 +275,8 @@ Public Class FinanceTests
                    Assert.Equal(200D, CDec(f.gwObjD.GetRowCellValue(b, f.colHrubaMarza)))
                    Assert.True(IsDBNull(f.gwObjD.GetRowCellValue(b, f.colPriemHodSadzba)))
                    Assert.Equal("", f.gwObjD.GetRowCellDisplayText(b, f.colPriemHodSadzba))
+                   Assert.Equal(z & "v", f.gwObjD.GetRowCellValue(a, f.colObjVnaZALTEZA))
+                   Assert.Equal(z & "d", f.gwObjD.GetRowCellValue(a, f.colOjbDZalteza))
 
                    f.gwObjD.FocusedRowHandle = Riadok(f.gwObjD, "KodObj", objA)
                    Obsluz(Sub() f.B_zobrazit.PerformClick())
