@@ -1000,8 +1000,10 @@ GO
 CREATE VIEW dbo.V_UctDennik
 AS
 SELECT KodPohyb, Spolocnost, ID, Datum, DatZdPln, Cislo, SText, UMD, UD, Kc, CisloZAK, ParSym, ParSym2, RefAD, Firma, ParICO, DatCreate, DatSave,
-    CASE WHEN (Spolocnost = 1 AND RefAD = 2) OR (Spolocnost = 2 AND (RefAD = 1119 OR RefAD = 1130)) THEN 1 ELSE 0 END AS MedziSpol
+    CASE WHEN (Spolocnost = 1 AND RefAD = 2) OR (Spolocnost = 2 AND (RefAD = 1119 OR RefAD = 1130)) THEN 1 ELSE 0 END AS MedziSpol,
+    s.SpolSkratka, YEAR(Datum) AS Rok, MONTH(Datum) AS Mesiac
 FROM dbo.T_UctDennik
+    LEFT JOIN dbo.T_Cis_Spolocnosti s ON s.KodSpol = Spolocnost
 GO
 
 -- Actual revenues: credits less debits of accounts 60x; actual material costs: debits less credits
