@@ -456,8 +456,8 @@ Public Class FinanceTests
         Ui.Sql("insert into T_UctDennik (Spolocnost, Datum, DatZdPln, UMD, UD, Kc, RefAD, SText) values (@p0, @p1, @p1, @p2, @p3, @p4, @p5, @p6)", spol, datum, md, dal, suma, refAD, text)
     End Sub
 
-    ' J35: the journal source lists the period's entries, the last day's to its end, and the
-    ' intercompany ones only when asked.
+    ' J35: the journal source lists the period's entries, the last day's to its end, each with its
+    ' company, year and month, and the intercompany ones only when asked.
     <Fact>
     Public Sub JournalSource_Period_ListsTheEntries()
         Dim z = Znacka("J35")
@@ -469,6 +469,8 @@ Public Class FinanceTests
                    Obdobie(f.eOd, f.eDo, 2072)
                    Assert.Equal(2, f.gwUctDennik.RowCount)
                    Assert.Equal(140D, Enumerable.Range(0, 2).Sum(Function(i) CDec(f.gwUctDennik.GetRowCellValue(i, f.colKc))))
+                   Dim posledny = Riadok(f.gwUctDennik, "Kc", 40D)
+                   Assert.Equal({"Beta", "2072", "12"}, {f.colSpolSkratka, f.colRok, f.colMesiac}.Select(Function(c) Convert.ToString(f.gwUctDennik.GetRowCellValue(posledny, c))).ToArray())
                    Obsluz(Sub() f.eMedziSpol.Checked = True)
                    Assert.Equal(3, f.gwUctDennik.RowCount)
                    f.Close()
