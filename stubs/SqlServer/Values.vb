@@ -311,7 +311,8 @@ Public Module Values
                                    End If
                                    Return Cast(a(0), t)
                                End Function)
-        reg("getdate", False, Function(a) DateText(DateTime.Now))
+        ' datetime keeps 1/300 s: the time is stored as a client reads it back, so it matches in later WHERE clauses
+        reg("getdate", False, Function(a) DateText(DateTime.Today.AddMilliseconds(Math.Round(Math.Round(DateTime.Now.TimeOfDay.TotalMilliseconds * 0.3) / 0.3))))
         reg("year", True, Function(a) CLng(ToDate(a(0)).Year))
         reg("month", True, Function(a) CLng(ToDate(a(0)).Month))
         reg("day", True, Function(a) CLng(ToDate(a(0)).Day))
