@@ -131,3 +131,15 @@ Public Module Ui
         End Using
     End Function
 End Module
+
+Public Module UiRibbon
+    ''' <summary>Clicks an item of F_Main's ribbon or status bar as a user would (a disabled item ignores it).</summary>
+    Public Sub Click(item As DevExpress.XtraBars.BarItem)
+        Dim all = Ui.AllControls(Ui.Main()).OfType(Of ToolStrip)().SelectMany(Function(s) StripItems(s.Items))
+        all.First(Function(i) i.Tag Is item).PerformClick()
+    End Sub
+
+    Private Function StripItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, StripItems(DirectCast(i, ToolStripDropDownItem).DropDownItems), Enumerable.Empty(Of ToolStripItem)())))
+    End Function
+End Module
