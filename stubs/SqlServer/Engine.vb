@@ -367,7 +367,9 @@ Public Class Engine
             If types(i) Is Nothing AndAlso spec IsNot Nothing AndAlso spec.SelectElements.All(Function(e) TypeOf e Is SelectScalarExpression) Then
                 types(i) = tr.StaticType(DirectCast(spec.SelectElements(i), SelectScalarExpression).Expression)
             End If
-            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse columnHints.TryGetValue(names(i), h)) Then types(i) = h
+            ' a date type known by the column's name only does not fit text that is no date (a view's 'yyyy-MM-dd' datum)
+            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse columnHints.TryGetValue(names(i), h)) AndAlso
+                Not (h.ToString().Contains("date") AndAlso result.Any(Function(r) TypeOf r(i) Is String AndAlso Not IsDateText(r(i)))) Then types(i) = h
         Next
         Dim wire = WireTypes(types, result)
         ' the rows are written aside first, so that a value that does not convert leaves no half row behind
