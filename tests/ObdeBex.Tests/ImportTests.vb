@@ -47,11 +47,6 @@ Public Class ImportTests
                            If(TypeOf v Is Decimal OrElse TypeOf v Is Double, Convert.ToDecimal(v).ToString("0.####", inv), Convert.ToString(v, inv)))))).ToArray()
     End Function
 
-    Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
-        Assert.True(item.Enabled, item.Caption)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
-    End Sub
-
     ''' <summary>
     ''' Opens F_Import from the ribbon as F_Main does (a modal window), chooses the year, runs the
     ''' action in it and closes it. Returns the texts of the windows the action opened.
@@ -79,7 +74,7 @@ Public Class ImportTests
                            End Try
                        End Sub
                    timer.Start()
-                   Klik(m.btnImport)
+                   UiRibbon.Click(m.btnImport)
                    timer.Dispose()
                    Assert.True(otvorene, "F_Import not shown")
                    If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
@@ -144,7 +139,7 @@ Public Class ImportTests
         For Each old In Application.OpenForms.OfType(Of F_DatovaZostava)().ToList()
             old.Close()
         Next
-        BezChyby(Obsluz(Sub() Klik(m.btmDatovaZostavaZvaracka)))
+        BezChyby(Obsluz(Sub() UiRibbon.Click(m.btmDatovaZostavaZvaracka)))
         Dim f = Ui.OpenForm(Of F_DatovaZostava)()
         Assert.Same(m, f.MdiParent)
         BezChyby(Obsluz(Sub() Ui.AllControls(f).OfType(Of Button)().Single(Function(b) b.Text = odkaz).PerformClick()))
@@ -366,7 +361,7 @@ Public Class ImportTests
         Try
             Ui.Run(Sub()
                        Dim m = Ui.Main()
-                       BezChyby(Obsluz(Sub() Klik(m.BarButtonItem26)))
+                       BezChyby(Obsluz(Sub() UiRibbon.Click(m.BarButtonItem26)))
                        Dim f = Ui.OpenForm(Of F_DatovaZostava_Nahratie)()
                        Assert.Same(m, f.MdiParent)
                        f.vpZariadenie.EditValue = "04180"
