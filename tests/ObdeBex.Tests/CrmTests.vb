@@ -115,6 +115,15 @@ Public Class CrmTests
         Ui.Run(Sub() Obsluz(test))
     End Sub
 
+    ''' <summary>Brings up the tab that holds the control, as the user does before using it.</summary>
+    Private Shared Sub Zalozka(control As Control)
+        Dim c = control
+        Do While c.Parent IsNot Nothing
+            If TypeOf c Is TabPage Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+            c = c.Parent
+        Loop
+    End Sub
+
     Private Shared Function Formular(Of T As Form)(work As Action(Of T)) As Action(Of Form)
         Return Sub(f) work(DirectCast(f, T))
     End Function
@@ -421,6 +430,7 @@ Public Class CrmTests
                       Spusti(Sub()
                                  Dim zoznam = ZoznamFiriem(z)
                                  Dim f = OtvorFirmu(zoznam, kod)
+                                 Zalozka(f.grSubory)
                                  Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {zdroj}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
                                  GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grSubory, {drop})
                                  Assert.Equal(1, f.gwSubory.RowCount)
@@ -475,7 +485,7 @@ Public Class CrmTests
                    Dim zaznam = Ui.OpenForm(Of F_Subor)()
                    Assert.Equal(kodSubor, CInt(zaznam.KODSubor))
                    zaznam.PopisTextEdit.EditValue = z & " nový popis"
-                   zaznam.BTOk.PerformClick()
+                   Obsluz(Sub() zaznam.BTOk.PerformClick())
                    Assert.False(zaznam.Visible)
                    Assert.Equal(z & " nový popis", Ui.Sql("select Popis from T_Subory where KodSubor = @p0", kodSubor))
                    Assert.Equal(z & " nový popis", f.gwSubory.GetRowCellValue(0, "Popis"))
@@ -567,6 +577,7 @@ Public Class CrmTests
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
                    Dim firma = OtvorFirmu(zoznam, kod)
+                   Zalozka(firma.grKontakty)
                    firma.gwKontakty.FocusedRowHandle = 0
                    Obsluz(Sub() firma.btnZobrKont.PerformClick(),
                           Formular(Of F_FirmaKontakt)(Sub(f)
