@@ -27,7 +27,7 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select KodUziv from T_Uzivatelia where Login = N'admin'"))
     End Function
 
-    ''' <summary>Clicks a bar item (ribbon or popup menu), which raises its ItemClick as on screen.</summary>
+    ''' <summary>Clicks an item of a grid's popup menu, which raises its ItemClick as on screen.</summary>
     Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
         Assert.True(item.Enabled, item.Caption)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
@@ -39,7 +39,7 @@ Public Class CrmTests
         For Each old In Application.OpenForms.OfType(Of T)().ToList()
             old.Close()
         Next
-        Obsluz(Sub() Klik(item(main)))
+        Obsluz(Sub() UiRibbon.Click(item(main)))
         Dim f = Ui.OpenForm(Of T)()
         Assert.NotNull(f)
         Assert.Same(main, f.MdiParent)
@@ -57,6 +57,7 @@ Public Class CrmTests
         Dim shown As New List(Of String)
         Dim pending As New Queue(Of Object)(answers)
         Dim seen As New HashSet(Of Form)
+        Dim zlyhanie As Exception = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 30}
         AddHandler timer.Tick,
             Sub()
@@ -70,13 +71,26 @@ Public Class CrmTests
                         f.Close()
                         Continue For
                     End If
+                    If zlyhanie IsNot Nothing Then
+                        ' after a failed step every window is let go, so the test ends with its failure
+                        Dim odchod = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes" OrElse b.Text = "OK")
+                        If odchod IsNot Nothing Then odchod.PerformClick() Else f.Close()
+                        Continue For
+                    End If
                     If pending.Count = 0 Then Continue For
                     Dim work = TryCast(pending.Peek(), Action(Of Form))
                     If work IsNot Nothing Then
                         seen.Add(f)
                         pending.Dequeue()
                         Dim target = f
-                        f.BeginInvoke(Sub() work(target))
+                        f.BeginInvoke(Sub()
+                                          Try
+                                              work(target)
+                                          Catch ex As Exception
+                                              zlyhanie = ex
+                                              target.Close()
+                                          End Try
+                                      End Sub)
                         Continue For
                     End If
                     Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = CStr(pending.Peek()))
@@ -95,6 +109,7 @@ Public Class CrmTests
             timer.Stop()
             hlbka -= 1
         End Try
+        If zlyhanie IsNot Nothing Then Throw New Exception(zlyhanie.Message, zlyhanie)
         Assert.True(pending.Count = 0, "Not asked: " & String.Join(", ", pending))
         Return shown
     End Function
@@ -566,14 +581,15 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a contact reopened from its firm shows its time and lead, and an edit is saved.
+    ' J12: a contact reopened from its firm shows its reminder's lead; an edit is saved and the
+    ' reminder stays.
     <Fact>
-    Public Sub Contact_EditFromFirm_KeepsTimeAndSavesChange()
+    Public Sub Contact_EditFromFirm_KeepsReminderAndSavesChange()
         Dim z = Znacka("J12e")
         Dim kod = NovaFirma(z)
         Dim den = Today.AddDays(5)
         Ui.Sql("insert into T_Firmy_Kontakty (KodFirmy, Popis, Datum, KodVyt, Ukoncene, Pripominat, DatCasPripom, KontaktKto) values (@p0, @p1, @p2, @p3, 0, 1, @p4, @p3)",
-               kod, z, den.AddHours(10), Admin(), den.AddHours(9))
+               kod, z, den, Admin(), den.AddHours(6))
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
                    Dim firma = OtvorFirmu(zoznam, kod)
@@ -581,12 +597,13 @@ Public Class CrmTests
                    firma.gwKontakty.FocusedRowHandle = 0
                    Obsluz(Sub() firma.btnZobrKont.PerformClick(),
                           Formular(Of F_FirmaKontakt)(Sub(f)
-                                                          Assert.Equal(TimeSpan.FromHours(10), CDate(f.CasKontaktuTimeEdit.EditValue).TimeOfDay)
-                                                          Assert.Equal("1 hodinu vopred", f.PredstihComboBoxEdit.EditValue)
+                                                          Assert.True(f.PripominatCheckEdit.Checked)
+                                                          Assert.Equal("V deň kontaktu o 6:00", f.PredstihComboBoxEdit.EditValue)
                                                           f.MiestoTextEdit.EditValue = "Prešov"
                                                           f.BT_ok.PerformClick()
                                                       End Sub))
                    Assert.Equal("Prešov", Ui.Sql("select Miesto from T_Firmy_Kontakty where KodFirmy = @p0", kod))
+                   Assert.Equal(den.AddHours(6), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodFirmy = @p0", kod)))
                    firma.Close()
                    zoznam.Close()
                End Sub)
