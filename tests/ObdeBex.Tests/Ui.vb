@@ -40,6 +40,8 @@ Public Module Ui
         _thread = New Thread(Sub()
                                  ' The program is written for a Slovak Windows (dates such as "31.12." & year).
                                  Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
+                                 ' Invoke runs the action in the test thread's context, whose culture flows with it.
+                                 Globalization.CultureInfo.DefaultThreadCurrentCulture = Thread.CurrentThread.CurrentCulture
                                  ObdeBex.My.MySettings.Default.ConnString = ConnString
                                  ObdeBex.My.MySettings.Default.server = Server
                                  ObdeBex.My.MySettings.Default.databaza = "ObdeBex"
