@@ -49,7 +49,7 @@ Public Class F_VykonyPoOperPoSprac
                 ' ddo takes the start date and dod the end date, both without time of day.
                 ddo = New Date(eOd.EditValue.year, eOd.EditValue.month, eOd.EditValue.day)
                 dod = New Date(eDo.EditValue.Year, eDo.EditValue.month, eDo.EditValue.day)
-                dotaz_v_pd = " and Kdy >= @ddo and Kdy <= @dod"
+                dotaz_v_pd = " and Kdy >= @ddo and Kdy <= @dod "
             End If
 
             ' These conditions mirror the Vyluc CASE below, so keep both lists in step. With
