@@ -1204,9 +1204,10 @@ FROM dbo.V_VykVyrMes_Dopl a
 GROUP BY a.Rok, a.Mesiac
 GO
 
+-- PercVyk is 0 while there is no plan yet: the dials of F_VykonyMesacneKum and F_VykonyTlac read it as a number.
 CREATE VIEW dbo.V_VykVyrMes_Kumul_Dopl
 AS
-SELECT Rok, Mesiac, PlanHod, PlanVyk, SkutHod, SkutVyk, CASE WHEN PlanVyk <> 0 THEN 100.0 * SkutVyk / PlanVyk END AS PercVyk,
+SELECT Rok, Mesiac, PlanHod, PlanVyk, SkutHod, SkutVyk, CASE WHEN PlanVyk <> 0 THEN 100.0 * SkutVyk / PlanVyk ELSE 0 END AS PercVyk,
     SkutVyk - PlanVyk AS KritVyk, SkutHod - PlanHod AS KritHod
 FROM dbo.V_VykVyrMes_Kumul
 GO
