@@ -1,5 +1,3 @@
-Imports ObdeBex
-
 ''' <summary>
 ''' The CRM part: firms, their persons, contacts with reminders, and the stored files of firms and
 ''' contacts, driven through the forms as F_Main opens them.
