@@ -29,7 +29,7 @@ Public Class Engine
     Private Shared ReadOnly Parsed As New Dictionary(Of String, TSqlFragment)
     Private ReadOnly functionTypes As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
     ''' <summary>Types that SQLite cannot report (views' computed columns, bigint identity columns), by column name.</summary>
-    Private ReadOnly columnHints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly objectHints As New Dictionary(Of String, Dictionary(Of String, SqlType))(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(folder As String)
         Me.folder = folder
@@ -86,7 +86,7 @@ Public Class Engine
     ''' <summary>Registers the functions and creates the views (as TEMP views, so they may read attached catalogs).</summary>
     Private Sub LoadObjects()
         For Each row In Rows("SELECT name, kind, body, needs, hints FROM __proc ORDER BY seq")
-            AddHints(If(IsNull(row(4)), "", CStr(row(4))))
+            AddHints(CStr(row(0)), If(IsNull(row(4)), "", CStr(row(4))))
             For Each need In CStr(If(IsNull(row(3)), "", row(3))).Split({","c}, StringSplitOptions.RemoveEmptyEntries)
                 Attach(need)
             Next
@@ -95,12 +95,24 @@ Public Class Engine
         Next
     End Sub
 
-    Private Sub AddHints(text As String)
+    Private Sub AddHints(name As String, text As String)
+        Dim hints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
         For Each pair In text.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim kv = pair.Split("="c)
-            columnHints(kv(0)) = SqlType.Parse(kv(1))
+            hints(kv(0)) = SqlType.Parse(kv(1))
         Next
+        objectHints(name) = hints
     End Sub
+
+    ''' <summary>The hint for a result column: from the statement's own aliases, else from the tables and views it reads.</summary>
+    Private Function Hint(tr As Translator, column As String) As SqlType
+        Dim h As SqlType = Nothing
+        If tr.Hints.TryGetValue(column, h) Then Return h
+        For Each t In tr.Tables
+            If objectHints.ContainsKey(t) AndAlso objectHints(t).TryGetValue(column, h) Then Return h
+        Next
+        Return Nothing
+    End Function
 
     Public Function FunctionType(name As String) As SqlType
         Dim t As SqlType = Nothing
@@ -316,7 +328,7 @@ Public Class Engine
             ' an identity column is SQLite's INTEGER key; its declared type is kept as a hint
             Dim hints = String.Join(";", ct.Definition.ColumnDefinitions.Where(Function(c) c.IdentityOptions IsNot Nothing).Select(Function(c) c.ColumnIdentifier.Value & "=" & SqlType.FromDataType(c.DataType).ToString()))
             If hints <> "" Then
-                AddHints(hints)
+                AddHints(ct.SchemaObjectName.BaseIdentifier.Value, hints)
                 Define(ct.SchemaObjectName.BaseIdentifier.Value, "T", "", "", hints)
             End If
         ElseIf TypeOf st Is AlterTableAddTableElementStatement Then
@@ -329,8 +341,18 @@ Public Class Engine
             Dim sql = "CREATE TEMP VIEW " & Translator.Quote(name) & cols & " AS " & tr.Query(v.SelectStatement.QueryExpression, top IsNot Nothing AndAlso top.Percent)
             Run("DROP VIEW IF EXISTS temp." & Translator.Quote(name))
             Run(sql)
-            Dim hints = String.Join(";", tr.Hints.Select(Function(h) h.Key & "=" & h.Value.ToString()))
-            AddHints(hints)
+            ' the view's hints: its own computed columns, and those of the tables and views it reads
+            Dim merged As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+            For Each t In tr.Tables.Where(Function(x) objectHints.ContainsKey(x))
+                For Each h In objectHints(t)
+                    merged(h.Key) = h.Value
+                Next
+            Next
+            For Each h In tr.Hints
+                merged(h.Key) = h.Value
+            Next
+            Dim hints = String.Join(";", merged.Select(Function(h) h.Key & "=" & h.Value.ToString()))
+            AddHints(name, hints)
             Define(name, "V", sql, String.Join(",", attached), hints)
         ElseIf TypeOf st Is FunctionStatementBody Then
             Dim f = DirectCast(st, FunctionStatementBody)
@@ -367,8 +389,9 @@ Public Class Engine
             If types(i) Is Nothing AndAlso spec IsNot Nothing AndAlso spec.SelectElements.All(Function(e) TypeOf e Is SelectScalarExpression) Then
                 types(i) = tr.StaticType(DirectCast(spec.SelectElements(i), SelectScalarExpression).Expression)
             End If
+            If types(i) Is Nothing Then h = Hint(tr, names(i))
             ' a date type known by the column's name only does not fit text that is no date (a view's 'yyyy-MM-dd' datum)
-            If types(i) Is Nothing AndAlso (tr.Hints.TryGetValue(names(i), h) OrElse columnHints.TryGetValue(names(i), h)) AndAlso
+            If types(i) Is Nothing AndAlso h IsNot Nothing AndAlso
                 Not (h.ToString().Contains("date") AndAlso result.Any(Function(r) TypeOf r(i) Is String AndAlso Not IsDateText(r(i)))) Then types(i) = h
         Next
         Dim wire = WireTypes(types, result)

@@ -9,6 +9,8 @@ Public Class Translator
     Public ReadOnly Used As New HashSet(Of String)
     ''' <summary>Types of the named result columns whose type SQLite cannot know (CAST, CONVERT, functions).</summary>
     Public ReadOnly Hints As New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+    ''' <summary>The tables and views the statement reads (their base names).</summary>
+    Public ReadOnly Tables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(engine As Engine)
         Me.engine = engine
@@ -100,6 +102,7 @@ Public Class Translator
     Public Function TableRef(r As TableReference) As String
         If TypeOf r Is NamedTableReference Then
             Dim n = DirectCast(r, NamedTableReference)
+            Tables.Add(n.SchemaObject.BaseIdentifier.Value)
             Return Table(n.SchemaObject) & If(n.Alias Is Nothing, "", " AS " & Quote(n.Alias.Value))
         ElseIf TypeOf r Is QualifiedJoin Then
             Dim j = DirectCast(r, QualifiedJoin)
