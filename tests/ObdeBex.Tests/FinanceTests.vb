@@ -33,19 +33,26 @@ Public Class FinanceTests
     ''' <summary>The month names the views give (Mesiac).</summary>
     Private Shared ReadOnly Mesiace As String() = {"01-jan", "02-feb", "03-mar", "04-apr", "05-máj", "06-jún", "07-júl", "08-aug", "09-sep", "10-okt", "11-nov", "12-dec"}
 
-    ''' <summary>Ui.Run in the program's Slovak culture (Control.Invoke runs the action in the calling thread's culture).</summary>
-    Private Shared Sub Spusti(action As Action)
-        Ui.Run(Sub()
-                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
-                   action()
-               End Sub)
-    End Sub
-
     ''' <summary>A pivot cell or chart point holds the expected sum.</summary>
     Private Shared Sub Suma(expected As Decimal, actual As Decimal?)
         Assert.True(actual.HasValue AndAlso actual.Value = expected, $"expected {expected}, got {If(actual.HasValue, actual.Value.ToString(), "empty")}")
     End Sub
 
+    ''' <summary>Clicks a ribbon item as a user would: an item of a drop-down (BarSubItem) once the drop-down has made its entries.</summary>
+    Private Shared Sub KlikRibbon(main As F_Main, item As DevExpress.XtraBars.BarItem)
+        For Each d In Ui.AllControls(main).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.OfType(Of ToolStripDropDownItem)()).ToList()
+            If Not TypeOf d.Tag Is DevExpress.XtraBars.BarSubItem Then Continue For
+            GetType(ToolStripDropDownItem).GetMethod("OnDropDownShow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {EventArgs.Empty})
+            Dim view = d.DropDownItems.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Tag Is item)
+            If view IsNot Nothing Then
+                view.PerformClick()
+                Return
+            End If
+        Next
+        UiRibbon.Click(item)
+    End Sub
+
+    ''' <summary>Clicks an item of a form's popup menu, which raises its ItemClick as on screen.</summary>
     Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
         Assert.True(item.Enabled, item.Caption)
         GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
@@ -57,7 +64,7 @@ Public Class FinanceTests
         For Each old In Application.OpenForms.OfType(Of T)().ToList()
             old.Close()
         Next
-        Obsluz(Sub() Klik(item(main)))
+        Obsluz(Sub() KlikRibbon(main, item(main)))
         Dim f = Ui.OpenForm(Of T)()
         Assert.NotNull(f)
         Assert.Same(main, f.MdiParent)
@@ -128,7 +135,7 @@ Public Class FinanceTests
     ''' <summary>The pivot's cell in the row with the given header and the column with the given caption; Nothing when empty or missing.</summary>
     Private Shared Function Bunka(p As DevExpress.XtraPivotGrid.PivotGridControl, riadok As String, stlpec As String) As Decimal?
         Dim t = Tabulka(p)
-        Dim col = t.Columns.Cast(Of DataColumn).LastOrDefault(Function(c) c.Caption = stlpec)
+        Dim col = t.Columns.Cast(Of DataColumn).FirstOrDefault(Function(c) c.ColumnName.StartsWith("C") AndAlso c.Caption = stlpec)
         Dim row = t.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) Convert.ToString(r(0)) = riadok)
         If col Is Nothing OrElse row Is Nothing OrElse IsDBNull(row(col)) Then Return Nothing
         Return Convert.ToDecimal(row(col))
@@ -158,7 +165,7 @@ Public Class FinanceTests
         Dim vysla = Objednavka(z & "b", 1, #3/6/2061#, 200, relTPObj:=2)
         Dim storno = Objednavka(z & "c", 2, #3/7/2061#, 300, storno:=#3/8/2061#)
         Dim medzi = Objednavka(z & "d", 1, #3/9/2061#, 400, refAD:=2)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_ObjZdroj)(Function(m) m.btmObjednavkyZdroj)
                    Obdobie(f.eOd, f.eDo, 2061)
                    Dim kody = Function() Enumerable.Range(0, f.gwObjednavky.RowCount).Select(Function(i) CLng(f.gwObjednavky.GetRowCellValue(i, "KodObj"))).OrderBy(Function(k) k).ToArray()
@@ -186,7 +193,7 @@ Public Class FinanceTests
         Objednavka(z & "b", 1, #4/20/2062#, 150, firma:=z & " Veľká")
         Objednavka(z & "c", 2, #5/2/2062#, 700, firma:=z & " Veľká")
         Objednavka(z & "d", 1, #5/3/2062#, 999, relTPObj:=2, firma:=z & " Malá")
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_ObjSkutocnost)(Function(m) m.btmObjPoObd)
                    Assert.Equal(1, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, 2062)
@@ -217,7 +224,7 @@ Public Class FinanceTests
         Objednavka(z & "b", 2, #6/30/2063#, 80)
         Objednavka(z & "c", 1, #6/15/2064#, 500)
         Objednavka(z & "d", 1, #6/16/2064#, 50, storno:=#6/17/2064#)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_ObjPorRokov)(Function(m) m.btnObjPorRokov)
                    Suma(200D, Bunka(f.grObj, "06-jún", "2063"))
                    Suma(500D, Bunka(f.grObj, "06-jún", "2064"))
@@ -232,7 +239,7 @@ Public Class FinanceTests
         Objednavka(z & "a", 1, #7/1/2065#, 300)
         Objednavka(z & "b", 1, #7/2/2065#, 30)
         Objednavka(z & "c", 2, #8/1/2065#, 45)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_ObjD_Vyhodnotenie)(Function(m) m.ObjDVyhodnotenie)
                    Obdobie(f.eOd, f.eDo, 2065)
                    Suma(330D, Bunka(f.grObj, "2065-07", "Alfa"))
@@ -262,7 +269,7 @@ Public Class FinanceTests
         Odvod(zakA, 200, 20)
         Odvod(zakB, 100, 0)
         Ui.Sql("update T_Obj set ObjVnaAGA = @p0, OjbDAga = @p1 where KodObj = @p2", z & "v", z & "d", objA)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_ObjD_Vyh_Tabulka)(Function(m) m.btmObjDVyhTabulka)
                    Obsluz(Sub()
                               f.vpIbaDodane.Checked = False
@@ -303,7 +310,7 @@ Public Class FinanceTests
         Faktura(z & "c", 1, #4/2/2066#, 300, storno:=#4/3/2066#)
         Faktura(z & "d", 1, #4/4/2066#, 400, agenda:=8)
         Faktura(z & "e", 1, #4/5/2066#, 500, refAD:=2)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
                    Obdobie(f.eOd, f.eDo, 2066)
                    Assert.Equal(2, f.gwFa.RowCount)
@@ -329,7 +336,7 @@ Public Class FinanceTests
         Dim z = Znacka("J33v")
         Dim a = Faktura(z & "a", 1, #9/1/2067#, 100)
         Faktura(z & "b", 1, #9/2/2067#, 250)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim trzby = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Obdobie(trzby.eOd, trzby.eDo, 2067)
                    Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
@@ -360,7 +367,7 @@ Public Class FinanceTests
         Faktura(z & "c", 2, #2/10/2068#, 400, agenda:=3)
         Faktura(z & "d", 2, #2/11/2068#, 999, agenda:=9)
         Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), z.Replace(" ", "_") & ".xlsx")
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Assert.Equal(1, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, 2068)
@@ -377,7 +384,7 @@ Public Class FinanceTests
                    Try
                        Obsluz(Sub() f.btnExportXls.PerformClick(), subor)
                    Catch ex As ComponentModel.Win32Exception
-                       ' the file is written; this machine has no program to open .xlsx files with
+                       ' the file is written; opening it fails here, where no program is registered for .xlsx
                    End Try
                    f.Close()
                End Sub)
@@ -401,7 +408,7 @@ Public Class FinanceTests
         Faktura(z & "b", 1, New Date(rok, 1, 20), 200)
         Faktura(z & "c", 1, New Date(rok, 2, 10), 400)
         Faktura(z & "d", 1, New Date(rok, 5, 5), 800)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Obdobie(f.eOd, f.eDo, rok)
                    Obsluz(Sub() f.eVybObdobia.EditValue = CShort(vyber))
@@ -422,7 +429,7 @@ Public Class FinanceTests
         Faktura(z & "a", 1, New Date(rok, 3, 1), 300, agenda:=1, firma:="J33 Malá")
         Faktura(z & "b", 2, New Date(rok, 4, 1), 100, agenda:=1, firma:="J33 Malá")
         Faktura(z & "c", 1, New Date(rok, 5, 1), 700, agenda:=2, firma:="J33 Veľká")
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) If(typZobr = 2, m.BarButtonItem2, m.btnTrzbyPoDruhoch))
                    Assert.Equal(typZobr, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, rok)
@@ -442,7 +449,7 @@ Public Class FinanceTests
         Faktura(z & "b", 2, #6/30/2070#, 80)
         Faktura(z & "c", 1, #6/15/2071#, 500)
         Faktura(z & "d", 1, #6/16/2071#, 50, agenda:=8)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_TrzbyPorPoRokoch)(Function(m) m.btnTrzbyPorPoRokoch)
                    Suma(200D, Bunka(f.grTrzby, "06-jún", "2070"))
                    Suma(500D, Bunka(f.grTrzby, "06-jún", "2071"))
@@ -464,7 +471,7 @@ Public Class FinanceTests
         Pohyb(1, #1/1/2072#, "311000", "602000", 100, text:=z)
         Pohyb(2, #12/31/2072 3:00:00 PM#, "501000", "321000", 40, text:=z)
         Pohyb(1, #6/1/2072#, "311000", "602000", 900, refAD:=2, text:=z)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_UctDennik_Zdroj)(Function(m) m.btnUctDenZdroj)
                    Obdobie(f.eOd, f.eDo, 2072)
                    Assert.Equal(2, f.gwUctDennik.RowCount)
@@ -483,7 +490,7 @@ Public Class FinanceTests
     Public Sub AddedValuePlan_CreateAndEdit_AddsOnlyMissingMonths()
         Ui.Sql("delete from T_PridHodnPlan where Rok = 2013")
         Ui.Sql("insert into T_PridHodnPlan (Rok, Mesiac, PlanVynosy, PlanMatNakl) values (2013, 1, 500, 100), (2013, 7, 700, 200)")
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
                    Obsluz(Sub() f.vpRok.EditValue = "2013")
                    Assert.Equal(2, f.gwPlanPridHodn.RowCount)
@@ -508,7 +515,7 @@ Public Class FinanceTests
     <Fact>
     Public Sub AddedValuePlan_NoYear_AddsNothing()
         Dim pred = CInt(Ui.Sql("select count(*) from T_PridHodnPlan"))
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
                    Obsluz(Sub() f.vpRok.EditValue = Nothing)
                    Dim shown = Obsluz(Sub() f.btnVytvAktPlan.PerformClick(), "OK")
@@ -530,7 +537,7 @@ Public Class FinanceTests
         Pohyb(1, #1/12/2014#, "311000", "602000", 5000, refAD:=2)
         Pohyb(1, #2/3/2014#, "311000", "602000", 50)
         Pohyb(1, #3/3/2014#, "311000", "602000", 70)
-        Spusti(Sub()
+        Ui.Run(Sub()
                    Dim f = Otvor(Of F_PridHodnPoMesiacoch)(Function(m) m.btnPridanaHodnota)
                    Obsluz(Sub()
                               f.vpRok.EditValue = "2014"
