@@ -38,20 +38,6 @@ Public Class FinanceTests
         Assert.True(actual.HasValue AndAlso actual.Value = expected, $"expected {expected}, got {If(actual.HasValue, actual.Value.ToString(), "empty")}")
     End Sub
 
-    ''' <summary>Clicks a ribbon item as a user would: an item of a drop-down (BarSubItem) once the drop-down has made its entries.</summary>
-    Private Shared Sub KlikRibbon(main As F_Main, item As DevExpress.XtraBars.BarItem)
-        For Each d In Ui.AllControls(main).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.OfType(Of ToolStripDropDownItem)()).ToList()
-            If Not TypeOf d.Tag Is DevExpress.XtraBars.BarSubItem Then Continue For
-            GetType(ToolStripDropDownItem).GetMethod("OnDropDownShow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, {EventArgs.Empty})
-            Dim view = d.DropDownItems.Cast(Of ToolStripItem)().FirstOrDefault(Function(i) i.Tag Is item)
-            If view IsNot Nothing Then
-                view.PerformClick()
-                Return
-            End If
-        Next
-        UiRibbon.Click(item)
-    End Sub
-
     ''' <summary>Clicks an item of a form's popup menu, which raises its ItemClick as on screen.</summary>
     Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
         Assert.True(item.Enabled, item.Caption)
@@ -64,7 +50,7 @@ Public Class FinanceTests
         For Each old In Application.OpenForms.OfType(Of T)().ToList()
             old.Close()
         Next
-        Obsluz(Sub() KlikRibbon(main, item(main)))
+        Obsluz(Sub() UiRibbon.Click(item(main)))
         Dim f = Ui.OpenForm(Of T)()
         Assert.NotNull(f)
         Assert.Same(main, f.MdiParent)

@@ -142,6 +142,12 @@ Public Module UiRibbon
     End Sub
 
     Private Function StripItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, StripItems(DirectCast(i, ToolStripDropDownItem).DropDownItems), Enumerable.Empty(Of ToolStripItem)())))
+        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, StripItems(Entries(DirectCast(i, ToolStripDropDownItem))), Enumerable.Empty(Of ToolStripItem)())))
+    End Function
+
+    ''' <summary>The entries of a drop-down, which a BarSubItem makes as it opens.</summary>
+    Private Function Entries(item As ToolStripDropDownItem) As ToolStripItemCollection
+        GetType(ToolStripDropDownItem).GetMethod("OnDropDownShow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+        Return item.DropDownItems
     End Function
 End Module
