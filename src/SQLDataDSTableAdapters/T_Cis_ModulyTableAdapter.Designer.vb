@@ -134,7 +134,7 @@ Namespace SQLDataDSTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Moduly] WHERE (([KodModul] = @Original_KodModul) AND (("& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[T_Cis_Moduly] WHERE (([KodModul] = @Original_KodModul) AND ("& _ 
                 "(@IsNull_ModulSkratka = 1 AND [ModulSkratka] IS NULL) OR ([ModulSkratka] = @Origi"& _ 
                 "nal_ModulSkratka)) AND ((@IsNull_Modul = 1 AND [Modul] IS NULL) OR ([Modul] = @Or"& _ 
                 "iginal_Modul)) AND ((@IsNull_Adresar = 1 AND [Adresar] IS NULL) OR ([Adresar] = "& _ 
