@@ -1,0 +1,212 @@
+Imports DevExpress.XtraGrid.Views.Grid
+
+Public Class SettingsTests
+    ' J43: "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account.
+    <Fact>
+    Public Sub Users_AddThroughDialog_SavedAndListed()
+        Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
+        Ui.Run(Sub()
+                   Dim m = Ui.Main()
+                   SessionTests.ClickItem(m.btnUzivatelia)
+                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
+                   Assert.Same(m, f.MdiParent)
+                   Assert.True(f.gwUzivatelia.RowCount > 0)
+                   f.gwUzivatelia.FocusedRowHandle = 0
+                   InDialog(Of F_Uzivatel)(Sub() f.B_pridat.PerformClick(),
+                                           Sub(d)
+                                               d.eMeno.EditValue = "Nový " & login
+                                               d.eLogin.EditValue = login
+                                               d.PristProgramCheckEdit.EditValue = True
+                                               d.PristTrzbyLookUpEdit.EditValue = 1
+                                               d.BT_ok.PerformClick()
+                                           End Sub)
+                   f.BT_obnovit.PerformClick()
+                   Assert.Contains(login, Enumerable.Range(0, f.gwUzivatelia.RowCount).Select(Function(i) CStr(f.gwUzivatelia.GetRowCellValue(i, "Login"))))
+               End Sub)
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0 and Meno = @p1 and PristProgram = 1 and Aktiv = 1 and PristTrzby = 1", login, "Nový " & login))
+    End Sub
+
+    ' J43 rule: F_Uzivatel refuses to save without a name; leaving it then drops the new account.
+    <Fact>
+    Public Sub Users_WithoutName_NotSaved()
+        Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
+        Dim shown As List(Of String) = Nothing
+        Dim ostalOtvoreny As Boolean
+        Ui.Run(Sub()
+                   Dim m = Ui.Main()
+                   SessionTests.ClickItem(m.btnUzivatelia)
+                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
+                   f.gwUzivatelia.FocusedRowHandle = 0
+                   shown = InDialog(Of F_Uzivatel)(Sub() f.B_pridat.PerformClick(),
+                                                   Sub(d)
+                                                       d.eLogin.EditValue = login
+                                                       d.BT_ok.PerformClick()
+                                                       ostalOtvoreny = d.Visible
+                                                       d.BT_storno.PerformClick()
+                                                   End Sub, "OK", "Yes")
+               End Sub)
+        Assert.True(ostalOtvoreny)
+        Assert.Equal(2, shown.Count)
+        Assert.Equal(0, Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0", login))
+    End Sub
+
+    ' J44: Nastavenia > "Rôzne" (F_Cis_Ini) saves the automatic import schedule and folders in T_Cis_Ini.
+    <Fact>
+    Public Sub ProgramSettings_Save_StoresScheduleInCisIni()
+        Try
+            Ui.Run(Sub()
+                       Dim f = CType(Nastavenia(Function(c) c.NavBarItem1), F_Cis_Ini)
+                       f.RunAutoImportCheckEdit.EditValue = True
+                       f.AutoImportHodinaTextEdit.EditValue = 5
+                       f.AutoImportMinutaTextEdit.EditValue = 30
+                       f.eAutoRok1.EditValue = "2009"
+                       f.eKalkAdr.EditValue = "/tmp/kalk"
+                       Assert.Empty(Ui.Answering(Sub() f.btnUlozit.PerformClick(), "OK"))
+                   End Sub)
+            Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Ini where KodCisIni = 0 and RunAutoImport = 1 and AutoImportHodina = 5 and AutoImportMinuta = 30 and AutoImportRok1 = '2009' and KalkAdr = '/tmp/kalk'"))
+        Finally
+            Ui.Sql("update T_Cis_Ini set RunAutoImport = 0, AutoImportHodina = 22, AutoImportMinuta = 0, AutoImportRok1 = @p0, KalkAdr = null where KodCisIni = 0", CStr(Today.Year))
+        End Try
+    End Sub
+
+    ' J44 rule: the costing folder is always required; hour, minute and year 1 only while the automatic import is on.
+    <Theory>
+    <InlineData(False, 5, Nothing)>
+    <InlineData(True, Nothing, "/tmp/kalk")>
+    Public Sub ProgramSettings_MissingRequired_NotSaved(autoImport As Boolean, hodina As Object, kalkAdr As String)
+        Dim povodne = Ui.Sql("select AutoImportMinuta from T_Cis_Ini where KodCisIni = 0")
+        Ui.Run(Sub()
+                   Dim f = CType(Nastavenia(Function(c) c.NavBarItem1), F_Cis_Ini)
+                   f.RunAutoImportCheckEdit.EditValue = autoImport
+                   f.AutoImportHodinaTextEdit.EditValue = hodina
+                   f.AutoImportMinutaTextEdit.EditValue = 17
+                   f.eKalkAdr.EditValue = kalkAdr
+                   Dim shown = Ui.Answering(Sub() f.btnUlozit.PerformClick(), "OK")
+                   Assert.Contains("doplnte povinné údaje", String.Join(vbLf, shown))
+               End Sub)
+        Assert.Equal(povodne, Ui.Sql("select AutoImportMinuta from T_Cis_Ini where KodCisIni = 0"))
+    End Sub
+
+    ' J44 rule: saving the settings is optimistic; a row changed meanwhile (an import took the lock) is not overwritten.
+    <Fact>
+    Public Sub ProgramSettings_RowChangedMeanwhile_NotOverwritten()
+        Dim povodne = Ui.Sql("select KalkAdr from T_Cis_Ini where KodCisIni = 0")
+        Try
+            Ui.Run(Sub()
+                       Dim f = CType(Nastavenia(Function(c) c.NavBarItem1), F_Cis_Ini)
+                       f.eKalkAdr.EditValue = "/tmp/stare"
+                       Ui.Sql("update T_Cis_Ini set BeziImport = 1, KtoImport = @p0, KedyImport = getdate() where KodCisIni = 0", SessionTests.UserCode("admin"))
+                       Assert.Single(Ui.Answering(Sub() f.btnUlozit.PerformClick(), "OK"))
+                   End Sub)
+            Assert.Equal(True, Ui.Sql("select BeziImport from T_Cis_Ini where KodCisIni = 0"))
+            Assert.Equal(povodne, Ui.Sql("select KalkAdr from T_Cis_Ini where KodCisIni = 0"))
+        Finally
+            Ui.Sql("update T_Cis_Ini set BeziImport = 0, KtoImport = null, KedyImport = null where KodCisIni = 0")
+        End Try
+    End Sub
+
+    ' J45: "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year.
+    <Fact>
+    Public Sub ConnectionStrings_Add_Saved()
+        Dim retazec = "Data Source=" & Ui.Server & ";Initial Catalog=Pohoda2;J45=" & Guid.NewGuid().ToString("N")
+        Ui.Run(Sub()
+                   Dim f = CType(Nastavenia(Function(c) c.NavBarItem2), F_PripRetazce)
+                   f.btnPridat.PerformClick()
+                   f.gwPripRet.SetFocusedRowCellValue(f.colSpol, 2)
+                   f.gwPripRet.SetFocusedRowCellValue(f.colRok, 1999)
+                   f.gwPripRet.SetFocusedRowCellValue(f.colPripRetazec, retazec)
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+               End Sub)
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_PripRet where Spol = 2 and Rok = 1999 and PripRetazec = @p0", retazec))
+    End Sub
+
+    ' J46: "Typy firmy" (F_Cis_TypyFirmy) adds a firm type and deletes it again.
+    <Fact>
+    Public Sub FirmTypes_AddThenDelete_Saved()
+        Dim typ = "J46 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Ui.Run(Sub()
+                   Dim f = CType(Nastavenia(Function(c) c.btmTypyFirmy), F_Cis_TypyFirmy)
+                   f.btnPridat.PerformClick()
+                   f.gwTypyFirmy.SetFocusedRowCellValue(f.colTypFirmy, typ)
+                   f.gwTypyFirmy.SetFocusedRowCellValue(f.colTypFirmySkratka, "J46")
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+                   Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
+                   f.gwTypyFirmy.FocusedRowHandle = Enumerable.Range(0, f.gwTypyFirmy.RowCount).Single(Function(i) CStr(f.gwTypyFirmy.GetRowCellValue(i, f.colTypFirmy)) = typ)
+                   Ui.Answering(Sub() f.btmZmazat.PerformClick(), "Yes")
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+               End Sub)
+        Assert.Equal(0, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
+    End Sub
+
+    ' J47: "Moduly a typy súborov": a new file type from the Typy súborov dialog (saved and reloaded into the
+    ' program's lists), then a new module, saved by Uložiť.
+    <Fact>
+    Public Sub Modules_NewFileTypeAndModule_Saved()
+        Dim typ = "J47 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim kodModul = 1000 + New Random().Next(100000)
+        Ui.Run(Sub()
+                   Dim f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
+                   InDialog(Of F_TypySuborov)(Sub() f.btnTypySuborov.PerformClick(),
+                                              Sub(d)
+                                                  d.gwTypySuborov.AddNewRow()
+                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSub, typ)
+                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSubSkratka, "J47")
+                                                  d.BTOk.PerformClick()
+                                              End Sub)
+                   Assert.Single(F_Main.ParamProg.DSCis.Tables("T_Cis_TypSubor").Select("TypSub = '" & typ & "'"))
+                   f.btbPridatModul.PerformClick()
+                   f.gwModuly.SetFocusedRowCellValue(f.colKodModul, kodModul)
+                   f.gwModuly.SetFocusedRowCellValue(f.colModulSkratka, "J47")
+                   f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+               End Sub)
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", kodModul, typ))
+    End Sub
+
+#Region "Helpers"
+    ''' <summary>Opens Nastavenia (F_Ciselniky) from the ribbon and clicks a link of its navigation; returns the form shown beside it.</summary>
+    Private Shared Function Nastavenia(link As Func(Of F_Ciselniky, DevExpress.XtraNavBar.NavBarItem)) As Form
+        SessionTests.ClickItem(Ui.Main().btnNastavenia)
+        Dim c = Ui.OpenForm(Of F_Ciselniky)()
+        Dim item = link(c)
+        Dim button = Ui.AllControls(c.NavBarControl1).OfType(Of Button).Single(Function(b) CType(b.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item)
+        ' An editor left with changes by an earlier test asks before it closes.
+        Ui.Answering(Sub() button.PerformClick(), "Yes")
+        Return CType(c.SplitContainerControl1.Panel2.Controls(0), Form)
+    End Function
+
+    ''' <summary>
+    ''' Runs the action; the modal T it opens is handed to fill (which ends by clicking its button), and each
+    ''' message box opened over it is answered in turn (by a second timer, as a timer does not tick again while
+    ''' its own handler waits in a modal window). Returns the texts of the answered boxes.
+    ''' </summary>
+    Private Shared Function InDialog(Of T As Form)(action As Action, fill As Action(Of T), ParamArray answers As String()) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim pending As New Queue(Of String)(answers)
+        Dim seen As New HashSet(Of Form)
+        Dim dialogTimer As New Timer With {.Interval = 50}
+        Dim answerTimer As New Timer With {.Interval = 50}
+        Dim top = Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+        AddHandler dialogTimer.Tick, Sub()
+                                         Dim d = TryCast(top(), T)
+                                         If d IsNot Nothing AndAlso seen.Add(d) Then fill(d)
+                                     End Sub
+        AddHandler answerTimer.Tick, Sub()
+                                         Dim box = top()
+                                         If box Is Nothing OrElse TypeOf box Is T OrElse pending.Count = 0 OrElse Not seen.Add(box) Then Return
+                                         shown.Add(String.Join(vbLf, Ui.AllControls(box).Select(Function(c) c.Text)))
+                                         Ui.AllControls(box).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = pending.Dequeue()).PerformClick()
+                                     End Sub
+        dialogTimer.Start()
+        answerTimer.Start()
+        Try
+            action()
+        Finally
+            dialogTimer.Stop()
+            answerTimer.Stop()
+        End Try
+        Return shown
+    End Function
+#End Region
+End Class
