@@ -50,6 +50,27 @@ Public Class SettingsTests
         Assert.Equal(0, Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0", login))
     End Sub
 
+    ' J43 rule: Zmazať deletes the focused account after asking; one that other rows refer to stays, and the user is told to deactivate it.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub Users_Delete_LinkedAccountStays(naviazany As Boolean)
+        Dim login = SessionTests.NewUser()
+        If naviazany Then Ui.Sql("insert into T_Firmy_Kontakty (Popis, KodVyt) values ('J43', @p0)", SessionTests.UserCode(login))
+        Dim shown As List(Of String) = Nothing
+        Ui.Run(Sub()
+                   SessionTests.ClickItem(Ui.Main().btnUzivatelia)
+                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
+                   f.BT_obnovit.PerformClick()
+                   f.gwUzivatelia.FocusedRowHandle = Enumerable.Range(0, f.gwUzivatelia.RowCount).Single(Function(i) CStr(f.gwUzivatelia.GetRowCellValue(i, "Login")) = login)
+                   ' The popup menu's Zmazať, as its click raises it.
+                   shown = Ui.Answering(Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.btmZmazat, {Nothing}), "Yes", "OK")
+               End Sub)
+        Assert.Equal(If(naviazany, 2, 1), shown.Count)
+        If naviazany Then Assert.Contains("nie je možné zmazať", shown(1))
+        Assert.Equal(If(naviazany, 1, 0), Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0", login))
+    End Sub
+
     ' J44: Nastavenia > "Rôzne" (F_Cis_Ini) saves the automatic import schedule and folders in T_Cis_Ini.
     <Fact>
     Public Sub ProgramSettings_Save_StoresScheduleInCisIni()
