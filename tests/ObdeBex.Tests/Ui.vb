@@ -84,7 +84,7 @@ Public Module Ui
                                            seen.Add(f)
                                            pending.Dequeue()
                                            shown.Add(String.Join(vbLf, AllControls(f).Select(Function(c) c.Text)))
-                                           button.PerformClick()
+                                           f.BeginInvoke(New Action(AddressOf button.PerformClick)) ' after this tick: a window the click opens must not stop the timer
                                        End If
                                    Next
                                End Sub
