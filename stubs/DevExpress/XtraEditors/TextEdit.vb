@@ -171,6 +171,8 @@ Namespace DevExpress.XtraEditors
                     spin.Text = ""
                 Else
                     spin.Value = Math.Max(spin.Minimum, Math.Min(spin.Maximum, Convert.ToDecimal(EditValue)))
+                    ' A value equal to the one before an empty display does not redraw the text by itself.
+                    If spin.Text = "" Then spin.Text = spin.Value.ToString()
                 End If
             Finally
                 updating = False
