@@ -25,12 +25,6 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select KodUziv from T_Uzivatelia where Login = N'admin'"))
     End Function
 
-    ''' <summary>Clicks an item of a grid's popup menu, which raises its ItemClick as on screen.</summary>
-    Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
-        Assert.True(item.Enabled, item.Caption)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
-    End Sub
-
     ''' <summary>Opens a form through its ribbon item and returns it (a new copy: any earlier copy is closed first).</summary>
     Private Shared Function Otvor(Of T As Form)(item As Func(Of F_Main, DevExpress.XtraBars.BarItem)) As T
         Dim main = Ui.Main()
@@ -177,13 +171,13 @@ Public Class CrmTests
                               f.BT_obnovit.PerformClick()
                           End Sub)
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() Klik(f.btmZneplatnitFirmu), "Yes")
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZneplatnitFirmu), "Yes")
                    Assert.True(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() Klik(f.btmZplatnitFirmu), "Yes")
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZplatnitFirmu), "Yes")
                    Assert.False(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() Klik(f.btmZmazatFirmu), "Yes")
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes")
                    Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
                    Assert.Equal(0, f.gwFirmy.RowCount)
                    f.Close()
@@ -206,7 +200,7 @@ Public Class CrmTests
                               f.BT_obnovit.PerformClick()
                           End Sub)
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Dim shown = Obsluz(Sub() Klik(f.btmZmazatFirmu), "Yes", answer)
+                   Dim shown = Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes", answer)
                    Assert.Contains("nie je možné natrvalo zmazať", shown(1))
                    Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
                    Assert.Equal(deactivated, CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))

@@ -38,12 +38,6 @@ Public Class FinanceTests
         Assert.True(actual.HasValue AndAlso actual.Value = expected, $"expected {expected}, got {If(actual.HasValue, actual.Value.ToString(), "empty")}")
     End Sub
 
-    ''' <summary>Clicks an item of a form's popup menu, which raises its ItemClick as on screen.</summary>
-    Private Shared Sub Klik(item As DevExpress.XtraBars.BarItem)
-        Assert.True(item.Enabled, item.Caption)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
-    End Sub
-
     ''' <summary>Opens a form through its ribbon item as a new MDI tab (an earlier copy is closed first).</summary>
     Private Shared Function Otvor(Of T As Form)(item As Func(Of F_Main, DevExpress.XtraBars.BarItem)) As T
         Dim main = Ui.Main()
@@ -301,14 +295,14 @@ Public Class FinanceTests
                    Obdobie(f.eOd, f.eDo, 2066)
                    Assert.Equal(2, f.gwFa.RowCount)
                    f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
-                   Obsluz(Sub() Klik(f.BarButtonItem1))
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem1))
                    Assert.True(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
                    Assert.True(CBool(f.gwFa.GetFocusedRowCellValue(f.colVylucitZFa)))
-                   Obsluz(Sub() Klik(f.BarButtonItem3))
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem3))
                    Assert.Equal({b}, Enumerable.Range(0, f.gwFa.RowCount).Select(Function(i) CLng(f.gwFa.GetRowCellValue(i, "KodFa"))).ToArray())
                    Obsluz(Sub() f.eZobrVyl.Checked = True)
                    f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
-                   Obsluz(Sub() Klik(f.BarButtonItem2))
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem2))
                    Assert.False(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
                    Obsluz(Sub() f.vpVsetky.Checked = True)
                    Assert.Equal(5, f.gwFa.RowCount)
@@ -329,13 +323,13 @@ Public Class FinanceTests
                    Dim fa = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
                    Obdobie(fa.eOd, fa.eDo, 2067)
                    fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
-                   Obsluz(Sub() Klik(fa.BarButtonItem1))
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem1))
                    Obsluz(Sub() trzby.BT_obnovit.PerformClick())
                    Suma(250D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
                    Suma(250D, Bunka(trzby.grTrzby, "Spolu", "Spolu"))
                    Obsluz(Sub() fa.eZobrVyl.Checked = True)
                    fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
-                   Obsluz(Sub() Klik(fa.BarButtonItem2))
+                   Obsluz(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem2))
                    Obsluz(Sub() trzby.BT_obnovit.PerformClick())
                    Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
                    fa.Close()

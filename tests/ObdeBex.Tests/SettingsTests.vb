@@ -64,7 +64,7 @@ Public Class SettingsTests
                    f.BT_obnovit.PerformClick()
                    f.gwUzivatelia.FocusedRowHandle = Enumerable.Range(0, f.gwUzivatelia.RowCount).Single(Function(i) CStr(f.gwUzivatelia.GetRowCellValue(i, "Login")) = login)
                    ' The popup menu's Zmazať, as its click raises it.
-                   shown = Ui.Answering(Sub() GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.btmZmazat, {Nothing}), "Yes", "OK")
+                   shown = Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazat), "Yes", "OK")
                End Sub)
         Assert.Equal(If(naviazany, 2, 1), shown.Count)
         If naviazany Then Assert.Contains("nie je možné zmazať", shown(1))

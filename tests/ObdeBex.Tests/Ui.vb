@@ -141,6 +141,12 @@ Public Module UiRibbon
         all.First(Function(i) i.Tag Is item).PerformClick()
     End Sub
 
+    ''' <summary>Clicks an item of a form's popup menu, which raises its ItemClick as on screen.</summary>
+    Public Sub ClickMenuItem(item As DevExpress.XtraBars.BarItem)
+        Assert.True(item.Enabled, item.Caption)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
+    End Sub
+
     Private Function StripItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
         Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, StripItems(Entries(DirectCast(i, ToolStripDropDownItem))), Enumerable.Empty(Of ToolStripItem)())))
     End Function
