@@ -5,11 +5,6 @@
 Public Class CrmTests
 
 #Region "Helpers"
-    ''' <summary>Marks each test's rows, so tests that share the database see only their own.</summary>
-    Private Shared Function Znacka(job As String) As String
-        Return job & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     Private Shared Function NovaFirma(nazov As String, Optional ico As String = Nothing, Optional vymazane As Boolean = False) As Integer
         Ui.Sql("insert into T_Firmy (NazovFirmy, Ico, Mesto, Vymazane) values (@p0, @p1, N'Žilina', @p2)", nazov, ico, vymazane)
         Return CInt(Ui.Sql("select max(KodFirmy) from T_Firmy where NazovFirmy = @p0", nazov))
@@ -25,101 +20,9 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select KodUziv from T_Uzivatelia where Login = N'admin'"))
     End Function
 
-    ''' <summary>Opens a form through its ribbon item and returns it (a new copy: any earlier copy is closed first).</summary>
-    Private Shared Function Otvor(Of T As Form)(item As Func(Of F_Main, DevExpress.XtraBars.BarItem)) As T
-        Dim main = Ui.Main()
-        For Each old In Application.OpenForms.OfType(Of T)().ToList()
-            old.Close()
-        Next
-        Obsluz(Sub() UiRibbon.Click(item(main)))
-        Dim f = Ui.OpenForm(Of T)()
-        Assert.NotNull(f)
-        Assert.Same(main, f.MdiParent)
-        Return f
-    End Function
-
-    ''' <summary>
-    ''' Runs the action; each modal window it opens is answered in turn: a text clicks the message box
-    ''' button of that text, an Action(Of Form) works the form as a user would. An error window
-    ''' (F_InfoOkno) is closed and its text lands in chyby. Returns the texts of the message boxes.
-    ''' </summary>
-    Private Shared Function Obsluz(chyby As List(Of String), action As Action, answers As Object()) As List(Of String)
-        hlbka += 1
-        Dim moja = hlbka
-        Dim shown As New List(Of String)
-        Dim pending As New Queue(Of Object)(answers)
-        Dim seen As New HashSet(Of Form)
-        Dim zlyhanie As Exception = Nothing
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 30}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.IsDisposed OrElse Not f.Visible OrElse Not f.Modal OrElse seen.Contains(f) Then Continue For
-                    Dim info = TryCast(f, F_InfoOkno)
-                    If info IsNot Nothing Then
-                        If moja <> hlbka Then Continue For
-                        seen.Add(f)
-                        chyby.Add(info.InfoText)
-                        f.Close()
-                        Continue For
-                    End If
-                    If zlyhanie IsNot Nothing Then
-                        ' after a failed step every window is let go, so the test ends with its failure
-                        Dim odchod = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes" OrElse b.Text = "OK")
-                        If odchod IsNot Nothing Then odchod.PerformClick() Else f.Close()
-                        Continue For
-                    End If
-                    If pending.Count = 0 Then Continue For
-                    Dim work = TryCast(pending.Peek(), Action(Of Form))
-                    If work IsNot Nothing Then
-                        seen.Add(f)
-                        pending.Dequeue()
-                        Dim target = f
-                        f.BeginInvoke(Sub()
-                                          Try
-                                              work(target)
-                                          Catch ex As Exception
-                                              zlyhanie = ex
-                                              target.Close()
-                                          End Try
-                                      End Sub)
-                        Continue For
-                    End If
-                    Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = CStr(pending.Peek()))
-                    If button Is Nothing Then Continue For
-                    seen.Add(f)
-                    pending.Dequeue()
-                    shown.Add(String.Join(vbLf, Ui.AllControls(f).Select(Function(c) c.Text)))
-                    button.PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Ui.Pump(50)
-        Finally
-            timer.Stop()
-            hlbka -= 1
-        End Try
-        If zlyhanie IsNot Nothing Then Throw New Exception(zlyhanie.Message, zlyhanie)
-        Assert.True(pending.Count = 0, "Not asked: " & String.Join(", ", pending))
-        Return shown
-    End Function
-
-    ''' <summary>The nesting of Obsluz: the innermost one takes the error windows.</summary>
-    Private Shared hlbka As Integer
-
-    ''' <summary>As Obsluz, and no error window may open.</summary>
-    Private Shared Function Obsluz(action As Action, ParamArray answers As Object()) As List(Of String)
-        Dim chyby As New List(Of String)
-        Dim shown = Obsluz(chyby, action, answers)
-        Assert.True(chyby.Count = 0, String.Join(vbLf, chyby))
-        Return shown
-    End Function
-
     ''' <summary>Runs the test's steps on the UI thread; an error window anywhere fails the test.</summary>
     Private Shared Sub Spusti(test As Action)
-        Ui.Run(Sub() Obsluz(test))
+        Ui.Run(Sub() Ui.Answering(test))
     End Sub
 
     ''' <summary>Brings up the tab that holds the control, as the user does before using it.</summary>
@@ -130,28 +33,24 @@ Public Class CrmTests
             c = c.Parent
         Loop
     End Sub
-
-    Private Shared Function Formular(Of T As Form)(work As Action(Of T)) As Action(Of Form)
-        Return Sub(f) work(DirectCast(f, T))
-    End Function
 #End Region
 
 #Region "Firms list (J06, J07)"
     ' J06: the firm list filters by text and by "active only".
     <Fact>
     Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
-        Dim z = Znacka("J06")
+        Dim z = Ui.Mark("J06")
         Dim aktivna = NovaFirma(z & " Alfa")
         Dim neaktivna = NovaFirma(z & " Beta", vymazane:=True)
         Spusti(Sub()
-                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-                   Obsluz(Sub()
-                              f.EC_fulltext.EditValue = z
-                              f.eIbaPlatne.Checked = False
-                              f.BT_obnovit.PerformClick()
-                          End Sub)
+                   Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Ui.Answering(Sub()
+                                    f.EC_fulltext.EditValue = z
+                                    f.eIbaPlatne.Checked = False
+                                    f.BT_obnovit.PerformClick()
+                                End Sub)
                    Assert.Equal(2, f.gwFirmy.RowCount)
-                   Obsluz(Sub() f.eIbaPlatne.Checked = True)
+                   Ui.Answering(Sub() f.eIbaPlatne.Checked = True)
                    Assert.Equal(1, f.gwFirmy.RowCount)
                    Assert.Equal(aktivna, CInt(f.gwFirmy.GetRowCellValue(0, f.colKodFirmy)))
                    f.Close()
@@ -161,23 +60,23 @@ Public Class CrmTests
     ' J07: deactivate, activate again, and delete a firm from the list's menu.
     <Fact>
     Public Sub FirmList_DeactivateActivateDelete_ChangesTheFirm()
-        Dim z = Znacka("J07")
+        Dim z = Ui.Mark("J07")
         Dim kod = NovaFirma(z)
         Spusti(Sub()
-                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-                   Obsluz(Sub()
-                              f.eIbaPlatne.Checked = False
-                              f.EC_fulltext.EditValue = z
-                              f.BT_obnovit.PerformClick()
-                          End Sub)
+                   Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Ui.Answering(Sub()
+                                    f.eIbaPlatne.Checked = False
+                                    f.EC_fulltext.EditValue = z
+                                    f.BT_obnovit.PerformClick()
+                                End Sub)
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZneplatnitFirmu), "Yes")
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZneplatnitFirmu), "Yes")
                    Assert.True(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZplatnitFirmu), "Yes")
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZplatnitFirmu), "Yes")
                    Assert.False(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes")
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes")
                    Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
                    Assert.Equal(0, f.gwFirmy.RowCount)
                    f.Close()
@@ -189,18 +88,18 @@ Public Class CrmTests
     <InlineData("Yes", True)>
     <InlineData("No", False)>
     Public Sub FirmList_DeleteFirmWithContacts_OffersDeactivation(answer As String, deactivated As Boolean)
-        Dim z = Znacka("J07c")
+        Dim z = Ui.Mark("J07c")
         Dim kod = NovaFirma(z)
         NovyKontakt(kod, z)
         Spusti(Sub()
-                   Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-                   Obsluz(Sub()
-                              f.eIbaPlatne.Checked = False
-                              f.EC_fulltext.EditValue = z
-                              f.BT_obnovit.PerformClick()
-                          End Sub)
+                   Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   Ui.Answering(Sub()
+                                    f.eIbaPlatne.Checked = False
+                                    f.EC_fulltext.EditValue = z
+                                    f.BT_obnovit.PerformClick()
+                                End Sub)
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
-                   Dim shown = Obsluz(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes", answer)
+                   Dim shown = Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes", answer)
                    Assert.Contains("nie je možné natrvalo zmazať", shown(1))
                    Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
                    Assert.Equal(deactivated, CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
@@ -237,15 +136,15 @@ Public Class CrmTests
     ' name, and a second run adds nothing.
     <Fact>
     Public Sub ImportFirms_FromBothCompanies_AddsNewAndLinksExisting()
-        Dim z = Znacka("J08")
+        Dim z = Ui.Mark("J08")
         Dim existujuca = NovaFirma(z & " Beta", "J08" & z.Substring(4))
         SImportom(Sub()
                       Dim idAlfa = AdresarPohody(1, z & " Alfa", "11" & z.Substring(4))
                       Dim idBeta = AdresarPohody(2, z & " Beta", "J08" & z.Substring(4))
                       Spusti(Sub()
-                                 Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-                                 Obsluz(Sub() f.btnImportPohoda.PerformClick())
-                                 Obsluz(Sub() f.btnImportPohoda.PerformClick())
+                                 Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                                 Ui.Answering(Sub() f.btnImportPohoda.PerformClick())
+                                 Ui.Answering(Sub() f.btnImportPohoda.PerformClick())
                                  f.Close()
                              End Sub)
                       Assert.Equal(1, CInt(Ui.Sql("select count(*) from T_Firmy where NazovFirmy = @p0", z & " Alfa")))
@@ -263,13 +162,13 @@ Public Class CrmTests
     <InlineData("No", False)>
     <InlineData("Yes", True)>
     Public Sub ImportFirms_WhileLocked_AsksBeforeTakingOver(answer As String, imported As Boolean)
-        Dim z = Znacka("J08L")
+        Dim z = Ui.Mark("J08L")
         SImportom(Sub()
                       AdresarPohody(1, z, Nothing)
                       Ui.Sql("update T_Cis_Ini set BeziImport = 1, KtoImport = @p0, KedyImport = getdate(), PCImport = N'iný' where KodCisIni = 0", Admin())
                       Spusti(Sub()
-                                 Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-                                 Dim shown = Obsluz(Sub() f.btnImportPohoda.PerformClick(), answer)
+                                 Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                                 Dim shown = Ui.Answering(Sub() f.btnImportPohoda.PerformClick(), answer)
                                  Assert.Contains("Už beží nejaký import", shown(0))
                                  f.Close()
                              End Sub)
@@ -282,19 +181,19 @@ Public Class CrmTests
 #Region "The firm (J09)"
     ''' <summary>The firm list showing only this test's firms.</summary>
     Private Shared Function ZoznamFiriem(z As String) As F_FirmyZoznam
-        Dim f = Otvor(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
-        Obsluz(Sub()
-                   f.eIbaPlatne.Checked = False
-                   f.EC_fulltext.EditValue = z
-                   f.BT_obnovit.PerformClick()
-               End Sub)
+        Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+        Ui.Answering(Sub()
+                         f.eIbaPlatne.Checked = False
+                         f.EC_fulltext.EditValue = z
+                         f.BT_obnovit.PerformClick()
+                     End Sub)
         Return f
     End Function
 
     ''' <summary>Opens the firm from the list with "Zobraziť" (a separate window).</summary>
     Private Shared Function OtvorFirmu(zoznam As F_FirmyZoznam, kod As Integer) As F_Firma
         zoznam.gwFirmy.FocusedRowHandle = zoznam.gwFirmy.LocateByValue("KodFirmy", kod)
-        Obsluz(Sub() zoznam.B_zobrazit.PerformClick())
+        Ui.Answering(Sub() zoznam.B_zobrazit.PerformClick())
         Dim firma = Ui.OpenForm(Of F_Firma)()
         Assert.Equal(kod, firma.Kodfirmy)
         Return firma
@@ -303,19 +202,19 @@ Public Class CrmTests
     ' J09: a new firm with a person is saved from the list's "Pridať"; the list then shows it.
     <Fact>
     Public Sub Firm_CreateWithPerson_SavesFirmAndPerson()
-        Dim z = Znacka("J09")
+        Dim z = Ui.Mark("J09")
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
-                   Obsluz(Sub() zoznam.B_pridat.PerformClick(),
-                          Formular(Of F_Firma)(Sub(f)
-                                                   f.NazovFirmyTextEdit.EditValue = z
-                                                   f.IcoTextEdit.EditValue = "J09"
-                                                   f.gwOsoby.AddNewRow()
-                                                   f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Nováková")
-                                                   f.gwOsoby.SetFocusedRowCellValue("Meno", "Jana")
-                                                   f.BT_ok.PerformClick()
-                                                   Assert.False(f.Visible)
-                                               End Sub))
+                   Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
+                                Ui.InDialog(Of F_Firma)(Sub(f)
+                                                            f.NazovFirmyTextEdit.EditValue = z
+                                                            f.IcoTextEdit.EditValue = "J09"
+                                                            f.gwOsoby.AddNewRow()
+                                                            f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Nováková")
+                                                            f.gwOsoby.SetFocusedRowCellValue("Meno", "Jana")
+                                                            f.BT_ok.PerformClick()
+                                                            Assert.False(f.Visible)
+                                                        End Sub))
                    Dim kod = CInt(Ui.Sql("select KodFirmy from T_Firmy where NazovFirmy = @p0", z))
                    Assert.Equal("J09", Ui.Sql("select Ico from T_Firmy where KodFirmy = @p0", kod))
                    Assert.Equal("Jana Nováková", Ui.Sql("select PlneMeno from T_Firmy_Osoby where KODfirmy = @p0", kod))
@@ -327,14 +226,14 @@ Public Class CrmTests
     ' J09: an existing firm opened from the list is edited and saved.
     <Fact>
     Public Sub Firm_EditExisting_SavesChange()
-        Dim z = Znacka("J09e")
+        Dim z = Ui.Mark("J09e")
         Dim kod = NovaFirma(z)
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
                    Dim f = OtvorFirmu(zoznam, kod)
                    Assert.Equal(z, f.NazovFirmyTextEdit.EditValue)
                    f.MestoTextEdit.EditValue = "Martin"
-                   Obsluz(Sub() f.BT_ok.PerformClick())
+                   Ui.Answering(Sub() f.BT_ok.PerformClick())
                    Assert.False(f.Visible)
                    Assert.Equal("Martin", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
                    zoznam.Close()
@@ -344,17 +243,17 @@ Public Class CrmTests
     ' J09: without a name the firm is not saved; the form stays open and says what is missing.
     <Fact>
     Public Sub Firm_EmptyName_IsNotSaved()
-        Dim z = Znacka("J09n")
+        Dim z = Ui.Mark("J09n")
         Dim kod = NovaFirma(z)
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
                    Dim f = OtvorFirmu(zoznam, kod)
                    f.NazovFirmyTextEdit.EditValue = Nothing
                    f.MestoTextEdit.EditValue = "Martin"
-                   Dim shown = Obsluz(Sub() f.BT_ok.PerformClick(), "OK")
+                   Dim shown = Ui.Answering(Sub() f.BT_ok.PerformClick(), "OK")
                    Assert.Contains("doplnte povinné údaje", shown(0))
                    Assert.True(f.Visible)
-                   Obsluz(Sub() f.BT_storno.PerformClick(), "Yes")
+                   Ui.Answering(Sub() f.BT_storno.PerformClick(), "Yes")
                    Assert.Equal(z, Ui.Sql("select NazovFirmy from T_Firmy where KodFirmy = @p0", kod))
                    Assert.Equal("Žilina", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
                    zoznam.Close()
@@ -364,7 +263,7 @@ Public Class CrmTests
     ' J09: a person row without a surname is not accepted: the grid keeps it focused until it has one.
     <Fact>
     Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
-        Dim z = Znacka("J09o")
+        Dim z = Ui.Mark("J09o")
         Dim kod = NovaFirma(z)
         Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Priezvisko) values (@p0, N'Prvá')", kod)
         Spusti(Sub()
@@ -378,7 +277,7 @@ Public Class CrmTests
                    f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Priezvisková")
                    f.gwOsoby.FocusedRowHandle = 0
                    Assert.Equal(0, f.gwOsoby.FocusedRowHandle)
-                   Obsluz(Sub() f.BT_ok.PerformClick())
+                   Ui.Answering(Sub() f.BT_ok.PerformClick())
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
                    zoznam.Close()
                End Sub)
@@ -388,7 +287,7 @@ Public Class CrmTests
     ' with an error and the other change stays.
     <Fact>
     Public Sub Firm_ChangedMeanwhile_SaveIsRefused()
-        Dim z = Znacka("J09c")
+        Dim z = Ui.Mark("J09c")
         Dim kod = NovaFirma(z)
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
@@ -396,11 +295,11 @@ Public Class CrmTests
                    Ui.Sql("update T_Firmy set Mesto = N'Poprad' where KodFirmy = @p0", kod)
                    f.MestoTextEdit.EditValue = "Martin"
                    Dim chyby As New List(Of String)
-                   Obsluz(chyby, Sub() f.BT_ok.PerformClick(), {})
+                   Ui.Answering(Sub() f.BT_ok.PerformClick(), {}, errors:=chyby)
                    Assert.Contains("Concurrency", chyby.Single())
                    Assert.True(f.Visible)
                    Assert.Equal("Poprad", Ui.Sql("select Mesto from T_Firmy where KodFirmy = @p0", kod))
-                   Obsluz(Sub() f.BT_storno.PerformClick(), "Yes")
+                   Ui.Answering(Sub() f.BT_storno.PerformClick(), "Yes")
                    zoznam.Close()
                End Sub)
     End Sub
@@ -429,7 +328,7 @@ Public Class CrmTests
     ' it removes both.
     <Fact>
     Public Sub FirmFiles_DropAndDelete_StoresAndRemovesTheFile()
-        Dim z = Znacka("J10")
+        Dim z = Ui.Mark("J10")
         Dim kod = NovaFirma(z)
         SoSubormi(Sub(root)
                       Dim zdroj = IO.Path.Combine(root, z.Replace(" ", "_") & ".txt")
@@ -446,7 +345,7 @@ Public Class CrmTests
                                  Assert.StartsWith(root & "/Firmy/" & Today.Year & "/" & kod & "/", ulozeny)
                                  Assert.Equal("obsah", IO.File.ReadAllText(ulozeny))
                                  f.gwSubory.FocusedRowHandle = 0
-                                 Obsluz(Sub() f.btnZmazatSub.PerformClick(), "Yes")
+                                 Ui.Answering(Sub() f.btnZmazatSub.PerformClick(), "Yes")
                                  Assert.False(IO.File.Exists(ulozeny))
                                  Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Subory where KodFirmy = @p0", kod)))
                                  Assert.Equal(0, f.gwSubory.RowCount)
@@ -464,12 +363,12 @@ Public Class CrmTests
     ' J15: the list of all stored files searches in their descriptions and names.
     <Fact>
     Public Sub FilesList_Search_ShowsMatchingFiles()
-        Dim z = Znacka("J15")
+        Dim z = Ui.Mark("J15")
         Dim kod = NovaFirma(z)
         Dim hladany = NovySubor(kod, z & " zmluva")
         NovySubor(kod, "J15 iný")
         Spusti(Sub()
-                   Dim f = Otvor(Of F_Subory)(Function(m) m.btmSubory)
+                   Dim f = Ui.OpenScreen(Of F_Subory)(Function(m) m.btmSubory)
                    f.vpFulltext.EditValue = z
                    f.BT_obnovit.PerformClick()
                    Assert.Equal(1, f.gwSubory.RowCount)
@@ -481,10 +380,10 @@ Public Class CrmTests
     ' J16: a file record opened from the files list is edited and saved; the list shows the change.
     <Fact>
     Public Sub FileRecord_EditDescription_SavesAndRefreshesList()
-        Dim z = Znacka("J16")
+        Dim z = Ui.Mark("J16")
         Dim kodSubor = NovySubor(NovaFirma(z), z)
         Spusti(Sub()
-                   Dim f = Otvor(Of F_Subory)(Function(m) m.btmSubory)
+                   Dim f = Ui.OpenScreen(Of F_Subory)(Function(m) m.btmSubory)
                    f.vpFulltext.EditValue = z
                    f.BT_obnovit.PerformClick()
                    f.gwSubory.FocusedRowHandle = 0
@@ -492,7 +391,7 @@ Public Class CrmTests
                    Dim zaznam = Ui.OpenForm(Of F_Subor)()
                    Assert.Equal(kodSubor, CInt(zaznam.KODSubor))
                    zaznam.PopisTextEdit.EditValue = z & " nový popis"
-                   Obsluz(Sub() zaznam.BTOk.PerformClick())
+                   Ui.Answering(Sub() zaznam.BTOk.PerformClick())
                    Assert.False(zaznam.Visible)
                    Assert.Equal(z & " nový popis", Ui.Sql("select Popis from T_Subory where KodSubor = @p0", kodSubor))
                    Assert.Equal(z & " nový popis", f.gwSubory.GetRowCellValue(0, "Popis"))
@@ -505,12 +404,12 @@ Public Class CrmTests
     ' J14: the persons list shows the firms' persons; "Zobraziť" opens the person's firm.
     <Fact>
     Public Sub PersonsList_ShowFirm_OpensThePersonsFirm()
-        Dim z = Znacka("J14")
+        Dim z = Ui.Mark("J14")
         Dim kod = NovaFirma(z)
         Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Meno, Priezvisko) values (@p0, N'Peter', @p1)", kod, z)
         Dim osoba = CInt(Ui.Sql("select KODosoby from T_Firmy_Osoby where Priezvisko = @p0", z))
         Spusti(Sub()
-                   Dim f = Otvor(Of F_FirmyOsobyZoznam)(Function(m) m.btnOsoby)
+                   Dim f = Ui.OpenScreen(Of F_FirmyOsobyZoznam)(Function(m) m.btnOsoby)
                    Dim riadok = f.gwOsoby.LocateByValue("KODosoby", osoba)
                    Assert.Equal(z, f.gwOsoby.GetRowCellValue(riadok, "NazovFirmy"))
                    f.gwOsoby.FocusedRowHandle = riadok
@@ -526,12 +425,12 @@ Public Class CrmTests
     ' J11: the contacts list filters by firm and by state (finished or not).
     <Fact>
     Public Sub ContactsList_FilterByFirmAndState_ShowsMatchingContacts()
-        Dim z = Znacka("J11")
+        Dim z = Ui.Mark("J11")
         Dim kod = NovaFirma(z)
         NovyKontakt(kod, z & " otvorený")
         Dim ukonceny = NovyKontakt(kod, z & " ukončený", ukoncene:=True)
         Spusti(Sub()
-                   Dim f = Otvor(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   Dim f = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
                    f.vpNazovFirmy.EditValue = z
                    f.BT_obnovit.PerformClick()
                    Assert.Equal(2, f.gwKontakty.RowCount)
@@ -545,23 +444,23 @@ Public Class CrmTests
     ' J12: a new contact with a time and a reminder two hours ahead is saved with its reminder time.
     <Fact>
     Public Sub Contact_NewWithReminder_SavesReminderTime()
-        Dim z = Znacka("J12")
+        Dim z = Ui.Mark("J12")
         Dim kod = NovaFirma(z)
         Dim den = Today.AddDays(3)
         Spusti(Sub()
-                   Dim zoznam = Otvor(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
-                   Obsluz(Sub() zoznam.B_pridat.PerformClick(),
-                          Formular(Of F_FirmaKontakt)(Sub(f)
-                                                          f.eKodFirmy.EditValue = kod
-                                                          f.DatumDateEdit.EditValue = den
-                                                          f.CasKontaktuTimeEdit.EditValue = den.AddHours(10)
-                                                          f.PripominatCheckEdit.Checked = True
-                                                          f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
-                                                          f.MiestoTextEdit.EditValue = "Košice"
-                                                          f.PopisRichTextBox.Text = z
-                                                          f.BT_ok.PerformClick()
-                                                          Assert.False(f.Visible)
-                                                      End Sub))
+                   Dim zoznam = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
+                                Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
+                                                                   f.eKodFirmy.EditValue = kod
+                                                                   f.DatumDateEdit.EditValue = den
+                                                                   f.CasKontaktuTimeEdit.EditValue = den.AddHours(10)
+                                                                   f.PripominatCheckEdit.Checked = True
+                                                                   f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
+                                                                   f.MiestoTextEdit.EditValue = "Košice"
+                                                                   f.PopisRichTextBox.Text = z
+                                                                   f.BT_ok.PerformClick()
+                                                                   Assert.False(f.Visible)
+                                                               End Sub))
                    Dim kont = CInt(Ui.Sql("select KodKont from T_Firmy_Kontakty where Popis = @p0", z))
                    Assert.Equal(kod, CInt(Ui.Sql("select KodFirmy from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.True(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", kont)))
@@ -577,7 +476,7 @@ Public Class CrmTests
     ' reminder stays.
     <Fact>
     Public Sub Contact_EditFromFirm_KeepsReminderAndSavesChange()
-        Dim z = Znacka("J12e")
+        Dim z = Ui.Mark("J12e")
         Dim kod = NovaFirma(z)
         Dim den = Today.AddDays(5)
         Ui.Sql("insert into T_Firmy_Kontakty (KodFirmy, Popis, Datum, KodVyt, Ukoncene, Pripominat, DatCasPripom, KontaktKto) values (@p0, @p1, @p2, @p3, 0, 1, @p4, @p3)",
@@ -587,13 +486,13 @@ Public Class CrmTests
                    Dim firma = OtvorFirmu(zoznam, kod)
                    Zalozka(firma.grKontakty)
                    firma.gwKontakty.FocusedRowHandle = 0
-                   Obsluz(Sub() firma.btnZobrKont.PerformClick(),
-                          Formular(Of F_FirmaKontakt)(Sub(f)
-                                                          Assert.True(f.PripominatCheckEdit.Checked)
-                                                          Assert.Equal("V deň kontaktu o 6:00", f.PredstihComboBoxEdit.EditValue)
-                                                          f.MiestoTextEdit.EditValue = "Prešov"
-                                                          f.BT_ok.PerformClick()
-                                                      End Sub))
+                   Ui.Answering(Sub() firma.btnZobrKont.PerformClick(),
+                                Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
+                                                                   Assert.True(f.PripominatCheckEdit.Checked)
+                                                                   Assert.Equal("V deň kontaktu o 6:00", f.PredstihComboBoxEdit.EditValue)
+                                                                   f.MiestoTextEdit.EditValue = "Prešov"
+                                                                   f.BT_ok.PerformClick()
+                                                               End Sub))
                    Assert.Equal("Prešov", Ui.Sql("select Miesto from T_Firmy_Kontakty where KodFirmy = @p0", kod))
                    Assert.Equal(den.AddHours(6), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodFirmy = @p0", kod)))
                    firma.Close()
@@ -605,7 +504,7 @@ Public Class CrmTests
     ' "Hotovo" finishes another.
     <Fact>
     Public Sub Reminders_SnoozeAndDone_UpdateTheContacts()
-        Dim z = Znacka("J13")
+        Dim z = Ui.Mark("J13")
         Dim kod = NovaFirma(z)
         Dim odlozit = NovyKontakt(kod, z & " a", Now.AddMinutes(-5))
         Dim hotovo = NovyKontakt(kod, z & " b", Now.AddMinutes(-5))

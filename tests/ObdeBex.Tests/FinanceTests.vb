@@ -6,10 +6,6 @@
 Public Class FinanceTests
 
 #Region "Helpers"
-    Private Shared Function Znacka(job As String) As String
-        Return job & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>An invoice of company spol (1 Alfa, 2 Beta) for the partner refAD; returns its KodFa.</summary>
     Private Shared Function Faktura(cislo As String, spol As Integer, datum As Date, suma As Decimal, Optional agenda As Integer = 1,
                                     Optional refAD As Integer = 100, Optional zakazka As String = Nothing, Optional storno As Date? = Nothing,
@@ -38,73 +34,12 @@ Public Class FinanceTests
         Assert.True(actual.HasValue AndAlso actual.Value = expected, $"expected {expected}, got {If(actual.HasValue, actual.Value.ToString(), "empty")}")
     End Sub
 
-    ''' <summary>Opens a form through its ribbon item as a new MDI tab (an earlier copy is closed first).</summary>
-    Private Shared Function Otvor(Of T As Form)(item As Func(Of F_Main, DevExpress.XtraBars.BarItem)) As T
-        Dim main = Ui.Main()
-        For Each old In Application.OpenForms.OfType(Of T)().ToList()
-            old.Close()
-        Next
-        Obsluz(Sub() UiRibbon.Click(item(main)))
-        Dim f = Ui.OpenForm(Of T)()
-        Assert.NotNull(f)
-        Assert.Same(main, f.MdiParent)
-        Return f
-    End Function
-
-    ''' <summary>
-    ''' Runs the action and answers each modal window it opens: a message box with the next answer's
-    ''' button, a file dialog with the next answer as the file name. Fails on an error window.
-    ''' </summary>
-    Private Shared Function Obsluz(action As Action, ParamArray answers As String()) As List(Of String)
-        Dim shown As New List(Of String), chyby As New List(Of String)
-        Dim pending As New Queue(Of String)(answers)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 30}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Not f.Visible OrElse Not f.Modal OrElse seen.Contains(f) Then Continue For
-                    If TypeOf f Is F_InfoOkno Then
-                        seen.Add(f)
-                        chyby.Add(DirectCast(f, F_InfoOkno).InfoText)
-                        f.Close()
-                        Continue For
-                    End If
-                    If pending.Count = 0 Then
-                        seen.Add(f)
-                        chyby.Add("Not expected: " & String.Join(vbLf, Ui.AllControls(f).Select(Function(c) c.Text)))
-                        f.Close()
-                        Continue For
-                    End If
-                    Dim nazov = Ui.AllControls(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                    Dim text = If(nazov Is Nothing, pending.Peek(), "Save")
-                    Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = text)
-                    If button Is Nothing Then Continue For
-                    seen.Add(f)
-                    If nazov IsNot Nothing Then nazov.Text = pending.Peek()
-                    pending.Dequeue()
-                    shown.Add(String.Join(vbLf, Ui.AllControls(f).Select(Function(c) c.Text)))
-                    button.PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Ui.Pump(50)
-        Finally
-            timer.Stop()
-        End Try
-        Assert.True(chyby.Count = 0, String.Join(vbLf, chyby))
-        Assert.True(pending.Count = 0, "Not asked: " & String.Join(", ", pending))
-        Return shown
-    End Function
-
     ''' <summary>Sets a later period as a user types both dates (each change reloads): the end first, so Od never passes Do.</summary>
     Private Shared Sub Obdobie(od As DevExpress.XtraEditors.DateEdit, [do] As DevExpress.XtraEditors.DateEdit, rok As Integer)
-        Obsluz(Sub()
-                   [do].EditValue = New Date(rok, 12, 31)
-                   od.EditValue = New Date(rok, 1, 1)
-               End Sub)
+        Ui.Answering(Sub()
+                         [do].EditValue = New Date(rok, 12, 31)
+                         od.EditValue = New Date(rok, 1, 1)
+                     End Sub)
     End Sub
 
     ''' <summary>The pivot as it is shown: the row headers, then one column per cell column, each captioned by its header.</summary>
@@ -140,25 +75,25 @@ Public Class FinanceTests
     ' intercompany ones only when asked.
     <Fact>
     Public Sub OrdersSource_Filters_ShowTheChosenOrders()
-        Dim z = Znacka("J27")
+        Dim z = Ui.Mark("J27")
         Dim dosla = Objednavka(z & "a", 1, #3/5/2061#, 100)
         Dim vysla = Objednavka(z & "b", 1, #3/6/2061#, 200, relTPObj:=2)
         Dim storno = Objednavka(z & "c", 2, #3/7/2061#, 300, storno:=#3/8/2061#)
         Dim medzi = Objednavka(z & "d", 1, #3/9/2061#, 400, refAD:=2)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_ObjZdroj)(Function(m) m.btmObjednavkyZdroj)
+                   Dim f = Ui.OpenScreen(Of F_ObjZdroj)(Function(m) m.btmObjednavkyZdroj)
                    Obdobie(f.eOd, f.eDo, 2061)
                    Dim kody = Function() Enumerable.Range(0, f.gwObjednavky.RowCount).Select(Function(i) CLng(f.gwObjednavky.GetRowCellValue(i, "KodObj"))).OrderBy(Function(k) k).ToArray()
                    Assert.Equal({dosla}, kody())
-                   Obsluz(Sub() f.eVysleObj.Checked = True)
+                   Ui.Answering(Sub() f.eVysleObj.Checked = True)
                    Assert.Equal({dosla, vysla}, kody())
-                   Obsluz(Sub() f.eDosleObj.Checked = False)
+                   Ui.Answering(Sub() f.eDosleObj.Checked = False)
                    Assert.Equal({vysla}, kody())
-                   Obsluz(Sub()
-                              f.eDosleObj.Checked = True
-                              f.eStornovane.Checked = True
-                              f.eMedziZav.Checked = True
-                          End Sub)
+                   Ui.Answering(Sub()
+                                    f.eDosleObj.Checked = True
+                                    f.eStornovane.Checked = True
+                                    f.eMedziZav.Checked = True
+                                End Sub)
                    Assert.Equal({dosla, vysla, storno, medzi}, kody())
                    f.Close()
                End Sub)
@@ -168,13 +103,13 @@ Public Class FinanceTests
     ' holds the same sums; by customer (TypZobr 2) the rows are the customers, largest first.
     <Fact>
     Public Sub OrdersActual_ByPeriodAndByCustomer_SumsTheOrders()
-        Dim z = Znacka("J28")
+        Dim z = Ui.Mark("J28")
         Objednavka(z & "a", 1, #4/5/2062#, 100, firma:=z & " Malá")
         Objednavka(z & "b", 1, #4/20/2062#, 150, firma:=z & " Veľká")
         Objednavka(z & "c", 2, #5/2/2062#, 700, firma:=z & " Veľká")
         Objednavka(z & "d", 1, #5/3/2062#, 999, relTPObj:=2, firma:=z & " Malá")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_ObjSkutocnost)(Function(m) m.btmObjPoObd)
+                   Dim f = Ui.OpenScreen(Of F_ObjSkutocnost)(Function(m) m.btmObjPoObd)
                    Assert.Equal(1, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, 2062)
                    Suma(250D, Bunka(f.grObj, "2062-04", "Alfa"))
@@ -186,7 +121,7 @@ Public Class FinanceTests
                    Suma(700D, Bod(f.ChartControl1, "Beta", "2062-05"))
                    f.Close()
 
-                   f = Otvor(Of F_ObjSkutocnost)(Function(m) m.BarButtonItem22)
+                   f = Ui.OpenScreen(Of F_ObjSkutocnost)(Function(m) m.BarButtonItem22)
                    Assert.Equal(2, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, 2062)
                    Dim t = Tabulka(f.grObj)
@@ -199,13 +134,13 @@ Public Class FinanceTests
     ' J29: orders compared by years: the month rows of each year's column sum that year's received orders.
     <Fact>
     Public Sub OrdersCompareYears_SumsEachYearByMonth()
-        Dim z = Znacka("J29")
+        Dim z = Ui.Mark("J29")
         Objednavka(z & "a", 1, #6/1/2063#, 120)
         Objednavka(z & "b", 2, #6/30/2063#, 80)
         Objednavka(z & "c", 1, #6/15/2064#, 500)
         Objednavka(z & "d", 1, #6/16/2064#, 50, storno:=#6/17/2064#)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_ObjPorRokov)(Function(m) m.btnObjPorRokov)
+                   Dim f = Ui.OpenScreen(Of F_ObjPorRokov)(Function(m) m.btnObjPorRokov)
                    Suma(200D, Bunka(f.grObj, "06-jún", "2063"))
                    Suma(500D, Bunka(f.grObj, "06-jún", "2064"))
                    f.Close()
@@ -215,12 +150,12 @@ Public Class FinanceTests
     ' J30: the incoming orders evaluation sums the received orders of the period per month and company.
     <Fact>
     Public Sub IncomingOrdersEvaluation_SumsPerMonthAndCompany()
-        Dim z = Znacka("J30")
+        Dim z = Ui.Mark("J30")
         Objednavka(z & "a", 1, #7/1/2065#, 300)
         Objednavka(z & "b", 1, #7/2/2065#, 30)
         Objednavka(z & "c", 2, #8/1/2065#, 45)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_ObjD_Vyhodnotenie)(Function(m) m.ObjDVyhodnotenie)
+                   Dim f = Ui.OpenScreen(Of F_ObjD_Vyhodnotenie)(Function(m) m.ObjDVyhodnotenie)
                    Obdobie(f.eOd, f.eDo, 2065)
                    Suma(330D, Bunka(f.grObj, "2065-07", "Alfa"))
                    Suma(45D, Bunka(f.grObj, "2065-08", "Beta"))
@@ -239,7 +174,7 @@ Public Class FinanceTests
     ' order's detail with its invoices and profit.
     <Fact>
     Public Sub IncomingOrdersTable_MarginAndRate_AndDetail()
-        Dim z = Znacka("J31")
+        Dim z = Ui.Mark("J31")
         Dim zakA = "A" & z.Substring(4), zakB = "B" & z.Substring(4)
         Dim objA = Objednavka(z & "a", 1, #2/10/2012#, 1000, zakazka:=zakA)
         Dim objB = Objednavka(z & "b", 1, #2/11/2012#, 500, zakazka:=zakB)
@@ -250,11 +185,11 @@ Public Class FinanceTests
         Odvod(zakB, 100, 0)
         Ui.Sql("update T_Obj set ObjVnaAGA = @p0, OjbDAga = @p1 where KodObj = @p2", z & "v", z & "d", objA)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_ObjD_Vyh_Tabulka)(Function(m) m.btmObjDVyhTabulka)
-                   Obsluz(Sub()
-                              f.vpIbaDodane.Checked = False
-                              f.vpRokZapis.EditValue = "2012"
-                          End Sub)
+                   Dim f = Ui.OpenScreen(Of F_ObjD_Vyh_Tabulka)(Function(m) m.btmObjDVyhTabulka)
+                   Ui.Answering(Sub()
+                                    f.vpIbaDodane.Checked = False
+                                    f.vpRokZapis.EditValue = "2012"
+                                End Sub)
                    Dim a = Riadok(f.gwObjD, "KodObj", objA), b = Riadok(f.gwObjD, "KodObj", objB)
                    Assert.Equal(1000D, CDec(f.gwObjD.GetRowCellValue(a, f.colFaSpoluBezDPH)))
                    Assert.Equal(800D, CDec(f.gwObjD.GetRowCellValue(a, f.colHrubaMarza)))
@@ -266,7 +201,7 @@ Public Class FinanceTests
                    Assert.Equal(z & "d", f.gwObjD.GetRowCellValue(a, f.colOjbDZalteza))
 
                    f.gwObjD.FocusedRowHandle = Riadok(f.gwObjD, "KodObj", objA)
-                   Obsluz(Sub() f.B_zobrazit.PerformClick())
+                   Ui.Answering(Sub() f.B_zobrazit.PerformClick())
                    Dim d = Ui.OpenForm(Of F_ObjD)()
                    Assert.Equal(objA, CLng(d.KodObj))
                    Assert.Equal(2, d.gwFaktury.RowCount)
@@ -284,27 +219,27 @@ Public Class FinanceTests
     ' "Zobr. vylúčené" is on, "Zruš vylúčenie" takes it back.
     <Fact>
     Public Sub InvoicesSource_ExcludeAndInclude_MarksTheInvoice()
-        Dim z = Znacka("J32")
+        Dim z = Ui.Mark("J32")
         Dim a = Faktura(z & "a", 1, #3/1/2066#, 100)
         Dim b = Faktura(z & "b", 2, #4/1/2066#, 200, agenda:=2)
         Faktura(z & "c", 1, #4/2/2066#, 300, storno:=#4/3/2066#)
         Faktura(z & "d", 1, #4/4/2066#, 400, agenda:=8)
         Faktura(z & "e", 1, #4/5/2066#, 500, refAD:=2)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
+                   Dim f = Ui.OpenScreen(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
                    Obdobie(f.eOd, f.eDo, 2066)
                    Assert.Equal(2, f.gwFa.RowCount)
                    f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem1))
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem1))
                    Assert.True(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
                    Assert.True(CBool(f.gwFa.GetFocusedRowCellValue(f.colVylucitZFa)))
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem3))
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem3))
                    Assert.Equal({b}, Enumerable.Range(0, f.gwFa.RowCount).Select(Function(i) CLng(f.gwFa.GetRowCellValue(i, "KodFa"))).ToArray())
-                   Obsluz(Sub() f.eZobrVyl.Checked = True)
+                   Ui.Answering(Sub() f.eZobrVyl.Checked = True)
                    f.gwFa.FocusedRowHandle = Riadok(f.gwFa, "KodFa", a)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem2))
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.BarButtonItem2))
                    Assert.False(CBool(Ui.Sql("select VylucitZFa from T_Fa where KodFa = @p0", a)))
-                   Obsluz(Sub() f.vpVsetky.Checked = True)
+                   Ui.Answering(Sub() f.vpVsetky.Checked = True)
                    Assert.Equal(5, f.gwFa.RowCount)
                    f.Close()
                End Sub)
@@ -313,24 +248,24 @@ Public Class FinanceTests
     ' J32/J33: an invoice excluded in the invoices source leaves the revenue sums, and comes back when included.
     <Fact>
     Public Sub Revenue_ExcludedInvoice_LeavesTheSumsUntilIncluded()
-        Dim z = Znacka("J33v")
+        Dim z = Ui.Mark("J33v")
         Dim a = Faktura(z & "a", 1, #9/1/2067#, 100)
         Faktura(z & "b", 1, #9/2/2067#, 250)
         Ui.Run(Sub()
-                   Dim trzby = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Dim trzby = Ui.OpenScreen(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Obdobie(trzby.eOd, trzby.eDo, 2067)
                    Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
-                   Dim fa = Otvor(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
+                   Dim fa = Ui.OpenScreen(Of F_FakturyVsetky)(Function(m) m.BarButtonItem25)
                    Obdobie(fa.eOd, fa.eDo, 2067)
                    fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem1))
-                   Obsluz(Sub() trzby.BT_obnovit.PerformClick())
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem1))
+                   Ui.Answering(Sub() trzby.BT_obnovit.PerformClick())
                    Suma(250D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
                    Suma(250D, Bunka(trzby.grTrzby, "Spolu", "Spolu"))
-                   Obsluz(Sub() fa.eZobrVyl.Checked = True)
+                   Ui.Answering(Sub() fa.eZobrVyl.Checked = True)
                    fa.gwFa.FocusedRowHandle = Riadok(fa.gwFa, "KodFa", a)
-                   Obsluz(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem2))
-                   Obsluz(Sub() trzby.BT_obnovit.PerformClick())
+                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(fa.BarButtonItem2))
+                   Ui.Answering(Sub() trzby.BT_obnovit.PerformClick())
                    Suma(350D, Bunka(trzby.grTrzby, "2067-09", "Alfa"))
                    fa.Close()
                    trzby.Close()
@@ -341,14 +276,14 @@ Public Class FinanceTests
     ' the same sums, and Export writes the pivot to an .xlsx file.
     <Fact>
     Public Sub RevenueByPeriod_PivotChartAndExport_HoldTheInvoiceSums()
-        Dim z = Znacka("J33")
+        Dim z = Ui.Mark("J33")
         Faktura(z & "a", 1, #1/2/2068#, 100)
         Faktura(z & "b", 1, #1/20/2068#, 200, agenda:=11)
         Faktura(z & "c", 2, #2/10/2068#, 400, agenda:=3)
         Faktura(z & "d", 2, #2/11/2068#, 999, agenda:=9)
         Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), z.Replace(" ", "_") & ".xlsx")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Dim f = Ui.OpenScreen(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Assert.Equal(1, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, 2068)
                    Suma(300D, Bunka(f.grTrzby, "2068-01", "Alfa"))
@@ -362,7 +297,7 @@ Public Class FinanceTests
                    Suma(400D, Bod(f.ChartControl1, "Beta", "2068-02"))
                    Assert.Null(Bod(f.ChartControl1, "Spolu", "2068-01"))
                    Try
-                       Obsluz(Sub() f.btnExportXls.PerformClick(), subor)
+                       Ui.Answering(Sub() f.btnExportXls.PerformClick(), subor)
                    Catch ex As ComponentModel.Win32Exception
                        ' the file is written; opening it fails here, where no program is registered for .xlsx
                    End Try
@@ -383,15 +318,15 @@ Public Class FinanceTests
     <InlineData(3, "2076-Q1", 700, 2)>
     <InlineData(4, "2077", 1500, 1)>
     Public Sub RevenueByPeriod_SwitchPeriod_RegroupsTheSameInvoices(vyber As Integer, riadok As String, sucet As Integer, riadkov As Integer)
-        Dim z = Znacka("J33o"), rok = 2073 + vyber
+        Dim z = Ui.Mark("J33o"), rok = 2073 + vyber
         Faktura(z & "a", 1, New Date(rok, 1, 2), 100)
         Faktura(z & "b", 1, New Date(rok, 1, 20), 200)
         Faktura(z & "c", 1, New Date(rok, 2, 10), 400)
         Faktura(z & "d", 1, New Date(rok, 5, 5), 800)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
+                   Dim f = Ui.OpenScreen(Of F_TrzbySkutocnost)(Function(m) m.btnVysleFaVsetky)
                    Obdobie(f.eOd, f.eDo, rok)
-                   Obsluz(Sub() f.eVybObdobia.EditValue = CShort(vyber))
+                   Ui.Answering(Sub() f.eVybObdobia.EditValue = CShort(vyber))
                    Suma(sucet, Bunka(f.grTrzby, riadok, "Alfa"))
                    Assert.Equal(riadkov + 1, Tabulka(f.grTrzby).Rows.Count)
                    Suma(1500D, Bunka(f.grTrzby, "Spolu", "Spolu"))
@@ -405,12 +340,12 @@ Public Class FinanceTests
     <InlineData(2, 2078, "J33 Veľká", "J33 Malá")>
     <InlineData(3, 2079, "Služby", "Výrobky")>
     Public Sub RevenueByCustomerOrType_RowsLargestFirst(typZobr As Integer, rok As Integer, prvy As String, druhy As String)
-        Dim z = Znacka("J33t")
+        Dim z = Ui.Mark("J33t")
         Faktura(z & "a", 1, New Date(rok, 3, 1), 300, agenda:=1, firma:="J33 Malá")
         Faktura(z & "b", 2, New Date(rok, 4, 1), 100, agenda:=1, firma:="J33 Malá")
         Faktura(z & "c", 1, New Date(rok, 5, 1), 700, agenda:=2, firma:="J33 Veľká")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_TrzbySkutocnost)(Function(m) If(typZobr = 2, m.BarButtonItem2, m.btnTrzbyPoDruhoch))
+                   Dim f = Ui.OpenScreen(Of F_TrzbySkutocnost)(Function(m) If(typZobr = 2, m.BarButtonItem2, m.btnTrzbyPoDruhoch))
                    Assert.Equal(typZobr, f.TypZobr)
                    Obdobie(f.eOd, f.eDo, rok)
                    Assert.Equal({prvy, druhy, "Spolu"}, Tabulka(f.grTrzby).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
@@ -424,13 +359,13 @@ Public Class FinanceTests
     ' J34: revenue compared by years: each year's column sums that year's counted invoices per month.
     <Fact>
     Public Sub RevenueCompareYears_SumsEachYearByMonth()
-        Dim z = Znacka("J34")
+        Dim z = Ui.Mark("J34")
         Faktura(z & "a", 1, #6/1/2070#, 120)
         Faktura(z & "b", 2, #6/30/2070#, 80)
         Faktura(z & "c", 1, #6/15/2071#, 500)
         Faktura(z & "d", 1, #6/16/2071#, 50, agenda:=8)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_TrzbyPorPoRokoch)(Function(m) m.btnTrzbyPorPoRokoch)
+                   Dim f = Ui.OpenScreen(Of F_TrzbyPorPoRokoch)(Function(m) m.btnTrzbyPorPoRokoch)
                    Suma(200D, Bunka(f.grTrzby, "06-jún", "2070"))
                    Suma(500D, Bunka(f.grTrzby, "06-jún", "2071"))
                    f.Close()
@@ -447,18 +382,18 @@ Public Class FinanceTests
     ' company, year and month, and the intercompany ones only when asked.
     <Fact>
     Public Sub JournalSource_Period_ListsTheEntries()
-        Dim z = Znacka("J35")
+        Dim z = Ui.Mark("J35")
         Pohyb(1, #1/1/2072#, "311000", "602000", 100, text:=z)
         Pohyb(2, #12/31/2072 3:00:00 PM#, "501000", "321000", 40, text:=z)
         Pohyb(1, #6/1/2072#, "311000", "602000", 900, refAD:=2, text:=z)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_UctDennik_Zdroj)(Function(m) m.btnUctDenZdroj)
+                   Dim f = Ui.OpenScreen(Of F_UctDennik_Zdroj)(Function(m) m.btnUctDenZdroj)
                    Obdobie(f.eOd, f.eDo, 2072)
                    Assert.Equal(2, f.gwUctDennik.RowCount)
                    Assert.Equal(140D, Enumerable.Range(0, 2).Sum(Function(i) CDec(f.gwUctDennik.GetRowCellValue(i, f.colKc))))
                    Dim posledny = Riadok(f.gwUctDennik, "Kc", 40D)
                    Assert.Equal({"Beta", "2072", "12"}, {f.colSpolSkratka, f.colRok, f.colMesiac}.Select(Function(c) Convert.ToString(f.gwUctDennik.GetRowCellValue(posledny, c))).ToArray())
-                   Obsluz(Sub() f.eMedziSpol.Checked = True)
+                   Ui.Answering(Sub() f.eMedziSpol.Checked = True)
                    Assert.Equal(3, f.gwUctDennik.RowCount)
                    f.Close()
                End Sub)
@@ -471,21 +406,21 @@ Public Class FinanceTests
         Ui.Sql("delete from T_PridHodnPlan where Rok = 2013")
         Ui.Sql("insert into T_PridHodnPlan (Rok, Mesiac, PlanVynosy, PlanMatNakl) values (2013, 1, 500, 100), (2013, 7, 700, 200)")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
-                   Obsluz(Sub() f.vpRok.EditValue = "2013")
+                   Dim f = Ui.OpenScreen(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
+                   Ui.Answering(Sub() f.vpRok.EditValue = "2013")
                    Assert.Equal(2, f.gwPlanPridHodn.RowCount)
-                   Obsluz(Sub() f.btnVytvAktPlan.PerformClick())
+                   Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
                    Assert.Equal(12, CInt(Ui.Sql("select count(*) from T_PridHodnPlan where Rok = 2013")))
                    Assert.Equal(12, CInt(Ui.Sql("select count(distinct Mesiac) from T_PridHodnPlan where Rok = 2013")))
                    Assert.Equal(500D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 1")))
                    Assert.Equal(0D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 2")))
-                   Obsluz(Sub() f.BT_obnovit.PerformClick())
+                   Ui.Answering(Sub() f.BT_obnovit.PerformClick())
                    Assert.Equal(12, f.gwPlanPridHodn.RowCount)
-                   Obsluz(Sub() f.btnVytvAktPlan.PerformClick())
+                   Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
                    Assert.Equal(12, CInt(Ui.Sql("select count(*) from T_PridHodnPlan where Rok = 2013")))
                    f.gwPlanPridHodn.FocusedRowHandle = Riadok(f.gwPlanPridHodn, "Mesiac", 3)
                    f.gwPlanPridHodn.SetFocusedRowCellValue(f.colPlanVynosy, 1234)
-                   Obsluz(Sub() f.btnUlozit.PerformClick())
+                   Ui.Answering(Sub() f.btnUlozit.PerformClick())
                    Assert.Equal(1234D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 3")))
                    f.Close()
                End Sub)
@@ -496,9 +431,9 @@ Public Class FinanceTests
     Public Sub AddedValuePlan_NoYear_AddsNothing()
         Dim pred = CInt(Ui.Sql("select count(*) from T_PridHodnPlan"))
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
-                   Obsluz(Sub() f.vpRok.EditValue = Nothing)
-                   Dim shown = Obsluz(Sub() f.btnVytvAktPlan.PerformClick(), "OK")
+                   Dim f = Ui.OpenScreen(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
+                   Ui.Answering(Sub() f.vpRok.EditValue = Nothing)
+                   Dim shown = Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick(), "OK")
                    Assert.Contains("Vyberte rok.", shown(0))
                    f.Close()
                End Sub)
@@ -518,11 +453,11 @@ Public Class FinanceTests
         Pohyb(1, #2/3/2014#, "311000", "602000", 50)
         Pohyb(1, #3/3/2014#, "311000", "602000", 70)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_PridHodnPoMesiacoch)(Function(m) m.btnPridanaHodnota)
-                   Obsluz(Sub()
-                              f.vpRok.EditValue = "2014"
-                              f.vpMesiac.EditValue = "2"
-                          End Sub)
+                   Dim f = Ui.OpenScreen(Of F_PridHodnPoMesiacoch)(Function(m) m.btnPridanaHodnota)
+                   Ui.Answering(Sub()
+                                    f.vpRok.EditValue = "2014"
+                                    f.vpMesiac.EditValue = "2"
+                                End Sub)
                    Dim gw = f.gwPridHodnMes
                    Dim jan = Riadok(gw, "Mesiac", 1), feb = Riadok(gw, "Mesiac", 2), mar = Riadok(gw, "Mesiac", 3)
                    Assert.Equal(600D, CDec(gw.GetRowCellValue(jan, f.colSkutPridHodn)))

@@ -7,10 +7,6 @@
 Public Class ImportTests
 
 #Region "Helpers"
-    Private Shared Function Znacka() As String
-        Return Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>The connection rows of a year: company 1 reads the catalog katalog1, company 2 katalog2.</summary>
     Private Shared Sub Pripojenie(rok As Integer, Optional katalog1 As String = "Pohoda1", Optional katalog2 As String = "Pohoda2")
         Ui.Sql("delete from T_Cis_PripRet where Rok = @p0", rok)
@@ -49,80 +45,24 @@ Public Class ImportTests
 
     ''' <summary>
     ''' Opens F_Import from the ribbon as F_Main does (a modal window), chooses the year, runs the
-    ''' action in it and closes it. Returns the texts of the windows the action opened.
+    ''' action in it and closes it. Returns the texts of the windows the action opened, an error
+    ''' window's as "Chyba: " and its text.
     ''' </summary>
     Private Shared Function VImporte(rok As String, tlacidlo As Func(Of F_Import, DevExpress.XtraEditors.SimpleButton), ParamArray odpovede As String()) As List(Of String)
         Dim okna As List(Of String) = Nothing
+        Dim chyby As New List(Of String)
         Ui.Run(Sub()
-                   Dim m = Ui.Main()
-                   Dim chyba As Exception = Nothing
-                   Dim otvorene As Boolean
-                   Dim timer As New Timer With {.Interval = 30}
-                   AddHandler timer.Tick,
-                       Sub()
-                           Dim f = Ui.OpenForm(Of F_Import)()
-                           If f Is Nothing OrElse Not f.Visible Then Return
-                           timer.Stop()
-                           otvorene = True
-                           Try
-                               f.vpRok.EditValue = rok
-                               okna = Obsluz(Sub() tlacidlo(f).PerformClick(), odpovede)
-                           Catch ex As Exception
-                               chyba = ex
-                           Finally
-                               f.Close()
-                           End Try
-                       End Sub
-                   timer.Start()
-                   UiRibbon.Click(m.btnImport)
-                   timer.Dispose()
-                   Assert.True(otvorene, "F_Import not shown")
-                   If chyba IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(chyba).Throw()
+                   Ui.Answering(Sub() UiRibbon.Click(Ui.Main().btnImport),
+                                Ui.InDialog(Of F_Import)(Sub(f)
+                                                             Try
+                                                                 f.vpRok.EditValue = rok
+                                                                 okna = Ui.Answering(Sub() tlacidlo(f).PerformClick(), odpovede, errors:=chyby)
+                                                             Finally
+                                                                 f.Close()
+                                                             End Try
+                                                         End Sub))
                End Sub)
-        Return okna
-    End Function
-
-    ''' <summary>
-    ''' Runs the action and answers each modal window it opens: an error window (shown as "Chyba: "
-    ''' and its text) with OK, a file dialog with the next answer as the file name, a message box
-    ''' with the next answer's button. Returns the texts of the windows.
-    ''' </summary>
-    Private Shared Function Obsluz(action As Action, ParamArray odpovede As String()) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim pending As New Queue(Of String)(odpovede)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New Timer With {.Interval = 30}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If Not f.Visible OrElse Not f.Modal OrElse seen.Contains(f) OrElse TypeOf f Is F_Import Then Continue For
-                    If TypeOf f Is F_InfoOkno Then
-                        seen.Add(f)
-                        shown.Add("Chyba: " & DirectCast(f, F_InfoOkno).InfoText)
-                        f.Close()
-                        Continue For
-                    End If
-                    If pending.Count = 0 Then Continue For
-                    Dim nazov = Ui.AllControls(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                    Dim text = If(nazov Is Nothing, pending.Peek(), "Open")
-                    Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = text)
-                    If button Is Nothing Then Continue For
-                    seen.Add(f)
-                    If nazov IsNot Nothing Then nazov.Text = pending.Peek()
-                    pending.Dequeue()
-                    shown.Add(String.Join(vbLf, Ui.AllControls(f).Select(Function(c) c.Text)))
-                    button.PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Ui.Pump(50)
-        Finally
-            timer.Dispose()
-        End Try
-        Assert.True(pending.Count = 0, "Not asked: " & String.Join(", ", pending))
-        Return shown
+        Return okna.Concat(chyby.Select(Function(c) "Chyba: " & c)).ToList()
     End Function
 
     Private Shared Sub BezChyby(okna As List(Of String))
@@ -135,14 +75,8 @@ Public Class ImportTests
 
     ''' <summary>Opens the welding-machine data set from the ribbon and the view of one of its navigation links.</summary>
     Private Shared Function Zostava(Of T As Form)(odkaz As String) As T
-        Dim m = Ui.Main()
-        For Each old In Application.OpenForms.OfType(Of F_DatovaZostava)().ToList()
-            old.Close()
-        Next
-        BezChyby(Obsluz(Sub() UiRibbon.Click(m.btmDatovaZostavaZvaracka)))
-        Dim f = Ui.OpenForm(Of F_DatovaZostava)()
-        Assert.Same(m, f.MdiParent)
-        BezChyby(Obsluz(Sub() Ui.AllControls(f).OfType(Of Button)().Single(Function(b) b.Text = odkaz).PerformClick()))
+        Dim f = Ui.OpenScreen(Of F_DatovaZostava)(Function(m) m.btmDatovaZostavaZvaracka)
+        Ui.Answering(Sub() Ui.AllControls(f).OfType(Of Button)().Single(Function(b) b.Text = odkaz).PerformClick())
         Return f.SplitContainerControl1.Panel2.Controls.OfType(Of T)().Single()
     End Function
 
@@ -161,7 +95,7 @@ Public Class ImportTests
     ' invoice type found from the number series; the year's old rows go, other years stay.
     <Fact>
     Public Sub ImportTrzby_ChosenYear_CopiesInvoicesOfBothCompanies()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2021)
         Ui.Sql("insert into T_Cis_CisRadyFa (Spol, Rok, TextKod, Agenda) values (1, 2021, '71', 2)")
         Faktura("Pohoda1", "FV71" & z, #3/10/2021#, 0)
@@ -182,7 +116,7 @@ Public Class ImportTests
     ' journal view marks the entries between the two companies.
     <Fact>
     Public Sub ImportUctDennik_ChosenYear_CopiesJournalOfBothCompanies()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2022)
         Pohyb("Pohoda1", "UD" & z, #2/3/2022#, 250)
         Pohyb("Pohoda1", "UD" & z, #12/31/2021#, 999)
@@ -200,7 +134,7 @@ Public Class ImportTests
     ' which is built again (orders typed in by hand and years without a connection stay out).
     <Fact>
     Public Sub ImportObjednavok_YearsWithConnection_RebuildOrders()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2024)
         Ui.Sql("delete from T_Cis_PripRet where Rok = 2098")
         Objednavka("Pohoda1", "OA" & z, #4/2/2024#, 1000)
@@ -218,7 +152,7 @@ Public Class ImportTests
     ' planned and reported operations and the workplace.
     <Fact>
     Public Sub ImportVyroba_CopiesJobsOperationsAndWorkplaces()
-        Dim z = Znacka(), k = 4101
+        Dim z = Ui.Mark(), k = 4101
         Ui.Sql("insert into TPV2000.dbo.zakazky (klic_zakazky, id_zakazky, stav_zakazky, objednavka, popis_zakazky, termin_zakazky) values (@p0, @p1, 'A', @p2, N'Rám', '2024-09-30')", k, "J41-" & z, "OBJ" & z)
         Ui.Sql("insert into TPV2000.dbo.polozky (klic_polozky, cislo_polozky, nazev_polozky) values (@p0, 'DIEL-41', N'Rám zváraný')", k)
         Ui.Sql("insert into TPV2000.dbo.vyrobni_prikazy (klic_vp, id_vp, stav_vp, klic_zakazky, klic_polozky, ks_plan) values (@p0, @p1, 'R', @p0, @p0, 5)", k, "VP" & z)
@@ -242,7 +176,7 @@ Public Class ImportTests
     ' production data.
     <Fact>
     Public Sub ImportVsetko_RunsOrdersInvoicesAndJournal_NotProduction()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2019)
         Faktura("Pohoda1", "FA" & z, #7/7/2019#, 10)
         Pohyb("Pohoda1", "UD" & z, #7/7/2019#, 20)
@@ -266,7 +200,7 @@ Public Class ImportTests
     <InlineData("Obj", "update Pohoda1.dbo.Obj set Kc0 = 300 where Cislo = @p0", "select sum(Kc0) from T_Obj where Cislo = @p0")>
     <InlineData("Vyroba", "update TPV2000.dbo.pracoviste set hod_naklady = 300 where cislo_pracoviste = @p0", "select sum(tp) from T_Kalk_Pracoviska where pr = @p0")>
     Public Sub Import_Repeated_ReplacesRows(import As String, zmena As String, vysledok As String)
-        Dim z = "R" & Znacka()
+        Dim z = "R" & Ui.Mark()
         Pripojenie(2016)
         Faktura("Pohoda1", z, #8/8/2016#, 100)
         Pohyb("Pohoda1", z, #8/8/2016#, 100)
@@ -286,7 +220,7 @@ Public Class ImportTests
     <InlineData(2023, True)>
     <InlineData(2014, False)>
     Public Sub ImportTrzby_YearWithoutConnection_UsesPreviousYearOnly(rok As Integer, importovane As Boolean)
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2022)
         Ui.Sql("delete from T_Cis_PripRet where Rok = @p0", rok)
         Faktura("Pohoda1", "FP" & z, New Date(rok, 2, 2), 10)
@@ -300,7 +234,7 @@ Public Class ImportTests
     ' declining leaves the year's rows and the other run's lock alone.
     <Fact>
     Public Sub ImportUctDennik_WhileAnotherImportRuns_IsRefused()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2017)
         Pohyb("Pohoda1", "NE" & z, #3/3/2017#, 10)
         Ui.Sql("insert into T_UctDennik (Spolocnost, Cislo, Datum, Kc) values (1, @p0, '2017-01-01', 5)", "ST" & z)
@@ -324,7 +258,7 @@ Public Class ImportTests
     <InlineData("Trzby", "T_Fa", 0)>
     <InlineData("UctDennik", "T_UctDennik", 1)>
     Public Sub Import_FirstCompanyFails_ShowsErrorAndReleasesLock(import As String, tabulka As String, zDruhej As Integer)
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Pripojenie(2018, katalog1:="TPV2000")
         Try
             Faktura("Pohoda2", "CH" & z, #4/4/2018#, 10)
@@ -344,7 +278,7 @@ Public Class ImportTests
     ' under a new import number and shown in the grid.
     <Fact>
     Public Sub Nahratie_Workbook_StoresMarkedRowsUpToKoniec()
-        Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), "J48-" & Znacka() & ".xlsx")
+        Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), "J48-" & Ui.Mark() & ".xlsx")
         Dim t As New DataTable
         For i = 1 To 9
             t.Columns.Add("c" & i, GetType(String))
@@ -360,12 +294,9 @@ Public Class ImportTests
         Dim predtym = Ui.Sql("select isnull(max(CisloImportu), 0) from T_ZvarackyZaznamy")
         Try
             Ui.Run(Sub()
-                       Dim m = Ui.Main()
-                       BezChyby(Obsluz(Sub() UiRibbon.Click(m.BarButtonItem26)))
-                       Dim f = Ui.OpenForm(Of F_DatovaZostava_Nahratie)()
-                       Assert.Same(m, f.MdiParent)
+                       Dim f = Ui.OpenScreen(Of F_DatovaZostava_Nahratie)(Function(m) m.BarButtonItem26)
                        f.vpZariadenie.EditValue = "04180"
-                       Dim okna = Obsluz(Sub() f.btnNahrajZvarackyDoGridu.PerformClick(), subor, "OK")
+                       Dim okna = Ui.Answering(Sub() f.btnNahrajZvarackyDoGridu.PerformClick(), subor, "OK")
                        Assert.Contains("Koniec", okna.Last())
                        Assert.Equal(2, CType(f.GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
                        f.Close()
@@ -392,12 +323,12 @@ Public Class ImportTests
         Zvaranie("33242321", #4/1/2041 9:00:00 AM#, 7)
         Ui.Run(Sub()
                    Dim d = Zostava(Of F_DatovaZostava_PocetnostVyroby)("Početnosť výroby")
-                   Obsluz(Sub()
-                            d.vpZariadenie.EditValue = "33242321"
-                            d.vpDatumOd.EditValue = #3/1/2041#
-                            d.vpDatumDo.EditValue = #3/31/2041#
-                            d.BT_obnovit.PerformClick()
-                        End Sub)
+                   Ui.Answering(Sub()
+                                  d.vpZariadenie.EditValue = "33242321"
+                                  d.vpDatumOd.EditValue = #3/1/2041#
+                                  d.vpDatumDo.EditValue = #3/31/2041#
+                                  d.BT_obnovit.PerformClick()
+                              End Sub)
                    Assert.Equal("Početnosť výroby", d.lPopis.Text)
                    Assert.Equal(9D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "3", "2")))
                    Assert.Equal(1D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "3", "5")))
@@ -416,12 +347,12 @@ Public Class ImportTests
         Zvaranie("33074193", #6/2/2041 3:00:01 PM#, 4)
         Ui.Run(Sub()
                    Dim d = Zostava(Of F_DatovaZostava_PocetnostVyroby)("Početnosť výroby")
-                   Obsluz(Sub()
-                            d.vpZariadenie.EditValue = "33074193"
-                            d.vpDatumOd.EditValue = #6/1/2041#
-                            d.vpDatumDo.EditValue = #6/30/2041#
-                            d.vpTyp.EditValue = 5
-                        End Sub)
+                   Ui.Answering(Sub()
+                                  d.vpZariadenie.EditValue = "33074193"
+                                  d.vpDatumOd.EditValue = #6/1/2041#
+                                  d.vpDatumDo.EditValue = #6/30/2041#
+                                  d.vpTyp.EditValue = 5
+                              End Sub)
                    Assert.Equal(5D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "6", "2", "1")))
                    Assert.Equal(4D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "6", "2", "2")))
                    d.ParentForm.Close()
@@ -432,28 +363,28 @@ Public Class ImportTests
     ' chosen machine, a deleted one is gone from the table.
     <Fact>
     Public Sub PlanUdrzby_AddAndDelete_SavesThePlan()
-        Dim z = Znacka()
+        Dim z = Ui.Mark()
         Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, '2043-05-10'), ('33242320', @p1, '2043-07-01'), ('04180', @p2, '2043-05-12')", "A" & z, "B" & z, "C" & z)
         Ui.Run(Sub()
                    Dim p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
-                   Obsluz(Sub()
-                            p.vpZariadenie.EditValue = "33242320"
-                            p.vpDatumOd.EditValue = #5/1/2043#
-                            p.vpDatumDo.EditValue = #5/31/2043#
-                        End Sub)
+                   Ui.Answering(Sub()
+                                  p.vpZariadenie.EditValue = "33242320"
+                                  p.vpDatumOd.EditValue = #5/1/2043#
+                                  p.vpDatumDo.EditValue = #5/31/2043#
+                              End Sub)
                    Dim udrzby = Function() Enumerable.Range(0, p.gwPlanUdrzby.RowCount).Select(Function(i) CStr(p.gwPlanUdrzby.GetRowCellValue(i, "Udrzba"))).ToArray()
                    Assert.Equal({"A" & z}, udrzby())
-                   Obsluz(Sub()
-                            p.btnPridat.PerformClick()
-                            p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)
-                            p.gwPlanUdrzby.SetFocusedRowCellValue(p.colPlanDatum, #5/20/2043#)
-                            p.btnUloz.PerformClick()
-                        End Sub)
+                   Ui.Answering(Sub()
+                                  p.btnPridat.PerformClick()
+                                  p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)
+                                  p.gwPlanUdrzby.SetFocusedRowCellValue(p.colPlanDatum, #5/20/2043#)
+                                  p.btnUloz.PerformClick()
+                              End Sub)
                    Assert.Equal("33242320", Ui.Sql("select Zariadenie from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "N" & z))
-                   Obsluz(Sub()
-                            p.gwPlanUdrzby.FocusedRowHandle = p.gwPlanUdrzby.LocateByValue("Udrzba", "A" & z)
-                            p.btnZmazat.PerformClick()
-                        End Sub, "Yes")
+                   Ui.Answering(Sub()
+                                  p.gwPlanUdrzby.FocusedRowHandle = p.gwPlanUdrzby.LocateByValue("Udrzba", "A" & z)
+                                  p.btnZmazat.PerformClick()
+                              End Sub, "Yes")
                    Assert.Equal(0, Ui.Sql("select count(*) from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "A" & z))
                    Assert.Equal(1, Ui.Sql("select count(*) from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "N" & z))
                    p.ParentForm.Close()

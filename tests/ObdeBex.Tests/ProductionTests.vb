@@ -14,15 +14,15 @@ Public Class ProductionTests
         Odpis("J17-A", 9171, #4/2/2013#, 4D, 10D)
         Odpis("J17-A", 9171, #4/2/2014#, 8D, 10D)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_OdvedeneOperacie)(Ui.Main().bntOdpisOper)
+                   Dim f = Ui.OpenScreen(Of F_OdvedeneOperacie)(Function(m) m.bntOdpisOper)
                    Try
-                       Bez(Sub()
-                               f.eOd.EditValue = #1/1/2013#
-                               f.eDo.EditValue = #12/31/2013#
-                               f.eCasSkup.EditValue = 2S
-                               f.eSkupZdroj.EditValue = 4S
-                               f.eSkupiny.Checked = True
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.eOd.EditValue = #1/1/2013#
+                                        f.eDo.EditValue = #12/31/2013#
+                                        f.eCasSkup.EditValue = 2S
+                                        f.eSkupZdroj.EditValue = 4S
+                                        f.eSkupiny.Checked = True
+                                    End Sub)
                        Dim mesiace = Riadky(f.gwOdvOper, "Príkaz", "J17-A")
                        Assert.Equal(2, mesiace.Count)
                        Assert.Equal(8D, CDec(f.gwOdvOper.GetRowCellValue(mesiace(0), "Čas")) + CDec(f.gwOdvOper.GetRowCellValue(mesiace(1), "Čas")))
@@ -40,7 +40,7 @@ Public Class ProductionTests
         Prac(9181, "Zváranie J18")
         Odpis("J18-A", 9181, #5/5/2013#, 1D, 1D)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_OperacieKalk)(Ui.Main().btnOperacie)
+                   Dim f = Ui.OpenScreen(Of F_OperacieKalk)(Function(m) m.btnOperacie)
                    Try
                        Dim r = f.SQLDataDS.Tables("V_Operacie").Select("Prikaz = 'J18-A'").Single()
                        Assert.Equal("Zváranie J18", r("NazovPracoviska"))
@@ -56,7 +56,7 @@ Public Class ProductionTests
     Public Sub Pracoviska_Open_ListsWorkplaceWithCostingName()
         Prac(9191, "Lakovňa J19")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_Pracoviska)(Ui.Main().btnPracoviska)
+                   Dim f = Ui.OpenScreen(Of F_Pracoviska)(Function(m) m.btnPracoviska)
                    Try
                        Dim r = Riadky(f.gwPracoviska, "KodPrac", 9191).Single()
                        Assert.Equal("P9191", f.gwPracoviska.GetRowCellValue(r, "pr"))
@@ -73,15 +73,15 @@ Public Class ProductionTests
         Prac(9201, "Fréza J20")
         Dim kod = Ui.Sql("INSERT INTO T_Pracoviska_Plan_Rocny (Rok, KodPrac, Sadzba, PriemPlanHodin) VALUES (2014, 9201, 12, 160); SELECT SCOPE_IDENTITY()")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_PracoviskaPlan)(Ui.Main().btnPracoviskaPlan)
+                   Dim f = Ui.OpenScreen(Of F_PracoviskaPlan)(Function(m) m.btnPracoviskaPlan)
                    Try
                        f.vpRok.EditValue = "2014"
                        Dim r = Riadky(f.gwPlanPrac, "KodPrac", 9201).Single()
                        f.gwPlanPrac.ClearSelection()
                        f.gwPlanPrac.SelectRow(r)
-                       Dim okna = Bez(Sub() f.btnVypPlanHodinPriem.PerformClick(), "Vypočítať plán. hodiny", "Yes")
+                       Dim okna = Ui.Answering(Sub() f.btnVypPlanHodinPriem.PerformClick(), "Vypočítať plán. hodiny", "Yes")
                        Assert.Equal(2, okna.Count)
-                       Bez(Sub() f.btnUlozit.PerformClick())
+                       Ui.Answering(Sub() f.btnUlozit.PerformClick())
                    Finally
                        f.Close()
                    End Try
@@ -97,11 +97,11 @@ Public Class ProductionTests
         Prac(9203, "Ohýbačka J20")
         Ui.Sql("INSERT INTO T_Pracoviska_Plan_Rocny (Rok, KodPrac, Sadzba, PlanMes01) VALUES (2015, 9202, 5, 77)")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_PracoviskaPlan)(Ui.Main().btnPracoviskaPlan)
+                   Dim f = Ui.OpenScreen(Of F_PracoviskaPlan)(Function(m) m.btnPracoviskaPlan)
                    Try
                        f.vpRok.EditValue = "2015"
-                       Bez(Sub() f.btnVytvAktPlan.PerformClick())
-                       Bez(Sub() f.btnVytvAktPlan.PerformClick())
+                       Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
+                       Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
                    Finally
                        f.Close()
                    End Try
@@ -118,12 +118,12 @@ Public Class ProductionTests
         Odpis("J21-A", 9211, #6/10/2016#, 3D, 30D)
         Odpis("J21-A", 9211, #7/10/2016#, 5D, 50D)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyPoOperPoSprac)(Ui.Main().btmVykonyPoOperaciach)
+                   Dim f = Ui.OpenScreen(Of F_VykonyPoOperPoSprac)(Function(m) m.btmVykonyPoOperaciach)
                    Try
-                       Bez(Sub()
-                               f.eOd.EditValue = #6/1/2016#
-                               f.eDo.EditValue = #6/30/2016#
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.eOd.EditValue = #6/1/2016#
+                                        f.eDo.EditValue = #6/30/2016#
+                                    End Sub)
                        Dim r = Riadky(f.gwOdvOper, "Prikaz", "J21-A").Single()
                        Assert.Equal(3D, CDec(f.gwOdvOper.GetRowCellValue(r, "Cas")))
                        Assert.Equal(0, CInt(f.gwOdvOper.GetRowCellValue(r, "Vyluc")))
@@ -145,18 +145,18 @@ Public Class ProductionTests
         Next
         Odpis("J21-C", 29, #8/10/2016#, 1D, 1D)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyPoOperPoSprac)(Ui.Main().btmVykonyPoOperaciach)
+                   Dim f = Ui.OpenScreen(Of F_VykonyPoOperPoSprac)(Function(m) m.btmVykonyPoOperaciach)
                    Try
-                       Bez(Sub()
-                               f.eOd.EditValue = #8/1/2016#
-                               f.eDo.EditValue = #8/31/2016#
-                               f.eVyluc.Checked = False
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.eOd.EditValue = #8/1/2016#
+                                        f.eDo.EditValue = #8/31/2016#
+                                        f.eVyluc.Checked = False
+                                    End Sub)
                        Dim vyluc = Function(p As String) f.gwOdvOper.GetRowCellValue(Riadky(f.gwOdvOper, "Prikaz", p).Single(), "Vyluc")
                        Assert.Equal({1, 1, 1, 1, 0, 1}, prikazy.Concat({"J21-C"}).Select(Function(p) CInt(vyluc(p))).ToArray())
-                       Bez(Sub() f.eVyluc.Checked = True)
+                       Ui.Answering(Sub() f.eVyluc.Checked = True)
                        Assert.Equal({"J21-B"}, prikazy.Concat({"J21-C"}).Where(Function(p) Riadky(f.gwOdvOper, "Prikaz", p).Any()).ToArray())
-                       Dim text = Bez(Sub() f.eCoJeVyluc.PerformClick(), "OK").Single()
+                       Dim text = Ui.Answering(Sub() f.eCoJeVyluc.PerformClick(), "OK").Single()
                        Assert.Contains("'REA'", text)
                        Assert.Contains("KodPrac <> 41", text)
                    Finally
@@ -174,15 +174,15 @@ Public Class ProductionTests
         Odpis("J22-A", 9221, #1/16/2017#, 12D, 0D)
         Odpis("J22-A", 9221, #3/16/2017#, 8D, 0D)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyPoPracMes)(Ui.Main().btnVykonyVyroby)
+                   Dim f = Ui.OpenScreen(Of F_VykonyPoPracMes)(Function(m) m.btnVykonyVyroby)
                    Try
-                       Bez(Sub() f.vpRok.EditValue = "2017")
+                       Ui.Answering(Sub() f.vpRok.EditValue = "2017")
                        Dim g = f.gwPlanVykon
                        Dim r = Riadky(g, "KodPrac", 9221).Single()
                        Dim hodnoty = {"PlanMes01", "SkutHod01", "VykonPlan01", "VykonSkut01", "PlanMes03", "SkutHod03", "PlanHodSpolu", "SkutHodSpolu", "VykSkutSpolu"}.
                            Select(Function(c) CDec(g.GetRowCellValue(r, c))).ToArray()
                        Assert.Equal({100D, 42D, 1000D, 420D, 0D, 8D, 150D, 50D, 500D}, hodnoty)
-                       Assert.Contains("Prikaz NOT LIKE 'Messer%'", Bez(Sub() f.eCoJeVyluc.PerformClick(), "OK").Single())
+                       Assert.Contains("Prikaz NOT LIKE 'Messer%'", Ui.Answering(Sub() f.eCoJeVyluc.PerformClick(), "OK").Single())
                    Finally
                        f.Close()
                    End Try
@@ -197,9 +197,9 @@ Public Class ProductionTests
         Vykon(2018, 3, 9232, 200, 150, 20, 18)
         Vykon(2018, 5, 9231, 0, 40, 0, 4)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyMesacne)(Ui.Main().btnVykMesacne)
+                   Dim f = Ui.OpenScreen(Of F_VykonyMesacne)(Function(m) m.btnVykMesacne)
                    Try
-                       Bez(Sub() f.vpRok.EditValue = "2018")
+                       Ui.Answering(Sub() f.vpRok.EditValue = "2018")
                        Dim g = f.gwVykonyMes
                        Assert.Equal(12, g.RowCount)
                        Dim mes = Function(m As Integer) Riadky(g, "Mesiac", m).Single()
@@ -223,9 +223,9 @@ Public Class ProductionTests
         Vykon(2019, 2, 9241, 100, 250, 10, 25)
         Vykon(2019, 4, 9241, 0, 20, 0, 2)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyMesacneKum)(Ui.Main().btnVykMesKum)
+                   Dim f = Ui.OpenScreen(Of F_VykonyMesacneKum)(Function(m) m.btnVykMesKum)
                    Try
-                       Bez(Sub() f.vpRok.EditValue = "2019")
+                       Ui.Answering(Sub() f.vpRok.EditValue = "2019")
                        Dim g = f.gwVykonyMes
                        Assert.Equal(12, g.RowCount)
                        Dim mes = Function(m As Integer) Riadky(g, "Mesiac", m).Single()
@@ -246,25 +246,35 @@ Public Class ProductionTests
             Vykon(2020, m, 9251, 100, 10 * m, 10, m)
         Next
         Ui.Run(Sub()
-                   Dim f = Otvor(Of F_VykonyTlac)(Ui.Main().btnVykMesTlac)
+                   Dim f = Ui.OpenScreen(Of F_VykonyTlac)(Function(m) m.btnVykMesTlac)
                    Dim nahlady = Application.OpenForms.Count
                    Try
-                       Bez(Sub()
-                               f.vpRok.EditValue = "2020"
-                               f.vpMesiac.EditValue = "6"
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.vpRok.EditValue = "2020"
+                                        f.vpMesiac.EditValue = "6"
+                                    End Sub)
                        Assert.IsType(Of DBNull)(f.gwVykonyMes.GetRowCellValue(Riadky(f.gwVykonyMes, "Mesiac", 7).Single(), "SkutVyk"))
-                       Bez(Sub() f.SimpleButton1.PerformClick())
+                       Ui.Answering(Sub() f.SimpleButton1.PerformClick())
                        Dim nahlad = Application.OpenForms.Cast(Of Form).Last()
                        Assert.Equal(nahlady + 1, Application.OpenForms.Count)
-                       Assert.NotEmpty(Ui.AllControls(nahlad).OfType(Of PictureBox)())
+                       Dim strany = Function(okno As Form) Ui.AllControls(okno).OfType(Of PictureBox)().Select(
+                           Function(p)
+                               Using png As New IO.MemoryStream
+                                   p.Image.Save(png, Drawing.Imaging.ImageFormat.Png)
+                                   Return Convert.ToBase64String(Security.Cryptography.SHA256.Create().ComputeHash(png.ToArray()))
+                               End Using
+                           End Function).ToArray()
+                       Dim tlacene = strany(nahlad)
+                       Assert.NotEmpty(tlacene)
                        nahlad.Close()
 
-                       ' The report the button hands to the preview, built as it builds it.
-                       Dim rep As New R_VykonyTlac With {.rok = f.vpRok.EditValue, .mesiac = f.vpMesiac.EditValue,
-                           .PercVyk = f.SQLDataDS.Tables("V_VykVyrMes_Kumul_DoplT").Select("Mesiac = 6")(0)("PercVyk")}
-                       Bez(Sub() Call New DevExpress.XtraReports.UI.ReportPrintTool(rep).ShowPreview())
-                       Application.OpenForms.Cast(Of Form).Last().Close()
+                       ' The button's report is a local it hands to the preview, which keeps only the drawn pages: those
+                       ' pages must be the ones of the report of June 2020 at 35 %, whose content is checked below.
+                       Dim rep As New R_VykonyTlac With {.rok = 2020, .mesiac = 6, .PercVyk = 35D}
+                       Ui.Answering(Sub() Call New DevExpress.XtraReports.UI.ReportPrintTool(rep).ShowPreview())
+                       Dim vzor = Application.OpenForms.Cast(Of Form).Last()
+                       Assert.Equal(strany(vzor), tlacene)
+                       vzor.Close()
                        Assert.Equal("35,00 %", rep.XrLabel3.Text)
                        Dim mes = CType(rep.r1.ReportSource, R_VykonyTlacMes).SQLDataDS.Tables("V_VykVyrMes_DoplT")
                        Assert.Equal(12, mes.Rows.Count)
@@ -284,23 +294,23 @@ Public Class ProductionTests
         Dim kodA = Ui.Sql("INSERT INTO T_Zariadenia (typZariadenia, serioveCislo, kodStavZariadenia) VALUES ('Čerpadlo', 'J26A-SN-A', 1); SELECT SCOPE_IDENTITY()")
         Dim kodB = Ui.Sql("INSERT INTO T_Zariadenia (typZariadenia, serioveCislo, kodStavZariadenia) VALUES ('Ventilátor', 'J26A-SN-B', 1); SELECT SCOPE_IDENTITY()")
         Ui.Run(Sub()
-                   Dim f = Otvor(Of fZariadenia)(Ui.Main().btZariadenia)
+                   Dim f = Ui.OpenScreen(Of fZariadenia)(Function(m) m.btZariadenia)
                    Dim g = f.gwZariadenia
                    Try
-                       Bez(Sub()
-                               f.vpVyhladavanie.EditValue = "J26A-SN"
-                               f.BT_obnovit.PerformClick()
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.vpVyhladavanie.EditValue = "J26A-SN"
+                                        f.BT_obnovit.PerformClick()
+                                    End Sub)
                        Assert.Equal(2, g.RowCount)
                        g.FocusedRowHandle = g.LocateByValue("kodZariadenia", CLng(kodA))
-                       Assert.Contains("J26A-SN-A", Bez(Sub() f.btZmazat.PerformClick(), "Yes").Single())
+                       Assert.Contains("J26A-SN-A", Ui.Answering(Sub() f.btZmazat.PerformClick(), "Yes").Single())
                        Assert.Equal(1, g.RowCount)
                        g.FocusedRowHandle = g.LocateByValue("kodZariadenia", CLng(kodB))
-                       Bez(Sub() f.btZobrazit.PerformClick(), New Action(Of Form)(Sub(k)
-                                                                                      Dim karta = CType(k, fZariadenie)
-                                                                                      karta.eMiesto.EditValue = "Hala J26"
-                                                                                      karta.BT_ok.PerformClick()
-                                                                                  End Sub))
+                       Ui.Answering(Sub() f.btZobrazit.PerformClick(),
+                                    Ui.InDialog(Of fZariadenie)(Sub(karta)
+                                                                    karta.eMiesto.EditValue = "Hala J26"
+                                                                    karta.BT_ok.PerformClick()
+                                                                End Sub))
                        Assert.Equal("Hala J26", g.GetRowCellValue(Riadky(g, "kodZariadenia", CLng(kodB)).Single(), "miestoZariadenia"))
                    Finally
                        f.Close()
@@ -317,14 +327,14 @@ Public Class ProductionTests
         Ui.Sql("CREATE TABLE T_TestZariadenieDiel (Kod int, kodZariadenia bigint REFERENCES T_Zariadenia (kodZariadenia))")
         Ui.Sql("INSERT INTO T_TestZariadenieDiel (Kod, kodZariadenia) VALUES (1, @p0)", kod)
         Ui.Run(Sub()
-                   Dim f = Otvor(Of fZariadenia)(Ui.Main().btZariadenia)
+                   Dim f = Ui.OpenScreen(Of fZariadenia)(Function(m) m.btZariadenia)
                    Try
-                       Bez(Sub()
-                               f.vpVyhladavanie.EditValue = "J26B-SN-C"
-                               f.BT_obnovit.PerformClick()
-                           End Sub)
+                       Ui.Answering(Sub()
+                                        f.vpVyhladavanie.EditValue = "J26B-SN-C"
+                                        f.BT_obnovit.PerformClick()
+                                    End Sub)
                        f.gwZariadenia.FocusedRowHandle = 0
-                       Dim okna = Bez(Sub() f.btZmazat.PerformClick(), "Yes", "OK")
+                       Dim okna = Ui.Answering(Sub() f.btZmazat.PerformClick(), "Yes", "OK")
                        Assert.Contains("nie je možné zmazať", okna(1))
                        Assert.Equal(1, f.gwZariadenia.RowCount)
                    Finally
@@ -357,74 +367,10 @@ Public Class ProductionTests
                rok, mesiac, kodPrac, planVyk, skutVyk, planHod, skutHod)
     End Sub
 
-    ''' <summary>Clicks the ribbon item (its tool strip view) and returns the MDI child that F_Main opened.</summary>
-    Private Shared Function Otvor(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
-        Dim main = Ui.Main()
-        Bez(Sub() UiRibbon.Click(item))
-        Dim f = Ui.OpenForm(Of T)()
-        Assert.NotNull(f)
-        Assert.Same(main, f.MdiParent)
-        Return f
-    End Function
-
     ''' <summary>The handles of the grid rows whose field has the value.</summary>
     Private Shared Function Riadky(g As DevExpress.XtraGrid.Views.Grid.GridView, pole As String, hodnota As Object) As List(Of Integer)
         Return Enumerable.Range(0, g.RowCount).Where(Function(r) Object.Equals(g.GetRowCellValue(r, pole), hodnota) OrElse
             (TypeOf hodnota Is Integer AndAlso Not IsDBNull(g.GetRowCellValue(r, pole)) AndAlso CInt(g.GetRowCellValue(r, pole)) = hodnota)).ToList()
-    End Function
-
-    ''' <summary>
-    ''' Runs the action; each modal window it opens takes the next step (a button text to click, or an
-    ''' Action(Of Form)); an error window (F_InfoOkno) fails the test. Returns the texts the windows showed.
-    ''' </summary>
-    Private Shared Function Bez(action As Action, ParamArray kroky As Object()) As List(Of String)
-        Dim shown As New List(Of String), chyby As New List(Of String)
-        Dim pending As New Queue(Of Object)(kroky)
-        Dim seen As New HashSet(Of Form), prve As New Dictionary(Of Form, DateTime)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not seen.Contains(x)).ToList()
-                    ' A message box under Mono draws its text itself rather than in a label.
-                    Dim sprava = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                    Dim text = String.Join(vbLf, {f.Text, sprava?.GetValue(f)}.Concat(Ui.AllControls(f).Select(Function(c) c.Text)))
-                    If TypeOf f Is F_InfoOkno OrElse pending.Count = 0 Then
-                        seen.Add(f)
-                        chyby.Add(If(TypeOf f Is F_InfoOkno, CType(f, F_InfoOkno).InfoText, text))
-                        f.Close()
-                    ElseIf TypeOf pending.Peek() Is Action(Of Form) Then
-                        seen.Add(f)
-                        shown.Add(text)
-                        Dim krok = CType(pending.Dequeue(), Action(Of Form))
-                        f.BeginInvoke(Sub() krok(f))
-                    Else
-                        Dim button = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = CStr(pending.Peek()))
-                        If button Is Nothing Then
-                            If Not prve.ContainsKey(f) Then prve(f) = DateTime.Now
-                            If DateTime.Now - prve(f) < TimeSpan.FromSeconds(5) Then Continue For
-                            seen.Add(f)
-                            chyby.Add("no button " & CStr(pending.Peek()) & " in " & text)
-                            f.Close()
-                            Continue For
-                        End If
-                        seen.Add(f)
-                        pending.Dequeue()
-                        shown.Add(text)
-                        ' Clicked after this tick, so a window the click opens gets its own ticks.
-                        f.BeginInvoke(Sub() button.PerformClick())
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-            Ui.Pump(100)
-        Finally
-            timer.Stop()
-        End Try
-        Assert.True(chyby.Count = 0, String.Join(vbLf, chyby))
-        Assert.Empty(pending)
-        Return shown
     End Function
 
 #End Region

@@ -1,5 +1,3 @@
-Imports ObdeBex
-
 Public Class SessionTests
     ' J01: log in through F_login; F_Main opens for that user.
     <Fact>
@@ -35,8 +33,9 @@ Public Class SessionTests
                    f.T_databaza.EditValue = "ObdeBex"
                    f.T_login.EditValue = login
                    f.T_heslo.EditValue = heslo
-                   Dim shown = Ui.Answering(Sub() f.B_ok.PerformClick(), "OK")
-                   Assert.Contains(sprava, String.Join(vbLf, shown))
+                   Dim chyby As New List(Of String)
+                   Dim shown = Ui.Answering(Sub() f.B_ok.PerformClick(), {"OK"}, errors:=chyby, ifAsked:=True)
+                   Assert.Contains(sprava, String.Join(vbLf, shown.Concat(chyby)))
                    Assert.Equal(before, Application.OpenForms.OfType(Of F_Main).Count())
                    f.Dispose()
                End Sub)
@@ -62,7 +61,7 @@ Public Class SessionTests
     ' J02: "Nastavenie" tab of F_login saves server and database; the next login form starts with them.
     <Fact>
     Public Sub LoginSettings_Save_NextLoginFormShowsThem()
-        Dim databaza = "J02_" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim databaza = "J02_" & Ui.Mark()
         Ui.Run(Sub()
                    Dim f As New F_login()
                    Dim dalsi As New F_login()
@@ -89,7 +88,7 @@ Public Class SessionTests
     Public Sub ChangePassword_FromStatusBar_StoresNewPassword()
         Dim login = NewUser(admin:=True)
         AsUser(login, Sub(m)
-                          ClickItem(m.btnZmenaHesla)
+                          UiRibbon.Click(m.btnZmenaHesla)
                           Dim f = Ui.OpenForm(Of F_ZmenaHesla)()
                           Assert.Equal(UserCode(login), CInt(f.KODUziv))
                           f.eNoveHeslo1.EditValue = "nove"
@@ -104,7 +103,7 @@ Public Class SessionTests
     Public Sub ChangePassword_WrongOldOrUnequalNew_KeepsPassword()
         Dim login = NewUser()
         AsUser(login, Sub(m)
-                          ClickItem(m.btnZmenaHesla)
+                          UiRibbon.Click(m.btnZmenaHesla)
                           Dim f = Ui.OpenForm(Of F_ZmenaHesla)()
                           f.ePovHeslo.EditValue = "zle"
                           f.eNoveHeslo1.EditValue = "nove"
@@ -149,7 +148,7 @@ Public Class SessionTests
     Public Sub About_Opens_AsSeparateWindow()
         Ui.Run(Sub()
                    Dim m = Ui.Main()
-                   ClickItem(m.btnOPrograme)
+                   UiRibbon.Click(m.btnOPrograme)
                    Dim f = Ui.OpenForm(Of F_OPrograme)()
                    Assert.NotNull(f)
                    Assert.Equal("O programe", f.Text)
@@ -203,7 +202,7 @@ Public Class SessionTests
     ' B2: at the time set in T_Cis_Ini, F_Main's Timer1 imports the invoices of AutoImportRok1.
     <Fact>
     Public Sub AutoImport_AtScheduledTime_ImportsYear1()
-        Dim cislo = "B2" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim cislo = "B2" & Ui.Mark()
         PohodaYear(2009)
         Ui.Sql("insert into Pohoda1.dbo.FA (Cislo, DatZdPln, DatUcP, KcCelkem) values (@p0, '2009-03-01', '2009-03-01', 100)", cislo)
         Dim login = NewUser(autoImport:=True)
@@ -223,7 +222,7 @@ Public Class SessionTests
     ' B2 rule: a start after the scheduled time moves the run to the next day instead of importing at once.
     <Fact>
     Public Sub AutoImport_StartAfterScheduledTime_WaitsForNextDay()
-        Dim cislo = "B2" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim cislo = "B2" & Ui.Mark()
         PohodaYear(2009)
         Ui.Sql("insert into Pohoda1.dbo.FA (Cislo, DatZdPln, DatUcP, KcCelkem) values (@p0, '2009-04-01', '2009-04-01', 100)", cislo)
         Dim login = NewUser(autoImport:=True)
@@ -242,7 +241,7 @@ Public Class SessionTests
     <InlineData("No")>
     <InlineData("Yes")>
     Public Sub ImportLock_HeldByAnother_AsksBeforeImporting(odpoved As String)
-        Dim cislo = "L" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim cislo = "L" & Ui.Mark()
         PohodaYear(2009)
         Ui.Sql("insert into Pohoda1.dbo.FA (Cislo, DatZdPln, DatUcP, KcCelkem) values (@p0, '2009-05-01', '2009-05-01', 100)", cislo)
         Dim ine = UserCode(NewUser())
@@ -305,13 +304,6 @@ Public Class SessionTests
                        spat.Dispose()
                    End Try
                End Sub)
-    End Sub
-
-    ''' <summary>Clicks the view (ribbon or status bar button) of a bar item, as the user does.</summary>
-    Friend Shared Sub ClickItem(item As DevExpress.XtraBars.BarItem)
-        Dim views = Application.OpenForms.Cast(Of Form).SelectMany(Function(f) Ui.AllControls(f)).OfType(Of ToolStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem))
-        views.First(Function(v) v.Tag Is item).PerformClick()
-        Ui.Pump(100)
     End Sub
 
     Private Shared Sub Tick(m As F_Main)

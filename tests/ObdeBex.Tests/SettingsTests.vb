@@ -1,25 +1,20 @@
-Imports DevExpress.XtraGrid.Views.Grid
-
 Public Class SettingsTests
     ' J43: "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account.
     <Fact>
     Public Sub Users_AddThroughDialog_SavedAndListed()
         Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
         Ui.Run(Sub()
-                   Dim m = Ui.Main()
-                   SessionTests.ClickItem(m.btnUzivatelia)
-                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
-                   Assert.Same(m, f.MdiParent)
+                   Dim f = Ui.OpenScreen(Of F_Uzivatelia)(Function(m) m.btnUzivatelia)
                    Assert.True(f.gwUzivatelia.RowCount > 0)
                    f.gwUzivatelia.FocusedRowHandle = 0
-                   InDialog(Of F_Uzivatel)(Sub() f.B_pridat.PerformClick(),
-                                           Sub(d)
-                                               d.eMeno.EditValue = "Nový " & login
-                                               d.eLogin.EditValue = login
-                                               d.PristProgramCheckEdit.EditValue = True
-                                               d.PristTrzbyLookUpEdit.EditValue = 1
-                                               d.BT_ok.PerformClick()
-                                           End Sub)
+                   Ui.Answering(Sub() f.B_pridat.PerformClick(),
+                                Ui.InDialog(Of F_Uzivatel)(Sub(d)
+                                                               d.eMeno.EditValue = "Nový " & login
+                                                               d.eLogin.EditValue = login
+                                                               d.PristProgramCheckEdit.EditValue = True
+                                                               d.PristTrzbyLookUpEdit.EditValue = 1
+                                                               d.BT_ok.PerformClick()
+                                                           End Sub))
                    f.BT_obnovit.PerformClick()
                    Assert.Contains(login, Enumerable.Range(0, f.gwUzivatelia.RowCount).Select(Function(i) CStr(f.gwUzivatelia.GetRowCellValue(i, "Login"))))
                End Sub)
@@ -33,17 +28,15 @@ Public Class SettingsTests
         Dim shown As List(Of String) = Nothing
         Dim ostalOtvoreny As Boolean
         Ui.Run(Sub()
-                   Dim m = Ui.Main()
-                   SessionTests.ClickItem(m.btnUzivatelia)
-                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
+                   Dim f = Ui.OpenScreen(Of F_Uzivatelia)(Function(m) m.btnUzivatelia)
                    f.gwUzivatelia.FocusedRowHandle = 0
-                   shown = InDialog(Of F_Uzivatel)(Sub() f.B_pridat.PerformClick(),
-                                                   Sub(d)
-                                                       d.eLogin.EditValue = login
-                                                       d.BT_ok.PerformClick()
-                                                       ostalOtvoreny = d.Visible
-                                                       d.BT_storno.PerformClick()
-                                                   End Sub, "OK", "Yes")
+                   shown = Ui.Answering(Sub() f.B_pridat.PerformClick(),
+                                        Ui.InDialog(Of F_Uzivatel)(Sub(d)
+                                                                       d.eLogin.EditValue = login
+                                                                       d.BT_ok.PerformClick()
+                                                                       ostalOtvoreny = d.Visible
+                                                                       d.BT_storno.PerformClick()
+                                                                   End Sub), "OK", "Yes")
                End Sub)
         Assert.True(ostalOtvoreny)
         Assert.Equal(2, shown.Count)
@@ -59,12 +52,11 @@ Public Class SettingsTests
         If naviazany Then Ui.Sql("insert into T_Firmy_Kontakty (Popis, KodVyt) values ('J43', @p0)", SessionTests.UserCode(login))
         Dim shown As List(Of String) = Nothing
         Ui.Run(Sub()
-                   SessionTests.ClickItem(Ui.Main().btnUzivatelia)
-                   Dim f = Ui.OpenForm(Of F_Uzivatelia)()
+                   Dim f = Ui.OpenScreen(Of F_Uzivatelia)(Function(m) m.btnUzivatelia)
                    f.BT_obnovit.PerformClick()
                    f.gwUzivatelia.FocusedRowHandle = Enumerable.Range(0, f.gwUzivatelia.RowCount).Single(Function(i) CStr(f.gwUzivatelia.GetRowCellValue(i, "Login")) = login)
                    ' The popup menu's Zmazať, as its click raises it.
-                   shown = Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazat), "Yes", "OK")
+                   shown = Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazat), If(naviazany, {"Yes", "OK"}, {"Yes"}))
                End Sub)
         Assert.Equal(If(naviazany, 2, 1), shown.Count)
         If naviazany Then Assert.Contains("nie je možné zmazať", shown(1))
@@ -82,7 +74,7 @@ Public Class SettingsTests
                        f.AutoImportMinutaTextEdit.EditValue = 30
                        f.eAutoRok1.EditValue = "2009"
                        f.eKalkAdr.EditValue = "/tmp/kalk"
-                       Assert.Empty(Ui.Answering(Sub() f.btnUlozit.PerformClick(), "OK"))
+                       Assert.Empty(Ui.Answering(Sub() f.btnUlozit.PerformClick()))
                    End Sub)
             Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Ini where KodCisIni = 0 and RunAutoImport = 1 and AutoImportHodina = 5 and AutoImportMinuta = 30 and AutoImportRok1 = '2009' and KalkAdr = '/tmp/kalk'"))
         Finally
@@ -117,7 +109,9 @@ Public Class SettingsTests
                        Dim f = CType(Nastavenia(Function(c) c.NavBarItem1), F_Cis_Ini)
                        f.eKalkAdr.EditValue = "/tmp/stare"
                        Ui.Sql("update T_Cis_Ini set BeziImport = 1, KtoImport = @p0, KedyImport = getdate() where KodCisIni = 0", SessionTests.UserCode("admin"))
-                       Assert.Single(Ui.Answering(Sub() f.btnUlozit.PerformClick(), "OK"))
+                       Dim chyby As New List(Of String)
+                       Ui.Answering(Sub() f.btnUlozit.PerformClick(), {}, errors:=chyby)
+                       Assert.Single(chyby)
                    End Sub)
             Assert.Equal(True, Ui.Sql("select BeziImport from T_Cis_Ini where KodCisIni = 0"))
             Assert.Equal(povodne, Ui.Sql("select KalkAdr from T_Cis_Ini where KodCisIni = 0"))
@@ -136,7 +130,7 @@ Public Class SettingsTests
                    f.gwPripRet.SetFocusedRowCellValue(f.colSpol, 2)
                    f.gwPripRet.SetFocusedRowCellValue(f.colRok, 1999)
                    f.gwPripRet.SetFocusedRowCellValue(f.colPripRetazec, retazec)
-                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_PripRet where Spol = 2 and Rok = 1999 and PripRetazec = @p0", retazec))
     End Sub
@@ -144,17 +138,17 @@ Public Class SettingsTests
     ' J46: "Typy firmy" (F_Cis_TypyFirmy) adds a firm type and deletes it again.
     <Fact>
     Public Sub FirmTypes_AddThenDelete_Saved()
-        Dim typ = "J46 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim typ = Ui.Mark("J46")
         Ui.Run(Sub()
                    Dim f = CType(Nastavenia(Function(c) c.btmTypyFirmy), F_Cis_TypyFirmy)
                    f.btnPridat.PerformClick()
                    f.gwTypyFirmy.SetFocusedRowCellValue(f.colTypFirmy, typ)
                    f.gwTypyFirmy.SetFocusedRowCellValue(f.colTypFirmySkratka, "J46")
-                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                    Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
                    f.gwTypyFirmy.FocusedRowHandle = Enumerable.Range(0, f.gwTypyFirmy.RowCount).Single(Function(i) CStr(f.gwTypyFirmy.GetRowCellValue(i, f.colTypFirmy)) = typ)
                    Ui.Answering(Sub() f.btmZmazat.PerformClick(), "Yes")
-                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.Equal(0, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
     End Sub
@@ -163,23 +157,23 @@ Public Class SettingsTests
     ' program's lists), then a new module, saved by Uložiť.
     <Fact>
     Public Sub Modules_NewFileTypeAndModule_Saved()
-        Dim typ = "J47 " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000)
         Ui.Run(Sub()
                    Dim f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
-                   InDialog(Of F_TypySuborov)(Sub() f.btnTypySuborov.PerformClick(),
-                                              Sub(d)
-                                                  d.gwTypySuborov.AddNewRow()
-                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSub, typ)
-                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSubSkratka, "J47")
-                                                  d.BTOk.PerformClick()
-                                              End Sub)
+                   Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
+                                Ui.InDialog(Of F_TypySuborov)(Sub(d)
+                                                                  d.gwTypySuborov.AddNewRow()
+                                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSub, typ)
+                                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSubSkratka, "J47")
+                                                                  d.BTOk.PerformClick()
+                                                              End Sub))
                    Assert.Single(F_Main.ParamProg.DSCis.Tables("T_Cis_TypSubor").Select("TypSub = '" & typ & "'"))
                    f.btbPridatModul.PerformClick()
                    f.gwModuly.SetFocusedRowCellValue(f.colKodModul, kodModul)
                    f.gwModuly.SetFocusedRowCellValue(f.colModulSkratka, "J47")
                    f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
-                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick(), "OK"))
+                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", kodModul, typ))
@@ -188,46 +182,14 @@ Public Class SettingsTests
 #Region "Helpers"
     ''' <summary>Opens Nastavenia (F_Ciselniky) from the ribbon and clicks a link of its navigation; returns the form shown beside it.</summary>
     Private Shared Function Nastavenia(link As Func(Of F_Ciselniky, DevExpress.XtraNavBar.NavBarItem)) As Form
-        SessionTests.ClickItem(Ui.Main().btnNastavenia)
+        UiRibbon.Click(Ui.Main().btnNastavenia)
         Dim c = Ui.OpenForm(Of F_Ciselniky)()
         Dim item = link(c)
         Dim button = Ui.AllControls(c.NavBarControl1).OfType(Of Button).Single(Function(b) CType(b.Tag, DevExpress.XtraNavBar.NavBarItemLink).Item Is item)
         ' An editor left with changes by an earlier test asks before it closes.
-        Ui.Answering(Sub() button.PerformClick(), "Yes")
+        Ui.Answering(Sub() button.PerformClick(), {"Yes"}, ifAsked:=True)
         Return CType(c.SplitContainerControl1.Panel2.Controls(0), Form)
     End Function
 
-    ''' <summary>
-    ''' Runs the action; the modal T it opens is handed to fill (which ends by clicking its button), and each
-    ''' message box opened over it is answered in turn (by a second timer, as a timer does not tick again while
-    ''' its own handler waits in a modal window). Returns the texts of the answered boxes.
-    ''' </summary>
-    Private Shared Function InDialog(Of T As Form)(action As Action, fill As Action(Of T), ParamArray answers As String()) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim pending As New Queue(Of String)(answers)
-        Dim seen As New HashSet(Of Form)
-        Dim dialogTimer As New Timer With {.Interval = 50}
-        Dim answerTimer As New Timer With {.Interval = 50}
-        Dim top = Function() Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-        AddHandler dialogTimer.Tick, Sub()
-                                         Dim d = TryCast(top(), T)
-                                         If d IsNot Nothing AndAlso seen.Add(d) Then fill(d)
-                                     End Sub
-        AddHandler answerTimer.Tick, Sub()
-                                         Dim box = top()
-                                         If box Is Nothing OrElse TypeOf box Is T OrElse pending.Count = 0 OrElse Not seen.Add(box) Then Return
-                                         shown.Add(String.Join(vbLf, Ui.AllControls(box).Select(Function(c) c.Text)))
-                                         Ui.AllControls(box).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = pending.Dequeue()).PerformClick()
-                                     End Sub
-        dialogTimer.Start()
-        answerTimer.Start()
-        Try
-            action()
-        Finally
-            dialogTimer.Stop()
-            answerTimer.Stop()
-        End Try
-        Return shown
-    End Function
 #End Region
 End Class

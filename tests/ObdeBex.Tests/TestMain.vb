@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-Imports Xunit.Runners
-
 ''' <summary>
 ''' Runs this assembly's tests in its own process, whose product name is ObdeBex as the program's is
 ''' (F_Main.OtvorForm finds the forms it opens by Application.ProductName), and prints
@@ -18,8 +14,8 @@ Module TestMain
         Next
         Dim passed = 0, failed = 0, skipped = 0
         Dim current = "", started = DateTime.Now
-        Dim done As New ManualResetEvent(False)
-        Dim runner = AssemblyRunner.WithoutAppDomain(Assembly.GetExecutingAssembly().Location)
+        Dim done As New Threading.ManualResetEvent(False)
+        Dim runner = AssemblyRunner.WithoutAppDomain(Reflection.Assembly.GetExecutingAssembly().Location)
         runner.OnTestStarting = Sub(info)
                                     current = info.TestDisplayName
                                     started = DateTime.Now

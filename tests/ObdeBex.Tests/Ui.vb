@@ -1,14 +1,12 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the program's forms the way the program does: on one UI thread with a message loop,
 ''' against the SQL stand-in that .ci/test started (OBDEBEX_SERVER). A modal window the program
 ''' opens is answered by clicking its button, as a user would.
 ''' </summary>
 Public Module Ui
-    Private _thread As Thread
+    Private _thread As Threading.Thread
     Private _host As Control
-    Private ReadOnly _ready As New ManualResetEvent(False)
+    Private ReadOnly _ready As New Threading.ManualResetEvent(False)
 
     Public ReadOnly Property Server As String
         Get
@@ -37,11 +35,11 @@ Public Module Ui
     End Sub
 
     Private Sub Start()
-        _thread = New Thread(Sub()
+        _thread = New Threading.Thread(Sub()
                                  ' The program is written for a Slovak Windows (dates such as "31.12." & year).
-                                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
+                                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
                                  ' Invoke runs the action in the test thread's context, whose culture flows with it.
-                                 Globalization.CultureInfo.DefaultThreadCurrentCulture = Thread.CurrentThread.CurrentCulture
+                                 Globalization.CultureInfo.DefaultThreadCurrentCulture = Threading.Thread.CurrentThread.CurrentCulture
                                  ObdeBex.My.MySettings.Default.ConnString = ConnString
                                  ObdeBex.My.MySettings.Default.server = Server
                                  ObdeBex.My.MySettings.Default.databaza = "ObdeBex"
@@ -52,7 +50,7 @@ Public Module Ui
                                  _ready.Set()
                                  Application.Run()
                              End Sub)
-        _thread.SetApartmentState(ApartmentState.STA)
+        _thread.SetApartmentState(Threading.ApartmentState.STA)
         _thread.IsBackground = True
         _thread.Start()
         _ready.WaitOne()
@@ -63,38 +61,134 @@ Public Module Ui
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
         Do
             Application.DoEvents()
-            Thread.Sleep(10)
+            Threading.Thread.Sleep(10)
         Loop While DateTime.Now < until
     End Sub
 
     ''' <summary>
-    ''' Runs the action; each modal window it opens is answered with the button whose text is the next
-    ''' of the answers. Returns the texts the answered windows showed.
+    ''' Runs the action and answers each modal window it opens, in turn, with the next answer: a text
+    ''' clicks the button of that text (a file dialog gets it as the file name and is confirmed), an
+    ''' Action(Of Form) (see InDialog) works the window as a user would. An error window (F_InfoOkno),
+    ''' a window no answer is left for, a button not found within 5 s, or an answer not asked for fails
+    ''' the test. Of nested calls only the innermost answers, and only windows opened after it began.
+    ''' Returns the texts of the windows answered with a text.
     ''' </summary>
-    Public Function Answering(action As Action, ParamArray answers As String()) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim pending As New Queue(Of String)(answers)
-        Dim seen As New HashSet(Of Form)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) AndAlso pending.Count > 0 Then
-                                           Dim button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = pending.Peek())
-                                           If button Is Nothing Then Continue For
-                                           seen.Add(f)
-                                           pending.Dequeue()
-                                           shown.Add(String.Join(vbLf, AllControls(f).Select(Function(c) c.Text)))
-                                           f.BeginInvoke(New Action(AddressOf button.PerformClick)) ' after this tick: a window the click opens must not stop the timer
-                                       End If
-                                   Next
-                               End Sub
+    Public Function Answering(action As Action, ParamArray answers As Object()) As List(Of String)
+        Return Answering(action, answers, Nothing, False)
+    End Function
+
+    ''' <summary>As Answering; errors: error windows are closed and their texts land here instead of failing the test; ifAsked: answers nobody asked for are let be.</summary>
+    Public Function Answering(action As Action, answers As Object(), Optional errors As List(Of String) = Nothing, Optional ifAsked As Boolean = False) As List(Of String)
+        _depth += 1
+        Dim mine = _depth
+        Dim shown As New List(Of String), faults As New List(Of String)
+        Dim pending As New Queue(Of Object)(answers)
+        Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim first As New Dictionary(Of Form, DateTime)
+        Dim failure As Exception = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 30}
+        AddHandler timer.Tick,
+            Sub()
+                If mine <> _depth Then Return
+                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not x.IsDisposed AndAlso Not seen.Contains(x)).ToList()
+                    Dim buttons = AllControls(f).OfType(Of Button)().ToList()
+                    Dim info = TryCast(f, ObdeBex.F_InfoOkno)
+                    If failure IsNot Nothing Then
+                        ' after a failed step every window is let go, so the test ends with its failure
+                        seen.Add(f)
+                        Dim leave = buttons.FirstOrDefault(Function(b) b.Text = "Yes" OrElse b.Text = "OK")
+                        If leave IsNot Nothing Then f.BeginInvoke(New Action(AddressOf leave.PerformClick)) Else f.Close()
+                    ElseIf info IsNot Nothing OrElse pending.Count = 0 Then
+                        seen.Add(f)
+                        If info Is Nothing Then
+                            faults.Add("Not expected: " & WindowText(f))
+                        ElseIf errors IsNot Nothing Then
+                            errors.Add(info.InfoText)
+                        Else
+                            faults.Add(info.InfoText)
+                        End If
+                        f.Close()
+                    ElseIf TypeOf pending.Peek() Is Action(Of Form) Then
+                        seen.Add(f)
+                        Dim work = CType(pending.Dequeue(), Action(Of Form))
+                        Dim target = f
+                        f.BeginInvoke(Sub()
+                                          Try
+                                              work(target)
+                                          Catch ex As Exception
+                                              failure = ex
+                                              If Not target.IsDisposed Then target.Close()
+                                          End Try
+                                      End Sub)
+                    Else
+                        Dim answer = CStr(pending.Peek())
+                        Dim button = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+                        Dim fileName As ComboBox = Nothing
+                        If button Is Nothing Then
+                            fileName = AllControls(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                            If fileName IsNot Nothing Then button = buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save")
+                        End If
+                        If button Is Nothing Then
+                            If Not first.ContainsKey(f) Then first(f) = DateTime.Now
+                            If DateTime.Now - first(f) < TimeSpan.FromSeconds(5) Then Continue For
+                            seen.Add(f)
+                            faults.Add("No button " & answer & " in: " & WindowText(f))
+                            f.Close()
+                            Continue For
+                        End If
+                        seen.Add(f)
+                        pending.Dequeue()
+                        shown.Add(WindowText(f))
+                        If fileName IsNot Nothing Then fileName.Text = answer
+                        ' clicked after this tick: a window the click opens gets ticks of its own
+                        f.BeginInvoke(New Action(AddressOf button.PerformClick))
+                    End If
+                Next
+            End Sub
         timer.Start()
         Try
             action()
+            Pump(50)
         Finally
-            timer.Stop()
+            timer.Dispose()
+            _depth -= 1
         End Try
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(faults.Count = 0, String.Join(vbLf, faults))
+        Assert.True(ifAsked OrElse pending.Count = 0, "Not asked: " & String.Join(", ", pending))
         Return shown
+    End Function
+
+    ''' <summary>The nesting of Answering: the innermost one answers.</summary>
+    Private _depth As Integer
+
+    ''' <summary>An answer for Answering: the window, a T, is handed to work, which ends by clicking its button.</summary>
+    Public Function InDialog(Of T As Form)(work As Action(Of T)) As Action(Of Form)
+        Return Sub(f) work(CType(f, T))
+    End Function
+
+    ''' <summary>The window's title and texts (a message box under Mono draws its text itself rather than in a label).</summary>
+    Private Function WindowText(f As Form) As String
+        Dim message = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return String.Join(vbLf, {f.Text, message?.GetValue(f)}.Concat(AllControls(f).Select(Function(c) c.Text)))
+    End Function
+
+    ''' <summary>Opens a screen through its ribbon item as F_Main does (an MDI child; an earlier copy is closed first) and returns it.</summary>
+    Public Function OpenScreen(Of T As Form)(item As Func(Of ObdeBex.F_Main, DevExpress.XtraBars.BarItem)) As T
+        Dim m = Main()
+        For Each old In Application.OpenForms.OfType(Of T)().ToList()
+            old.Close()
+        Next
+        Answering(Sub() UiRibbon.Click(item(m)))
+        Dim f = OpenForm(Of T)()
+        Assert.NotNull(f)
+        Assert.Same(m, f.MdiParent)
+        Return f
+    End Function
+
+    ''' <summary>Marks a test's rows (the job and 8 random characters), so tests that share the database see only their own.</summary>
+    Public Function Mark(Optional job As String = "") As String
+        Return If(job = "", "", job & " ") & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
@@ -135,9 +229,9 @@ Public Module Ui
 End Module
 
 Public Module UiRibbon
-    ''' <summary>Clicks an item of F_Main's ribbon or status bar as a user would (a disabled item ignores it).</summary>
+    ''' <summary>Clicks an item of a main window's ribbon or status bar as a user would (a disabled item ignores it).</summary>
     Public Sub Click(item As DevExpress.XtraBars.BarItem)
-        Dim all = Ui.AllControls(Ui.Main()).OfType(Of ToolStrip)().SelectMany(Function(s) StripItems(s.Items))
+        Dim all = Application.OpenForms.OfType(Of ObdeBex.F_Main)().SelectMany(Function(m) Ui.AllControls(m)).OfType(Of ToolStrip)().SelectMany(Function(s) StripItems(s.Items))
         all.First(Function(i) i.Tag Is item).PerformClick()
     End Sub
 
