@@ -34,4 +34,19 @@ Public Class R_VykonyTlacMes
 
   End Sub
 
+  Private Sub Detail_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
+    Try
+      rMesiac.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.Mesiac")
+      rPlanHod.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.PlanHod", "{0:n0}")
+      rSkutHod.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.SkutHod", "{0:n0}")
+      rKritHod.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.KritHod", "{0:n0}")
+      rPlanVyk.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.PlanVyk", "{0:n0}")
+      rSkutVyk.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.SkutVyk", "{0:n0}")
+      rKritVyk.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.KritVyk", "{0:n0}")
+      rPercVyk.DataBindings.Add("Text", SqlDataDS, "V_VykVyrMes_DoplT.PercVyk", "{0:n2}")
+    Catch ex As Exception
+      M_Rozne.zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
+    End Try
+  End Sub
+
 End Class
