@@ -42,6 +42,7 @@ Public Class F_Subory
                 sFilter = " and (Popis like '%' + @textHladat + '%' " &
                     "or NazovSuboru like '%' + @textHladat + '%') "
             End If
+            If Not prazdna(vpTypSub.EditValue) Then sFilter &= " and KodTypSubor = @KodTypSub "
 
 
             Using SQLConn As New SqlConnection(My.Settings.ConnString)
@@ -57,6 +58,7 @@ Public Class F_Subory
                 ' The parameter is always added. When no search text is set, the query does not
                 ' reference it and its empty value has no effect.
                 SQLAdapt1.SelectCommand.Parameters.AddWithValue("@textHladat", textHladat)
+                SQLAdapt1.SelectCommand.Parameters.AddWithValue("@KodTypSub", If(prazdna(vpTypSub.EditValue), DBNull.Value, vpTypSub.EditValue))
                 SQLAdapt1.Fill(SQLDataDS, "V_Subory")
                 SQLConn.Close()
             End Using
