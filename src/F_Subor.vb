@@ -332,4 +332,12 @@ Public Class F_Subor
     Private Sub btnStiahnut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStiahnut.Click
         StiahSubor()
     End Sub
+
+    Private Sub btnCopyClip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyClip.Click
+        Try
+            M_Subory.UlozDoClipBoardu(_KODSubor)
+        Catch ex As Exception
+            zobr_chybu(Reflection.MethodBase.GetCurrentMethod().Name & vbCrLf & vbCrLf & ex.ToString)
+        End Try
+    End Sub
 End Class
