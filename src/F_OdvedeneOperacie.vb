@@ -3,6 +3,8 @@
 ''' and per source.
 ''' </summary>
 Public Class F_OdvedeneOperacie
+    ' The last exclusion clause, shown by eCoJeVyluc.
+    Private pomfiltrovat As String = ""
 
     Private Sub F_OperacieOdvPrac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         eOd.DateTime = M_Rozne.FirstDayOfMonth( M_Rozne.datetime_server())
@@ -17,7 +19,7 @@ Public Class F_OdvedeneOperacie
     Private Sub filtruj()
         Try
             Dim datumur As String, datumOd As String,           datumdo As String, t1 As String, t2 As String, t3 As String, t4 As String, tabulka As String
-            Dim data As SqlClient.SqlDataAdapter, pomfiltrovat As String
+            Dim data As SqlClient.SqlDataAdapter
             Me.Cursor = Cursors.WaitCursor
 
             pomfiltrovat = ""
@@ -251,6 +253,10 @@ Public Class F_OdvedeneOperacie
 
     Private Sub eVyluc_CheckedChanged(sender As Object, e As EventArgs) Handles eVyluc.CheckedChanged
         filtruj()
+    End Sub
+
+    Private Sub eCoJeVyluc_Click(sender As Object, e As EventArgs) Handles eCoJeVyluc.Click
+        MsgBox(pomfiltrovat)
     End Sub
 
 End Class
