@@ -113,7 +113,7 @@ Public Class cUctDennikImport
             Dim r_sampInformPohoda As DataRow
             Pocitadlo = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            _eProgress.Caption = "Import objednávok pre rok: " & r.ToString & ", " & M_Rozne.SpolText(Spol)
+            _eProgress.Caption = "Import účtovného denníka pre rok: " & r.ToString & ", " & M_Rozne.SpolText(Spol)
             For Each r_sampInformPohoda In ds.Tables("pUD").Rows
                 _eProgress.EditValue = Pocitadlo
                 Pocitadlo = Pocitadlo + 1
