@@ -360,29 +360,38 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select max(KodSubor) from T_Subory where Popis = @p0", popis))
     End Function
 
-    ' J15: the list of all stored files searches in their descriptions and names.
+    ' J15: the list of all stored files searches in their descriptions and names, and lists the files
+    ' of the chosen type only.
     <Fact>
     Public Sub FilesList_Search_ShowsMatchingFiles()
         Dim z = Ui.Mark("J15")
         Dim kod = NovaFirma(z)
         Dim hladany = NovySubor(kod, z & " zmluva")
-        NovySubor(kod, "J15 iný")
+        Dim iny = NovySubor(kod, "J15 iný")
+        Dim typy = {hladany, iny}.Select(Function(s) CInt(Ui.Sql("insert into T_Cis_TypSubor (TypSubSkratka, TypSub) values ('J15', @p0); " &
+            "update T_Subory set KodTypSubor = scope_identity() where KodSubor = @p1; select scope_identity()", z & s, s))).ToArray()
         Spusti(Sub()
                    Dim f = Ui.OpenScreen(Of F_Subory)(Function(m) m.btmSubory)
+                   Dim kody = Function() Enumerable.Range(0, f.gwSubory.RowCount).Select(Function(r) CInt(f.gwSubory.GetRowCellValue(r, "KodSubor"))).ToArray()
                    f.vpFulltext.EditValue = z
                    f.BT_obnovit.PerformClick()
-                   Assert.Equal(1, f.gwSubory.RowCount)
-                   Assert.Equal(hladany, CInt(f.gwSubory.GetRowCellValue(0, "KodSubor")))
+                   Assert.Equal({hladany}, kody())
+                   f.vpFulltext.EditValue = Nothing
+                   f.vpTypSub.EditValue = typy(1)
+                   Assert.Equal({iny}, kody())
+                   f.vpTypSub.EditValue = Nothing
+                   Assert.Subset(kody().ToHashSet(), {hladany, iny}.ToHashSet())
                    f.Close()
                End Sub)
     End Sub
 
-    ' J16: a file record opened from the files list is edited and saved; the list shows the change.
+    ' J16: a file record opened from the files list puts its file on the clipboard, is edited and saved;
+    ' the list shows the change.
     <Fact>
     Public Sub FileRecord_EditDescription_SavesAndRefreshesList()
         Dim z = Ui.Mark("J16")
         Dim kodSubor = NovySubor(NovaFirma(z), z)
-        Spusti(Sub()
+        SoSubormi(Sub(root) Spusti(Sub()
                    Dim f = Ui.OpenScreen(Of F_Subory)(Function(m) m.btmSubory)
                    f.vpFulltext.EditValue = z
                    f.BT_obnovit.PerformClick()
@@ -390,13 +399,19 @@ Public Class CrmTests
                    f.btnZobrZaznSub.PerformClick()
                    Dim zaznam = Ui.OpenForm(Of F_Subor)()
                    Assert.Equal(kodSubor, CInt(zaznam.KODSubor))
+                   Dim subor = CestaSuboru(kodSubor)
+                   IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(subor))
+                   IO.File.WriteAllText(subor, "obsah")
+                   Clipboard.Clear()
+                   zaznam.btnCopyClip.PerformClick()
+                   Assert.Equal({subor}, CType(Clipboard.GetData(DataFormats.FileDrop), String())?.Select(Function(c) c.Replace("\", "/")))
                    zaznam.PopisTextEdit.EditValue = z & " nový popis"
                    Ui.Answering(Sub() zaznam.BTOk.PerformClick())
                    Assert.False(zaznam.Visible)
                    Assert.Equal(z & " nový popis", Ui.Sql("select Popis from T_Subory where KodSubor = @p0", kodSubor))
                    Assert.Equal(z & " nový popis", f.gwSubory.GetRowCellValue(0, "Popis"))
                    f.Close()
-               End Sub)
+               End Sub))
     End Sub
 #End Region
 
