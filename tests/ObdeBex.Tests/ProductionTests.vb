@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class ProductionTests
 
-    ' J17: source operations, summed per month and order for the chosen dates.
+    ' J17: source operations, summed per month and order for the chosen dates; the exclusion rule shown.
     <Fact>
     Public Sub OdvedeneOperacie_GroupedByMonthAndOrder_SumsHoursAndOutput()
         Prac(9171, "Lis J17")
@@ -28,6 +28,7 @@ Public Class ProductionTests
                        Assert.Equal(8D, CDec(f.gwOdvOper.GetRowCellValue(mesiace(0), "Čas")) + CDec(f.gwOdvOper.GetRowCellValue(mesiace(1), "Čas")))
                        Dim marec = mesiace.Single(Function(r) f.gwOdvOper.GetRowCellValue(r, "Mesiac") = "3/2013")
                        Assert.Equal(160D, CDec(f.gwOdvOper.GetRowCellValue(marec, "Výkon")))
+                       Assert.Contains("KodPrac <> 41", Ui.Answering(Sub() f.eCoJeVyluc.PerformClick(), "OK").Single())
                    Finally
                        f.Close()
                    End Try
@@ -276,6 +277,10 @@ Public Class ProductionTests
                        Assert.Equal(strany(vzor), tlacene)
                        vzor.Close()
                        Assert.Equal("35,00 %", rep.XrLabel3.Text)
+                       ' The monthly subreport's June row as printed: the numbers as n0, the percentage as n2.
+                       Dim texty = CType(GetType(DevExpress.XtraReports.UI.XtraReport).GetField("built", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rep), IEnumerable).
+                           Cast(Of Object)().Select(Function(i) CStr(i.GetType().GetField("Text").GetValue(i)))
+                       Assert.Contains("|6|10|6|-4|100|60|-40|60,00|", String.Join("|", texty))
                        Dim mes = CType(rep.r1.ReportSource, R_VykonyTlacMes).SQLDataDS.Tables("V_VykVyrMes_DoplT")
                        Assert.Equal(12, mes.Rows.Count)
                        Assert.Equal(60D, mes.Select("Mesiac = 6")(0)("SkutVyk"))
