@@ -112,8 +112,8 @@ Public Class ImportTests
         Assert.False(Zamknute())
     End Sub
 
-    ' J39: the journal entries of the chosen year come from both companies into T_UctDennik; the
-    ' journal view marks the entries between the two companies.
+    ' J39: the journal entries of the chosen year come from both companies into T_UctDennik, under a
+    ' progress caption that names the journal; the journal view marks the entries between the two companies.
     <Fact>
     Public Sub ImportUctDennik_ChosenYear_CopiesJournalOfBothCompanies()
         Dim z = Ui.Mark()
@@ -124,6 +124,7 @@ Public Class ImportTests
         Ui.Sql("update T_CasAktualizacie set UctDennik = null where KodAkt = 0")
 
         BezChyby(VImporte("2022", Function(f) f.btmImpUctDennik))
+        Ui.Run(Sub() Assert.StartsWith("Import účtovného denníka pre rok: 2022", Ui.Main().eProgress.Caption))
 
         Assert.Equal({"1|250|0|601000", "2|75|1|601000"}, Riadky("select Spolocnost, Kc, MedziSpol, UD from V_UctDennik where Cislo = @p0 order by Spolocnost", "UD" & z))
         Assert.NotEqual(DBNull.Value, Ui.Sql("select UctDennik from T_CasAktualizacie where KodAkt = 0"))
