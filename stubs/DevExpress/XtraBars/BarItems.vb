@@ -295,6 +295,8 @@ Namespace DevExpress.XtraBars
             MyBase.UpdateView(view)
             Dim host = CType(CType(view, ToolStripControlHost).Control, EditHost)
             host.Caption.Text = Caption
+            ' Mono's strip leaves a hosted control shown when its item is no longer available.
+            host.Visible = view.Available
             view.Size = host.GetPreferredSize(Size.Empty)
         End Sub
 

@@ -343,7 +343,7 @@ Namespace DevExpress.XtraCharts
             Next
         End Sub
 
-        ''' <summary>The arguments of all series, each series' order kept (numbers sorted when the scale is numerical).</summary>
+        ''' <summary>The arguments of all series, each series' order kept, in the pivot's row order when bound to one (numbers sorted when the scale is numerical).</summary>
         Private Function Arguments() As List(Of String)
             Dim args As New List(Of Object)
             For Each s In _series
@@ -358,6 +358,10 @@ Namespace DevExpress.XtraCharts
                     End If
                 Next
             Next
+            If boundPivot IsNot Nothing Then
+                Dim rows = Enumerable.Range(0, boundPivot.Result.RowCount).Select(Function(i) boundPivot.Result.RowHeader(i)).ToList()
+                args = args.OrderBy(Function(a) rows.IndexOf(Convert.ToString(a, CultureInfo.CurrentCulture))).ToList()
+            End If
             If _series.Count > 0 AndAlso _series(0).ArgumentScaleType = ScaleType.Numerical AndAlso args.All(Function(a) IsNumeric(a)) Then
                 args = args.OrderBy(Function(a) Convert.ToDouble(a, CultureInfo.InvariantCulture)).ToList()
             End If
