@@ -334,11 +334,15 @@ Namespace DevExpress.XtraEditors
             UpdateDisplay()
         End Sub
 
-        ''' <summary>Items fill the box evenly: as many rows as fit in the height, the rest in columns.</summary>
+        ''' <summary>Items fill the box evenly: as many rows as fit in the height (more, while a line still fits, when the widest caption would be cut), the rest in columns.</summary>
         Private Sub LayoutButtons()
             Dim count = panel.Controls.Count
             If count = 0 Then Return
             Dim rows = Math.Max(1, Math.Min(count, panel.ClientSize.Height \ 22))
+            Dim widest = panel.Controls.Cast(Of Control)().Max(Function(c) TextRenderer.MeasureText(c.Text, c.Font).Width + 20)
+            While rows < count AndAlso panel.ClientSize.Height \ (rows + 1) >= panel.Font.Height AndAlso panel.ClientSize.Width \ CInt(Math.Ceiling(count / rows)) - 4 < widest
+                rows += 1
+            End While
             Dim columns = CInt(Math.Ceiling(count / rows))
             Dim w = Math.Max(1, panel.ClientSize.Width \ columns), h = Math.Max(1, panel.ClientSize.Height \ rows)
             For i = 0 To count - 1

@@ -66,6 +66,8 @@ Namespace DevExpress.XtraEditors
                 For i = made.Count - 1 To 0 Step -1
                     row.Controls.Add(made(i))
                 Next
+                ' Mono's table does not widen its columns for a control that spans them: the buttons set its least width.
+                table.MinimumSize = New Size(row.PreferredSize.Width, 0)
                 table.Controls.Add(row, 0, 1)
                 table.SetColumnSpan(row, 2)
                 Controls.Add(table)
