@@ -63,6 +63,20 @@ Public Class FinanceTests
         Return If(p Is Nothing, CType(Nothing, Decimal?), CDec(p.Value))
     End Function
 
+    ''' <summary>The chart's arguments, as its export (btnGrafToXls) writes them, follow the pivot's rows (its total row aside).</summary>
+    Private Shared Sub GrafPodlaPivotu(export As DevExpress.XtraEditors.SimpleButton, p As DevExpress.XtraPivotGrid.PivotGridControl, z As String)
+        Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), z.Replace(" ", "_") & ".xlsx")
+        Try
+            Ui.Answering(Sub() export.PerformClick(), subor)
+        Catch ex As ComponentModel.Win32Exception
+            ' the file is written; opening it fails here, where no program is registered for .xlsx
+        End Try
+        Dim argumenty = MiniExcelLibs.MiniExcel.Query(subor).Cast(Of IDictionary(Of String, Object)).Skip(1).Select(Function(r) CStr(r("A"))).ToArray()
+        IO.File.Delete(subor)
+        Dim riadky = Tabulka(p).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray()
+        Assert.Equal(riadky.Take(riadky.Length - 1).ToArray(), argumenty)
+    End Sub
+
     Private Shared Function Riadok(gw As DevExpress.XtraGrid.Views.Grid.GridView, pole As String, hodnota As Object) As Integer
         Dim h = gw.LocateByValue(pole, hodnota)
         Assert.True(h >= 0, pole & " " & Convert.ToString(hodnota) & " not shown")
@@ -131,7 +145,8 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J29: orders compared by years: the month rows of each year's column sum that year's received orders.
+    ' J29: orders compared by years: the month rows of each year's column sum that year's received orders;
+    ' the chart shows the months in the pivot's order, though a later year brings a month between earlier ones.
     <Fact>
     Public Sub OrdersCompareYears_SumsEachYearByMonth()
         Dim z = Ui.Mark("J29")
@@ -139,10 +154,13 @@ Public Class FinanceTests
         Objednavka(z & "b", 2, #6/30/2063#, 80)
         Objednavka(z & "c", 1, #6/15/2064#, 500)
         Objednavka(z & "d", 1, #6/16/2064#, 50, storno:=#6/17/2064#)
+        Objednavka(z & "e", 1, #12/1/2063#, 10)
+        Objednavka(z & "f", 1, #11/1/2064#, 10)
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of F_ObjPorRokov)(Function(m) m.btnObjPorRokov)
                    Suma(200D, Bunka(f.grObj, "06-jún", "2063"))
                    Suma(500D, Bunka(f.grObj, "06-jún", "2064"))
+                   GrafPodlaPivotu(f.btnGrafToXls, f.grObj, z)
                    f.Close()
                End Sub)
     End Sub
@@ -356,7 +374,8 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J34: revenue compared by years: each year's column sums that year's counted invoices per month.
+    ' J34: revenue compared by years: each year's column sums that year's counted invoices per month;
+    ' the chart shows the months in the pivot's order.
     <Fact>
     Public Sub RevenueCompareYears_SumsEachYearByMonth()
         Dim z = Ui.Mark("J34")
@@ -364,10 +383,13 @@ Public Class FinanceTests
         Faktura(z & "b", 2, #6/30/2070#, 80)
         Faktura(z & "c", 1, #6/15/2071#, 500)
         Faktura(z & "d", 1, #6/16/2071#, 50, agenda:=8)
+        Faktura(z & "e", 1, #12/1/2070#, 10)
+        Faktura(z & "f", 1, #11/1/2071#, 10)
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of F_TrzbyPorPoRokoch)(Function(m) m.btnTrzbyPorPoRokoch)
                    Suma(200D, Bunka(f.grTrzby, "06-jún", "2070"))
                    Suma(500D, Bunka(f.grTrzby, "06-jún", "2071"))
+                   GrafPodlaPivotu(f.btnGrafToXls, f.grTrzby, z)
                    f.Close()
                End Sub)
     End Sub

@@ -113,7 +113,8 @@ Public Class ImportTests
     End Sub
 
     ' J39: the journal entries of the chosen year come from both companies into T_UctDennik, under a
-    ' progress caption that names the journal; the journal view marks the entries between the two companies.
+    ' progress caption that names the journal and is hidden at the end; the journal view marks the
+    ' entries between the two companies.
     <Fact>
     Public Sub ImportUctDennik_ChosenYear_CopiesJournalOfBothCompanies()
         Dim z = Ui.Mark()
@@ -124,7 +125,12 @@ Public Class ImportTests
         Ui.Sql("update T_CasAktualizacie set UctDennik = null where KodAkt = 0")
 
         BezChyby(VImporte("2022", Function(f) f.btmImpUctDennik))
-        Ui.Run(Sub() Assert.StartsWith("Import účtovného denníka pre rok: 2022", Ui.Main().eProgress.Caption))
+        Ui.Run(Sub()
+                   Dim m = Ui.Main()
+                   Assert.StartsWith("Import účtovného denníka pre rok: 2022", m.eProgress.Caption)
+                   ' the progress bar and its caption leave the status bar when the import ends
+                   Assert.False(m.RibbonStatusBar.Items.OfType(Of ToolStripControlHost)().Single(Function(v) v.Tag Is m.eProgress).Control.Visible)
+               End Sub)
 
         Assert.Equal({"1|250|0|601000", "2|75|1|601000"}, Riadky("select Spolocnost, Kc, MedziSpol, UD from V_UctDennik where Cislo = @p0 order by Spolocnost", "UD" & z))
         Assert.NotEqual(DBNull.Value, Ui.Sql("select UctDennik from T_CasAktualizacie where KodAkt = 0"))
