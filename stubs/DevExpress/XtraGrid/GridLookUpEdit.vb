@@ -34,7 +34,7 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly box As New TextBox With {.ReadOnly = True, .BackColor = SystemColors.Window}
         Private ReadOnly dropButton As New Button With {.Dock = DockStyle.Right, .Width = 18, .TabStop = False}
-        Private popup As ToolStripDropDown
+        Private popup As GridPopup
         Private popupGrid As GridControl
 
         Public Event EditValueChanging As ChangingEventHandler
@@ -83,7 +83,7 @@ Namespace DevExpress.XtraEditors
             popupGrid.MainView = view
             AddHandler view.RowClick, AddressOf PopupRowClick
             AddHandler popupGrid.KeyDown, AddressOf PopupKeyDown
-            popup = New ToolStripDropDown With {.Padding = Padding.Empty, .AutoClose = True}
+            popup = New GridPopup With {.Padding = Padding.Empty, .AutoClose = True}
             popup.Items.Add(New ToolStripControlHost(popupGrid) With {.Padding = Padding.Empty, .AutoSize = False, .Size = popupGrid.Size})
             AddHandler popup.Closed, AddressOf PopupClosed
             Dim h = view.LocateByValue(Properties.ValueMember, EditValue)
@@ -102,14 +102,14 @@ Namespace DevExpress.XtraEditors
                 Pick(Properties.View.FocusedRowHandle)
             ElseIf e.KeyCode = Keys.Escape Then
                 e.Handled = True
-                popup.Close()
+                popup.CloseAsEscape()
             End If
         End Sub
 
         ''' <summary>Takes the key of a row of the drop-down grid, as the user's pick.</summary>
         Private Sub Pick(rowHandle As Integer)
             Dim value = Properties.View.GetRowCellValue(rowHandle, Properties.ValueMember)
-            popup.Close()
+            popup.CloseAsEscape()
             Dim e As New ChangingEventArgs(EditValue, value)
             RaiseEvent EditValueChanging(Me, e)
             If Not e.Cancel Then EditValue = e.NewValue
@@ -127,6 +127,23 @@ Namespace DevExpress.XtraEditors
             view.ReleaseData()
             BeginInvoke(New MethodInvoker(Sub() p.Dispose()))
         End Sub
+
+        ''' <summary>
+        ''' The drop-down. Mono gives the keyboard back only when a drop-down is closed as by Esc: after Close
+        ''' its message loop still sends the keys and clicks to the hidden (and then disposed) drop-down.
+        ''' </summary>
+        Private Class GridPopup
+            Inherits ToolStripDropDown
+
+            Public Sub CloseAsEscape()
+                If Not ProcessDialogKey(Keys.Escape) Then Close()
+            End Sub
+
+            ''' <summary>The arrows move in the grid (Mono's drop-down would take them to move between its items, or close).</summary>
+            Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+                Return (keyData < Keys.Left OrElse keyData > Keys.Down) AndAlso MyBase.ProcessDialogKey(keyData)
+            End Function
+        End Class
     End Class
 
 End Namespace
