@@ -11,8 +11,8 @@ Namespace DevExpress.XtraEditors
     Public Class DateEdit
         Inherits BaseEdit
 
-        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom}
-        Private updating As Boolean
+        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CalendarFont = New Font("Arial", 8.25F)}
+        Private updating, dropped As Boolean
 
         Public Sub New()
             Me.New(New RepositoryItemDateEdit)
@@ -28,6 +28,14 @@ Namespace DevExpress.XtraEditors
             AddHandler picker.CloseUp, Sub()
                                            If IsEmpty(EditValue) Then EditValue = picker.Value.Date
                                        End Sub
+            ' Mono raises no CloseUp: its picker takes the focus back as the calendar closes.
+            AddHandler picker.DropDown, Sub() dropped = True
+            AddHandler picker.GotFocus, Sub()
+                                            If dropped AndAlso IsEmpty(EditValue) Then EditValue = picker.Value.Date
+                                            dropped = False
+                                            If IsEmpty(EditValue) Then ShowFields(picker, Properties.DisplayPattern(), updating)
+                                        End Sub
+            AddHandler picker.LostFocus, Sub() UpdateDisplay()
             AddHandler picker.KeyDown, Sub(s, e)
                                            If e.KeyCode = Keys.Delete AndAlso Not Properties.ReadOnly Then EditValue = Nothing
                                        End Sub
@@ -66,6 +74,18 @@ Namespace DevExpress.XtraEditors
             Return picked.Date + If(TypeOf EditValue Is Date, CDate(EditValue).TimeOfDay, TimeSpan.Zero)
         End Function
 
+        ''' <summary>
+        ''' An empty editor taking the focus shows today's fields to type into, its value still empty: the blank
+        ''' format " " leaves Mono's picker no field to edit.
+        ''' </summary>
+        Friend Shared Sub ShowFields(picker As DateTimePicker, pattern As String, ByRef updating As Boolean)
+            updating = True
+            picker.CustomFormat = pattern
+            picker.Value = Date.Today
+            updating = False
+            picker.Refresh()
+        End Sub
+
         Protected Overrides Sub UpdateDisplay()
             updating = True
             If TypeOf EditValue Is Date AndAlso CDate(EditValue) >= picker.MinDate AndAlso CDate(EditValue) <= picker.MaxDate Then
@@ -101,6 +121,10 @@ Namespace DevExpress.XtraEditors
             AddHandler picker.ValueChanged, Sub()
                                                 If Not updating Then EditValue = picker.Value
                                             End Sub
+            AddHandler picker.GotFocus, Sub()
+                                            If IsEmpty(EditValue) Then DateEdit.ShowFields(picker, "HH:mm", updating)
+                                        End Sub
+            AddHandler picker.LostFocus, Sub() UpdateDisplay()
         End Sub
 
         Public Shadows ReadOnly Property Properties As RepositoryItemTimeEdit
