@@ -456,28 +456,42 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a new contact with a time and a reminder two hours ahead is saved with its reminder time.
+    ' J12: a new contact whose firm and person are picked in the drop-downs and whose time is typed,
+    ' with a reminder two hours ahead, is saved with its reminder time.
     <Fact>
     Public Sub Contact_NewWithReminder_SavesReminderTime()
         Dim z = Ui.Mark("J12")
         Dim kod = NovaFirma(z)
+        Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Meno, Priezvisko) values (@p0, N'Ján', @p1)", kod, z)
         Dim den = Today.AddDays(3)
         Spusti(Sub()
                    Dim zoznam = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   Dim rozbal = Function(e As DevExpress.XtraEditors.GridLookUpEdit) Ui.AllControls(e).OfType(Of Button)().Single()
                    Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
                                 Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
-                                                                   f.eKodFirmy.EditValue = kod
                                                                    f.DatumDateEdit.EditValue = den
-                                                                   f.CasKontaktuTimeEdit.EditValue = den.AddHours(10)
                                                                    f.PripominatCheckEdit.Checked = True
-                                                                   f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
                                                                    f.MiestoTextEdit.EditValue = "Košice"
                                                                    f.PopisRichTextBox.Text = z
-                                                                   f.BT_ok.PerformClick()
-                                                                   Assert.False(f.Visible)
+                                                                   Dim firmy = f.eKodFirmy.Properties.View
+                                                                   UiInput.Steps(f, Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
+                                                                                 Sub() UiInput.Press("1", "0"),
+                                                                                 Sub() UiInput.Click(rozbal(f.eKodFirmy)),
+                                                                                 Sub()
+                                                                                     firmy.FocusedRowHandle = firmy.LocateByValue("KodFirmy", kod)
+                                                                                     UiInput.Press("Return")
+                                                                                 End Sub,
+                                                                                 Sub() UiInput.Click(rozbal(f.KodOsobyGridLookUpEdit)),
+                                                                                 Sub() UiInput.Press("Return"),
+                                                                                 Sub() UiInput.Click(f.MiestoTextEdit),
+                                                                                 Sub()
+                                                                                     f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
+                                                                                     f.BT_ok.PerformClick()
+                                                                                 End Sub)
                                                                End Sub))
                    Dim kont = CInt(Ui.Sql("select KodKont from T_Firmy_Kontakty where Popis = @p0", z))
                    Assert.Equal(kod, CInt(Ui.Sql("select KodFirmy from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Equal(z, Ui.Sql("select Priezvisko from T_Firmy_Osoby where KODosoby = (select KodOsoby from T_Firmy_Kontakty where KodKont = @p0)", kont))
                    Assert.True(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(den.AddHours(8), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(Admin(), CInt(Ui.Sql("select KontaktKto from T_Firmy_Kontakty where KodKont = @p0", kont)))

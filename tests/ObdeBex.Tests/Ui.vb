@@ -251,3 +251,49 @@ Public Module UiRibbon
         Return item.DropDownItems
     End Function
 End Module
+
+''' <summary>
+''' A user's clicks and keys, sent through the X server (XTEST), so that the message loop that runs takes
+''' them as it takes a user's, Mono's handling of drop-downs and pickers included. Steps runs the work
+''' from that loop a moment apart, as input sent from inside a handler arrives only when it returns.
+''' </summary>
+Public Module UiInput
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Declare Function XStringToKeysym Lib "libX11.so.6" (name As String) As IntPtr
+    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (display As IntPtr, keysym As IntPtr) As Byte
+    Private Declare Function XTestFakeMotionEvent Lib "libXtst.so.6" (display As IntPtr, screen As Integer, x As Integer, y As Integer, delay As IntPtr) As Integer
+    Private Declare Function XTestFakeButtonEvent Lib "libXtst.so.6" (display As IntPtr, button As Integer, press As Integer, delay As IntPtr) As Integer
+    Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (display As IntPtr, keycode As Integer, press As Integer, delay As IntPtr) As Integer
+    Private ReadOnly _display As IntPtr = XOpenDisplay(IntPtr.Zero)
+
+    ''' <summary>Clicks the control at the point of it (its middle when none is given).</summary>
+    Public Sub Click(c As Control, Optional at As Drawing.Point? = Nothing)
+        Dim p = c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
+        XTestFakeMotionEvent(_display, -1, p.X, p.Y, IntPtr.Zero)
+        XTestFakeButtonEvent(_display, 1, 1, IntPtr.Zero)
+        XTestFakeButtonEvent(_display, 1, 0, IntPtr.Zero)
+        XFlush(_display)
+    End Sub
+
+    ''' <summary>Presses and lets go of keys, named as X names them ("Return", "Down", "7").</summary>
+    Public Sub Press(ParamArray names As String())
+        For Each name In names
+            Dim code = XKeysymToKeycode(_display, XStringToKeysym(name))
+            XTestFakeKeyEvent(_display, code, 1, IntPtr.Zero)
+            XTestFakeKeyEvent(_display, code, 0, IntPtr.Zero)
+        Next
+        XFlush(_display)
+    End Sub
+
+    ''' <summary>Runs the steps on the window from the message loop, 300 ms apart, and returns at once; they end when the window is gone, and a step that fails lands in the loop.</summary>
+    Public Sub Steps(window As Form, ParamArray work As Action())
+        Dim pending As New Queue(Of Action)(work)
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   If pending.Count = 1 OrElse Not window.Visible Then timer.Dispose()
+                                   If window.Visible Then pending.Dequeue()()
+                               End Sub
+        timer.Start()
+    End Sub
+End Module
