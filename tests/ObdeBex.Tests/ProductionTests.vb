@@ -293,11 +293,13 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J26: the device list filtered by a search text, a device deleted, and one changed on its card.
+    ' J26: the device list filtered by a search text, a device deleted, and one changed on its card,
+    ' its customer picked in the drop-down.
     <Fact>
     Public Sub Zariadenia_FilterDeleteAndCard_UpdateTheDevices()
         Dim kodA = Ui.Sql("INSERT INTO T_Zariadenia (typZariadenia, serioveCislo, kodStavZariadenia) VALUES ('Čerpadlo', 'J26A-SN-A', 1); SELECT SCOPE_IDENTITY()")
         Dim kodB = Ui.Sql("INSERT INTO T_Zariadenia (typZariadenia, serioveCislo, kodStavZariadenia) VALUES ('Ventilátor', 'J26A-SN-B', 1); SELECT SCOPE_IDENTITY()")
+        Dim zakaznik = CInt(Ui.Sql("INSERT INTO T_Firmy (NazovFirmy, Vymazane) VALUES (@p0, 0); SELECT SCOPE_IDENTITY()", Ui.Mark("J26")))
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of fZariadenia)(Function(m) m.btZariadenia)
                    Dim g = f.gwZariadenia
@@ -313,8 +315,17 @@ Public Class ProductionTests
                        g.FocusedRowHandle = g.LocateByValue("kodZariadenia", CLng(kodB))
                        Ui.Answering(Sub() f.btZobrazit.PerformClick(),
                                     Ui.InDialog(Of fZariadenie)(Sub(karta)
-                                                                    karta.eMiesto.EditValue = "Hala J26"
-                                                                    karta.BT_ok.PerformClick()
+                                                                    Dim firmy = karta.eZakaznik.Properties.View
+                                                                    UiInput.Steps(karta, Sub() UiInput.Click(Ui.AllControls(karta.eZakaznik).OfType(Of Button)().Single()),
+                                                                                  Sub()
+                                                                                      firmy.FocusedRowHandle = firmy.LocateByValue("KodFirmy", zakaznik)
+                                                                                      UiInput.Press("Return")
+                                                                                  End Sub,
+                                                                                  Sub() UiInput.Click(karta.eMiesto),
+                                                                                  Sub()
+                                                                                      karta.eMiesto.EditValue = "Hala J26"
+                                                                                      karta.BT_ok.PerformClick()
+                                                                                  End Sub)
                                                                 End Sub))
                        Assert.Equal("Hala J26", g.GetRowCellValue(Riadky(g, "kodZariadenia", CLng(kodB)).Single(), "miestoZariadenia"))
                    Finally
@@ -323,6 +334,7 @@ Public Class ProductionTests
                End Sub)
         Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM T_Zariadenia WHERE kodZariadenia = @p0", kodA)))
         Assert.Equal("Hala J26", Ui.Sql("SELECT miestoZariadenia FROM T_Zariadenia WHERE kodZariadenia = @p0", kodB))
+        Assert.Equal(zakaznik, CInt(Ui.Sql("SELECT kodZakaznik FROM T_Zariadenia WHERE kodZariadenia = @p0", kodB)))
     End Sub
 
     ' J26 error path: a device that other rows still refer to is not deleted (SQL error 547 told as a warning).
