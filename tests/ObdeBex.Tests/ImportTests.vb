@@ -366,21 +366,38 @@ Public Class ImportTests
                End Sub)
     End Sub
 
-    ' J50: the maintenance plan of a machine for the chosen dates; a new entry is saved for the
-    ' chosen machine, a deleted one is gone from the table.
+    ' J50: the maintenance plan of a machine for the dates typed and picked in the empty date fields
+    ' (from the 1st of this month to today); a new entry is saved for the chosen machine, a deleted
+    ' one is gone from the table.
     <Fact>
     Public Sub PlanUdrzby_AddAndDelete_SavesThePlan()
         Dim z = Ui.Mark()
-        Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, '2043-05-10'), ('33242320', @p1, '2043-07-01'), ('04180', @p2, '2043-05-12')", "A" & z, "B" & z, "C" & z)
+        Dim prvy = Today.AddDays(1 - Today.Day)
+        Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, @p3), ('33242320', @p1, @p4), ('04180', @p2, @p5)", "A" & z, "B" & z, "C" & z, prvy, Today.AddDays(1), prvy)
+        Dim p As F_PlanUdrzby = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
-                   Dim p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
-                   Ui.Answering(Sub()
-                                  p.vpZariadenie.EditValue = "33242320"
-                                  p.vpDatumOd.EditValue = #5/1/2043#
-                                  p.vpDatumDo.EditValue = #5/31/2043#
-                              End Sub)
+                   p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
+                   Ui.Answering(Sub() p.vpZariadenie.EditValue = "33242320")
+                   Dim doPicker = Ui.AllControls(p.vpDatumDo).OfType(Of DateTimePicker)().Single()
+                   hotovo = UiInput.Steps(p, Sub() UiInput.Click(p.vpDatumOd, New Drawing.Point(8, 10)),
+                                          Sub() UiInput.Press("0", "1"),
+                                          Sub() UiInput.Click(p.vpDatumDo, New Drawing.Point(p.vpDatumDo.Width - 8, 10)),
+                                          Sub()
+                                              ' today's day in the calendar that dropped down
+                                              Dim kalendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(doPicker), MonthCalendar)
+                                              Dim dnes = Enumerable.Range(0, kalendar.Width * kalendar.Height).Select(Function(i) New Drawing.Point(i Mod kalendar.Width, i \ kalendar.Width)).
+                                                  Where(Function(b) kalendar.HitTest(b).HitArea = MonthCalendar.HitArea.Date AndAlso kalendar.HitTest(b).Time = Today).ToList()
+                                              UiInput.Click(kalendar, New Drawing.Point(CInt(dnes.Average(Function(b) b.X)), CInt(dnes.Average(Function(b) b.Y))))
+                                          End Sub)
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub()
+                   Ui.Pump(300)
+                   Assert.Equal(prvy, p.vpDatumOd.EditValue)
+                   Assert.Equal(Today, p.vpDatumDo.EditValue)
                    Dim udrzby = Function() Enumerable.Range(0, p.gwPlanUdrzby.RowCount).Select(Function(i) CStr(p.gwPlanUdrzby.GetRowCellValue(i, "Udrzba"))).ToArray()
-                   Assert.Equal({"A" & z}, udrzby())
+                   Assert.Equal({"A" & z}, udrzby().Where(Function(u) u.EndsWith(z)))
                    Ui.Answering(Sub()
                                   p.btnPridat.PerformClick()
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)

@@ -286,14 +286,21 @@ Public Module UiInput
         XFlush(_display)
     End Sub
 
-    ''' <summary>Runs the steps on the window from the message loop, 300 ms apart, and returns at once; they end when the window is gone, and a step that fails lands in the loop.</summary>
-    Public Sub Steps(window As Form, ParamArray work As Action())
+    ''' <summary>
+    ''' Runs the steps on the window from the message loop, 300 ms apart, and returns at once, with what is set
+    ''' when they are done; they end when the window is gone, and a step that fails lands in the loop.
+    ''' </summary>
+    Public Function Steps(window As Form, ParamArray work As Action()) As Threading.ManualResetEvent
         Dim pending As New Queue(Of Action)(work)
+        Dim done As New Threading.ManualResetEvent(False)
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick, Sub()
-                                   If pending.Count = 1 OrElse Not window.Visible Then timer.Dispose()
-                                   If window.Visible Then pending.Dequeue()()
+                                   If window.Visible AndAlso pending.Count > 0 Then pending.Dequeue()()
+                                   If pending.Count > 0 AndAlso window.Visible Then Return
+                                   timer.Dispose()
+                                   done.Set()
                                End Sub
         timer.Start()
-    End Sub
+        Return done
+    End Function
 End Module
