@@ -6,7 +6,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' A date picker: EditValue holds a boxed Date (a text set from code is read as a date), DateTime gives it as a
-    ''' Date; an empty editor shows nothing.
+    ''' Date; an empty editor shows nothing until it takes the focus.
     ''' </summary>
     Public Class DateEdit
         Inherits BaseEdit
