@@ -21,10 +21,28 @@ Public Class F_Moduly
 
             LoadData()
 
+            ' The types are bound to their table and follow the current module here, since Mono's
+            ' BindingSource drops the relation set as DataMember before its DataSource.
+            Me.BS_Typy.DataSource = Me.SQLDataDS
+            Me.BS_Typy.DataMember = "T_Cis_ModulTypSubor"
+            BS_Moduly_CurrentItemChanged(Nothing, Nothing)
+
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
         End Try
 
+    End Sub
+
+
+    Private Sub BS_Moduly_CurrentItemChanged(sender As Object, e As EventArgs) Handles BS_Moduly.CurrentItemChanged
+        If Me.BS_Typy.DataSource IsNot Me.SQLDataDS Then Return
+        Try
+            Me.BS_Typy.EndEdit()
+            Dim modul = TryCast(Me.BS_Moduly.Current, DataRowView)
+            Me.BS_Typy.Filter = "KodModul = " & If(modul Is Nothing OrElse IsDBNull(modul("KodModul")), -1, modul("KodModul"))
+        Catch ex As Exception
+            zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
+        End Try
     End Sub
 
 
@@ -78,7 +96,7 @@ Public Class F_Moduly
         Try
 
             ' Pending grid edits are committed to the bound rows first, so UpdateAll sees them.
-            ' The types are bound through the module relation.
+            ' The types are bound to their table, filtered by the current module.
             Me.BS_Typy.EndEdit()
             Me.BS_Moduly.EndEdit()
 
@@ -124,6 +142,7 @@ Public Class F_Moduly
         Me.gwTypySuborov.SelectRow(GridControl.NewItemRowHandle)
         ' A new type row starts with Predv set to False rather than empty.
         Me.gwTypySuborov.SetFocusedRowCellValue(Me.colPredv, False)
+        If Me.BS_Moduly.Current IsNot Nothing Then Me.gwTypySuborov.SetFocusedRowCellValue(Me.colKodModul1, Me.BS_Moduly.Current("KodModul"))
 
     End Sub
 
