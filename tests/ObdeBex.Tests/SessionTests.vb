@@ -120,12 +120,19 @@ Public Class SessionTests
         Assert.Equal("nove", Ui.Sql("select Heslo from T_Uzivatelia where Login = @p0", login))
     End Sub
 
-    ' J04: status bar "Záložky hore", "Kopírovať iba bunku" and the skin are kept in the settings.
+    ' J04: status bar "Záložky hore", "Kopírovať iba bunku" and the skin are kept in the settings, which the
+    ' program saves as it ends (My.Application's Shutdown): the next start has them, its login form the last
+    ' login, and a setting still at its default (the server) keeps it.
     <Fact>
     Public Sub Personalise_StatusBarChoices_AreKeptAndApplied()
         Ui.Run(Sub()
                    Dim m = Ui.Main()
                    Dim s = Global.ObdeBex.My.MySettings.Default
+                   ' Saved as an earlier run left them: all three off.
+                   m.eZalozkyHore.EditValue = False
+                   m.eCopyCell.EditValue = False
+                   m.eTema.EditValue = "DevExpress Style"
+                   s.Save()
                    Try
                        m.eZalozkyHore.EditValue = True
                        Assert.Equal(DevExpress.XtraTab.TabHeaderLocation.Bottom, m.XtraTabbedMdiManager1.HeaderLocation)
@@ -134,10 +141,26 @@ Public Class SessionTests
                        Assert.True(s.copycell)
                        m.eTema.EditValue = "Darkroom"
                        Assert.Equal("Darkroom", s.user_tema)
+                       ' As on a first start, before anything was saved: the server is at its default.
+                       s.PropertyValues.Remove("server")
+                       s.PropertyValues.Add(New Configuration.SettingsPropertyValue(s.Properties("server")))
+                       Dim posledny = s.LoginName
+                       Koniec()
+                       s.Reload()
+                       Assert.True(s.ZalozkyHore AndAlso s.copycell)
+                       Assert.Equal("Darkroom", s.user_tema)
+                       Using prihlasenie As New F_login()
+                           prihlasenie.Show()
+                           Assert.Equal(posledny, prihlasenie.T_login.EditValue)
+                           Assert.Equal(s.Properties("server").DefaultValue, prihlasenie.T_server.EditValue)
+                       End Using
                    Finally
                        m.eZalozkyHore.EditValue = False
                        m.eCopyCell.EditValue = False
                        m.eTema.EditValue = "DevExpress Style"
+                       s.server = Ui.Server
+                       s("ObdeBexConnectionStringTPV") = Ui.ConnString
+                       s.Save()
                    End Try
                    Assert.Equal(DevExpress.XtraTab.TabHeaderLocation.Top, m.XtraTabbedMdiManager1.HeaderLocation)
                End Sub)
@@ -263,6 +286,11 @@ Public Class SessionTests
     End Sub
 
 #Region "Helpers"
+    ''' <summary>What ends the program after its last window closes: My.Application raises Shutdown (F_Main itself stays open).</summary>
+    Private Shared Sub Koniec()
+        GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Global.ObdeBex.My.MyProject.Application, Nothing)
+    End Sub
+
     ''' <summary>A new account (password "pw") with the given rights; returns its login.</summary>
     Friend Shared Function NewUser(Optional pristProgram As Boolean = True, Optional admin As Boolean = False, Optional vyroba As Integer = 2,
                                    Optional trzby As Integer = 2, Optional obj As Integer = 2, Optional uctDennik As Integer = 2,

@@ -153,33 +153,60 @@ Public Class SettingsTests
         Assert.Equal(0, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
     End Sub
 
-    ' J47: "Moduly a typy súborov": a new file type from the Typy súborov dialog (saved and reloaded into the
-    ' program's lists), then a new module, saved by Uložiť.
+    ' J47: "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
+    ' program's lists), then two new modules, the first with two of them and the second with one, saved by
+    ' Uložiť. Opened again, each module lists its own types, and Vymazať deletes a type, not its module.
     <Fact>
     Public Sub Modules_NewFileTypeAndModule_Saved()
         Dim typ = Ui.Mark("J47")
-        Dim kodModul = 1000 + New Random().Next(100000)
+        Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
         Ui.Run(Sub()
                    Dim f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
                                 Ui.InDialog(Of F_TypySuborov)(Sub(d)
-                                                                  d.gwTypySuborov.AddNewRow()
-                                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSub, typ)
-                                                                  d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSubSkratka, "J47")
+                                                                  For Each t In {typ, typ & "b"}
+                                                                      d.gwTypySuborov.AddNewRow()
+                                                                      d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSub, t)
+                                                                      d.gwTypySuborov.SetFocusedRowCellValue(d.colTypSubSkratka, "J47")
+                                                                  Next
                                                                   d.BTOk.PerformClick()
                                                               End Sub))
                    Assert.Single(F_Main.ParamProg.DSCis.Tables("T_Cis_TypSubor").Select("TypSub = '" & typ & "'"))
-                   f.btbPridatModul.PerformClick()
-                   f.gwModuly.SetFocusedRowCellValue(f.colKodModul, kodModul)
-                   f.gwModuly.SetFocusedRowCellValue(f.colModulSkratka, "J47")
-                   f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
+                   Dim a = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ))
+                   Dim b = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ & "b"))
+                   Ui.Answering(Sub()
+                                    For Each modul In {({kodModul, a, b}), ({druhyModul, a})}
+                                        f.btbPridatModul.PerformClick()
+                                        f.gwModuly.SetFocusedRowCellValue(f.colKodModul, modul(0))
+                                        f.gwModuly.SetFocusedRowCellValue(f.colModulSkratka, "J47")
+                                        f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
+                                        For Each kodTyp In modul.Skip(1)
+                                            f.btnPridatTyp.PerformClick()
+                                            f.gwTypySuborov.SetFocusedRowCellValue(f.colKodTypSub, kodTyp)
+                                        Next
+                                    Next
+                                    f.BT_ulozit.PerformClick()
+                                End Sub)
+                   f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
+                   Assert.Equal({a}, TypyModulu(f, druhyModul))
+                   Assert.Equal({a, b}, TypyModulu(f, kodModul))
+                   f.gwTypySuborov.FocusedRowHandle = Array.IndexOf(TypyModulu(f, kodModul), b)
+                   f.btnZmazatTyp.PerformClick()
                    Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
-        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", kodModul, typ))
+        Assert.Equal(2, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul in (@p0, @p1) and Modul = @p2", kodModul, druhyModul, typ))
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", kodModul))
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", druhyModul))
     End Sub
 
 #Region "Helpers"
+    ''' <summary>Focuses the module's row in F_Moduly's upper grid; returns the file types its lower grid then lists, in order.</summary>
+    Private Shared Function TypyModulu(f As F_Moduly, kodModul As Integer) As Integer()
+        f.gwModuly.FocusedRowHandle = Enumerable.Range(0, f.gwModuly.RowCount).Single(Function(i) CInt(f.gwModuly.GetRowCellValue(i, f.colKodModul)) = kodModul)
+        Return Enumerable.Range(0, f.gwTypySuborov.RowCount).Select(Function(i) CInt(f.gwTypySuborov.GetRowCellValue(i, f.colKodTypSub))).ToArray()
+    End Function
+
     ''' <summary>Opens Nastavenia (F_Ciselniky) from the ribbon and clicks a link of its navigation; returns the form shown beside it.</summary>
     Private Shared Function Nastavenia(link As Func(Of F_Ciselniky, DevExpress.XtraNavBar.NavBarItem)) As Form
         UiRibbon.Click(Ui.Main().btnNastavenia)
