@@ -16,7 +16,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Prikazy_2017Row
+    Public Class T_Prikazy_2017Row
         Inherits Global.System.Data.DataRow
         
         Private tableT_Prikazy_2017 As T_Prikazy_2017DataTable

@@ -68,7 +68,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_ZvarackyZaznamyPoDnochRow
+    Public Class T_ZvarackyZaznamyPoDnochRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_ZvarackyZaznamyPoDnoch As T_ZvarackyZaznamyPoDnochDataTable
@@ -122,7 +122,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class TPV2000_OdvOperRow
+    Public Class TPV2000_OdvOperRow
         Inherits Global.System.Data.DataRow
         
         Private tableTPV2000_OdvOper As TPV2000_OdvOperDataTable

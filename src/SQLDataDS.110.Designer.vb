@@ -34,7 +34,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class V_160_TempRow
+    Public Class V_160_TempRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_160_Temp As V_160_TempDataTable

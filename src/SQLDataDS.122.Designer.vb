@@ -22,7 +22,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class V_OperacieOdpis_PoPracPoMes_VykonRow
+    Public Class V_OperacieOdpis_PoPracPoMes_VykonRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_OperacieOdpis_PoPracPoMes_Vykon As V_OperacieOdpis_PoPracPoMes_VykonDataTable

@@ -359,7 +359,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class V_PracoviskaRow
+    Public Class V_PracoviskaRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_Pracoviska As V_PracoviskaDataTable

@@ -245,7 +245,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class V_PridHodnPlanSkut_Mes_KumulRow
+    Public Class V_PridHodnPlanSkut_Mes_KumulRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_PridHodnPlanSkut_Mes_Kumul As V_PridHodnPlanSkut_Mes_KumulDataTable

@@ -79,7 +79,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_CisRadyFaDataTable
+    Public Class T_Cis_CisRadyFaDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_CisRadyFaRow)
         
         Private columnKodCisRadFa As Global.System.Data.DataColumn

@@ -76,7 +76,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_ModulTypSuborDataTable
+    Public Class T_Cis_ModulTypSuborDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_ModulTypSuborRow)
         
         Private columnKodModulTypSub As Global.System.Data.DataColumn

@@ -127,7 +127,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_PravFormyDataTable
+    Public Class T_Cis_PravFormyDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_PravFormyRow)
         
         Private columnKodPravForma As Global.System.Data.DataColumn

@@ -168,7 +168,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_SpolDruhObjDDataTable
+    Public Class T_Cis_SpolDruhObjDDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_SpolDruhObjDRow)
         
         Private columnKodDruhObjD As Global.System.Data.DataColumn

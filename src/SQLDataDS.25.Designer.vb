@@ -103,7 +103,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_StavyZariadeniaDataTable
+    Public Class T_Cis_StavyZariadeniaDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_StavyZariadeniaRow)
         
         Private columnkodStavZariadenia As Global.System.Data.DataColumn

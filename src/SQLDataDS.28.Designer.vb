@@ -153,7 +153,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_Cis_VznikFirmyDataTable
+    Public Class T_Cis_VznikFirmyDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_Cis_VznikFirmyRow)
         
         Private columnKodVznikFirmy As Global.System.Data.DataColumn

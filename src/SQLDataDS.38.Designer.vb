@@ -76,7 +76,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class T_PracoviskaDataTable
+    Public Class T_PracoviskaDataTable
         Inherits Global.System.Data.TypedTableBase(Of T_PracoviskaRow)
         
         Private columnKodPrac As Global.System.Data.DataColumn

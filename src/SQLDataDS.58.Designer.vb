@@ -76,7 +76,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class TPV2000_ZoznamVPDataTable
+    Public Class TPV2000_ZoznamVPDataTable
         Inherits Global.System.Data.TypedTableBase(Of TPV2000_ZoznamVPRow)
         
         Private columnklic_vp As Global.System.Data.DataColumn

@@ -73,7 +73,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class _1_9_2022___31_12_2022DataTable
+    Public Class _1_9_2022___31_12_2022DataTable
         Inherits Global.System.Data.TypedTableBase(Of _1_9_2022___31_12_2022Row)
         
         Private columnColumn_0 As Global.System.Data.DataColumn

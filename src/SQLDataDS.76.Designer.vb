@@ -109,7 +109,7 @@ Partial Public Class SQLDataDS
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class V_VykVyrMes_DoplDataTable
+    Public Class V_VykVyrMes_DoplDataTable
         Inherits Global.System.Data.TypedTableBase(Of V_VykVyrMes_DoplRow)
 
         Private columnRok As Global.System.Data.DataColumn

@@ -3,7 +3,7 @@ Partial Public Class SQLDataDS
     
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class V_VykVyrMes_KumulDataTable
+    Public Class V_VykVyrMes_KumulDataTable
         Inherits Global.System.Data.TypedTableBase(Of V_VykVyrMes_KumulRow)
         
         Private columnRok As Global.System.Data.DataColumn

@@ -108,7 +108,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class MachineState_052023Row
+    Public Class MachineState_052023Row
         Inherits Global.System.Data.DataRow
         
         Private tableMachineState_052023 As MachineState_052023DataTable

@@ -91,7 +91,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_AgendyRow
+    Public Class T_Cis_AgendyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_Agendy As T_Cis_AgendyDataTable
@@ -165,7 +165,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_CisRadyRow
+    Public Class T_Cis_CisRadyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_CisRady As T_Cis_CisRadyDataTable
@@ -327,7 +327,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_CisRadyFaRow
+    Public Class T_Cis_CisRadyFaRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_CisRadyFa As T_Cis_CisRadyFaDataTable

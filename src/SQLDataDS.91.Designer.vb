@@ -147,7 +147,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_DruhyPristRow
+    Public Class T_Cis_DruhyPristRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_DruhyPrist As T_Cis_DruhyPristDataTable

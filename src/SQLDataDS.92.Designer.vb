@@ -29,7 +29,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_PripRetRow
+    Public Class T_Cis_PripRetRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_PripRet As T_Cis_PripRetDataTable
@@ -218,7 +218,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_RokyRow
+    Public Class T_Cis_RokyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_Roky As T_Cis_RokyDataTable
@@ -265,7 +265,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_RokyMesiaceRow
+    Public Class T_Cis_RokyMesiaceRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_RokyMesiace As T_Cis_RokyMesiaceDataTable
@@ -324,7 +324,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_SpolDruhObjDRow
+    Public Class T_Cis_SpolDruhObjDRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_SpolDruhObjD As T_Cis_SpolDruhObjDDataTable
@@ -388,7 +388,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_SpolocnostiRow
+    Public Class T_Cis_SpolocnostiRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_Spolocnosti As T_Cis_SpolocnostiDataTable
@@ -509,7 +509,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Cis_StatyRow
+    Public Class T_Cis_StatyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Cis_Staty As T_Cis_StatyDataTable

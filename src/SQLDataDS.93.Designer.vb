@@ -37,7 +37,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_DatovaZostavaPlanUdrzbyRow
+    Public Class T_DatovaZostavaPlanUdrzbyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_DatovaZostavaPlanUdrzby As T_DatovaZostavaPlanUdrzbyDataTable

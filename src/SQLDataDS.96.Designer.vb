@@ -72,7 +72,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Firmy_TypFirmyRow
+    Public Class T_Firmy_TypFirmyRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Firmy_TypFirmy As T_Firmy_TypFirmyDataTable
@@ -164,7 +164,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_Kalk_PracoviskaRow
+    Public Class T_Kalk_PracoviskaRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_Kalk_Pracoviska As T_Kalk_PracoviskaDataTable
@@ -309,7 +309,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class T_KoefZavOdPriemVykonovRow
+    Public Class T_KoefZavOdPriemVykonovRow
         Inherits Global.System.Data.DataRow
         
         Private tableT_KoefZavOdPriemVykonov As T_KoefZavOdPriemVykonovDataTable

@@ -16,7 +16,7 @@ Partial Public Class SQLDataDS
         End Sub
     End Class
     
-    Partial Public Class V_VykVyrMes_KumulRow
+    Public Class V_VykVyrMes_KumulRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_VykVyrMes_Kumul As V_VykVyrMes_KumulDataTable
@@ -178,7 +178,7 @@ Partial Public Class SQLDataDS
     '''<summary>
     '''Represents strongly named DataRow class.
     '''</summary>
-    Partial Public Class V_VykVyrMes_Kumul_DoplRow
+    Public Class V_VykVyrMes_Kumul_DoplRow
         Inherits Global.System.Data.DataRow
         
         Private tableV_VykVyrMes_Kumul_Dopl As V_VykVyrMes_Kumul_DoplDataTable
