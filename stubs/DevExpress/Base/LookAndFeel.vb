@@ -4,10 +4,7 @@
 Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
-        Flat
         UltraFlat
-        Style3D
-        Office2003
         Skin
     End Enum
 

@@ -30,14 +30,4 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Friend NotInheritable Class StubPreview
-        Private Sub New()
-        End Sub
-
-        ''' <summary>Shows the document's pages in a non-modal preview window (Mono's PrintPreviewDialog needs an installed printer).</summary>
-        Public Shared Sub Show(document As DevExpress.XtraPrinting.PageDocument, Optional title As String = Nothing)
-            document.ShowPreview(title)
-        End Sub
-    End Class
-
 End Namespace

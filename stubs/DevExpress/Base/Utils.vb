@@ -26,22 +26,18 @@ Namespace DevExpress.Utils
     Public Enum WordWrap
         [Default]
         Wrap
-        NoWrap
     End Enum
 
     Public Enum FormatType
         None
         Numeric
         DateTime
-        Custom
     End Enum
 
     Public Enum ToolTipIconType
         None
         Information
-        Warning
         [Error]
-        Question
     End Enum
 
     ''' <summary>How a value is turned into text: FormatString is either a composite "{0:n2}" or a plain "n2".</summary>
@@ -181,26 +177,15 @@ Namespace DevExpress.Utils
         End Function
     End Class
 
-    ''' <summary>Shows tooltips of the controls it is set on (a WinForms ToolTip underneath).</summary>
+    ''' <summary>The designer's tooltip component; the editors show their own tooltips.</summary>
     Public Class ToolTipController
         Inherits Component
-
-        Private ReadOnly tip As New ToolTip
 
         Public Sub New()
         End Sub
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Sub SetToolTip(control As Control, text As String)
-            tip.SetToolTip(control, text)
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then tip.Dispose()
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 

@@ -133,13 +133,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The WinForms control that does the editing.</summary>
-        Protected ReadOnly Property Inner As Control
-            Get
-                Return _inner
-            End Get
-        End Property
-
         ''' <summary>Puts the editing control inside and raises its keyboard and mouse events as the editor's.</summary>
         Protected Sub HostInner(c As Control)
             _inner = c

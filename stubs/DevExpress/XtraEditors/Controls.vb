@@ -6,25 +6,18 @@ Namespace DevExpress.XtraEditors.Controls
         [Default]
         NoBorder
         Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Enum ButtonPredefines
         Glyph
         Combo
         DropDown
-        Ellipsis
         Delete
         OK
     End Enum
 
     Public Enum CheckStyles
         Standard
-        Radio
         UserDefined
         Style14
     End Enum
@@ -39,7 +32,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Enum EditValueChangedFiringMode
         [Default]
-        Buffered
     End Enum
 
     Public Enum ProgressViewStyle
@@ -54,15 +46,10 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
 
     Public Class EditorButton
-        Public Property Kind As ButtonPredefines = ButtonPredefines.Ellipsis
-        Public Property Caption As String = ""
-        Public Property Visible As Boolean = True
-
         Public Sub New()
         End Sub
 
         Public Sub New(kind As ButtonPredefines)
-            Me.Kind = kind
         End Sub
     End Class
 
@@ -113,12 +100,8 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class LookUpColumnInfo
         Public Property FieldName As String = ""
         Public Property Caption As String = ""
-        Public Property Width As Integer = 20
         Public Property Visible As Boolean = True
         Public Property SortOrder As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.None
-        Public Property FormatType As DevExpress.Utils.FormatType = DevExpress.Utils.FormatType.None
-        Public Property FormatString As String = ""
-        Public Property Alignment As DevExpress.Utils.HorzAlignment = DevExpress.Utils.HorzAlignment.Default
 
         Public Sub New()
         End Sub
@@ -135,11 +118,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(fieldName As String, caption As String, width As Integer, formatType As DevExpress.Utils.FormatType,
                        formatString As String, visible As Boolean, alignment As DevExpress.Utils.HorzAlignment)
             Me.New(fieldName, caption)
-            Me.Width = width
-            Me.FormatType = formatType
-            Me.FormatString = formatString
             Me.Visible = visible
-            Me.Alignment = alignment
         End Sub
     End Class
 
@@ -275,9 +254,6 @@ Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
         DateTime
-        Numeric
-        RegEx
-        Simple
     End Enum
 
     Public Class MaskProperties

@@ -8,7 +8,6 @@ Namespace DevExpress.XtraGrid.Columns
 
     Public Enum FilterPopupMode
         [Default]
-        List
         CheckedList
     End Enum
 

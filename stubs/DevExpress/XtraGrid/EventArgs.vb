@@ -9,7 +9,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Enum ShowFilterPanelMode
         [Default]
-        ShowAlways
         Never
     End Enum
 
@@ -39,14 +38,12 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class InvalidRowExceptionEventArgs
         Inherits EventArgs
 
-        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Row As Object
         Public Property ErrorText As String
         Public Property WindowCaption As String = "Error"
         Public Property ExceptionMode As ExceptionMode = ExceptionMode.DisplayError
 
         Public Sub New(rowHandle As Integer, row As Object, errorText As String)
-            Me.RowHandle = rowHandle
             Me.Row = row
             Me.ErrorText = errorText
         End Sub
@@ -55,12 +52,10 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public Class CellValueChangedEventArgs
         Inherits EventArgs
 
-        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property Value As Object
 
         Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
-            Me.RowHandle = rowHandle
             Me.Column = column
             Me.Value = value
         End Sub
@@ -71,10 +66,8 @@ End Namespace
 Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum DrawFocusRectStyle
-        None
         CellFocus
         RowFocus
-        RowFullFocus
     End Enum
 
     Public Enum NewItemRowPosition
@@ -85,7 +78,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum GridMenuType
         User
-        Summary
         Column
         Group
         Row
@@ -134,10 +126,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class InitNewRowEventArgs
         Inherits EventArgs
 
-        Public ReadOnly Property RowHandle As Integer
-
         Public Sub New(rowHandle As Integer)
-            Me.RowHandle = rowHandle
         End Sub
     End Class
 

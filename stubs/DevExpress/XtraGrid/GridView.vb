@@ -401,11 +401,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return rowHandle = GridControl.AutoFilterRowHandle
         End Function
 
-        Public Function GetDataRow(rowHandle As Integer) As DataRow
-            Dim drv = TryCast(ItemOf(rowHandle), DataRowView)
-            Return If(drv Is Nothing, Nothing, drv.Row)
-        End Function
-
         Public Function GetRowCellValue(rowHandle As Integer, column As GridColumn) As Object
             If column Is Nothing Then Return Nothing
             Return ReadValue(ItemOf(rowHandle), column.FieldName)
@@ -921,7 +916,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Shows a print preview of the shown columns and rows.</summary>
         Public Sub ShowPrintPreview()
-            StubPreview.Show(New GridPrintDocument(ToTable(), If(GridControl IsNot Nothing AndAlso GridControl.FindForm() IsNot Nothing, GridControl.FindForm().Text, Name)))
+            Call New GridPrintDocument(ToTable(), If(GridControl IsNot Nothing AndAlso GridControl.FindForm() IsNot Nothing, GridControl.FindForm().Text, Name)).ShowPreview(Nothing)
         End Sub
 
 #End Region

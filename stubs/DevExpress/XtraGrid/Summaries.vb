@@ -11,7 +11,6 @@ Namespace DevExpress.XtraGrid
         Public Property SummaryType As SummaryItemType = SummaryItemType.None
         Public Property FieldName As String = ""
         Public Property DisplayFormat As String = ""
-        Public Property Tag As Object
         Friend Owner As Object
         Private _summaryValue As Object
 
@@ -99,14 +98,11 @@ Namespace DevExpress.XtraGrid
     Public Class GridGroupSummaryItem
         Inherits GridSummaryItem
 
-        Public Property ShowInGroupColumnFooter As GridColumn
-
         Public Sub New()
         End Sub
 
         Public Sub New(summaryType As SummaryItemType, fieldName As String, showInGroupColumnFooter As GridColumn, displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
-            Me.ShowInGroupColumnFooter = showInGroupColumnFooter
         End Sub
     End Class
 

@@ -7,10 +7,7 @@ Namespace DevExpress.XtraNavBar
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
 
-        Public ReadOnly Property Link As NavBarItemLink
-
         Public Sub New(link As NavBarItemLink)
-            Me.Link = link
         End Sub
     End Class
 
