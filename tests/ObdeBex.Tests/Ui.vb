@@ -238,7 +238,7 @@ Public Module UiRibbon
     ''' <summary>Clicks an item of a form's popup menu, which raises its ItemClick as on screen.</summary>
     Public Sub ClickMenuItem(item As DevExpress.XtraBars.BarItem)
         Assert.True(item.Enabled, item.Caption)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {Nothing})
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("OnItemClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
     Private Function StripItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)

@@ -15,14 +15,12 @@ Namespace DevExpress.XtraBars
     End Enum
 
     Public Enum BarItemPaintStyle
-        [Standard]
         CaptionInMenu
         CaptionGlyph
     End Enum
 
     <Flags>
     Public Enum BarLinkUserDefines
-        None = 0
         PaintStyle = 1
     End Enum
 
@@ -39,14 +37,6 @@ Namespace DevExpress.XtraBars
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
-
-        Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
-
-        Public Sub New(item As BarItem, link As BarItemLink)
-            Me.Item = item
-            Me.Link = link
-        End Sub
     End Class
 
     Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)
@@ -68,7 +58,6 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         ''' <summary>Kept for the designer: the status bar lays its items out left to right.</summary>
         Public Property Alignment As BarItemLinkAlignment
-        Public Property Manager As BarManager
 
         Public Event ItemClick As ItemClickEventHandler
 
@@ -132,18 +121,18 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
-        Protected Sub OnItemClick(link As BarItemLink)
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
+        Protected Sub OnItemClick()
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs())
         End Sub
 
         ''' <summary>A new view of this item for a tool strip (inMenu False) or a drop-down menu (inMenu True).</summary>
-        Friend Function CreateView(link As BarItemLink, inMenu As Boolean, group As DevExpress.XtraBars.Ribbon.RibbonPageGroup) As ToolStripItem
+        Friend Function CreateView(inMenu As Boolean, group As DevExpress.XtraBars.Ribbon.RibbonPageGroup) As ToolStripItem
             For Each old In Views.Keys.Where(Function(v) v.IsDisposed).ToList()
                 Views.Remove(old)
             Next
             Dim view = MakeView(inMenu)
             view.Tag = Me
-            AddHandler view.Click, Sub(s, e) If ClicksOnView() Then OnItemClick(link)
+            AddHandler view.Click, Sub(s, e) If ClicksOnView() Then OnItemClick()
             Views(view) = group
             UpdateView(view)
             Return view
@@ -274,7 +263,6 @@ Namespace DevExpress.XtraBars
         Private Sub EditorValueChanged(sender As Object, e As EventArgs)
             If syncing Then Return
             Dim editor = CType(sender, DevExpress.XtraEditors.BaseEdit)
-            If _edit IsNot Nothing Then _edit.RaiseEditValueChanged(editor)
             EditValue = editor.EditValue
         End Sub
 
@@ -403,7 +391,7 @@ Namespace DevExpress.XtraBars
             entries.Clear()
             For Each info In Me
                 If info.BeginGroup AndAlso entries.Count > 0 Then entries.Add(New ToolStripSeparator())
-                entries.Add(info.Item.CreateView(New BarItemLink(info.Item, info.BeginGroup), True, Nothing))
+                entries.Add(info.Item.CreateView(True, Nothing))
             Next
         End Sub
     End Class
@@ -411,24 +399,10 @@ Namespace DevExpress.XtraBars
     Public Class BarItems
         Inherits System.Collections.ObjectModel.Collection(Of BarItem)
 
-        Private ReadOnly manager As BarManager
-
-        Public Sub New()
-        End Sub
-
-        Friend Sub New(manager As BarManager)
-            Me.manager = manager
-        End Sub
-
         Public Sub AddRange(items As BarItem())
             For Each barItem In items
                 Add(barItem)
             Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItem)
-            MyBase.InsertItem(index, item)
-            If manager IsNot Nothing Then item.Manager = manager
         End Sub
     End Class
 

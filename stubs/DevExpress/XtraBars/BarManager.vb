@@ -9,7 +9,7 @@ Namespace DevExpress.XtraBars
         Implements ISupportInitialize
 
         Public ReadOnly Property DockControls As New System.Collections.ObjectModel.Collection(Of BarDockControl)
-        Public ReadOnly Property Items As New BarItems(Me)
+        Public ReadOnly Property Items As New BarItems
         Public Property Form As Control
         Public Property MaxItemId As Integer
 

@@ -75,7 +75,7 @@ Namespace DevExpress.XtraBars.Ribbon
                     If group.Text <> "" Then strip.Items.Add(New ToolStripLabel(group.Text) With {.ForeColor = SystemColors.GrayText})
                     For Each link In group.ItemLinks
                         If link.BeginGroup Then strip.Items.Add(New ToolStripSeparator())
-                        strip.Items.Add(link.Item.CreateView(link, False, group))
+                        strip.Items.Add(link.Item.CreateView(False, group))
                     Next
                 Next
                 Dim pageTab As New TabPage(page.Text) With {.Name = page.Name, .Tag = page}
@@ -174,7 +174,7 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.New()
             Dock = DockStyle.Bottom
             GripStyle = ToolStripGripStyle.Hidden
-            ItemLinks = New BarItemLinkCollection(Sub(link) Items.Add(link.Item.CreateView(link, False, Nothing)))
+            ItemLinks = New BarItemLinkCollection(Sub(link) Items.Add(link.Item.CreateView(False, Nothing)))
         End Sub
     End Class
 

@@ -15,13 +15,11 @@ Namespace DevExpress.XtraCharts
     Public Enum ScaleType
         Qualitative
         Numerical
-        DateTime
         Auto
     End Enum
 
     Public Enum ScaleMode
         Automatic
-        Manual
     End Enum
 
     Public Enum NumericFormat

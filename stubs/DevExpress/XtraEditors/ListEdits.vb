@@ -38,24 +38,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Property SelectedIndex As Integer
-            Get
-                Return _selectedIndex
-            End Get
-            Set(value As Integer)
-                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value), Nothing)
-            End Set
-        End Property
-
-        Public Property SelectedItem As Object
-            Get
-                Return If(_selectedIndex >= 0, Properties.Items(_selectedIndex), Nothing)
-            End Get
-            Set(value As Object)
-                EditValue = value
-            End Set
-        End Property
-
         Private Sub FillItems()
             updating = True
             combo.Items.Clear()
@@ -307,15 +289,6 @@ Namespace DevExpress.XtraEditors
             Get
                 Return DirectCast(MyBase.Properties, RepositoryItemRadioGroup)
             End Get
-        End Property
-
-        Public Property SelectedIndex As Integer
-            Get
-                Return _selectedIndex
-            End Get
-            Set(value As Integer)
-                EditValue = If(value >= 0 AndAlso value < Properties.Items.Count, Properties.Items(value).Value, Nothing)
-            End Set
         End Property
 
         Private Sub MakeButtons()

@@ -47,15 +47,8 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        ''' <summary>Raised by hosts when an editor made from this item changes its value; sender is the editor.</summary>
-        Public Event EditValueChanged As EventHandler
-
         ''' <summary>Raised when a setting that a live editor shows has changed (and at EndInit).</summary>
         Public Event PropertiesChanged As EventHandler
-
-        Public Sub RaiseEditValueChanged(editor As Object)
-            RaiseEvent EditValueChanged(editor, EventArgs.Empty)
-        End Sub
 
         Protected Sub OnPropertiesChanged()
             If initializing = 0 Then RaiseEvent PropertiesChanged(Me, EventArgs.Empty)
