@@ -258,24 +258,10 @@ Public Class ProductionTests
                        Ui.Answering(Sub() f.SimpleButton1.PerformClick())
                        Dim nahlad = Application.OpenForms.Cast(Of Form).Last()
                        Assert.Equal(nahlady + 1, Application.OpenForms.Count)
-                       Dim strany = Function(okno As Form) Ui.AllControls(okno).OfType(Of PictureBox)().Select(
-                           Function(p)
-                               Using png As New IO.MemoryStream
-                                   p.Image.Save(png, Drawing.Imaging.ImageFormat.Png)
-                                   Return Convert.ToBase64String(Security.Cryptography.SHA256.Create().ComputeHash(png.ToArray()))
-                               End Using
-                           End Function).ToArray()
-                       Dim tlacene = strany(nahlad)
-                       Assert.NotEmpty(tlacene)
+                       Assert.NotEmpty(Ui.AllControls(nahlad).OfType(Of PictureBox)())
+                       ' The report the button built and handed to the preview: June 2020 at 35 %.
+                       Dim rep = CType(nahlad.Tag, R_VykonyTlac)
                        nahlad.Close()
-
-                       ' The button's report is a local it hands to the preview, which keeps only the drawn pages: those
-                       ' pages must be the ones of the report of June 2020 at 35 %, whose content is checked below.
-                       Dim rep As New R_VykonyTlac With {.rok = 2020, .mesiac = 6, .PercVyk = 35D}
-                       Ui.Answering(Sub() Call New DevExpress.XtraReports.UI.ReportPrintTool(rep).ShowPreview())
-                       Dim vzor = Application.OpenForms.Cast(Of Form).Last()
-                       Assert.Equal(strany(vzor), tlacene)
-                       vzor.Close()
                        Assert.Equal("35,00 %", rep.XrLabel3.Text)
                        ' The monthly subreport's June row as printed: the numbers as n0, the percentage as n2.
                        Dim texty = CType(GetType(DevExpress.XtraReports.UI.XtraReport).GetField("built", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(rep), IEnumerable).

@@ -46,9 +46,9 @@ Namespace DevExpress.XtraPrinting
             Return pages
         End Function
 
-        ''' <summary>Shows the pages one under another in a non-modal window.</summary>
-        Public Sub ShowPreview(title As String)
-            Dim frm As New Form With {.Text = If(String.IsNullOrEmpty(title), DocumentName, title), .Size = New Size(1000, 800), .StartPosition = FormStartPosition.CenterScreen}
+        ''' <summary>Shows the pages one under another in a non-modal window, whose Tag keeps the report they come from.</summary>
+        Public Sub ShowPreview(title As String, Optional report As Object = Nothing)
+            Dim frm As New Form With {.Text = If(String.IsNullOrEmpty(title), DocumentName, title), .Size = New Size(1000, 800), .StartPosition = FormStartPosition.CenterScreen, .Tag = report}
             Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.DarkGray}
             For Each page In RenderPages()
                 panel.Controls.Add(New PictureBox With {.Image = page, .Size = page.Size, .Margin = New Padding(10), .BorderStyle = BorderStyle.FixedSingle})

@@ -534,7 +534,7 @@ Namespace DevExpress.XtraReports.UI
 
         Public Sub ShowPreview()
             Dim doc = report.CreateDocument()
-            doc.ShowPreview(doc.DocumentName)
+            doc.ShowPreview(doc.DocumentName, report)
         End Sub
     End Class
 
