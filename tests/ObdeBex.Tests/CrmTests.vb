@@ -466,7 +466,6 @@ Public Class CrmTests
         Dim den = Today.AddDays(3)
         Spusti(Sub()
                    Dim zoznam = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
-                   Dim rozbal = Function(e As DevExpress.XtraEditors.GridLookUpEdit) Ui.AllControls(e).OfType(Of Button)().Single()
                    Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
                                 Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
                                                                    f.DatumDateEdit.EditValue = den
@@ -476,12 +475,12 @@ Public Class CrmTests
                                                                    Dim firmy = f.eKodFirmy.Properties.View
                                                                    UiInput.Steps(f, Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
                                                                                  Sub() UiInput.Press("1", "0"),
-                                                                                 Sub() UiInput.Click(rozbal(f.eKodFirmy)),
+                                                                                 Sub() UiInput.OpenDropDown(f.eKodFirmy),
                                                                                  Sub()
                                                                                      firmy.FocusedRowHandle = firmy.LocateByValue("KodFirmy", kod)
                                                                                      UiInput.Press("Return")
                                                                                  End Sub,
-                                                                                 Sub() UiInput.Click(rozbal(f.KodOsobyGridLookUpEdit)),
+                                                                                 Sub() UiInput.OpenDropDown(f.KodOsobyGridLookUpEdit),
                                                                                  Sub() UiInput.Press("Return"),
                                                                                  Sub() UiInput.Click(f.MiestoTextEdit),
                                                                                  Sub()

@@ -302,7 +302,7 @@ Public Class ProductionTests
                        Ui.Answering(Sub() f.btZobrazit.PerformClick(),
                                     Ui.InDialog(Of fZariadenie)(Sub(karta)
                                                                     Dim firmy = karta.eZakaznik.Properties.View
-                                                                    UiInput.Steps(karta, Sub() UiInput.Click(Ui.AllControls(karta.eZakaznik).OfType(Of Button)().Single()),
+                                                                    UiInput.Steps(karta, Sub() UiInput.OpenDropDown(karta.eZakaznik),
                                                                                   Sub()
                                                                                       firmy.FocusedRowHandle = firmy.LocateByValue("KodFirmy", zakaznik)
                                                                                       UiInput.Press("Return")

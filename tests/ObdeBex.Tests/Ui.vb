@@ -276,6 +276,11 @@ Public Module UiInput
         XFlush(_display)
     End Sub
 
+    ''' <summary>Clicks the drop-down button of a grid lookup editor.</summary>
+    Public Sub OpenDropDown(edit As DevExpress.XtraEditors.GridLookUpEdit)
+        Click(Ui.AllControls(edit).OfType(Of Button)().Single())
+    End Sub
+
     ''' <summary>Presses and lets go of keys, named as X names them ("Return", "Down", "7").</summary>
     Public Sub Press(ParamArray names As String())
         For Each name In names
