@@ -2,6 +2,7 @@ Public Class F_Cis_TypyFirmy
 
     Private Sub F_Cis_TypyFirmy_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
+            Me.T_Cis_TypyFirmyTableAdapter.Connection = New SqlClient.SqlConnection(My.Settings.ConnString)
             LoadData()
         Catch ex As Exception
             M_Rozne.zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
