@@ -27,6 +27,7 @@ Public Class F_Subor
     End Property
 
     Private Sub F_Certifikat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.T_SuboryTableAdapter.Connection = New SqlClient.SqlConnection(My.Settings.ConnString)
         NastavMaxDlzky()
         ' load_data runs before the lookups are filled because, for an existing record, it reads
         ' _KodModul from the stored row, and the file type filter below is built from it.
