@@ -11,10 +11,10 @@ Public Class F_TypySuborov
 
     Private Sub F_TypySuborov_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Me.T_Cis_TypSuborTableAdapter.Connection = New SqlClient.SqlConnection(My.Settings.ConnString)
         Me.T_Cis_TypSuborTableAdapter.Fill(Me.SqlDataDS.T_Cis_TypSubor)
 
         'Načítanie zoznamu dokumentov a popisu k nim
-        Me.T_Cis_TypSuborTableAdapter.Connection = New SqlClient.SqlConnection(My.Settings.ConnString)
         ' ClearBeforeFill is set, so this fill replaces the rows loaded above rather than adding
         ' to them.
         Me.T_Cis_TypSuborTableAdapter.Fill(Me.SqlDataDS.T_Cis_TypSubor)
