@@ -159,7 +159,6 @@ Public Class SessionTests
                        m.eCopyCell.EditValue = False
                        m.eTema.EditValue = "DevExpress Style"
                        s.server = Ui.Server
-                       s("ObdeBexConnectionStringTPV") = Ui.ConnString
                        s.Save()
                    End Try
                    Assert.Equal(DevExpress.XtraTab.TabHeaderLocation.Top, m.XtraTabbedMdiManager1.HeaderLocation)

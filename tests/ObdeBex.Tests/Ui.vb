@@ -43,7 +43,6 @@ Public Module Ui
                                  ObdeBex.My.MySettings.Default.ConnString = ConnString
                                  ObdeBex.My.MySettings.Default.server = Server
                                  ObdeBex.My.MySettings.Default.databaza = "ObdeBex"
-                                 ObdeBex.My.MySettings.Default("ObdeBexConnectionStringTPV") = ConnString
                                  _host = New Control()
                                  _host.CreateControl()
                                  Dim h = _host.Handle
