@@ -276,7 +276,7 @@ CREATE TABLE dbo.T_Firmy_Kontakty (
     KodFirmy int NULL REFERENCES dbo.T_Firmy (KodFirmy),
     KodOsoby int NULL REFERENCES dbo.T_Firmy_Osoby (KODosoby),
     Popis nvarchar(max) NULL,
-    Datum date NULL,
+    Datum datetime NULL,
     Miesto nvarchar(100) NULL,
     KodVyt int NULL REFERENCES dbo.T_Uzivatelia (KodUziv),
     DatVyt datetime NULL,

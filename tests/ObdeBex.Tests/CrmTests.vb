@@ -457,7 +457,8 @@ Public Class CrmTests
     End Sub
 
     ' J12: a new contact whose firm and person are picked in the drop-downs and whose time is typed,
-    ' with a reminder two hours ahead, is saved with its reminder time.
+    ' with a reminder two hours ahead, is saved with its time and reminder time, and opened again from
+    ' the list shows both.
     <Fact>
     Public Sub Contact_NewWithReminder_SavesReminderTime()
         Dim z = Ui.Mark("J12")
@@ -492,10 +493,16 @@ Public Class CrmTests
                    Assert.Equal(kod, CInt(Ui.Sql("select KodFirmy from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(z, Ui.Sql("select Priezvisko from T_Firmy_Osoby where KODosoby = (select KodOsoby from T_Firmy_Kontakty where KodKont = @p0)", kont))
                    Assert.True(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.Equal(den.AddHours(10), CDate(Ui.Sql("select Datum from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(den.AddHours(8), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(Admin(), CInt(Ui.Sql("select KontaktKto from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Contains(z, CStr(Ui.Sql("select PopisRtf from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(kont, CInt(zoznam.gwKontakty.GetFocusedRowCellValue("KodKont")))
+                   zoznam.B_zobrazit.PerformClick()
+                   Dim znova = Ui.OpenForm(Of F_FirmaKontakt)()
+                   Assert.Equal("10:00", znova.CasKontaktuTimeEdit.Text)
+                   Assert.Equal("2 hodiny vopred", znova.PredstihComboBoxEdit.EditValue)
+                   znova.Close()
                    zoznam.Close()
                End Sub)
     End Sub
@@ -517,6 +524,7 @@ Public Class CrmTests
                    Ui.Answering(Sub() firma.btnZobrKont.PerformClick(),
                                 Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
                                                                    Assert.True(f.PripominatCheckEdit.Checked)
+                                                                   Assert.Equal("", f.CasKontaktuTimeEdit.Text)
                                                                    Assert.Equal("V deň kontaktu o 6:00", f.PredstihComboBoxEdit.EditValue)
                                                                    f.MiestoTextEdit.EditValue = "Prešov"
                                                                    f.BT_ok.PerformClick()
