@@ -89,7 +89,6 @@ Namespace DevExpress.XtraGrid
                 .EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
                 .RowHeadersWidth = 24
                 .BackgroundColor = SystemColors.Window
-                .StandardTab = True
             End With
             Controls.Add(cells)
             Controls.Add(footer)
@@ -759,6 +758,13 @@ Namespace DevExpress.XtraGrid
                     Quiet -= 1
                 End Try
             End Sub
+
+            ''' <summary>Down, or Tab past the last column, on the new item row (no cell to go to): the row typed into it is committed and an empty one follows.</summary>
+            Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+                If MyBase.ProcessDataGridViewKey(e) Then Return True
+                Dim v = DirectCast(Parent, GridControl).View
+                Return (e.KeyData = Keys.Down OrElse e.KeyData = Keys.Tab) AndAlso v IsNot Nothing AndAlso v.FocusedRowHandle = NewItemRowHandle AndAlso EndEdit() AndAlso v.CommitNewItemRow(e.KeyData = Keys.Tab)
+            End Function
         End Class
 
     End Class

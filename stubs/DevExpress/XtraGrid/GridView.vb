@@ -607,6 +607,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
         End Function
 
+        ''' <summary>
+        ''' Down, or Tab past the last column (firstColumn), on the row being added in the new item row: commits it and
+        ''' focuses the empty new item row under it; a row that is not valid keeps the focus. False when no such row has it.
+        ''' </summary>
+        Friend Function CommitNewItemRow(firstColumn As Boolean) As Boolean
+            If newItem Is Nothing OrElse focusedItem IsNot newItem OrElse Not ShowsNewItemRow Then Return False
+            If CommitRow() AndAlso FocusRow(GridControl.NewItemRowHandle, False) AndAlso firstColumn Then FocusedColumn = VisibleColumns().First()
+            Return True
+        End Function
+
         Public Sub SelectRow(rowHandle As Integer)
             Dim item = ItemOf(rowHandle)
             If item Is Nothing Then Return
