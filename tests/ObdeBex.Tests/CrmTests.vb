@@ -199,9 +199,11 @@ Public Class CrmTests
         Return firma
     End Function
 
-    ' J09: a new firm with a person is saved from the list's "Pridať"; the list then shows it.
+    ' J09: a new firm with two persons, typed one after the other into the persons grid's new item row
+    ' (Down after the first, Tab past the last column after the second), is saved from the list's
+    ' "Pridať"; the list then shows it.
     <Fact>
-    Public Sub Firm_CreateWithPerson_SavesFirmAndPerson()
+    Public Sub Firm_CreateWithPersons_SavesFirmAndPersons()
         Dim z = Ui.Mark("J09")
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
@@ -209,15 +211,21 @@ Public Class CrmTests
                                 Ui.InDialog(Of F_Firma)(Sub(f)
                                                             f.NazovFirmyTextEdit.EditValue = z
                                                             f.IcoTextEdit.EditValue = "J09"
-                                                            f.gwOsoby.AddNewRow()
-                                                            f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Nováková")
-                                                            f.gwOsoby.SetFocusedRowCellValue("Meno", "Jana")
-                                                            f.BT_ok.PerformClick()
-                                                            Assert.False(f.Visible)
+                                                            Dim osoby = Ui.AllControls(f.grOsoby).OfType(Of DataGridView)().Single()
+                                                            Dim meno = osoby.GetCellDisplayRectangle(1, 0, False)
+                                                            UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
+                                                                          Sub() UiInput.Press("j", "a", "n", "a", "Tab"),
+                                                                          Sub() UiInput.Press("n", "o", "v", "a", "k", "Down"),
+                                                                          Sub() UiInput.Press("Left"),
+                                                                          Sub() UiInput.Press("p", "e", "t", "e", "r", "Tab"),
+                                                                          Sub() UiInput.Press("k", "r", "a", "l", "Tab"),
+                                                                          Sub() UiInput.Press("End", "Tab"),
+                                                                          Sub() f.BT_ok.PerformClick())
                                                         End Sub))
                    Dim kod = CInt(Ui.Sql("select KodFirmy from T_Firmy where NazovFirmy = @p0", z))
                    Assert.Equal("J09", Ui.Sql("select Ico from T_Firmy where KodFirmy = @p0", kod))
-                   Assert.Equal("Jana Nováková", Ui.Sql("select PlneMeno from T_Firmy_Osoby where KODfirmy = @p0", kod))
+                   Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
+                   Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0 and PlneMeno in (N'jana novak', N'peter kral')", kod)))
                    Assert.Equal(kod, CInt(zoznam.gwFirmy.GetFocusedRowCellValue(zoznam.colKodFirmy)))
                    zoznam.Close()
                End Sub)
