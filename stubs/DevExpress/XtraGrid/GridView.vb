@@ -463,7 +463,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If column Is Nothing Then Return ""
                 Dim text As String = Nothing
                 If AutoFilterTexts.TryGetValue(column, text) AndAlso Not String.IsNullOrEmpty(text) Then Return text
-                Return If(column.FilterInfo.ByValue, PlainText(column.FilterInfo.Value), If(column.FilterInfo.FilterString, ""))
+                Return If(column.FilterInfo.ByValue, FormatCell(column.FilterInfo.Value, column), If(column.FilterInfo.FilterString, ""))
             End If
             Return GetCellText(ItemOf(rowHandle), column)
         End Function
@@ -487,6 +487,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End Try
             End If
             If TypeOf value Is Boolean Then Return If(CBool(value), ChrW(&H2611), ChrW(&H2610))
+            If TypeOf value Is Date Then Return CDate(value).ToString("d", CultureInfo.CurrentCulture)
             Return plain
         End Function
 
