@@ -445,13 +445,15 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J11: the contacts list filters by firm and by state (finished or not).
+    ' J11: the contacts list filters by firm and by state (finished or not), and shows a contact's date
+    ' without its time.
     <Fact>
     Public Sub ContactsList_FilterByFirmAndState_ShowsMatchingContacts()
         Dim z = Ui.Mark("J11")
         Dim kod = NovaFirma(z)
         NovyKontakt(kod, z & " otvorený")
         Dim ukonceny = NovyKontakt(kod, z & " ukončený", ukoncene:=True)
+        Ui.Sql("update T_Firmy_Kontakty set Datum = @p0 where KodKont = @p1", Today.AddHours(10), ukonceny)
         Spusti(Sub()
                    Dim f = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
                    f.vpNazovFirmy.EditValue = z
@@ -460,6 +462,7 @@ Public Class CrmTests
                    f.vpStav.EditValue = 2
                    Assert.Equal(1, f.gwKontakty.RowCount)
                    Assert.Equal(ukonceny, CInt(f.gwKontakty.GetRowCellValue(0, "KodKont")))
+                   Assert.Equal(Today.ToString("d"), f.gwKontakty.GetRowCellDisplayText(0, f.colDatum))
                    f.Close()
                End Sub)
     End Sub
