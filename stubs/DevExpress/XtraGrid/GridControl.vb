@@ -477,6 +477,8 @@ Namespace DevExpress.XtraGrid
             Dim col = ColumnAt(e.ColumnIndex)
             If v Is Nothing OrElse col Is Nothing OrElse e.RowIndex < 0 Then Return
             Dim h = HandleAt(e.RowIndex)
+            ' Mono raises no CellErrorTextNeeded: its cell draws the mark and the tooltip from the text it holds.
+            cells(e.ColumnIndex, e.RowIndex).ErrorText = v.GetColumnError(h, col)
             If h = AutoFilterRowHandle Then e.CellStyle.BackColor = Color.FromArgb(245, 245, 235)
             Dim app = v.GetCellAppearance(h, col)
             If Not app.BackColor.IsEmpty Then e.CellStyle.BackColor = app.BackColor

@@ -209,6 +209,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim previous = focusedItem
                 focusedItem = If(h >= 0, rows(h), Nothing)
                 If focusedItem IsNot previous Then
+                    columnErrors.Clear()
                     selection.Clear()
                     If focusedItem IsNot Nothing Then selection.Add(focusedItem)
                 End If
