@@ -268,7 +268,8 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: a person row without a surname is not accepted: the grid keeps it focused until it has one.
+    ' J09: a person row without a surname is not accepted: Down keeps it focused and its surname cell
+    ' shows "Nesmie byť prázdne" until it has one.
     <Fact>
     Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
         Dim z = Ui.Mark("J09o")
@@ -277,15 +278,24 @@ Public Class CrmTests
         Spusti(Sub()
                    Dim zoznam = ZoznamFiriem(z)
                    Dim f = OtvorFirmu(zoznam, kod)
-                   f.gwOsoby.AddNewRow()
-                   f.gwOsoby.SetFocusedRowCellValue("Meno", "Bez")
-                   Dim novy = f.gwOsoby.FocusedRowHandle
-                   f.gwOsoby.FocusedRowHandle = 0
-                   Assert.Equal(novy, f.gwOsoby.FocusedRowHandle)
-                   f.gwOsoby.SetFocusedRowCellValue("Priezvisko", "Priezvisková")
-                   f.gwOsoby.FocusedRowHandle = 0
-                   Assert.Equal(0, f.gwOsoby.FocusedRowHandle)
-                   Ui.Answering(Sub() f.BT_ok.PerformClick())
+                   Dim osoby = Ui.AllControls(f.grOsoby).OfType(Of DataGridView)().Single()
+                   Dim meno = osoby.GetCellDisplayRectangle(1, 1, False)
+                   Dim drzany As Integer, chyba = "", potom = ""
+                   Dim hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
+                                              Sub() UiInput.Press("b", "e", "z", "Down"),
+                                              Sub()
+                                                  drzany = f.gwOsoby.FocusedRowHandle
+                                                  chyba = osoby(2, 1).ErrorText
+                                                  UiInput.Press("Tab", "k", "o", "v", "a", "Down")
+                                              End Sub,
+                                              Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
+                                              Sub() f.BT_ok.PerformClick())
+                   Do Until hotovo.WaitOne(0)
+                       Ui.Pump(50)
+                   Loop
+                   Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, drzany)
+                   Assert.Equal("Nesmie byť prázdne", chyba)
+                   Assert.Equal("", potom)
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
                    zoznam.Close()
                End Sub)
