@@ -563,14 +563,23 @@ Namespace DevExpress.XtraGrid
         Private Sub OnCellEditorKeyDown(sender As Object, e As KeyEventArgs)
             If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Escape Then
                 e.Handled = True
+                If e.KeyCode = Keys.Escape Then RemoveHandler cellEditor.EditValueChanged, AddressOf OnCellEditorValueChanged
                 CloseCellEditor()
                 cells.Focus()
             End If
         End Sub
 
+        ''' <summary>Return in the cell's editor keeps its value and closes it (the inner grid would take the key to move down).</summary>
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+            If keyData <> Keys.Enter OrElse cellEditor Is Nothing OrElse Not cellEditor.ContainsFocus Then Return MyBase.ProcessCmdKey(msg, keyData)
+            CloseCellEditor()
+            Return True
+        End Function
+
         Friend Sub CloseCellEditor()
             Dim ed = cellEditor
             If ed Is Nothing Then Return
+            If ed.ContainsFocus Then cells.Focus()
             cellEditor = Nothing
             RemoveHandler ed.EditValueChanged, AddressOf OnCellEditorValueChanged
             RemoveHandler ed.KeyDown, AddressOf OnCellEditorKeyDown
