@@ -120,18 +120,27 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' J45: "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year.
+    ' J45: "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year;
+    ' the company is typed into its drop-down cell and Tab goes on to the year, as a user types them.
     <Fact>
     Public Sub ConnectionStrings_Add_Saved()
         Dim retazec = "Data Source=" & Ui.Server & ";Initial Catalog=Pohoda2;J45=" & Guid.NewGuid().ToString("N")
+        Dim f As F_PripRetazce = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
-                   Dim f = CType(Nastavenia(Function(c) c.NavBarItem2), F_PripRetazce)
+                   f = CType(Nastavenia(Function(c) c.NavBarItem2), F_PripRetazce)
                    f.btnPridat.PerformClick()
-                   f.gwPripRet.SetFocusedRowCellValue(f.colSpol, 2)
-                   f.gwPripRet.SetFocusedRowCellValue(f.colRok, 1999)
-                   f.gwPripRet.SetFocusedRowCellValue(f.colPripRetazec, retazec)
-                   Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
+                   Dim bunky = Ui.AllControls(f.grPripRet).OfType(Of DataGridView)().Single()
+                   hotovo = UiInput.Steps(f, Sub()
+                                                 Dim spol = bunky.GetCellDisplayRectangle(0, bunky.CurrentCell.RowIndex, False)
+                                                 UiInput.Click(bunky, New Drawing.Point(spol.X + 5, spol.Y + 5))
+                                             End Sub,
+                                          Sub() UiInput.Press("b", "e", "t", "a", "Tab"),
+                                          Sub() UiInput.Press("1", "9", "9", "9", "Tab"),
+                                          Sub() f.gwPripRet.SetFocusedRowCellValue(f.colPripRetazec, retazec))
                End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub() Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick())))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_PripRet where Spol = 2 and Rok = 1999 and PripRetazec = @p0", retazec))
     End Sub
 
