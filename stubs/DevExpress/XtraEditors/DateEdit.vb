@@ -11,7 +11,7 @@ Namespace DevExpress.XtraEditors
     Public Class DateEdit
         Inherits BaseEdit
 
-        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .CalendarFont = New Font("Arial", 8.25F)}
+        Private ReadOnly picker As New FieldPicker With {.Format = DateTimePickerFormat.Custom, .CalendarFont = New Font("Arial", 8.25F)}
         Private updating, dropped As Boolean
 
         Public Sub New()
@@ -86,6 +86,27 @@ Namespace DevExpress.XtraEditors
             picker.Refresh()
         End Sub
 
+        ''' <summary>
+        ''' The picker of a date or time editor. A digit typed into the fields an empty editor shows makes them its value
+        ''' first (typing what they show raises no ValueChanged); a separator of the fields moves on to the next one, and
+        ''' the focus selects the first field (Mono's picker does neither, its Right key does both; Windows' does so itself).
+        ''' </summary>
+        Friend Class FieldPicker
+            Inherits DateTimePicker
+
+            Protected Overrides Sub OnGotFocus(e As EventArgs)
+                MyBase.OnGotFocus(e)
+                OnKeyDown(New KeyEventArgs(Keys.Right))
+            End Sub
+
+            Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+                Dim edit = DirectCast(Parent, BaseEdit)
+                If Char.IsDigit(e.KeyChar) AndAlso IsEmpty(edit.EditValue) AndAlso CustomFormat <> " " Then edit.EditValue = Value
+                MyBase.OnKeyPress(e)
+                If Char.IsPunctuation(e.KeyChar) AndAlso CustomFormat.Contains(e.KeyChar) Then OnKeyDown(New KeyEventArgs(Keys.Right))
+            End Sub
+        End Class
+
         Protected Overrides Sub UpdateDisplay()
             updating = True
             If TypeOf EditValue Is Date AndAlso CDate(EditValue) >= picker.MinDate AndAlso CDate(EditValue) <= picker.MaxDate Then
@@ -95,6 +116,7 @@ Namespace DevExpress.XtraEditors
                 picker.CustomFormat = " "
             End If
             updating = False
+            picker.Invalidate() ' Mono's picker repaints no new CustomFormat
         End Sub
 
         Protected Overrides Sub ApplyProperties()
@@ -107,7 +129,7 @@ Namespace DevExpress.XtraEditors
     Public Class TimeEdit
         Inherits BaseEdit
 
-        Private ReadOnly picker As New DateTimePicker With {.Format = DateTimePickerFormat.Custom, .ShowUpDown = True}
+        Private ReadOnly picker As New DateEdit.FieldPicker With {.Format = DateTimePickerFormat.Custom, .ShowUpDown = True}
         Private updating As Boolean
 
         Public Sub New()
@@ -154,6 +176,7 @@ Namespace DevExpress.XtraEditors
                 picker.CustomFormat = " "
             End If
             updating = False
+            picker.Invalidate()
         End Sub
 
         Protected Overrides Sub ApplyProperties()
