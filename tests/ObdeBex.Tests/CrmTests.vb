@@ -477,25 +477,26 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a new contact whose firm and person are picked in the drop-downs and whose time is typed,
-    ' with a reminder two hours ahead, is saved with its time and reminder time, and opened again from
-    ' the list shows both.
+    ' J12: a new contact whose firm and person are picked in the drop-downs and whose date and time are
+    ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
+    ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both.
     <Fact>
     Public Sub Contact_NewWithReminder_SavesReminderTime()
         Dim z = Ui.Mark("J12")
         Dim kod = NovaFirma(z)
         Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Meno, Priezvisko) values (@p0, N'Ján', @p1)", kod, z)
-        Dim den = Today.AddDays(3)
+        Dim den = Today
         Spusti(Sub()
                    Dim zoznam = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
                    Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
                                 Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
-                                                                   f.DatumDateEdit.EditValue = den
                                                                    f.PripominatCheckEdit.Checked = True
                                                                    f.MiestoTextEdit.EditValue = "Košice"
                                                                    f.PopisRichTextBox.Text = z
                                                                    Dim firmy = f.eKodFirmy.Properties.View
-                                                                   UiInput.Steps(f, Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
+                                                                   UiInput.Steps(f, Sub() UiInput.Click(f.DatumDateEdit, New Drawing.Point(8, 10)),
+                                                                                 Sub() UiInput.Press(den.ToString("d").Select(Function(c) If(c = "."c, "period", c.ToString())).ToArray()),
+                                                                                 Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
                                                                                  Sub() UiInput.Press("1", "0"),
                                                                                  Sub() UiInput.OpenDropDown(f.eKodFirmy),
                                                                                  Sub()
@@ -525,6 +526,8 @@ Public Class CrmTests
                    Assert.Equal("2 hodiny vopred", znova.PredstihComboBoxEdit.EditValue)
                    znova.Close()
                    zoznam.Close()
+                   ' the reminder, due today, would pop up in the tests after this one
+                   Ui.Sql("update T_Firmy_Kontakty set Pripominat = 0 where KodKont = @p0", kont)
                End Sub)
     End Sub
 
