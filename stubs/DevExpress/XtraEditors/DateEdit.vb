@@ -87,12 +87,15 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ''' <summary>
-        ''' The picker of a date or time editor. A digit typed into the fields an empty editor shows makes them its value
-        ''' first (typing what they show raises no ValueChanged); a separator of the fields moves on to the next one, and
-        ''' the focus selects the first field (Mono's picker does neither, its Right key does both; Windows' does so itself).
+        ''' The picker of a date or time editor. Fields typed into while an empty editor shows them become its value as the
+        ''' user moves on to another field or leaves it (typing what they show raises no ValueChanged); a separator of the
+        ''' fields moves on to the next one, and the focus selects the first field (Mono's picker does neither, its Right
+        ''' key does both; Windows' does so itself).
         ''' </summary>
         Friend Class FieldPicker
             Inherits DateTimePicker
+
+            Private typed As Boolean
 
             Protected Overrides Sub OnGotFocus(e As EventArgs)
                 MyBase.OnGotFocus(e)
@@ -100,10 +103,25 @@ Namespace DevExpress.XtraEditors
             End Sub
 
             Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
-                Dim edit = DirectCast(Parent, BaseEdit)
-                If Char.IsDigit(e.KeyChar) AndAlso IsEmpty(edit.EditValue) AndAlso CustomFormat <> " " Then edit.EditValue = Value
+                typed = typed OrElse Char.IsDigit(e.KeyChar)
                 MyBase.OnKeyPress(e)
                 If Char.IsPunctuation(e.KeyChar) AndAlso CustomFormat.Contains(e.KeyChar) Then OnKeyDown(New KeyEventArgs(Keys.Right))
+            End Sub
+
+            Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+                MyBase.OnKeyDown(e)
+                If e.KeyCode = Keys.Left OrElse e.KeyCode = Keys.Right Then TakeTyped()
+            End Sub
+
+            Protected Overrides Sub OnLostFocus(e As EventArgs)
+                TakeTyped()
+                typed = False
+                MyBase.OnLostFocus(e)
+            End Sub
+
+            Private Sub TakeTyped()
+                Dim edit = DirectCast(Parent, BaseEdit)
+                If typed AndAlso IsEmpty(edit.EditValue) AndAlso CustomFormat <> " " Then edit.EditValue = Value
             End Sub
         End Class
 
