@@ -561,11 +561,10 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub OnCellEditorKeyDown(sender As Object, e As KeyEventArgs)
-            If e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Escape Then
+            If e.KeyCode = Keys.Escape Then
                 e.Handled = True
-                If e.KeyCode = Keys.Escape Then RemoveHandler cellEditor.EditValueChanged, AddressOf OnCellEditorValueChanged
+                RemoveHandler cellEditor.EditValueChanged, AddressOf OnCellEditorValueChanged
                 CloseCellEditor()
-                cells.Focus()
             End If
         End Sub
 
