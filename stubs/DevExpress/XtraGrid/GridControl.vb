@@ -568,10 +568,11 @@ Namespace DevExpress.XtraGrid
             End If
         End Sub
 
-        ''' <summary>Return in the cell's editor keeps its value and closes it (the inner grid would take the key to move down).</summary>
+        ''' <summary>Return in the cell's editor, or in a text cell being edited, keeps its value and closes it on the same cell (the inner grid would take the key to move down).</summary>
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-            If keyData <> Keys.Enter OrElse cellEditor Is Nothing OrElse Not cellEditor.ContainsFocus Then Return MyBase.ProcessCmdKey(msg, keyData)
+            If keyData <> Keys.Enter OrElse Not cells.IsCurrentCellInEditMode AndAlso (cellEditor Is Nothing OrElse Not cellEditor.ContainsFocus) Then Return MyBase.ProcessCmdKey(msg, keyData)
             CloseCellEditor()
+            cells.EndEdit()
             Return True
         End Function
 
