@@ -422,13 +422,15 @@ Public Class FinanceTests
     End Sub
 
     ' J36: "Vytvoriť plán" adds only the year's missing months (zero plans), keeps the months
-    ' already planned, and an edited plan is saved.
+    ' already planned, and a plan typed month under month (Return, then Down) is saved.
     <Fact>
     Public Sub AddedValuePlan_CreateAndEdit_AddsOnlyMissingMonths()
         Ui.Sql("delete from T_PridHodnPlan where Rok = 2013")
         Ui.Sql("insert into T_PridHodnPlan (Rok, Mesiac, PlanVynosy, PlanMatNakl) values (2013, 1, 500, 100), (2013, 7, 700, 200)")
+        Dim f As F_PlanPridHodn = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
-                   Dim f = Ui.OpenScreen(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
+                   f = Ui.OpenScreen(Of F_PlanPridHodn)(Function(m) m.btnPlanPridHodn)
                    Ui.Answering(Sub() f.vpRok.EditValue = "2013")
                    Assert.Equal(2, f.gwPlanPridHodn.RowCount)
                    Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
@@ -440,12 +442,21 @@ Public Class FinanceTests
                    Assert.Equal(12, f.gwPlanPridHodn.RowCount)
                    Ui.Answering(Sub() f.btnVytvAktPlan.PerformClick())
                    Assert.Equal(12, CInt(Ui.Sql("select count(*) from T_PridHodnPlan where Rok = 2013")))
-                   f.gwPlanPridHodn.FocusedRowHandle = Riadok(f.gwPlanPridHodn, "Mesiac", 3)
-                   f.gwPlanPridHodn.SetFocusedRowCellValue(f.colPlanVynosy, 1234)
-                   Ui.Answering(Sub() f.btnUlozit.PerformClick())
-                   Assert.Equal(1234D, CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = 3")))
-                   f.Close()
+                   f.gwPlanPridHodn.FocusedRowHandle = Riadok(f.gwPlanPridHodn, "Mesiac", 1)
+                   f.gwPlanPridHodn.FocusedColumn = f.colPlanVynosy
+                   Dim bunky = Ui.AllControls(f.grPridHodnPlan).OfType(Of DataGridView)().Single()
+                   hotovo = UiInput.Steps(f, Sub()
+                                                 Dim jan = bunky.GetCellDisplayRectangle(bunky.CurrentCell.ColumnIndex, bunky.CurrentCell.RowIndex, False)
+                                                 UiInput.Click(bunky, New Drawing.Point(jan.X + 5, jan.Y + 5))
+                                             End Sub,
+                                          Sub() UiInput.Press("1", "2", "0", "0", "0", "Return"),
+                                          Sub() UiInput.Press("Down", "8", "0", "0", "0", "Return"),
+                                          Sub() UiInput.Press("Down", "9", "5", "0", "0", "Return"),
+                                          Sub() Ui.Answering(Sub() f.btnUlozit.PerformClick()))
                End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub() f.Close())
+        Assert.Equal({12000D, 8000D, 9500D, 0D, 0D}, Enumerable.Range(1, 5).Select(Function(m) CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = @p0", m))).ToArray())
     End Sub
 
     ' J36: without a year no plan is made; the user is told to choose one.
