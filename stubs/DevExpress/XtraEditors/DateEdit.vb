@@ -87,17 +87,29 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ''' <summary>
-        ''' The picker of a date or time editor. Fields typed into while an empty editor shows them become its value as the
-        ''' user moves on to another field or leaves it (typing what they show raises no ValueChanged); a separator of the
-        ''' fields moves on to the next one, and the focus selects the first field (Mono's picker does neither, its Right
-        ''' key does both; Windows' does so itself).
+        ''' The picker of a date or time editor. What is typed into its fields, empty or not, becomes the editor's value as
+        ''' a whole when the user leaves it or presses Return (the keys raise no ValueChanged, and typing what an empty
+        ''' editor shows raises none either); a separator of the fields moves on to the next one, and the focus selects the
+        ''' first field (Mono's picker does neither, its Right key does both; Windows' does so itself).
         ''' </summary>
         Friend Class FieldPicker
             Inherits DateTimePicker
 
-            Private typed As Boolean
+            Private typed, keying As Boolean
+
+            Protected Overrides Sub WndProc(ByRef m As Message)
+                Dim key = m.Msg = &H100 OrElse m.Msg = &H102 ' WM_KEYDOWN, WM_CHAR
+                If key Then keying = True
+                MyBase.WndProc(m)
+                If key Then keying = False
+            End Sub
+
+            Protected Overrides Sub OnValueChanged(e As EventArgs)
+                If keying Then typed = True Else MyBase.OnValueChanged(e)
+            End Sub
 
             Protected Overrides Sub OnGotFocus(e As EventArgs)
+                typed = False
                 MyBase.OnGotFocus(e)
                 OnKeyDown(New KeyEventArgs(Keys.Right))
             End Sub
@@ -110,18 +122,18 @@ Namespace DevExpress.XtraEditors
 
             Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
                 MyBase.OnKeyDown(e)
-                If e.KeyCode = Keys.Left OrElse e.KeyCode = Keys.Right Then TakeTyped()
+                If e.KeyCode = Keys.Return Then TakeTyped()
             End Sub
 
             Protected Overrides Sub OnLostFocus(e As EventArgs)
                 TakeTyped()
-                typed = False
                 MyBase.OnLostFocus(e)
             End Sub
 
             Private Sub TakeTyped()
-                Dim edit = DirectCast(Parent, BaseEdit)
-                If typed AndAlso IsEmpty(edit.EditValue) AndAlso CustomFormat <> " " Then edit.EditValue = Value
+                If Not typed OrElse CustomFormat = " " Then Return
+                typed = False
+                DirectCast(Parent, BaseEdit).EditValue = Value
             End Sub
         End Class
 
