@@ -366,38 +366,30 @@ Public Class ImportTests
                End Sub)
     End Sub
 
-    ' J50: the maintenance plan of a machine for the dates typed and picked in the empty date fields
-    ' (from the 1st of this month to today); a new entry is saved for the chosen machine, a deleted
-    ' one is gone from the table.
+    ' J50: the maintenance plan of a machine for the dates typed with digits and dots into the empty date
+    ' fields, each ended with Return; a new entry is saved for the chosen machine, a deleted one is gone
+    ' from the table.
     <Fact>
     Public Sub PlanUdrzby_AddAndDelete_SavesThePlan()
         Dim z = Ui.Mark()
-        Dim prvy = Today.AddDays(1 - Today.Day)
-        Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, @p3), ('33242320', @p1, @p4), ('04180', @p2, @p5)", "A" & z, "B" & z, "C" & z, prvy, Today.AddDays(1), prvy)
+        Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, @p4), ('33242320', @p1, @p5), ('33242320', @p2, @p6), ('04180', @p3, @p5)", "A" & z, "B" & z, "C" & z, "D" & z, #3/10/2026#, #6/15/2026#, #11/20/2026#)
         Dim p As F_PlanUdrzby = Nothing
         Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
                    p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
                    Ui.Answering(Sub() p.vpZariadenie.EditValue = "33242320")
-                   Dim doPicker = Ui.AllControls(p.vpDatumDo).OfType(Of DateTimePicker)().Single()
                    hotovo = UiInput.Steps(p, Sub() UiInput.Click(p.vpDatumOd, New Drawing.Point(8, 10)),
-                                          Sub() UiInput.Press("0", "1"),
-                                          Sub() UiInput.Click(p.vpDatumDo, New Drawing.Point(p.vpDatumDo.Width - 8, 10)),
-                                          Sub()
-                                              ' today's day in the calendar that dropped down
-                                              Dim kalendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(doPicker), MonthCalendar)
-                                              Dim dnes = Enumerable.Range(0, kalendar.Width * kalendar.Height).Select(Function(i) New Drawing.Point(i Mod kalendar.Width, i \ kalendar.Width)).
-                                                  Where(Function(b) kalendar.HitTest(b).HitArea = MonthCalendar.HitArea.Date AndAlso kalendar.HitTest(b).Time = Today).ToList()
-                                              UiInput.Click(kalendar, New Drawing.Point(CInt(dnes.Average(Function(b) b.X)), CInt(dnes.Average(Function(b) b.Y))))
-                                          End Sub)
+                                          Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6", "Return"),
+                                          Sub() UiInput.Click(p.vpDatumDo, New Drawing.Point(8, 10)),
+                                          Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Ui.Run(Sub()
                    Ui.Pump(300)
-                   Assert.Equal(prvy, p.vpDatumOd.EditValue)
-                   Assert.Equal(Today, p.vpDatumDo.EditValue)
+                   Assert.Equal(#4/1/2026#, p.vpDatumOd.EditValue)
+                   Assert.Equal(#11/30/2026#, p.vpDatumDo.EditValue)
                    Dim udrzby = Function() Enumerable.Range(0, p.gwPlanUdrzby.RowCount).Select(Function(i) CStr(p.gwPlanUdrzby.GetRowCellValue(i, "Udrzba"))).ToArray()
-                   Assert.Equal({"A" & z}, udrzby().Where(Function(u) u.EndsWith(z)))
+                   Assert.Equal({"B" & z, "C" & z}, udrzby().Where(Function(u) u.EndsWith(z)))
                    Ui.Answering(Sub()
                                   p.btnPridat.PerformClick()
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)
@@ -406,10 +398,10 @@ Public Class ImportTests
                               End Sub)
                    Assert.Equal("33242320", Ui.Sql("select Zariadenie from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "N" & z))
                    Ui.Answering(Sub()
-                                  p.gwPlanUdrzby.FocusedRowHandle = p.gwPlanUdrzby.LocateByValue("Udrzba", "A" & z)
+                                  p.gwPlanUdrzby.FocusedRowHandle = p.gwPlanUdrzby.LocateByValue("Udrzba", "B" & z)
                                   p.btnZmazat.PerformClick()
                               End Sub, "Yes")
-                   Assert.Equal(0, Ui.Sql("select count(*) from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "A" & z))
+                   Assert.Equal(0, Ui.Sql("select count(*) from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "B" & z))
                    Assert.Equal(1, Ui.Sql("select count(*) from T_DatovaZostavaPlanUdrzby where Udrzba = @p0", "N" & z))
                    p.ParentForm.Close()
                End Sub)
