@@ -36,14 +36,18 @@ Public Class CrmTests
 #End Region
 
 #Region "Firms list (J06, J07)"
-    ' J06: the firm list filters by text and by "active only".
+    ' J06: the firm list filters by text and by "active only", and by text typed after a click into its
+    ' auto-filter row.
     <Fact>
     Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
         Dim z = Ui.Mark("J06")
         Dim aktivna = NovaFirma(z & " Alfa")
         Dim neaktivna = NovaFirma(z & " Beta", vymazane:=True)
+        Dim f As F_FirmyZoznam = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
+        Dim riadky As Integer
         Spusti(Sub()
-                   Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
                    Ui.Answering(Sub()
                                     f.EC_fulltext.EditValue = z
                                     f.eIbaPlatne.Checked = False
@@ -53,6 +57,17 @@ Public Class CrmTests
                    Ui.Answering(Sub() f.eIbaPlatne.Checked = True)
                    Assert.Equal(1, f.gwFirmy.RowCount)
                    Assert.Equal(aktivna, CInt(f.gwFirmy.GetRowCellValue(0, f.colKodFirmy)))
+                   Ui.Answering(Sub() f.eIbaPlatne.Checked = False)
+                   Dim bunky = Ui.AllControls(f.grFirmy).OfType(Of DataGridView)().Single()
+                   Dim nazov = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colNazovFirmy).Index, 0, False)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(nazov.X + 5, nazov.Y + 5)),
+                                          Sub() UiInput.Press("b", "e", "t", "a", "Return"),
+                                          Sub() riadky = f.gwFirmy.RowCount)
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Assert.Equal(1, riadky)
+        Spusti(Sub()
+                   Assert.Equal(neaktivna, CInt(f.gwFirmy.GetRowCellValue(0, f.colKodFirmy)))
                    f.Close()
                End Sub)
     End Sub

@@ -652,7 +652,7 @@ Namespace DevExpress.XtraGrid
             Dim info As New GridHitInfo With {.HitPoint = pt}
             Dim v = View
             If v Is Nothing Then Return info
-            SyncNow()
+            If syncPending Then SyncNow()
             If footer.Visible AndAlso footer.Bounds.Contains(pt) Then
                 info.HitTest = GridHitTest.Footer
                 Return info
