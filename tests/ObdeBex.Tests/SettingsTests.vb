@@ -121,7 +121,8 @@ Public Class SettingsTests
     End Sub
 
     ' J45: "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year;
-    ' the company is typed into its drop-down cell and Tab goes on to the year, as a user types them.
+    ' Tab goes from Pridať (past Uložiť) to the new row's drop-down company cell, whose first typed key opens
+    ' its editor; the company is typed there and Tab goes on to the year, as a user types them.
     <Fact>
     Public Sub ConnectionStrings_Add_Saved()
         Dim retazec = "Data Source=" & Ui.Server & ";Initial Catalog=Pohoda2;J45=" & Guid.NewGuid().ToString("N")
@@ -129,12 +130,8 @@ Public Class SettingsTests
         Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.NavBarItem2), F_PripRetazce)
-                   f.btnPridat.PerformClick()
-                   Dim bunky = Ui.AllControls(f.grPripRet).OfType(Of DataGridView)().Single()
-                   hotovo = UiInput.Steps(f, Sub()
-                                                 Dim spol = bunky.GetCellDisplayRectangle(0, bunky.CurrentCell.RowIndex, False)
-                                                 UiInput.Click(bunky, New Drawing.Point(spol.X + 5, spol.Y + 5))
-                                             End Sub,
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(f.btnPridat),
+                                          Sub() UiInput.Press("Tab", "Tab"),
                                           Sub() UiInput.Press("b", "e", "t", "a", "Tab"),
                                           Sub() UiInput.Press("1", "9", "9", "9", "Tab"),
                                           Sub() f.gwPripRet.SetFocusedRowCellValue(f.colPripRetazec, retazec))

@@ -114,6 +114,7 @@ Namespace DevExpress.XtraGrid
             AddHandler cells.MouseUp, AddressOf OnCellsMouseUp
             AddHandler cells.DoubleClick, AddressOf OnCellsDoubleClick
             AddHandler cells.KeyDown, Sub(s, e) OnKeyDown(e)
+            AddHandler cells.KeyPress, AddressOf OnCellsKeyPress
             AddHandler cells.DragEnter, Sub(s, e) OnDragEnter(e)
             AddHandler cells.DragOver, Sub(s, e) OnDragOver(e)
             AddHandler cells.DragDrop, Sub(s, e) OnDragDrop(e)
@@ -566,6 +567,16 @@ Namespace DevExpress.XtraGrid
                 RemoveHandler cellEditor.EditValueChanged, AddressOf OnCellEditorValueChanged
                 CloseCellEditor()
             End If
+        End Sub
+
+        ''' <summary>The key that opens a cell's editor reaches the grid, not the editor: it is typed into the editor once that is open.</summary>
+        Private Sub OnCellsKeyPress(sender As Object, e As KeyPressEventArgs)
+            If Char.IsControl(e.KeyChar) Then Return
+            BeginInvoke(New MethodInvoker(Sub()
+                                              If cellEditor Is Nothing Then Return
+                                              Dim box As Object = cellEditor.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.ContainsFocus)
+                                              If TypeOf box Is ComboBox OrElse TypeOf box Is TextBox AndAlso Not box.ReadOnly Then box.SelectedText = e.KeyChar.ToString()
+                                          End Sub))
         End Sub
 
         ''' <summary>Return in the cell's editor, or in a text cell being edited, keeps its value and closes it on the same cell (the inner grid would take the key to move down).</summary>
