@@ -464,6 +464,7 @@ Namespace DevExpress.XtraGrid
             End If
             Try
                 v.SetCellFromEditor(h, col, text)
+                v.SetColumnError(col, "")
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is OverflowException
                 v.SetColumnError(col, ex.Message)
             End Try
@@ -780,6 +781,32 @@ Namespace DevExpress.XtraGrid
                     Quiet -= 1
                 End Try
             End Sub
+
+            ''' <summary>Mono's grid hides the tooltip of an error mark only as the mouse moves over a marked cell: it goes as the mouse moves elsewhere or leaves the grid, or the mark changes.</summary>
+            Private Shared ReadOnly hideErrorTip As Reflection.MethodInfo = GetType(DataGridView).GetMethod("MouseLeftErrorIcon", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+            Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+                Dim hit = HitTest(e.X, e.Y)
+                If hit.Type <> DataGridViewHitTestType.Cell OrElse Me(hit.ColumnIndex, hit.RowIndex).ErrorText = "" Then hideErrorTip?.Invoke(Me, {Nothing})
+                MyBase.OnMouseMove(e)
+            End Sub
+
+            Protected Overrides Sub OnMouseLeave(e As EventArgs)
+                hideErrorTip?.Invoke(Me, {Nothing})
+                MyBase.OnMouseLeave(e)
+            End Sub
+
+            Protected Overrides Sub OnCellErrorTextChanged(e As DataGridViewCellEventArgs)
+                hideErrorTip?.Invoke(Me, {Nothing})
+                MyBase.OnCellErrorTextChanged(e)
+            End Sub
+
+            ''' <summary>Escape restores the value of the cell being edited and takes its mark away (as a value taken does).</summary>
+            Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+                Dim g = DirectCast(Parent, GridControl)
+                If keyData = Keys.Escape AndAlso IsCurrentCellInEditMode AndAlso g.View IsNot Nothing Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
+                Return MyBase.ProcessDialogKey(keyData)
+            End Function
 
             ''' <summary>Down, or Tab past the last column, on the new item row (no cell to go to): the row typed into it is committed and an empty one follows.</summary>
             Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
