@@ -295,15 +295,27 @@ Public Class CrmTests
                    Dim f = OtvorFirmu(zoznam, kod)
                    Dim osoby = Ui.AllControls(f.grOsoby).OfType(Of DataGridView)().Single()
                    Dim meno = osoby.GetCellDisplayRectangle(1, 1, False)
-                   Dim drzany As Integer, chyba = "", potom = ""
+                   Dim drzany As Integer, chyba = "", potom = "", tipPri = False, tipPotom = True
+                   ' the tooltip of the mark, under the mouse resting on it, goes as the cell is edited
+                   Dim tip = Function() CType(GetType(ToolTip).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(
+                                 GetType(DataGridView).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(osoby)), Control).Visible
                    Dim hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
                                               Sub() UiInput.Press("b", "e", "z", "Down"),
                                               Sub()
                                                   drzany = f.gwOsoby.FocusedRowHandle
                                                   chyba = osoby(2, 1).ErrorText
+                                                  Dim znak = osoby(2, 1).ErrorIconBounds
+                                                  UiInput.Hover(osoby, osoby.GetCellDisplayRectangle(2, 1, False).Location + New Drawing.Size(znak.X + znak.Width \ 2, znak.Y + znak.Height \ 2))
+                                              End Sub,
+                                              Sub() Return,
+                                              Sub()
+                                                  tipPri = tip()
                                                   UiInput.Press("Tab", "k", "o", "v", "a", "Down")
                                               End Sub,
-                                              Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
+                                              Sub()
+                                                  potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText))
+                                                  tipPotom = tip()
+                                              End Sub,
                                               Sub() f.BT_ok.PerformClick())
                    Do Until hotovo.WaitOne(0)
                        Ui.Pump(50)
@@ -311,6 +323,8 @@ Public Class CrmTests
                    Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, drzany)
                    Assert.Equal("Nesmie byť prázdne", chyba)
                    Assert.Equal("", potom)
+                   Assert.True(tipPri)
+                   Assert.False(tipPotom)
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
                    zoznam.Close()
                End Sub)

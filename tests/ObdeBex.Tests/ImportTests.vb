@@ -390,8 +390,30 @@ Public Class ImportTests
                    Assert.Equal(#11/30/2026#, p.vpDatumDo.EditValue)
                    Dim udrzby = Function() Enumerable.Range(0, p.gwPlanUdrzby.RowCount).Select(Function(i) CStr(p.gwPlanUdrzby.GetRowCellValue(i, "Udrzba"))).ToArray()
                    Assert.Equal({"B" & z, "C" & z}, udrzby().Where(Function(u) u.EndsWith(z)))
+                   Ui.Answering(Sub() p.btnPridat.PerformClick())
+               End Sub)
+        ' a wrong date typed into the new row's date cell is marked; Escape from the date typed next restores the value and takes the mark away
+        Dim bunky = Ui.AllControls(p.grPlanUdrzby).OfType(Of DataGridView)().Single()
+        Dim datum = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colPlanDatum).Index, riadok = 0
+        Dim chyba = "", potom = ""
+        Ui.Run(Sub()
+                   riadok = bunky.CurrentCell.RowIndex
+                   Dim bod = bunky.GetCellDisplayRectangle(datum, riadok, False).Location + New Drawing.Size(5, 5)
+                   hotovo = UiInput.Steps(p, Sub() UiInput.Click(bunky, bod),
+                                          Sub() UiInput.Press("3", "1", "period", "x", "Return"),
+                                          Sub()
+                                              chyba = bunky(datum, riadok).ErrorText
+                                              UiInput.Click(bunky, bod)
+                                          End Sub,
+                                          Sub() UiInput.Press("2", "Escape"),
+                                          Sub() potom = bunky(datum, riadok).ErrorText)
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub()
+                   Ui.Pump(300)
+                   Assert.NotEqual("", chyba)
+                   Assert.Equal("", potom)
                    Ui.Answering(Sub()
-                                  p.btnPridat.PerformClick()
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colPlanDatum, #5/20/2043#)
                                   p.btnUloz.PerformClick()

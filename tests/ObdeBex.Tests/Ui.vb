@@ -275,6 +275,13 @@ Public Module UiInput
         XFlush(_display)
     End Sub
 
+    ''' <summary>Moves the mouse over the control to the point of it.</summary>
+    Public Sub Hover(c As Control, at As Drawing.Point)
+        Dim p = c.PointToScreen(at)
+        XTestFakeMotionEvent(_display, -1, p.X, p.Y, IntPtr.Zero)
+        XFlush(_display)
+    End Sub
+
     ''' <summary>Clicks the drop-down button of a grid lookup editor.</summary>
     Public Sub OpenDropDown(edit As DevExpress.XtraEditors.GridLookUpEdit)
         Click(Ui.AllControls(edit).OfType(Of Button)().Single())
