@@ -68,18 +68,28 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J20: the monthly plan hours from the average (F_VypPlanHodZPriemVyk confirmed), saved.
+    ' J20: the monthly plan hours from the average (F_VypPlanHodZPriemVyk confirmed) for the rows picked
+    ' with a click and a Ctrl+click, saved; the year's other row is left as it was.
     <Fact>
     Public Sub PracoviskaPlan_VypocetZPriemeru_FillsMonthsAndSaves()
         Prac(9201, "Fréza J20")
-        Dim kod = Ui.Sql("INSERT INTO T_Pracoviska_Plan_Rocny (Rok, KodPrac, Sadzba, PriemPlanHodin) VALUES (2014, 9201, 12, 160); SELECT SCOPE_IDENTITY()")
+        Prac(9204, "Vŕtačka J20")
+        Prac(9205, "Brúska J20")
+        Ui.Sql("INSERT INTO T_Pracoviska_Plan_Rocny (Rok, KodPrac, Sadzba, PriemPlanHodin) VALUES (2014, 9201, 12, 160), (2014, 9204, 12, 100), (2014, 9205, 12, 80)")
+        Dim f As F_PracoviskaPlan = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
-                   Dim f = Ui.OpenScreen(Of F_PracoviskaPlan)(Function(m) m.btnPracoviskaPlan)
+                   f = Ui.OpenScreen(Of F_PracoviskaPlan)(Function(m) m.btnPracoviskaPlan)
+                   f.vpRok.EditValue = "2014"
+                   Dim bunky = Ui.AllControls(f.grPlanPrac).OfType(Of DataGridView)().Single()
+                   Dim bunka = Function(kodPrac As Integer) bunky.GetCellDisplayRectangle(2, Riadky(f.gwPlanPrac, "KodPrac", kodPrac).Single() + bunky.RowCount - f.gwPlanPrac.RowCount, False).Location + New Drawing.Size(5, 5)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, bunka(9201)),
+                                          Sub() UiInput.Click(bunky, bunka(9205), "Control_L"))
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub()
                    Try
-                       f.vpRok.EditValue = "2014"
-                       Dim r = Riadky(f.gwPlanPrac, "KodPrac", 9201).Single()
-                       f.gwPlanPrac.ClearSelection()
-                       f.gwPlanPrac.SelectRow(r)
+                       Ui.Pump(300)
                        Dim okna = Ui.Answering(Sub() f.btnVypPlanHodinPriem.PerformClick(), "Vypočítať plán. hodiny", "Yes")
                        Assert.Equal(2, okna.Count)
                        Ui.Answering(Sub() f.btnUlozit.PerformClick())
@@ -87,8 +97,7 @@ Public Class ProductionTests
                        f.Close()
                    End Try
                End Sub)
-        Assert.Equal(160, CInt(Ui.Sql("SELECT PlanMes01 FROM T_Pracoviska_Plan_Rocny WHERE KodPlanPrac = @p0", kod)))
-        Assert.Equal(1920, CInt(Ui.Sql("SELECT PlanRok FROM T_Pracoviska_Plan_Rocny WHERE KodPlanPrac = @p0", kod)))
+        Assert.Equal({1920, 0, 960}, {9201, 9204, 9205}.Select(Function(k) CInt(Ui.Sql("SELECT PlanRok FROM T_Pracoviska_Plan_Rocny WHERE Rok = 2014 AND KodPrac = @p0", k))).ToArray())
     End Sub
 
     ' J20 rule: "Vytvoriť plán" adds a zero row for each workplace that has none for the year, only once.
