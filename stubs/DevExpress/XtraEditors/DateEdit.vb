@@ -90,12 +90,15 @@ Namespace DevExpress.XtraEditors
         ''' The picker of a date or time editor. What is typed into its fields, empty or not, becomes the editor's value as
         ''' a whole when the user leaves it or presses Return (the keys raise no ValueChanged, and typing what an empty
         ''' editor shows raises none either); a separator of the fields moves on to the next one, and the focus selects the
-        ''' first field (Mono's picker does neither, its Right key does both; Windows' does so itself).
+        ''' first field (Mono's picker does neither, its Right key does both; Windows' does so itself). Mono's picker checks a
+        ''' typed day against the month and year it shows and cuts it to a shorter month typed after it (31 typed over 30.11.
+        ''' keeps 30): a whole date typed from the first field, whose month and year the picker took, gives its day too.
         ''' </summary>
         Friend Class FieldPicker
             Inherits DateTimePicker
 
             Private typed, keying As Boolean
+            Private typedText As String = "" ' the digits and separators typed since the focus or a click chose a field
 
             Protected Overrides Sub WndProc(ByRef m As Message)
                 Dim key = m.Msg = &H100 OrElse m.Msg = &H102 ' WM_KEYDOWN, WM_CHAR
@@ -110,14 +113,22 @@ Namespace DevExpress.XtraEditors
 
             Protected Overrides Sub OnGotFocus(e As EventArgs)
                 typed = False
+                typedText = ""
                 MyBase.OnGotFocus(e)
                 OnKeyDown(New KeyEventArgs(Keys.Right))
             End Sub
 
+            Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+                typedText = ""
+                MyBase.OnMouseDown(e)
+            End Sub
+
             Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
                 typed = typed OrElse Char.IsDigit(e.KeyChar)
+                Dim separator = Char.IsPunctuation(e.KeyChar) AndAlso CustomFormat.Contains(e.KeyChar)
+                If separator OrElse Char.IsDigit(e.KeyChar) Then typedText &= e.KeyChar
                 MyBase.OnKeyPress(e)
-                If Char.IsPunctuation(e.KeyChar) AndAlso CustomFormat.Contains(e.KeyChar) Then OnKeyDown(New KeyEventArgs(Keys.Right))
+                If separator Then OnKeyDown(New KeyEventArgs(Keys.Right))
             End Sub
 
             Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
@@ -133,7 +144,10 @@ Namespace DevExpress.XtraEditors
             Private Sub TakeTyped()
                 If Not typed OrElse CustomFormat = " " Then Return
                 typed = False
-                DirectCast(Parent, BaseEdit).EditValue = Value
+                Dim whole As Date
+                Dim wholeDate = Date.TryParseExact(typedText, CustomFormat.Replace("dd", "d").Replace("MM", "M"), CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault, whole) AndAlso whole.Year = Value.Year AndAlso whole.Month = Value.Month
+                typedText = ""
+                DirectCast(Parent, BaseEdit).EditValue = If(wholeDate, whole.Date + Value.TimeOfDay, Value)
             End Sub
         End Class
 
