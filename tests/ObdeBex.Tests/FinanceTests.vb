@@ -422,7 +422,8 @@ Public Class FinanceTests
     End Sub
 
     ' J36: "Vytvoriť plán" adds only the year's missing months (zero plans), keeps the months
-    ' already planned, and a plan typed month under month (Return, then Down) is saved.
+    ' already planned, and a plan typed month under month (Return, then Down) is saved; a value
+    ' mistyped and dropped with Escape is typed again into the same cell.
     <Fact>
     Public Sub AddedValuePlan_CreateAndEdit_AddsOnlyMissingMonths()
         Ui.Sql("delete from T_PridHodnPlan where Rok = 2013")
@@ -451,7 +452,8 @@ Public Class FinanceTests
                                              End Sub,
                                           Sub() UiInput.Press("1", "2", "0", "0", "0", "Return"),
                                           Sub() UiInput.Press("Down", "8", "0", "0", "0", "Return"),
-                                          Sub() UiInput.Press("Down", "9", "5", "0", "0", "Return"),
+                                          Sub() UiInput.Press("Down", "9", "1", "Escape"),
+                                          Sub() UiInput.Press("9", "5", "0", "0", "Return"),
                                           Sub() Ui.Answering(Sub() f.btnUlozit.PerformClick()))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))

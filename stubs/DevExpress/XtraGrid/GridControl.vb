@@ -807,11 +807,15 @@ Namespace DevExpress.XtraGrid
                 MyBase.OnCellErrorTextChanged(e)
             End Sub
 
-            ''' <summary>Escape restores the value of the cell being edited and takes its mark away (as a value taken does).</summary>
+            ''' <summary>Escape restores the value of the cell being edited and takes its mark away (as a value taken does); the grid keeps the focus and shows the cell's display text, so the next key edits the cell again (Mono's grid leaves the focus on its hidden editor and raises no CellEndEdit).</summary>
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
                 Dim g = DirectCast(Parent, GridControl)
-                If keyData = Keys.Escape AndAlso IsCurrentCellInEditMode AndAlso g.View IsNot Nothing Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
-                Return MyBase.ProcessDialogKey(keyData)
+                If keyData <> Keys.Escape OrElse Not IsCurrentCellInEditMode Then Return MyBase.ProcessDialogKey(keyData)
+                If g.View IsNot Nothing Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
+                Dim done = MyBase.ProcessDialogKey(keyData)
+                g.editCell = New Point(-1, -1)
+                Focus()
+                Return done
             End Function
 
             ''' <summary>Down, or Tab past the last column, on the new item row (no cell to go to): the row typed into it is committed and an empty one follows.</summary>
