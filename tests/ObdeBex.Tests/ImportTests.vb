@@ -378,9 +378,9 @@ Public Class ImportTests
         Ui.Run(Sub()
                    p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
                    Ui.Answering(Sub() p.vpZariadenie.EditValue = "33242320")
-                   hotovo = UiInput.Steps(p, Sub() UiInput.Click(p.vpDatumOd, New Drawing.Point(8, 10)),
+                   hotovo = UiInput.Steps(p, Sub() UiInput.Click(p.vpDatumOd),
                                           Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6", "Return"),
-                                          Sub() UiInput.Click(p.vpDatumDo, New Drawing.Point(8, 10)),
+                                          Sub() UiInput.Click(p.vpDatumDo),
                                           Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))

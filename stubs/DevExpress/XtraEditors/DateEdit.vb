@@ -102,9 +102,16 @@ Namespace DevExpress.XtraEditors
 
             Protected Overrides Sub WndProc(ByRef m As Message)
                 Dim key = m.Msg = &H100 OrElse m.Msg = &H102 ' WM_KEYDOWN, WM_CHAR
+                Dim blankClick = m.Msg = &H201 AndAlso CustomFormat = " " ' WM_LBUTTONDOWN into an empty editor, before the focus shows its fields
                 If key Then keying = True
                 MyBase.WndProc(m)
                 If key Then keying = False
+                If blankClick AndAlso Focused Then ' its click types from the first field, as the focus does, not from the field it hit (one on the arrow drops the calendar)
+                    Dim pattern = CustomFormat
+                    CustomFormat = " " ' the fields chosen afresh have none selected
+                    CustomFormat = pattern
+                    OnKeyDown(New KeyEventArgs(Keys.Right))
+                End If
             End Sub
 
             Protected Overrides Sub OnValueChanged(e As EventArgs)
