@@ -797,6 +797,16 @@ Namespace DevExpress.XtraGrid
                 MyBase.OnMouseMove(e)
             End Sub
 
+            ''' <summary>A right click on a selected row moves the focus to its cell and keeps the rows picked, so that the menu acts on them all (Mono's grid selects the clicked row alone on any button).</summary>
+            Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+                Dim g = DirectCast(Parent, GridControl)
+                Dim picked = If(e.Button = MouseButtons.Right AndAlso g.View IsNot Nothing AndAlso g.View.IsRowSelected(g.HandleAt(HitTest(e.X, e.Y).RowIndex)), g.View.GetSelectedRows(), Nothing)
+                MyBase.OnMouseDown(e)
+                If picked Is Nothing Then Return
+                g.View.SetSelectionFromGrid(picked)
+                g.OnSelectionChanged()
+            End Sub
+
             Protected Overrides Sub OnMouseLeave(e As EventArgs)
                 hideErrorTip?.Invoke(Me, {Nothing})
                 MyBase.OnMouseLeave(e)
