@@ -72,13 +72,17 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J07: deactivate, activate again, and delete a firm from the list's menu.
+    ' J07: deactivate and activate a firm from the list's menu, then delete it and a second one picked with
+    ' a click and a Ctrl+click through the menu of a right click.
     <Fact>
     Public Sub FirmList_DeactivateActivateDelete_ChangesTheFirm()
         Dim z = Ui.Mark("J07")
         Dim kod = NovaFirma(z)
+        Dim druha = NovaFirma(z & " 2")
+        Dim f As F_FirmyZoznam = Nothing
+        Dim hotovo As Threading.ManualResetEvent = Nothing
         Spusti(Sub()
-                   Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
+                   f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
                    Ui.Answering(Sub()
                                     f.eIbaPlatne.Checked = False
                                     f.EC_fulltext.EditValue = z
@@ -90,9 +94,19 @@ Public Class CrmTests
                    f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
                    Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZplatnitFirmu), "Yes")
                    Assert.False(CBool(Ui.Sql("select Vymazane from T_Firmy where KodFirmy = @p0", kod)))
-                   f.gwFirmy.FocusedRowHandle = f.gwFirmy.LocateByValue("KodFirmy", kod)
+                   Dim bunky = Ui.AllControls(f.grFirmy).OfType(Of DataGridView)().Single()
+                   Dim nazov = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colNazovFirmy).Index
+                   Dim bunka = Function(k As Integer) bunky.GetCellDisplayRectangle(nazov, f.gwFirmy.LocateByValue("KodFirmy", k) + bunky.RowCount - f.gwFirmy.RowCount, False).Location + New Drawing.Size(5, 5)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, bunka(kod)),
+                                          Sub() UiInput.Click(bunky, bunka(druha), "Control_L"),
+                                          Sub() UiInput.Click(bunky, bunka(kod), button:=3),
+                                          Sub() UiInput.Press("Escape"))
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Spusti(Sub()
+                   Ui.Pump(300)
                    Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes")
-                   Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy = @p0", kod)))
+                   Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy in (@p0, @p1)", kod, druha)))
                    Assert.Equal(0, f.gwFirmy.RowCount)
                    f.Close()
                End Sub)

@@ -266,14 +266,14 @@ Public Module UiInput
     Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (display As IntPtr, keycode As Integer, press As Integer, delay As IntPtr) As Integer
     Private ReadOnly _display As IntPtr = XOpenDisplay(IntPtr.Zero)
 
-    ''' <summary>Clicks the control at the point of it (its middle when none is given), holding the key named as X names it ("Control_L") when one is, let go 100 ms later as a user's hand is.</summary>
-    Public Sub Click(c As Control, Optional at As Drawing.Point? = Nothing, Optional holding As String = Nothing)
+    ''' <summary>Clicks the control at the point of it (its middle when none is given) with the mouse button (3 the right one), holding the key named as X names it ("Control_L") when one is, let go 100 ms later as a user's hand is.</summary>
+    Public Sub Click(c As Control, Optional at As Drawing.Point? = Nothing, Optional holding As String = Nothing, Optional button As Integer = 1)
         Dim p = c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
         Dim key = If(holding Is Nothing, 0, XKeysymToKeycode(_display, XStringToKeysym(holding)))
         XTestFakeMotionEvent(_display, -1, p.X, p.Y, IntPtr.Zero)
         If key <> 0 Then XTestFakeKeyEvent(_display, key, 1, IntPtr.Zero)
-        XTestFakeButtonEvent(_display, 1, 1, IntPtr.Zero)
-        XTestFakeButtonEvent(_display, 1, 0, IntPtr.Zero)
+        XTestFakeButtonEvent(_display, button, 1, IntPtr.Zero)
+        XTestFakeButtonEvent(_display, button, 0, IntPtr.Zero)
         If key <> 0 Then XTestFakeKeyEvent(_display, key, 0, New IntPtr(100))
         XFlush(_display)
     End Sub
