@@ -374,11 +374,18 @@ Public Class ImportTests
         Dim z = Ui.Mark()
         Ui.Sql("insert into T_DatovaZostavaPlanUdrzby (Zariadenie, Udrzba, PlanDatum) values ('33242320', @p0, @p4), ('33242320', @p1, @p5), ('33242320', @p2, @p6), ('04180', @p3, @p5)", "A" & z, "B" & z, "C" & z, "D" & z, #3/10/2026#, #6/15/2026#, #11/20/2026#)
         Dim p As F_PlanUdrzby = Nothing
+        Dim bunky As DataGridView = Nothing
         Dim hotovo As Threading.ManualResetEvent = Nothing
+        ' a Typ údržby cell clicked into edit first: the date editor clicked next takes the focus
         Ui.Run(Sub()
                    p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
                    Ui.Answering(Sub() p.vpZariadenie.EditValue = "33242320")
-                   hotovo = UiInput.Steps(p, Sub() UiInput.Click(p.vpDatumOd),
+                   bunky = Ui.AllControls(p.grPlanUdrzby).OfType(Of DataGridView)().Single()
+                   hotovo = UiInput.Steps(p, Sub()
+                                                 Dim udrzba = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colUdrzba).Index
+                                                 UiInput.Click(bunky, bunky.GetCellDisplayRectangle(udrzba, bunky.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
+                                             End Sub,
+                                          Sub() UiInput.Click(p.vpDatumOd),
                                           Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6", "Return"),
                                           Sub() UiInput.Click(p.vpDatumDo),
                                           Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"))
@@ -393,7 +400,6 @@ Public Class ImportTests
                    Ui.Answering(Sub() p.btnPridat.PerformClick())
                End Sub)
         ' a wrong date typed into the new row's date cell is marked; Escape from the date typed next restores the value and takes the mark away
-        Dim bunky = Ui.AllControls(p.grPlanUdrzby).OfType(Of DataGridView)().Single()
         Dim datum = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colPlanDatum).Index, riadok = 0
         Dim chyba = "", potom = ""
         Ui.Run(Sub()

@@ -828,6 +828,13 @@ Namespace DevExpress.XtraGrid
                 Return done
             End Function
 
+            ''' <summary>Leaving the grid while a cell is edited ends the edit, and the control clicked takes the focus (Mono's grid disposes its focused editing box as it leaves, which drops the focus from the form).</summary>
+            Protected Overrides Sub OnLeave(e As EventArgs)
+                Dim dropped = EditingControl IsNot Nothing AndAlso EditingControl.ContainsFocus
+                MyBase.OnLeave(e)
+                If dropped Then BeginInvoke(New MethodInvoker(Sub() FindForm()?.ActiveControl?.Focus()))
+            End Sub
+
             ''' <summary>Down, or Tab past the last column, on the new item row (no cell to go to): the row typed into it is committed and an empty one follows.</summary>
             Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
                 If MyBase.ProcessDataGridViewKey(e) Then Return True
