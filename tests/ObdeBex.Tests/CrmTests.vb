@@ -73,13 +73,14 @@ Public Class CrmTests
     End Sub
 
     ' J07: deactivate and activate a firm from the list's menu, then delete it and a second one picked with
-    ' a click and a Ctrl+click through the menu of a right click.
+    ' a click and a Ctrl+click through "Zmazať firmu" clicked in the menu of a right click, which closes.
     <Fact>
     Public Sub FirmList_DeactivateActivateDelete_ChangesTheFirm()
         Dim z = Ui.Mark("J07")
         Dim kod = NovaFirma(z)
         Dim druha = NovaFirma(z & " 2")
         Dim f As F_FirmyZoznam = Nothing
+        Dim menu As ToolStripDropDown = Nothing
         Dim hotovo As Threading.ManualResetEvent = Nothing
         Spusti(Sub()
                    f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
@@ -100,12 +101,21 @@ Public Class CrmTests
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, bunka(kod)),
                                           Sub() UiInput.Click(bunky, bunka(druha), "Control_L"),
                                           Sub() UiInput.Click(bunky, bunka(kod), button:=3),
-                                          Sub() UiInput.Press("Escape"))
+                                          Sub() Return,
+                                          Sub()
+                                              menu = CType(GetType(DevExpress.XtraBars.PopupMenu).GetField("menu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f.MenuR), ToolStripDropDown)
+                                              Dim zmazat = menu.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Tag Is f.btmZmazatFirmu).Bounds
+                                              UiInput.Click(menu, New Drawing.Point(zmazat.X + 10, zmazat.Y + zmazat.Height \ 2))
+                                          End Sub)
                End Sub)
-        Assert.True(hotovo.WaitOne(20000))
         Spusti(Sub()
-                   Ui.Pump(300)
-                   Ui.Answering(Sub() UiRibbon.ClickMenuItem(f.btmZmazatFirmu), "Yes")
+                   Dim koniec = DateTime.Now.AddSeconds(20)
+                   Ui.Answering(Sub()
+                                    Do Until hotovo.WaitOne(0) AndAlso f.gwFirmy.RowCount = 0 OrElse DateTime.Now > koniec
+                                        Ui.Pump(50)
+                                    Loop
+                                End Sub, "Yes")
+                   Assert.False(menu.Visible)
                    Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy where KodFirmy in (@p0, @p1)", kod, druha)))
                    Assert.Equal(0, f.gwFirmy.RowCount)
                    f.Close()
