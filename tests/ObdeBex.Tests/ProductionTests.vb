@@ -69,7 +69,8 @@ Public Class ProductionTests
     End Sub
 
     ' J20: the monthly plan hours from the average (F_VypPlanHodZPriemVyk confirmed) for the rows picked
-    ' with a click and a Ctrl+click, saved; the year's other row is left as it was.
+    ' with a click and a Ctrl+click, saved; the year's other row is left as it was. January's coefficient,
+    ' typed with Return and left by clicking the button, is saved and used.
     <Fact>
     Public Sub PracoviskaPlan_VypocetZPriemeru_FillsMonthsAndSaves()
         Prac(9201, "Fréza J20")
@@ -87,17 +88,29 @@ Public Class ProductionTests
                                           Sub() UiInput.Click(bunky, bunka(9205), "Control_L"))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
-        Ui.Run(Sub()
-                   Try
-                       Ui.Pump(300)
-                       Dim okna = Ui.Answering(Sub() f.btnVypPlanHodinPriem.PerformClick(), "Vypočítať plán. hodiny", "Yes")
-                       Assert.Equal(2, okna.Count)
-                       Ui.Answering(Sub() f.btnUlozit.PerformClick())
-                   Finally
-                       f.Close()
-                   End Try
-               End Sub)
-        Assert.Equal({1920, 0, 960}, {9201, 9204, 9205}.Select(Function(k) CInt(Ui.Sql("SELECT PlanRok FROM T_Pracoviska_Plan_Rocny WHERE Rok = 2014 AND KodPrac = @p0", k))).ToArray())
+        Try
+            Ui.Run(Sub()
+                       Try
+                           Ui.Pump(300)
+                           Dim okna = Ui.Answering(Sub() f.btnVypPlanHodinPriem.PerformClick(),
+                                                   Ui.InDialog(Of F_VypPlanHodZPriemVyk)(Sub(d)
+                                                                                             Dim koef = Ui.AllControls(d.grKoef).OfType(Of DataGridView)().Single()
+                                                                                             Dim januar = koef.GetCellDisplayRectangle(1, Riadky(d.gwKoef, "Mesiac", 1).Single() + koef.RowCount - d.gwKoef.RowCount, False).Location + New Drawing.Size(5, 5)
+                                                                                             UiInput.Steps(d, Sub() UiInput.Click(koef, januar),
+                                                                                                           Sub() UiInput.Press("2", "Return"),
+                                                                                                           Sub() UiInput.Click(d.btnVypocitaj))
+                                                                                         End Sub), "Yes")
+                           Assert.Equal(1, okna.Count)
+                           Ui.Answering(Sub() f.btnUlozit.PerformClick())
+                       Finally
+                           f.Close()
+                       End Try
+                   End Sub)
+            Assert.Equal(2D, CDec(Ui.Sql("SELECT Koeficient FROM T_KoefZavOdPriemVykonov WHERE Mesiac = 1")))
+            Assert.Equal({2080, 0, 1040}, {9201, 9204, 9205}.Select(Function(k) CInt(Ui.Sql("SELECT PlanRok FROM T_Pracoviska_Plan_Rocny WHERE Rok = 2014 AND KodPrac = @p0", k))).ToArray())
+        Finally
+            Ui.Sql("UPDATE T_KoefZavOdPriemVykonov SET Koeficient = 1 WHERE Mesiac = 1")
+        End Try
     End Sub
 
     ' J20 rule: "Vytvoriť plán" adds a zero row for each workplace that has none for the year, only once.

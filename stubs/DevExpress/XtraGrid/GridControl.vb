@@ -214,6 +214,12 @@ Namespace DevExpress.XtraGrid
             cells.Focus()
         End Sub
 
+        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid takes the focus back.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            If View IsNot Nothing AndAlso Not View.CommitRow() Then BeginInvoke(New MethodInvoker(Sub() cells.Focus()))
+        End Sub
+
 #End Region
 
 #Region "keeping the inner grid in step with the view"
