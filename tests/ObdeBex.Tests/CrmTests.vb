@@ -37,7 +37,7 @@ Public Class CrmTests
 
 #Region "Firms list (J06, J07)"
     ' J06: the firm list filters by text and by "active only", and by text typed after a click into its
-    ' auto-filter row.
+    ' auto-filter row, which keeps the focus after Return.
     <Fact>
     Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
         Dim z = Ui.Mark("J06")
@@ -46,6 +46,7 @@ Public Class CrmTests
         Dim f As F_FirmyZoznam = Nothing
         Dim hotovo As Threading.ManualResetEvent = Nothing
         Dim riadky As Integer
+        Dim fokus As Integer
         Spusti(Sub()
                    f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
                    Ui.Answering(Sub()
@@ -62,10 +63,14 @@ Public Class CrmTests
                    Dim nazov = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colNazovFirmy).Index, 0, False)
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(nazov.X + 5, nazov.Y + 5)),
                                           Sub() UiInput.Press("b", "e", "t", "a", "Return"),
-                                          Sub() riadky = f.gwFirmy.RowCount)
+                                          Sub()
+                                              riadky = f.gwFirmy.RowCount
+                                              fokus = f.gwFirmy.FocusedRowHandle
+                                          End Sub)
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Assert.Equal(1, riadky)
+        Assert.Equal(DevExpress.XtraGrid.GridControl.AutoFilterRowHandle, fokus)
         Spusti(Sub()
                    Assert.Equal(neaktivna, CInt(f.gwFirmy.GetRowCellValue(0, f.colKodFirmy)))
                    f.Close()

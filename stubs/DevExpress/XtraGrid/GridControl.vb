@@ -633,7 +633,7 @@ Namespace DevExpress.XtraGrid
             Finally
                 syncing = False
             End Try
-            If h = AutoFilterRowHandle OrElse h = v.FocusedRowHandle Then Return
+            If h = v.FocusedRowHandle Then Return
             ' A click with Ctrl or Shift moves the focus and keeps the rows picked so far; the inner grid then adds or takes out the row.
             Dim picked = If(v.OptionsSelection.MultiSelect AndAlso MouseButtons <> MouseButtons.None AndAlso (ModifierKeys And (Keys.Control Or Keys.Shift)) <> Keys.None, cells.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) HandleAt(r.Index)).ToList(), Nothing)
             If Not v.FocusRow(h, False) Then BeginInvoke(New MethodInvoker(Sub() OnFocusChanged()))

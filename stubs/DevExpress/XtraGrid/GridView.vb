@@ -201,7 +201,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Else
                 newItem = Nothing
             End If
-            Dim keepNew = focusedHandle = GridControl.NewItemRowHandle AndAlso ((newItem IsNot Nothing AndAlso focusedItem Is newItem) OrElse (focusedItem Is Nothing AndAlso ShowsNewItemRow))
+            Dim keepNew = focusedHandle = GridControl.AutoFilterRowHandle AndAlso OptionsView.ShowAutoFilterRow OrElse focusedHandle = GridControl.NewItemRowHandle AndAlso ((newItem IsNot Nothing AndAlso focusedItem Is newItem) OrElse (focusedItem Is Nothing AndAlso ShowsNewItemRow))
             If Not keepNew Then
                 Dim h = If(focusedItem Is Nothing, -1, rows.IndexOf(focusedItem))
                 If h < 0 Then h = If(rows.Count = 0, GridControl.InvalidRowHandle, Math.Min(Math.Max(focusedHandle, 0), rows.Count - 1))
@@ -545,7 +545,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Function FocusRow(rowHandle As Integer, fromManager As Boolean) As Boolean
             EnsureRows()
             Dim item = ItemOf(rowHandle)
-            If item Is Nothing AndAlso Not IsEmptyNewItemRow(rowHandle) Then Return False
+            If item Is Nothing AndAlso Not IsEmptyNewItemRow(rowHandle) AndAlso Not (IsFilterRow(rowHandle) AndAlso OptionsView.ShowAutoFilterRow) Then Return False
             If item Is focusedItem AndAlso rowHandle = focusedHandle Then Return True
             If Not CommitRow() Then Return False
             focusedHandle = If(item Is Nothing, rowHandle, HandleOf(item))
