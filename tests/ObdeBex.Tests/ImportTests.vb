@@ -367,8 +367,8 @@ Public Class ImportTests
     End Sub
 
     ' J50: the maintenance plan of a machine for the dates typed with digits and dots into the empty date
-    ' fields, each ended with Return; a new entry is saved for the chosen machine, a deleted one is gone
-    ' from the table.
+    ' fields, the first taken as the second is clicked, the second with Return; a new entry is saved for the
+    ' chosen machine, a deleted one is gone from the table.
     <Fact>
     Public Sub PlanUdrzby_AddAndDelete_SavesThePlan()
         Dim z = Ui.Mark()
@@ -386,7 +386,7 @@ Public Class ImportTests
                                                  UiInput.Click(bunky, bunky.GetCellDisplayRectangle(udrzba, bunky.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
                                              End Sub,
                                           Sub() UiInput.Click(p.vpDatumOd),
-                                          Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6", "Return"),
+                                          Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6"),
                                           Sub() UiInput.Click(p.vpDatumDo),
                                           Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"))
                End Sub)

@@ -97,21 +97,29 @@ Namespace DevExpress.XtraEditors
         Friend Class FieldPicker
             Inherits DateTimePicker
 
-            Private typed, keying As Boolean
+            Private typed, keying, dropping As Boolean
             Private typedText As String = "" ' the digits and separators typed since the focus or a click chose a field
 
             Protected Overrides Sub WndProc(ByRef m As Message)
                 Dim key = m.Msg = &H100 OrElse m.Msg = &H102 ' WM_KEYDOWN, WM_CHAR
                 Dim blankClick = m.Msg = &H201 AndAlso CustomFormat = " " ' WM_LBUTTONDOWN into an empty editor, before the focus shows its fields
                 If key Then keying = True
+                dropping = False
                 MyBase.WndProc(m)
                 If key Then keying = False
+                ' the click keeps the focus that the editor left, taking its typed date, gave to another control (F_PlanUdrzby focuses its grid)
+                If m.Msg = &H201 AndAlso Not Focused AndAlso Not dropping Then Focus()
                 If blankClick AndAlso Focused Then ' its click types from the first field, as the focus does, not from the field it hit (one on the arrow drops the calendar)
                     Dim pattern = CustomFormat
                     CustomFormat = " " ' the fields chosen afresh have none selected
                     CustomFormat = pattern
                     OnKeyDown(New KeyEventArgs(Keys.Right))
                 End If
+            End Sub
+
+            Protected Overrides Sub OnDropDown(e As EventArgs)
+                dropping = True
+                MyBase.OnDropDown(e)
             End Sub
 
             Protected Overrides Sub OnValueChanged(e As EventArgs)
