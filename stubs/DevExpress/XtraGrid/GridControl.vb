@@ -829,7 +829,7 @@ Namespace DevExpress.XtraGrid
                 If keyData <> Keys.Escape OrElse Not IsCurrentCellInEditMode Then Return MyBase.ProcessDialogKey(keyData)
                 If g.View IsNot Nothing Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
                 Dim done = MyBase.ProcessDialogKey(keyData)
-                g.editCell = New Point(-1, -1)
+                OnCellEndEdit(New DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex))
                 Focus()
                 Return done
             End Function
