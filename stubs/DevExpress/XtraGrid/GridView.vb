@@ -201,8 +201,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Else
                 newItem = Nothing
             End If
-            Dim keepNew = focusedHandle = GridControl.AutoFilterRowHandle AndAlso OptionsView.ShowAutoFilterRow OrElse focusedHandle = GridControl.NewItemRowHandle AndAlso ((newItem IsNot Nothing AndAlso focusedItem Is newItem) OrElse (focusedItem Is Nothing AndAlso ShowsNewItemRow))
-            If Not keepNew Then
+            Dim keepFocusedRow = IsFilterRow(focusedHandle) AndAlso OptionsView.ShowAutoFilterRow OrElse focusedHandle = GridControl.NewItemRowHandle AndAlso ((newItem IsNot Nothing AndAlso focusedItem Is newItem) OrElse (focusedItem Is Nothing AndAlso ShowsNewItemRow))
+            If Not keepFocusedRow Then
                 Dim h = If(focusedItem Is Nothing, -1, rows.IndexOf(focusedItem))
                 If h < 0 Then h = If(rows.Count = 0, GridControl.InvalidRowHandle, Math.Min(Math.Max(focusedHandle, 0), rows.Count - 1))
                 focusedHandle = h
