@@ -97,7 +97,7 @@ Namespace DevExpress.XtraEditors
         Friend Class FieldPicker
             Inherits DateTimePicker
 
-            Private typed, keying, dropping As Boolean
+            Private typed, keying, dropping, clicked As Boolean
             Private typedText As String = "" ' the digits and separators typed since the focus or a click chose a field
 
             Protected Overrides Sub WndProc(ByRef m As Message)
@@ -108,7 +108,11 @@ Namespace DevExpress.XtraEditors
                 MyBase.WndProc(m)
                 If key Then keying = False
                 ' the click keeps the focus that the editor left, taking its typed date, gave to another control (F_PlanUdrzby focuses its grid)
-                If m.Msg = &H201 AndAlso Not Focused AndAlso Not dropping Then Focus()
+                If m.Msg = &H201 AndAlso Not Focused AndAlso Not dropping Then
+                    clicked = True ' the field the click chose, before the focus came, stays chosen
+                    Focus()
+                    clicked = False
+                End If
                 If blankClick AndAlso Focused Then ' its click types from the first field, as the focus does, not from the field it hit (one on the arrow drops the calendar)
                     Dim pattern = CustomFormat
                     CustomFormat = " " ' the fields chosen afresh have none selected
@@ -130,7 +134,7 @@ Namespace DevExpress.XtraEditors
                 typed = False
                 typedText = ""
                 MyBase.OnGotFocus(e)
-                OnKeyDown(New KeyEventArgs(Keys.Right))
+                If Not clicked Then OnKeyDown(New KeyEventArgs(Keys.Right))
             End Sub
 
             Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
