@@ -376,23 +376,30 @@ Public Class ImportTests
         Dim p As F_PlanUdrzby = Nothing
         Dim bunky As DataGridView = Nothing
         Dim hotovo As Threading.ManualResetEvent = Nothing
-        ' a Typ údržby cell clicked into edit first: the date editor clicked next takes the focus
+        Dim prvy As Object = Nothing
+        ' a Typ údržby cell clicked into edit first: the date editor clicked next takes the focus, and the filled one
+        ' clicked on its day takes the date typed there
         Ui.Run(Sub()
                    p = Zostava(Of F_PlanUdrzby)("Plán prediktívnej údržby")
                    Ui.Answering(Sub() p.vpZariadenie.EditValue = "33242320")
                    bunky = Ui.AllControls(p.grPlanUdrzby).OfType(Of DataGridView)().Single()
-                   hotovo = UiInput.Steps(p, Sub()
-                                                 Dim udrzba = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colUdrzba).Index
-                                                 UiInput.Click(bunky, bunky.GetCellDisplayRectangle(udrzba, bunky.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
-                                             End Sub,
+                   Dim udrzba As Action = Sub() UiInput.Click(bunky, bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colUdrzba).Index, bunky.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
+                   hotovo = UiInput.Steps(p, udrzba,
                                           Sub() UiInput.Click(p.vpDatumOd),
-                                          Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6"),
+                                          Sub() UiInput.Press("0", "1", "period", "0", "2", "period", "2", "0", "2", "6"),
                                           Sub() UiInput.Click(p.vpDatumDo),
-                                          Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"))
+                                          Sub() UiInput.Press("3", "0", "period", "1", "1", "period", "2", "0", "2", "6", "Return"),
+                                          Sub()
+                                              prvy = p.vpDatumOd.EditValue
+                                              udrzba()
+                                          End Sub,
+                                          Sub() UiInput.Click(p.vpDatumOd, New Drawing.Point(8, 10)),
+                                          Sub() UiInput.Press("0", "1", "period", "0", "4", "period", "2", "0", "2", "6", "Return"))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Ui.Run(Sub()
                    Ui.Pump(300)
+                   Assert.Equal(#2/1/2026#, prvy)
                    Assert.Equal(#4/1/2026#, p.vpDatumOd.EditValue)
                    Assert.Equal(#11/30/2026#, p.vpDatumDo.EditValue)
                    Dim udrzby = Function() Enumerable.Range(0, p.gwPlanUdrzby.RowCount).Select(Function(i) CStr(p.gwPlanUdrzby.GetRowCellValue(i, "Udrzba"))).ToArray()
