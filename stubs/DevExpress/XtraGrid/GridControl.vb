@@ -65,6 +65,7 @@ Namespace DevExpress.XtraGrid
         Private cellEditor As BaseEdit
         Private cellEditorHandle As Integer
         Private cellEditorColumn As GridColumn
+        Private refusedError As String
         Friend InitCount As Integer
 
         Public ReadOnly Property EmbeddedNavigator As New ControlNavigator
@@ -473,6 +474,7 @@ Namespace DevExpress.XtraGrid
                 v.SetColumnError(col, "")
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException OrElse TypeOf ex Is OverflowException
                 v.SetColumnError(col, ex.Message)
+                refusedError = ex.Message
             End Try
         End Sub
 
@@ -826,6 +828,11 @@ Namespace DevExpress.XtraGrid
             ''' <summary>Escape restores the value of the cell being edited and takes its mark away (as a value taken does); the grid keeps the focus and shows the cell's display text, so the next key edits the cell again (Mono's grid leaves the focus on its hidden editor and raises no CellEndEdit).</summary>
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
                 Dim g = DirectCast(Parent, GridControl)
+                ' Return closed the edit of a refused value (its old value shown): Escape on that cell takes its mark away as well
+                If keyData = Keys.Escape AndAlso Not IsCurrentCellInEditMode AndAlso g.View IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso g.refusedError IsNot Nothing AndAlso g.View.GetColumnError(g.HandleAt(CurrentCell.RowIndex), g.ColumnAt(CurrentCell.ColumnIndex)) = g.refusedError Then
+                    g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
+                    Return True
+                End If
                 If keyData <> Keys.Escape OrElse Not IsCurrentCellInEditMode Then Return MyBase.ProcessDialogKey(keyData)
                 If g.View IsNot Nothing Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
                 Dim done = MyBase.ProcessDialogKey(keyData)
