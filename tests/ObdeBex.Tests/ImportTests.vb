@@ -406,26 +406,35 @@ Public Class ImportTests
                    Assert.Equal({"B" & z, "C" & z}, udrzby().Where(Function(u) u.EndsWith(z)))
                    Ui.Answering(Sub() p.btnPridat.PerformClick())
                End Sub)
-        ' a wrong date typed into the new row's date cell is marked; Escape from the date typed next restores the value and takes the mark away
+        ' a wrong date typed into the new row's date cell with Return is marked, and Escape takes the mark away; typed
+        ' again, the mark goes as well with Escape from the date typed next, which restores the value
         Dim datum = bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is p.colPlanDatum).Index, riadok = 0
-        Dim chyba = "", potom = ""
+        Dim znacky As New List(Of Boolean)
         Ui.Run(Sub()
                    riadok = bunky.CurrentCell.RowIndex
                    Dim bod = bunky.GetCellDisplayRectangle(datum, riadok, False).Location + New Drawing.Size(5, 5)
+                   Dim znacka = Sub() znacky.Add(bunky(datum, riadok).ErrorText <> "")
                    hotovo = UiInput.Steps(p, Sub() UiInput.Click(bunky, bod),
                                           Sub() UiInput.Press("3", "1", "period", "x", "Return"),
                                           Sub()
-                                              chyba = bunky(datum, riadok).ErrorText
+                                              znacka()
+                                              UiInput.Press("Escape")
+                                          End Sub,
+                                          Sub()
+                                              znacka()
+                                              UiInput.Press("3", "1", "period", "x", "Return")
+                                          End Sub,
+                                          Sub()
+                                              znacka()
                                               UiInput.Click(bunky, bod)
                                           End Sub,
                                           Sub() UiInput.Press("2", "Escape"),
-                                          Sub() potom = bunky(datum, riadok).ErrorText)
+                                          Sub() znacka())
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Ui.Run(Sub()
                    Ui.Pump(300)
-                   Assert.NotEqual("", chyba)
-                   Assert.Equal("", potom)
+                   Assert.Equal({True, False, True, False}, znacky)
                    Ui.Answering(Sub()
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colUdrzba, "N" & z)
                                   p.gwPlanUdrzby.SetFocusedRowCellValue(p.colPlanDatum, #5/20/2043#)
