@@ -159,6 +159,8 @@ Namespace DevExpress.XtraEditors
         Private Sub ComboLeft(sender As Object, e As EventArgs)
             Dim rows = ListProperties.GetRows()
             Dim index = rows.FindIndex(Function(r) String.Equals(r.Value, combo.Text, StringComparison.CurrentCultureIgnoreCase))
+            ' Else the first row whose text begins with the typed letters, as the lookup's search takes it (letter by letter, any case).
+            If index < 0 Then index = rows.FindIndex(Function(r) r.Value.StartsWith(combo.Text, StringComparison.OrdinalIgnoreCase))
             If index >= 0 AndAlso combo.Text <> "" Then EditValue = rows(index).Key
             ShowValue()
         End Sub
