@@ -160,14 +160,16 @@ Public Class SettingsTests
     End Sub
 
     ' J47: "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
-    ' program's lists), then two new modules, the first with two of them and the second with one, saved by
-    ' Uložiť. Opened again, each module lists its own types, and Vymazať deletes a type, not its module.
+    ' program's lists), then two new modules, the first with two of them and the second with one, whose first
+    ' letters (in small letters) are typed into its cell and taken by Return, saved by Uložiť. Opened again, each
+    ' module lists its own types, and Vymazať deletes a type, not its module.
     <Fact>
     Public Sub Modules_NewFileTypeAndModule_Saved()
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
+        Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing
         Ui.Run(Sub()
-                   Dim f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
+                   f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
                                 Ui.InDialog(Of F_TypySuborov)(Sub(d)
                                                                   For Each t In {typ, typ & "b"}
@@ -178,10 +180,10 @@ Public Class SettingsTests
                                                                   d.BTOk.PerformClick()
                                                               End Sub))
                    Assert.Single(F_Main.ParamProg.DSCis.Tables("T_Cis_TypSubor").Select("TypSub = '" & typ & "'"))
-                   Dim a = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ))
-                   Dim b = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ & "b"))
+                   a = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ))
+                   b = CInt(Ui.Sql("select KodTypSub from T_Cis_TypSubor where TypSub = @p0", typ & "b"))
                    Ui.Answering(Sub()
-                                    For Each modul In {({kodModul, a, b}), ({druhyModul, a})}
+                                    For Each modul In {({kodModul, a, b}), ({druhyModul})}
                                         f.btbPridatModul.PerformClick()
                                         f.gwModuly.SetFocusedRowCellValue(f.colKodModul, modul(0))
                                         f.gwModuly.SetFocusedRowCellValue(f.colModulSkratka, "J47")
@@ -191,8 +193,17 @@ Public Class SettingsTests
                                             f.gwTypySuborov.SetFocusedRowCellValue(f.colKodTypSub, kodTyp)
                                         Next
                                     Next
-                                    f.BT_ulozit.PerformClick()
+                                    f.btnPridatTyp.PerformClick()
                                 End Sub)
+                   Dim bunky = Ui.AllControls(f.grTypySuborov).OfType(Of DataGridView)().Single()
+                   Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, bunky.CurrentCell.RowIndex, False)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Y + 5)),
+                                          Sub() UiInput.Press(typ.ToLower().Substring(0, 8).Select(Function(c) If(c = " "c, "space", c.ToString())).ToArray()),
+                                          Sub() UiInput.Press("Return"),
+                                          Sub() Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Assert.Equal({a}, TypyModulu(f, druhyModul))
                    Assert.Equal({a, b}, TypyModulu(f, kodModul))
