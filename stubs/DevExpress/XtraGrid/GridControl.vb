@@ -796,13 +796,15 @@ Namespace DevExpress.XtraGrid
                 End Try
             End Sub
 
-            ''' <summary>Mono's grid hides the tooltip of an error mark only as the mouse moves over a marked cell: it goes as the mouse moves elsewhere or leaves the grid, or the mark changes.</summary>
+            ''' <summary>Mono's grid hides the tooltip of an error mark only as the mouse moves over a marked cell: it goes as the mouse moves elsewhere or leaves the grid, the mark changes, or the cell's editor opens over it.</summary>
             Private Shared ReadOnly hideErrorTip As Reflection.MethodInfo = GetType(DataGridView).GetMethod("MouseLeftErrorIcon", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
 
             Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
                 Dim hit = HitTest(e.X, e.Y)
                 If hit.Type <> DataGridViewHitTestType.Cell OrElse Me(hit.ColumnIndex, hit.RowIndex).ErrorText = "" Then hideErrorTip?.Invoke(Me, {Nothing})
                 MyBase.OnMouseMove(e)
+                ' the mouse resting where a cell's editor opens is on the editor: the move that Mono's X11 still sends the grid there brings back no tooltip
+                If IsCurrentCellInEditMode AndAlso EditingControl.Bounds.Contains(e.Location) Then hideErrorTip?.Invoke(Me, {Nothing})
             End Sub
 
             ''' <summary>A right click on a selected row moves the focus to its cell and keeps the rows picked, so that the menu acts on them all (Mono's grid selects the clicked row alone on any button).</summary>
