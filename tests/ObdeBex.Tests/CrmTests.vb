@@ -339,12 +339,14 @@ Public Class CrmTests
                                               Sub() Return,
                                               Sub()
                                                   tipPri = tip()
-                                                  UiInput.Press("Tab", "k", "o", "v", "a", "Down")
+                                                  UiInput.Press("Tab", "k", "o", "v", "a")
                                               End Sub,
+                                              Sub() Return,
                                               Sub()
-                                                  potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText))
                                                   tipPotom = tip()
+                                                  UiInput.Press("Down")
                                               End Sub,
+                                              Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
                                               Sub() f.BT_ok.PerformClick())
                    Do Until hotovo.WaitOne(0)
                        Ui.Pump(50)
