@@ -161,13 +161,14 @@ Public Class SettingsTests
 
     ' J47: "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
     ' program's lists), then two new modules, the first with two of them and the second with one, whose first
-    ' letters (in small letters) are typed into its cell and taken by Return, saved by Uložiť. Opened again, each
-    ' module lists its own types, and Vymazať deletes a type, not its module.
+    ' letters (in small letters) are typed into its cell and taken by a click below the rows, which closes the
+    ' cell's editor; saved by Uložiť. Opened again, each module lists its own types, and Vymazať deletes a type,
+    ' not its module.
     <Fact>
     Public Sub Modules_NewFileTypeAndModule_Saved()
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
-        Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing
+        Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
@@ -199,10 +200,12 @@ Public Class SettingsTests
                    Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, bunky.CurrentCell.RowIndex, False)
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Y + 5)),
                                           Sub() UiInput.Press(typ.ToLower().Substring(0, 8).Select(Function(c) If(c = " "c, "space", c.ToString())).ToArray()),
-                                          Sub() UiInput.Press("Return"),
+                                          Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Bottom + 20)),
+                                          Sub() otvoreny = bunky.Controls.OfType(Of DevExpress.XtraEditors.LookUpEdit)().Any(),
                                           Sub() Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
+        Assert.False(otvoreny)
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Assert.Equal({a}, TypyModulu(f, druhyModul))

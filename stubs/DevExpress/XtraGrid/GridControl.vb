@@ -708,6 +708,8 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Private Sub OnCellsMouseDown(sender As Object, e As MouseEventArgs)
+            ' the open editor takes the clicks on its own cell: a click that reaches the grid is outside it, and ends its edit with the value taken
+            CloseCellEditor()
             If e.Button <> MouseButtons.Right OrElse View Is Nothing Then Return
             Dim hit = CalcHitInfo(New Point(e.X + cells.Left, e.Y + cells.Top))
             If hit.InRow AndAlso hit.RowHandle >= 0 AndAlso Not View.IsRowSelected(hit.RowHandle) Then View.FocusRow(hit.RowHandle, False)
