@@ -268,9 +268,8 @@ Public Module UiInput
 
     ''' <summary>Clicks the control at the point of it (its middle when none is given) with the mouse button (3 the right one), holding the key named as X names it ("Control_L") when one is, let go 100 ms later as a user's hand is.</summary>
     Public Sub Click(c As Control, Optional at As Drawing.Point? = Nothing, Optional holding As String = Nothing, Optional button As Integer = 1)
-        Dim p = c.PointToScreen(If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
         Dim key = If(holding Is Nothing, 0, XKeysymToKeycode(_display, XStringToKeysym(holding)))
-        XTestFakeMotionEvent(_display, -1, p.X, p.Y, IntPtr.Zero)
+        Hover(c, If(at, New Drawing.Point(c.Width \ 2, c.Height \ 2)))
         If key <> 0 Then XTestFakeKeyEvent(_display, key, 1, IntPtr.Zero)
         XTestFakeButtonEvent(_display, button, 1, IntPtr.Zero)
         XTestFakeButtonEvent(_display, button, 0, IntPtr.Zero)
