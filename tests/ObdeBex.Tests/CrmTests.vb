@@ -244,8 +244,8 @@ Public Class CrmTests
     End Function
 
     ' J09: a new firm with two persons, typed one after the other into the persons grid's new item row
-    ' (Down after the first, Tab past the last column after the second), is saved from the list's
-    ' "Pridať"; the list then shows it.
+    ' (the first from its title, taken by Tab, then Down; Tab past the last column after the second), is
+    ' saved from the list's "Pridať"; the list then shows it.
     <Fact>
     Public Sub Firm_CreateWithPersons_SavesFirmAndPersons()
         Dim z = Ui.Mark("J09")
@@ -256,8 +256,9 @@ Public Class CrmTests
                                                             f.NazovFirmyTextEdit.EditValue = z
                                                             f.IcoTextEdit.EditValue = "J09"
                                                             Dim osoby = Ui.AllControls(f.grOsoby).OfType(Of DataGridView)().Single()
-                                                            Dim meno = osoby.GetCellDisplayRectangle(1, 0, False)
-                                                            UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
+                                                            Dim titul = osoby.GetCellDisplayRectangle(0, 0, False)
+                                                            UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(titul.X + 5, titul.Y + 5)),
+                                                                          Sub() UiInput.Press("i", "n", "Tab"),
                                                                           Sub() UiInput.Press("j", "a", "n", "a", "Tab"),
                                                                           Sub() UiInput.Press("n", "o", "v", "a", "k", "Down"),
                                                                           Sub() UiInput.Press("Left"),
@@ -270,6 +271,7 @@ Public Class CrmTests
                    Assert.Equal("J09", Ui.Sql("select Ico from T_Firmy where KodFirmy = @p0", kod))
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0 and PlneMeno in (N'jana novak', N'peter kral')", kod)))
+                   Assert.Equal("Ing.", Ui.Sql("select t.Titul from T_Firmy_Osoby o join T_Cis_Tituly t on t.KodTitul = o.KodTitulPred where o.KODfirmy = @p0 and o.PlneMeno = N'jana novak'", kod))
                    Assert.Equal(kod, CInt(zoznam.gwFirmy.GetFocusedRowCellValue(zoznam.colKodFirmy)))
                    zoznam.Close()
                End Sub)

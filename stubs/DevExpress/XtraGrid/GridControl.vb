@@ -625,9 +625,7 @@ Namespace DevExpress.XtraGrid
 
         Private Sub OnCurrentCellChanged(sender As Object, e As EventArgs)
             If syncing OrElse cells.Quiet > 0 OrElse View Is Nothing OrElse cells.CurrentCell Is Nothing Then Return
-            CloseCellEditor()
             Dim v = View
-            Dim h = HandleAt(cells.CurrentCell.RowIndex)
             Dim col = ColumnAt(cells.CurrentCell.ColumnIndex)
             syncing = True
             Try
@@ -635,6 +633,9 @@ Namespace DevExpress.XtraGrid
             Finally
                 syncing = False
             End Try
+            ' the editor's value taken as it closes may add the new item row, which brings the current cell back to the focused column: that is the one moved to
+            CloseCellEditor()
+            Dim h = HandleAt(cells.CurrentCell.RowIndex)
             If h = v.FocusedRowHandle Then Return
             ' A click with Ctrl or Shift moves the focus and keeps the rows picked so far; the inner grid then adds or takes out the row.
             Dim picked = If(v.OptionsSelection.MultiSelect AndAlso MouseButtons <> MouseButtons.None AndAlso (ModifierKeys And (Keys.Control Or Keys.Shift)) <> Keys.None, cells.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) HandleAt(r.Index)).ToList(), Nothing)
