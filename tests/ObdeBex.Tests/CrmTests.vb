@@ -315,22 +315,24 @@ Public Class CrmTests
     End Sub
 
     ' J09: a person row without a surname is not accepted: Down keeps it focused and its surname cell
-    ' shows "Nesmie byť prázdne" until it has one.
+    ' shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves the mark).
     <Fact>
     Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
         Dim z = Ui.Mark("J09o")
         Dim kod = NovaFirma(z)
         Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Priezvisko) values (@p0, N'Prvá')", kod)
+        Dim drzany As Integer, chyba = "", poEscape = "", potom = "", tipPri = False, tipPotom = True
+        Dim zoznam As F_FirmyZoznam = Nothing, hotovo As Threading.ManualResetEvent = Nothing
+        ' the steps run from the program's own message loop, which hands Escape to the grid as a dialog key
         Spusti(Sub()
-                   Dim zoznam = ZoznamFiriem(z)
+                   zoznam = ZoznamFiriem(z)
                    Dim f = OtvorFirmu(zoznam, kod)
                    Dim osoby = Ui.AllControls(f.grOsoby).OfType(Of DataGridView)().Single()
                    Dim meno = osoby.GetCellDisplayRectangle(1, 1, False)
-                   Dim drzany As Integer, chyba = "", potom = "", tipPri = False, tipPotom = True
                    ' the tooltip of the mark, under the mouse resting on it, goes as the cell is edited
                    Dim tip = Function() CType(GetType(ToolTip).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(
                                  GetType(DataGridView).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(osoby)), Control).Visible
-                   Dim hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
                                               Sub() UiInput.Press("b", "e", "z", "Down"),
                                               Sub()
                                                   drzany = f.gwOsoby.FocusedRowHandle
@@ -341,7 +343,11 @@ Public Class CrmTests
                                               Sub() Return,
                                               Sub()
                                                   tipPri = tip()
-                                                  UiInput.Press("Tab", "k", "o", "v", "a")
+                                                  UiInput.Press("Tab", "F2", "Escape")
+                                              End Sub,
+                                              Sub()
+                                                  poEscape = osoby(2, 1).ErrorText
+                                                  UiInput.Press("k", "o", "v", "a")
                                               End Sub,
                                               Sub() Return,
                                               Sub()
@@ -350,11 +356,12 @@ Public Class CrmTests
                                               End Sub,
                                               Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
                                               Sub() f.BT_ok.PerformClick())
-                   Do Until hotovo.WaitOne(0)
-                       Ui.Pump(50)
-                   Loop
+               End Sub)
+        Assert.True(hotovo.WaitOne(20000))
+        Ui.Run(Sub()
                    Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, drzany)
                    Assert.Equal("Nesmie byť prázdne", chyba)
+                   Assert.Equal(chyba, poEscape)
                    Assert.Equal("", potom)
                    Assert.True(tipPri)
                    Assert.False(tipPotom)
