@@ -333,29 +333,29 @@ Public Class CrmTests
                    Dim tip = Function() CType(GetType(ToolTip).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(
                                  GetType(DataGridView).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(osoby)), Control).Visible
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
-                                              Sub() UiInput.Press("b", "e", "z", "Down"),
-                                              Sub()
-                                                  drzany = f.gwOsoby.FocusedRowHandle
-                                                  chyba = osoby(2, 1).ErrorText
-                                                  Dim znak = osoby(2, 1).ErrorIconBounds
-                                                  UiInput.Hover(osoby, osoby.GetCellDisplayRectangle(2, 1, False).Location + New Drawing.Size(znak.X + znak.Width \ 2, znak.Y + znak.Height \ 2))
-                                              End Sub,
-                                              Sub() Return,
-                                              Sub()
-                                                  tipPri = tip()
-                                                  UiInput.Press("Tab", "F2", "Escape")
-                                              End Sub,
-                                              Sub()
-                                                  poEscape = osoby(2, 1).ErrorText
-                                                  UiInput.Press("k", "o", "v", "a")
-                                              End Sub,
-                                              Sub() Return,
-                                              Sub()
-                                                  tipPotom = tip()
-                                                  UiInput.Press("Down")
-                                              End Sub,
-                                              Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
-                                              Sub() f.BT_ok.PerformClick())
+                                          Sub() UiInput.Press("b", "e", "z", "Down"),
+                                          Sub()
+                                              drzany = f.gwOsoby.FocusedRowHandle
+                                              chyba = osoby(2, 1).ErrorText
+                                              Dim znak = osoby(2, 1).ErrorIconBounds
+                                              UiInput.Hover(osoby, osoby.GetCellDisplayRectangle(2, 1, False).Location + New Drawing.Size(znak.X + znak.Width \ 2, znak.Y + znak.Height \ 2))
+                                          End Sub,
+                                          Sub() Return,
+                                          Sub()
+                                              tipPri = tip()
+                                              UiInput.Press("Tab", "F2", "Escape")
+                                          End Sub,
+                                          Sub()
+                                              poEscape = osoby(2, 1).ErrorText
+                                              UiInput.Press("k", "o", "v", "a")
+                                          End Sub,
+                                          Sub() Return,
+                                          Sub()
+                                              tipPotom = tip()
+                                              UiInput.Press("Down")
+                                          End Sub,
+                                          Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
+                                          Sub() f.BT_ok.PerformClick())
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Ui.Run(Sub()
