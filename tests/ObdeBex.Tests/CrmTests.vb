@@ -546,7 +546,8 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a new contact whose firm and person are picked in the drop-downs and whose date and time are
+    ' J12: a new contact whose firm's first letters are typed (in small letters) and whose person is then
+    ' picked in its drop-down, which offers that firm's persons, and whose date and time are
     ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
     ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both.
     <Fact>
@@ -562,16 +563,12 @@ Public Class CrmTests
                                                                    f.PripominatCheckEdit.Checked = True
                                                                    f.MiestoTextEdit.EditValue = "Košice"
                                                                    f.PopisRichTextBox.Text = z
-                                                                   Dim firmy = f.eKodFirmy.Properties.View
                                                                    UiInput.Steps(f, Sub() UiInput.Click(f.DatumDateEdit, New Drawing.Point(8, 10)),
                                                                                  Sub() UiInput.Press(den.ToString("d").Select(Function(c) If(c = "."c, "period", c.ToString())).ToArray()),
                                                                                  Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
                                                                                  Sub() UiInput.Press("1", "0"),
-                                                                                 Sub() UiInput.OpenDropDown(f.eKodFirmy),
-                                                                                 Sub()
-                                                                                     firmy.FocusedRowHandle = firmy.LocateByValue("KodFirmy", kod)
-                                                                                     UiInput.Press("Return")
-                                                                                 End Sub,
+                                                                                 Sub() UiInput.Click(f.eKodFirmy, New Drawing.Point(8, 10)),
+                                                                                 Sub() UiInput.Press(z.ToLower().Substring(0, 8).Select(Function(c) If(c = " "c, "space", c.ToString())).Concat({"Tab"}).ToArray()),
                                                                                  Sub() UiInput.OpenDropDown(f.KodOsobyGridLookUpEdit),
                                                                                  Sub() UiInput.Press("Return"),
                                                                                  Sub() UiInput.Click(f.MiestoTextEdit),

@@ -157,11 +157,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub ComboLeft(sender As Object, e As EventArgs)
-            Dim rows = ListProperties.GetRows()
-            Dim index = rows.FindIndex(Function(r) String.Equals(r.Value, combo.Text, StringComparison.CurrentCultureIgnoreCase))
-            ' Else the first row whose text begins with the typed letters, as the lookup's search takes it (letter by letter, any case).
-            If index < 0 Then index = rows.FindIndex(Function(r) r.Value.StartsWith(combo.Text, StringComparison.OrdinalIgnoreCase))
-            If index >= 0 AndAlso combo.Text <> "" Then EditValue = rows(index).Key
+            Dim index = ListProperties.IndexOfText(combo.Text)
+            If index >= 0 Then EditValue = ListProperties.GetRows()(index).Key
             ShowValue()
         End Sub
 
@@ -468,6 +465,15 @@ Namespace DevExpress.XtraEditors.Repository
                 Next
             End If
             Return rows
+        End Function
+
+        ''' <summary>The row that typed text takes: the one whose text it is, else the first whose text begins with it, as the lookup's search takes it (letter by letter, any case); -1 for none.</summary>
+        Friend Function IndexOfText(text As String) As Integer
+            If text = "" Then Return -1
+            Dim list = GetRows()
+            Dim index = list.FindIndex(Function(r) String.Equals(r.Value, text, StringComparison.CurrentCultureIgnoreCase))
+            If index < 0 Then index = list.FindIndex(Function(r) r.Value.StartsWith(text, StringComparison.OrdinalIgnoreCase))
+            Return index
         End Function
 
         ''' <summary>The position of the row with this key, or -1.</summary>

@@ -28,11 +28,12 @@ Namespace DevExpress.XtraEditors
     ''' <summary>
     ''' Shows the DisplayMember text of its key; the button (or F4, Alt+Down) drops down a grid of Properties.View
     ''' over Properties.DataSource, and a click or Enter on a row picks its key (EditValueChanging first; Cancel keeps the old key).
+    ''' Typed text is taken as LookUpEdit takes it, with Tab or Enter.
     ''' </summary>
     Public Class GridLookUpEdit
         Inherits BaseEdit
 
-        Private ReadOnly box As New TextBox With {.ReadOnly = True, .BackColor = SystemColors.Window}
+        Private ReadOnly box As New TextBox With {.BackColor = SystemColors.Window}
         Private ReadOnly dropButton As New Button With {.Dock = DockStyle.Right, .Width = 18, .TabStop = False}
         Private popup As GridPopup
         Private popupGrid As GridControl
@@ -49,9 +50,17 @@ Namespace DevExpress.XtraEditors
             Controls.Add(dropButton)
             AddHandler dropButton.Click, Sub() ShowPopup()
             AddHandler dropButton.Paint, Sub(s, e) ControlPaint.DrawComboButton(e.Graphics, dropButton.ClientRectangle, If(dropButton.Enabled, ButtonState.Normal, ButtonState.Inactive))
+            ' Mono's form would take Alt+Down to move to the next control.
+            AddHandler box.PreviewKeyDown, Sub(s, e) e.IsInputKey = e.IsInputKey OrElse e.KeyData = (Keys.Alt Or Keys.Down)
             AddHandler box.KeyDown, Sub(s, e)
                                         If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then ShowPopup()
+                                        If e.KeyCode = Keys.Enter Then TakeTyped()
                                     End Sub
+            AddHandler box.Leave, Sub() TakeTyped()
+            ' Letters typed over the shown text begin a new search.
+            AddHandler box.KeyPress, Sub(s, e)
+                                         If Not box.ReadOnly AndAlso Not Char.IsControl(e.KeyChar) AndAlso box.Text = Properties.GetDisplayText(EditValue) Then box.Text = ""
+                                     End Sub
             AddHandler properties.ListChanged, Sub()
                                                    If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf UpdateDisplay)) Else UpdateDisplay()
                                                End Sub
@@ -69,6 +78,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub ApplyProperties()
             dropButton.Enabled = Not Properties.ReadOnly
+            box.ReadOnly = Properties.ReadOnly
             Properties.Appearance.ApplyTo(box)
             MyBase.ApplyProperties()
         End Sub
@@ -110,10 +120,23 @@ Namespace DevExpress.XtraEditors
         Private Sub Pick(rowHandle As Integer)
             Dim value = Properties.View.GetRowCellValue(rowHandle, Properties.ValueMember)
             popup.CloseAsEscape()
+            Take(value)
+            box.Focus()
+        End Sub
+
+        ''' <summary>The typed text takes the row that LookUpEdit's typing would; text that no row's text begins with shows the old key again.</summary>
+        Private Sub TakeTyped()
+            If box.Text <> Properties.GetDisplayText(EditValue) Then
+                Dim index = Properties.IndexOfText(box.Text)
+                If index >= 0 Then Take(Properties.GetRows()(index).Key)
+            End If
+            UpdateDisplay()
+        End Sub
+
+        Private Sub Take(value As Object)
             Dim e As New ChangingEventArgs(EditValue, value)
             RaiseEvent EditValueChanging(Me, e)
             If Not e.Cancel Then EditValue = e.NewValue
-            box.Focus()
         End Sub
 
         Private Sub PopupClosed(sender As Object, e As ToolStripDropDownClosedEventArgs)
