@@ -157,7 +157,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub ComboLeft(sender As Object, e As EventArgs)
-            Dim index = ListProperties.IndexOfText(combo.Text)
+            Dim index = RepositoryItemListSource.IndexOfText(ListProperties.GetRows().Select(Function(r) r.Value).ToList(), combo.Text)
             If index >= 0 Then EditValue = ListProperties.GetRows()(index).Key
             ShowValue()
         End Sub
@@ -467,12 +467,11 @@ Namespace DevExpress.XtraEditors.Repository
             Return rows
         End Function
 
-        ''' <summary>The row that typed text takes: the one whose text it is, else the first whose text begins with it, as the lookup's search takes it (letter by letter, any case); -1 for none.</summary>
-        Friend Function IndexOfText(text As String) As Integer
+        ''' <summary>The row of these texts (as listed) that typed text takes: the one whose text it is, else the first whose text begins with it, as the lookup's search takes it (letter by letter, any case); -1 for none.</summary>
+        Friend Shared Function IndexOfText(texts As List(Of String), text As String) As Integer
             If text = "" Then Return -1
-            Dim list = GetRows()
-            Dim index = list.FindIndex(Function(r) String.Equals(r.Value, text, StringComparison.CurrentCultureIgnoreCase))
-            If index < 0 Then index = list.FindIndex(Function(r) r.Value.StartsWith(text, StringComparison.OrdinalIgnoreCase))
+            Dim index = texts.FindIndex(Function(t) String.Equals(t, text, StringComparison.CurrentCultureIgnoreCase))
+            If index < 0 Then index = texts.FindIndex(Function(t) t.StartsWith(text, StringComparison.OrdinalIgnoreCase))
             Return index
         End Function
 

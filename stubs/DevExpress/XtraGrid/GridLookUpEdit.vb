@@ -124,11 +124,15 @@ Namespace DevExpress.XtraEditors
             box.Focus()
         End Sub
 
-        ''' <summary>The typed text takes the row that LookUpEdit's typing would; text that no row's text begins with shows the old key again.</summary>
+        ''' <summary>The typed text takes the row of the drop-down's list (its filters and sort) that LookUpEdit's typing would; text that no row's text begins with shows the old key again.</summary>
         Private Sub TakeTyped()
             If box.Text <> Properties.GetDisplayText(EditValue) Then
-                Dim index = Properties.IndexOfText(box.Text)
-                If index >= 0 Then Take(Properties.GetRows()(index).Key)
+                Dim view = Properties.View
+                Dim g = If(popupGrid, New GridControl With {.BindingContext = New BindingContext(), .DataSource = Properties.DataSource, .MainView = view})
+                Dim keys = Enumerable.Range(0, view.RowCount).Select(Function(h) view.GetRowCellValue(h, Properties.ValueMember)).ToList()
+                If g IsNot popupGrid Then g.Dispose() : view.GridControl = Nothing
+                Dim index = RepositoryItemListSource.IndexOfText(keys.Select(AddressOf Properties.GetDisplayText).ToList(), box.Text)
+                If index >= 0 Then Take(keys(index))
             End If
             UpdateDisplay()
         End Sub
