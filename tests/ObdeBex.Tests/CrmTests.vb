@@ -546,7 +546,8 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a new contact whose firm's first letters are typed (in small letters) and whose person is then
+    ' J12: a new contact whose firm's first letters are typed (in small letters, after its list opened with F4
+    ' was closed with Escape) and whose person is then
     ' picked in its drop-down, which offers that firm's persons, and whose date and time are
     ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
     ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both.
@@ -568,6 +569,8 @@ Public Class CrmTests
                                                                                  Sub() UiInput.Click(f.CasKontaktuTimeEdit, New Drawing.Point(8, 10)),
                                                                                  Sub() UiInput.Press("1", "0"),
                                                                                  Sub() UiInput.Click(f.eKodFirmy, New Drawing.Point(8, 10)),
+                                                                                 Sub() UiInput.Press("F4"),
+                                                                                 Sub() UiInput.Press("Escape"),
                                                                                  Sub() UiInput.Press(z.ToLower().Substring(0, 8).Select(Function(c) If(c = " "c, "space", c.ToString())).Concat({"Tab"}).ToArray()),
                                                                                  Sub() UiInput.OpenDropDown(f.KodOsobyGridLookUpEdit),
                                                                                  Sub() UiInput.Press("Return"),

@@ -153,6 +153,7 @@ Namespace DevExpress.XtraEditors
             view.GridControl = Nothing
             view.ReleaseData()
             BeginInvoke(New MethodInvoker(Sub() p.Dispose()))
+            If e.CloseReason = ToolStripDropDownCloseReason.Keyboard Then box.Focus()
         End Sub
 
         ''' <summary>
