@@ -226,6 +226,8 @@ Partial Public Class F_FirmaKontakt
                     ' Setting Rtf throws on text that is not valid RTF, and the plain Popis is
                     ' shown instead.
                     PopisRichTextBox.Rtf = rtf
+                    ' Mono's RichTextBox reads an empty paragraph more at the end of the RTF; it would be saved with each OK.
+                    If PopisRichTextBox.Text = obyčajnýText & vbLf Then PopisRichTextBox.Select(obyčajnýText.Length, 1) : PopisRichTextBox.SelectedText = ""
                 Catch
                     PopisRichTextBox.Text = obyčajnýText
                 End Try

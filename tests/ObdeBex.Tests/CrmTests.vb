@@ -550,7 +550,8 @@ Public Class CrmTests
     ' was closed with Escape) and whose person is then
     ' picked in its drop-down, which offers that firm's persons, and whose date and time are
     ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
-    ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both.
+    ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both
+    ' and saves its description unchanged.
     <Fact>
     Public Sub Contact_NewWithReminder_SavesReminderTime()
         Dim z = Ui.Mark("J12")
@@ -593,7 +594,8 @@ Public Class CrmTests
                    Dim znova = Ui.OpenForm(Of F_FirmaKontakt)()
                    Assert.Equal("10:00", znova.CasKontaktuTimeEdit.Text)
                    Assert.Equal("2 hodiny vopred", znova.PredstihComboBoxEdit.EditValue)
-                   znova.Close()
+                   znova.BT_ok.PerformClick()
+                   Assert.Equal(z, Ui.Sql("select Popis from T_Firmy_Kontakty where KodKont = @p0", kont))
                    zoznam.Close()
                    ' the reminder, due today, would pop up in the tests after this one
                    Ui.Sql("update T_Firmy_Kontakty set Pripominat = 0 where KodKont = @p0", kont)
