@@ -547,8 +547,8 @@ Public Class CrmTests
     End Sub
 
     ' J12: a new contact whose firm's first letters are typed (in small letters, after its list opened with F4
-    ' was closed with Escape) and whose person is then
-    ' picked in its drop-down, which offers that firm's persons, and whose date and time are
+    ' was closed with Escape), whose person is then picked in its drop-down, which offers that firm's
+    ' persons, whose type is picked in its list opened with F4, and whose date and time are
     ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
     ' ahead, is saved with its date, time and reminder time, and opened again from the list shows both
     ' and saves its description unchanged.
@@ -560,6 +560,7 @@ Public Class CrmTests
         Dim den = Today
         Spusti(Sub()
                    Dim zoznam = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
+                   Dim typOtvoreny = False
                    Ui.Answering(Sub() zoznam.B_pridat.PerformClick(),
                                 Ui.InDialog(Of F_FirmaKontakt)(Sub(f)
                                                                    f.PripominatCheckEdit.Checked = True
@@ -575,6 +576,12 @@ Public Class CrmTests
                                                                                  Sub() UiInput.Press(z.ToLower().Substring(0, 8).Select(Function(c) If(c = " "c, "space", c.ToString())).Concat({"Tab"}).ToArray()),
                                                                                  Sub() UiInput.OpenDropDown(f.KodOsobyGridLookUpEdit),
                                                                                  Sub() UiInput.Press("Return"),
+                                                                                 Sub() UiInput.Click(f.KodTypKontLookUpEdit, New Drawing.Point(8, 10)),
+                                                                                 Sub() UiInput.Press("F4"),
+                                                                                 Sub()
+                                                                                     typOtvoreny = Ui.AllControls(f.KodTypKontLookUpEdit).OfType(Of ComboBox)().Single().DroppedDown
+                                                                                     UiInput.Press("Down", "Return")
+                                                                                 End Sub,
                                                                                  Sub() UiInput.Click(f.MiestoTextEdit),
                                                                                  Sub()
                                                                                      f.PredstihComboBoxEdit.EditValue = "2 hodiny vopred"
@@ -585,6 +592,8 @@ Public Class CrmTests
                    Assert.Equal(kod, CInt(Ui.Sql("select KodFirmy from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(z, Ui.Sql("select Priezvisko from T_Firmy_Osoby where KODosoby = (select KodOsoby from T_Firmy_Kontakty where KodKont = @p0)", kont))
                    Assert.True(CBool(Ui.Sql("select Pripominat from T_Firmy_Kontakty where KodKont = @p0", kont)))
+                   Assert.True(typOtvoreny)
+                   Assert.NotEqual(DBNull.Value, Ui.Sql("select KodTypKont from T_Firmy_Kontakty where KodKont = @p0", kont))
                    Assert.Equal(den.AddHours(10), CDate(Ui.Sql("select Datum from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(den.AddHours(8), CDate(Ui.Sql("select DatCasPripom from T_Firmy_Kontakty where KodKont = @p0", kont)))
                    Assert.Equal(Admin(), CInt(Ui.Sql("select KontaktKto from T_Firmy_Kontakty where KodKont = @p0", kont)))
