@@ -139,8 +139,8 @@ Namespace DevExpress.XtraEditors
             c.Dock = DockStyle.Fill
             Controls.Add(c)
             AddHandler c.KeyDown, Sub(s, e) OnKeyDown(e)
-            ' F4 drops down the list as Alt+Down does (Mono's ComboBox opens on Alt+Down only).
-            If TypeOf c Is ComboBox Then AddHandler c.KeyDown, Sub(s, e) If e.KeyData = Keys.F4 Then DirectCast(c, ComboBox).DroppedDown = True
+            ' F4 drops down the list as Alt+Down does (Mono's ComboBox opens on Alt+Down only; taken here, the key does not reach Windows' ComboBox, which would close it again).
+            If TypeOf c Is ComboBox Then AddHandler c.KeyDown, Sub(s, e) If e.KeyData = Keys.F4 Then DirectCast(c, ComboBox).DroppedDown = True : e.Handled = True
             AddHandler c.KeyUp, Sub(s, e) OnKeyUp(e)
             AddHandler c.KeyPress, Sub(s, e) OnKeyPress(e)
             AddHandler c.Click, Sub(s, e) OnClick(e)
