@@ -162,8 +162,8 @@ Public Class SettingsTests
     ' J47: "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
     ' program's lists), then two new modules, the first with two of them and the second with one, whose first
     ' letters (in small letters) are typed into its cell and taken by a click below the rows, which closes the
-    ' cell's editor; saved by Uložiť. Opened again, each module lists its own types, and Vymazať deletes a type,
-    ' not its module.
+    ' cell's editor; saved by Uložiť. Opened again, each module lists its own types, Vymazať deletes a type,
+    ' not its module, and a type changed with Down in its cell and left with Escape is saved unchanged.
     <Fact>
     Public Sub Modules_NewFileTypeAndModule_Saved()
         Dim typ = Ui.Mark("J47")
@@ -213,11 +213,18 @@ Public Class SettingsTests
                    f.gwTypySuborov.FocusedRowHandle = Array.IndexOf(TypyModulu(f, kodModul), b)
                    f.btnZmazatTyp.PerformClick()
                    Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
+                   TypyModulu(f, druhyModul)
+                   Dim bunky = Ui.AllControls(f.grTypySuborov).OfType(Of DataGridView)().Single()
+                   Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, 0, False)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Y + 5)),
+                                          Sub() UiInput.Press("Down"), Sub() UiInput.Press("Escape"),
+                                          Sub() Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick())))
                End Sub)
+        Assert.True(hotovo.WaitOne(20000))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
         Assert.Equal(2, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul in (@p0, @p1) and Modul = @p2", kodModul, druhyModul, typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", kodModul))
-        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", druhyModul))
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0 and KodTypSub = @p1", druhyModul, a))
     End Sub
 
 #Region "Helpers"

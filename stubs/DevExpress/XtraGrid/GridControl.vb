@@ -65,6 +65,7 @@ Namespace DevExpress.XtraGrid
         Private cellEditor As BaseEdit
         Private cellEditorHandle As Integer
         Private cellEditorColumn As GridColumn
+        Private cellEditorOldValue As Object
         Private refusedError As String
         Friend InitCount As Integer
 
@@ -546,7 +547,7 @@ Namespace DevExpress.XtraGrid
             v.SetCellFromEditor(h, col, If(check.IsChecked(value), check.ValueUnchecked, check.ValueChecked))
         End Sub
 
-        ''' <summary>Opens the column's editor over the focused cell; each change of its value is written into the row.</summary>
+        ''' <summary>Opens the column's editor over the focused cell; each change of its value is written into the row, and Escape puts back the value the cell held.</summary>
         Friend Sub ShowCellEditor(h As Integer, col As GridColumn)
             CloseCellEditor()
             Dim v = View
@@ -560,6 +561,7 @@ Namespace DevExpress.XtraGrid
             cellEditor = ed
             cellEditorHandle = h
             cellEditorColumn = col
+            cellEditorOldValue = v.GetRowCellValue(h, col)
             AddHandler ed.EditValueChanged, AddressOf OnCellEditorValueChanged
             AddHandler ed.KeyDown, AddressOf OnCellEditorKeyDown
             cells.Controls.Add(ed)
@@ -574,6 +576,7 @@ Namespace DevExpress.XtraGrid
             If e.KeyCode = Keys.Escape Then
                 e.Handled = True
                 RemoveHandler cellEditor.EditValueChanged, AddressOf OnCellEditorValueChanged
+                If Not Object.Equals(View.GetRowCellValue(cellEditorHandle, cellEditorColumn), cellEditorOldValue) Then View.SetCellFromEditor(cellEditorHandle, cellEditorColumn, cellEditorOldValue)
                 CloseCellEditor()
             End If
         End Sub
