@@ -168,7 +168,7 @@ Public Class SettingsTests
     Public Sub Modules_NewFileTypeAndModule_Saved()
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
-        Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True
+        Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True, hlasenia As List(Of String) = Nothing
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
@@ -218,9 +218,10 @@ Public Class SettingsTests
                    Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, 0, False)
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Y + 5)),
                                           Sub() UiInput.Press("Down"), Sub() UiInput.Press("Escape"),
-                                          Sub() Assert.Empty(Ui.Answering(Sub() f.BT_ulozit.PerformClick())))
+                                          Sub() hlasenia = Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
+        Assert.Empty(hlasenia)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
         Assert.Equal(2, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul in (@p0, @p1) and Modul = @p2", kodModul, druhyModul, typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", kodModul))
