@@ -315,7 +315,8 @@ Public Class CrmTests
     End Sub
 
     ' J09: a person row without a surname is not accepted: Down keeps it focused and its surname cell
-    ' shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves the mark).
+    ' shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves the mark). A title picked
+    ' with Down in the new item row adds a row, and Escape then drops it: no nameless person is stored.
     <Fact>
     Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
         Dim z = Ui.Mark("J09o")
@@ -354,7 +355,12 @@ Public Class CrmTests
                                               tipPotom = tip()
                                               UiInput.Press("Down")
                                           End Sub,
-                                          Sub() potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText)),
+                                          Sub()
+                                              potom = String.Concat(osoby.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(2).ErrorText))
+                                              UiInput.Click(osoby, osoby.GetCellDisplayRectangle(0, osoby.RowCount - 1, False).Location + New Drawing.Size(5, 5))
+                                          End Sub,
+                                          Sub() UiInput.Press("Down"),
+                                          Sub() UiInput.Press("Escape"),
                                           Sub() f.BT_ok.PerformClick())
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
@@ -366,6 +372,7 @@ Public Class CrmTests
                    Assert.True(tipPri)
                    Assert.False(tipPotom)
                    Assert.Equal(2, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0", kod)))
+                   Assert.Equal(0, CInt(Ui.Sql("select count(*) from T_Firmy_Osoby where KODfirmy = @p0 and Priezvisko is null", kod)))
                    zoznam.Close()
                End Sub)
     End Sub

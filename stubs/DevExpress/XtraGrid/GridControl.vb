@@ -833,14 +833,14 @@ Namespace DevExpress.XtraGrid
                 MyBase.OnCellErrorTextChanged(e)
             End Sub
 
-            ''' <summary>Escape restores the value of the cell being edited and takes the mark of a refused value away (the program's own marks stay); the grid keeps the focus and shows the cell's display text, so the next key edits the cell again (Mono's grid leaves the focus on its hidden editor and raises no CellEndEdit).</summary>
+            ''' <summary>Escape restores the value of the cell being edited and takes the mark of a refused value away (the program's own marks stay); with no editor open and no such mark it drops the focused row's changes (GridView.CancelRow); the grid keeps the focus and shows the cell's display text, so the next key edits the cell again (Mono's grid leaves the focus on its hidden editor and raises no CellEndEdit).</summary>
             Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
                 Dim g = DirectCast(Parent, GridControl)
                 If keyData <> Keys.Escape Then Return MyBase.ProcessDialogKey(keyData)
                 Dim refused = g.View IsNot Nothing AndAlso CurrentCell IsNot Nothing AndAlso g.refusedError IsNot Nothing AndAlso g.View.GetColumnError(g.HandleAt(CurrentCell.RowIndex), g.ColumnAt(CurrentCell.ColumnIndex)) = g.refusedError
                 If refused Then g.View.SetColumnError(g.ColumnAt(CurrentCell.ColumnIndex), "")
                 ' Return closed the edit of a refused value (its old value shown): Escape on that cell takes its mark away as well
-                If Not IsCurrentCellInEditMode Then Return refused OrElse MyBase.ProcessDialogKey(keyData)
+                If Not IsCurrentCellInEditMode Then Return refused OrElse (g.cellEditor Is Nothing AndAlso g.View IsNot Nothing AndAlso g.View.CancelRow()) OrElse MyBase.ProcessDialogKey(keyData)
                 Dim done = MyBase.ProcessDialogKey(keyData)
                 OnCellEndEdit(New DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex))
                 Focus()

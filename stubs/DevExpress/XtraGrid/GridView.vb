@@ -66,6 +66,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private newItem As Object
         Private ReadOnly selection As New HashSet(Of Object)
         Private rowModified As Boolean
+        Private ReadOnly valuesBefore As New Dictionary(Of String, Object)
+        Private unchangedBefore As Boolean
         Private validatingRow As Boolean
         Private syncingPosition As Boolean
         Private ReadOnly columnErrors As New Dictionary(Of GridColumn, String)
@@ -454,6 +456,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             If Not Object.Equals(ItemOf(rowHandle), focusedItem) Then Return
             If IsEmptyNewItemRow(rowHandle) Then AddNewRow()
+            ' the values the row held before its first edit, which Escape puts back (CancelRow)
+            If Not rowModified Then
+                valuesBefore.Clear()
+                unchangedBefore = TypeOf focusedItem Is DataRowView AndAlso DirectCast(focusedItem, DataRowView).Row.RowState = DataRowState.Unchanged
+            End If
+            If Not valuesBefore.ContainsKey(column.FieldName) Then valuesBefore.Add(column.FieldName, ReadValue(focusedItem, column.FieldName))
             SetRowCellValue(rowHandle, column, value)
             rowModified = True
         End Sub
@@ -607,6 +615,24 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 validatingRow = False
             End Try
+        End Function
+
+        ''' <summary>Escape with no cell editor open: the focused row's changes are dropped (the row being added goes, an edited row gets back its values) with the marks of its values; False when it has none.</summary>
+        Friend Function CancelRow() As Boolean
+            If Not rowModified OrElse focusedItem Is Nothing Then Return False
+            If focusedItem Is newItem Then
+                DeleteRow(GridControl.NewItemRowHandle)
+            ElseIf unchangedBefore Then
+                DirectCast(focusedItem, DataRowView).Row.RejectChanges()
+            Else
+                For Each p In valuesBefore
+                    WriteValue(focusedItem, p.Key, p.Value)
+                Next
+            End If
+            rowModified = False
+            columnErrors.Clear()
+            RefreshData()
+            Return True
         End Function
 
         ''' <summary>
