@@ -169,6 +169,7 @@ Public Class SettingsTests
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
         Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True, hlasenia As List(Of String) = Nothing
+        Dim tretiModul = kodModul + 400000, bezKodu As List(Of String) = Nothing, sKodom As List(Of String) = Nothing, chyba As Exception = Nothing
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
@@ -216,12 +217,39 @@ Public Class SettingsTests
                    TypyModulu(f, druhyModul)
                    Dim bunky = Ui.AllControls(f.grTypySuborov).OfType(Of DataGridView)().Single()
                    Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, 0, False)
+                   ' The user clicks the Kód modulu cell of the focused module row, types the code and clicks Uložiť; the windows shown meanwhile are answered (a failure is kept, as a step's own would end the run).
+                   Dim moduly = Ui.AllControls(f.grModuly).OfType(Of DataGridView)().Single()
+                   Dim ulozit = Function(kod As String, odpovede As Object()) As List(Of String)
+                                    Try
+                                        Return Ui.Answering(Sub()
+                                                                UiInput.Click(moduly, moduly.GetCellDisplayRectangle(moduly.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodModul).Index, moduly.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
+                                                                Ui.Pump(300)
+                                                                UiInput.Press(kod.Select(Function(c) c.ToString()).ToArray())
+                                                                UiInput.Click(f.BT_ulozit)
+                                                                Ui.Pump(1000)
+                                                            End Sub, odpovede)
+                                    Catch ex As Exception
+                                        chyba = ex
+                                        Return Nothing
+                                    End Try
+                                End Function
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(bunka.X + 5, bunka.Y + 5)),
                                           Sub() UiInput.Press("Down"), Sub() UiInput.Press("Escape"),
-                                          Sub() hlasenia = Ui.Answering(Sub() f.BT_ulozit.PerformClick()))
+                                          Sub() hlasenia = Ui.Answering(Sub() f.BT_ulozit.PerformClick()),
+                                          Sub()
+                                              f.btbPridatModul.PerformClick()
+                                              f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
+                                          End Sub,
+                                          Sub() bezKodu = ulozit("", {"OK"}),
+                                          Sub() sKodom = ulozit(CStr(tretiModul), {}))
                End Sub)
-        Assert.True(hotovo.WaitOne(20000))
+        Assert.True(hotovo.WaitOne(30000))
+        Assert.Null(chyba)
         Assert.Empty(hlasenia)
+        ' a module row without its code shows its box once as Uložiť is clicked and keeps the focus: the code typed into it then, Uložiť stores it
+        Assert.Single(bezKodu)
+        Assert.Empty(sKodom)
+        Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", tretiModul, typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
         Assert.Equal(2, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul in (@p0, @p1) and Modul = @p2", kodModul, druhyModul, typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", kodModul))

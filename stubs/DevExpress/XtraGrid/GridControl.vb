@@ -216,10 +216,10 @@ Namespace DevExpress.XtraGrid
             cells.Focus()
         End Sub
 
-        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid takes the focus back.</summary>
-        Protected Overrides Sub OnLeave(e As EventArgs)
-            MyBase.OnLeave(e)
-            If View IsNot Nothing AndAlso Not View.CommitRow() Then BeginInvoke(New MethodInvoker(Sub() cells.Focus()))
+        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus, and the click that would have taken it goes no further.</summary>
+        Protected Overrides Sub OnValidating(e As CancelEventArgs)
+            MyBase.OnValidating(e)
+            If View IsNot Nothing AndAlso Not View.CommitRow() Then e.Cancel = True
         End Sub
 
 #End Region
