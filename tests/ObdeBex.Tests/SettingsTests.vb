@@ -169,7 +169,7 @@ Public Class SettingsTests
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
         Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True, hlasenia As List(Of String) = Nothing
-        Dim tretiModul = kodModul + 400000, bezKodu As List(Of String) = Nothing, sKodom As List(Of String) = Nothing, chyba As Exception = Nothing
+        Dim tretiModul = kodModul + 400000, bezKodu As List(Of String) = Nothing, sKodom As List(Of String) = Nothing, znova As List(Of String) = Nothing, poEscape As List(Of String) = Nothing, zhoda = False, chyba As Exception = Nothing
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
@@ -241,7 +241,17 @@ Public Class SettingsTests
                                               f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
                                           End Sub,
                                           Sub() bezKodu = ulozit("", {"OK"}),
-                                          Sub() sKodom = ulozit(CStr(tretiModul), {}))
+                                          Sub() sKodom = ulozit(CStr(tretiModul), {}),
+                                          Sub()
+                                              f.btbPridatModul.PerformClick()
+                                              f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
+                                          End Sub,
+                                          Sub() znova = ulozit("", {"OK"}),
+                                          Sub() UiInput.Press("Escape"),
+                                          Sub()
+                                              zhoda = Object.Equals(f.gwModuly.GetFocusedRowCellValue(f.colKodModul), CType(f.BS_Moduly.Current, DataRowView)("KodModul"))
+                                              poEscape = ulozit("", {})
+                                          End Sub)
                End Sub)
         Assert.True(hotovo.WaitOne(30000))
         Assert.Null(chyba)
@@ -250,6 +260,11 @@ Public Class SettingsTests
         Assert.Single(bezKodu)
         Assert.Empty(sKodom)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", tretiModul, typ))
+        ' another one without its code, its box closed, is dropped by Escape (the focus back on the module whose types are shown): Uložiť then shows nothing and stores the rest unchanged
+        Assert.Single(znova)
+        Assert.True(zhoda)
+        Assert.Empty(poEscape)
+        Assert.Equal(3, Ui.Sql("select count(*) from T_Cis_Moduly where Modul = @p0", typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_TypSubor where TypSub = @p0 and TypSubSkratka = 'J47'", typ))
         Assert.Equal(2, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul in (@p0, @p1) and Modul = @p2", kodModul, druhyModul, typ))
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_ModulTypSubor where KodModul = @p0", kodModul))

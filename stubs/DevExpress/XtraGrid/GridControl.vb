@@ -216,10 +216,13 @@ Namespace DevExpress.XtraGrid
             cells.Focus()
         End Sub
 
-        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus, and the click that would have taken it goes no further.</summary>
+        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus (its grid focused again once its box is closed), and the click that would have taken it goes no further.</summary>
         Protected Overrides Sub OnValidating(e As CancelEventArgs)
             MyBase.OnValidating(e)
-            If View IsNot Nothing AndAlso Not View.CommitRow() Then e.Cancel = True
+            If View IsNot Nothing AndAlso Not View.CommitRow() Then
+                e.Cancel = True
+                BeginInvoke(New MethodInvoker(Sub() cells.Focus()))
+            End If
         End Sub
 
 #End Region

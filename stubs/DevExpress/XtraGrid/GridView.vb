@@ -622,6 +622,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not rowModified OrElse focusedItem Is Nothing Then Return False
             If focusedItem Is newItem Then
                 DeleteRow(GridControl.NewItemRowHandle)
+                ' the focus goes back to the data source's current row, which the rest of the form shows
+                OnPositionChanged(manager, EventArgs.Empty)
             ElseIf unchangedBefore Then
                 DirectCast(focusedItem, DataRowView).Row.RejectChanges()
             Else
