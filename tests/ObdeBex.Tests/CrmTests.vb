@@ -314,15 +314,16 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: a person row without a surname is not accepted: Down keeps it focused and its surname cell
-    ' shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves the mark). A title picked
-    ' with Down in the new item row adds a row, and Escape then drops it: no nameless person is stored.
+    ' J09: a person row without a surname is not accepted: Down keeps it focused, a click on OK then neither saves
+    ' nor closes, and its surname cell shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves
+    ' the mark). A title picked with Down in the new item row adds a row, and Escape then drops it: no nameless
+    ' person is stored.
     <Fact>
     Public Sub Firm_PersonWithoutSurname_IsNotAccepted()
         Dim z = Ui.Mark("J09o")
         Dim kod = NovaFirma(z)
         Ui.Sql("insert into T_Firmy_Osoby (KODfirmy, Priezvisko) values (@p0, N'Prvá')", kod)
-        Dim drzany As Integer, chyba = "", poEscape = "", potom = "", tipPri = False, tipPotom = True
+        Dim drzany As Integer, chyba = "", poEscape = "", potom = "", tipPri = False, tipPotom = True, otvorena = False, poOk As Exception = Nothing
         Dim zoznam As F_FirmyZoznam = Nothing, hotovo As Threading.ManualResetEvent = Nothing
         ' the steps run from the program's own message loop, which hands Escape to the grid as a dialog key
         Spusti(Sub()
@@ -335,6 +336,17 @@ Public Class CrmTests
                                  GetType(DataGridView).GetField("tooltip_window", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(osoby)), Control).Visible
                    hotovo = UiInput.Steps(f, Sub() UiInput.Click(osoby, New Drawing.Point(meno.X + 5, meno.Y + 5)),
                                           Sub() UiInput.Press("b", "e", "z", "Down"),
+                                          Sub()
+                                              Try
+                                                  Ui.Answering(Sub()
+                                                                   UiInput.Click(f.BT_ok)
+                                                                   Ui.Pump(500)
+                                                               End Sub)
+                                              Catch ex As Exception
+                                                  poOk = ex
+                                              End Try
+                                              otvorena = f.Visible
+                                          End Sub,
                                           Sub()
                                               drzany = f.gwOsoby.FocusedRowHandle
                                               chyba = osoby(2, 1).ErrorText
@@ -365,6 +377,8 @@ Public Class CrmTests
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
         Ui.Run(Sub()
+                   Assert.Null(poOk)
+                   Assert.True(otvorena)
                    Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, drzany)
                    Assert.Equal("Nesmie byť prázdne", chyba)
                    Assert.Equal(chyba, poEscape)

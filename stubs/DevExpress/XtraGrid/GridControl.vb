@@ -216,15 +216,6 @@ Namespace DevExpress.XtraGrid
             cells.Focus()
         End Sub
 
-        ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus (its grid focused again once its box is closed), and the click that would have taken it goes no further.</summary>
-        Protected Overrides Sub OnValidating(e As CancelEventArgs)
-            MyBase.OnValidating(e)
-            If View IsNot Nothing AndAlso Not View.CommitRow() Then
-                e.Cancel = True
-                BeginInvoke(New MethodInvoker(Sub() cells.Focus()))
-            End If
-        End Sub
-
 #End Region
 
 #Region "keeping the inner grid in step with the view"
@@ -824,6 +815,15 @@ Namespace DevExpress.XtraGrid
                 If picked Is Nothing Then Return
                 g.View.SetSelectionFromGrid(picked)
                 g.OnSelectionChanged()
+            End Sub
+
+            ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus (given back where its box took it), and the click that would have taken it goes no further (validated here, not on the grid control, whose focus Mono would pass on to this grid and so let the click through).</summary>
+            Protected Overrides Sub OnValidating(e As CancelEventArgs)
+                MyBase.OnValidating(e)
+                Dim v = DirectCast(Parent, GridControl).View
+                If v Is Nothing OrElse v.CommitRow() Then Return
+                e.Cancel = True
+                BeginInvoke(New MethodInvoker(Sub() If Not ContainsFocus Then Focus()))
             End Sub
 
             Protected Overrides Sub OnMouseLeave(e As EventArgs)
