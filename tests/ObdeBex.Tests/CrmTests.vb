@@ -37,7 +37,7 @@ Public Class CrmTests
 
 #Region "Firms list (J06, J07)"
     ' J06: the firm list filters by text and by "active only", and by text typed after a click into its
-    ' auto-filter row, which keeps the focus after Return.
+    ' auto-filter row, which keeps the focus after Return; a click on a row's indicator focuses that row.
     <Fact>
     Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
         Dim z = Ui.Mark("J06")
@@ -47,6 +47,7 @@ Public Class CrmTests
         Dim hotovo As Threading.ManualResetEvent = Nothing
         Dim riadky As Integer
         Dim fokus As Integer
+        Dim naIndikatore As Integer
         Spusti(Sub()
                    f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
                    Ui.Answering(Sub()
@@ -61,7 +62,10 @@ Public Class CrmTests
                    Ui.Answering(Sub() f.eIbaPlatne.Checked = False)
                    Dim bunky = Ui.AllControls(f.grFirmy).OfType(Of DataGridView)().Single()
                    Dim nazov = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colNazovFirmy).Index, 0, False)
-                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(nazov.X + 5, nazov.Y + 5)),
+                   Dim druhy = bunky.GetRowDisplayRectangle(bunky.RowCount - 1, False)
+                   hotovo = UiInput.Steps(f, Sub() UiInput.Click(bunky, New Drawing.Point(5, druhy.Y + 5)),
+                                          Sub() naIndikatore = f.gwFirmy.FocusedRowHandle,
+                                          Sub() UiInput.Click(bunky, New Drawing.Point(nazov.X + 5, nazov.Y + 5)),
                                           Sub() UiInput.Press("b", "e", "t", "a", "Return"),
                                           Sub()
                                               riadky = f.gwFirmy.RowCount
@@ -69,6 +73,7 @@ Public Class CrmTests
                                           End Sub)
                End Sub)
         Assert.True(hotovo.WaitOne(20000))
+        Assert.Equal(1, naIndikatore)
         Assert.Equal(1, riadky)
         Assert.Equal(DevExpress.XtraGrid.GridControl.AutoFilterRowHandle, fokus)
         Spusti(Sub()

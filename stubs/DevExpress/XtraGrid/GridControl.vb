@@ -807,11 +807,17 @@ Namespace DevExpress.XtraGrid
                 If IsCurrentCellInEditMode AndAlso EditingControl.Bounds.Contains(e.Location) Then hideErrorTip?.Invoke(Me, {Nothing})
             End Sub
 
-            ''' <summary>A right click on a selected row moves the focus to its cell and keeps the rows picked, so that the menu acts on them all (Mono's grid selects the clicked row alone on any button).</summary>
+            ''' <summary>A right click on a selected row moves the focus to its cell and keeps the rows picked, so that the menu acts on them all (Mono's grid selects the clicked row alone on any button); a left click on a row's indicator makes its cell in the current column current, as a click on the cell does (Mono's grid only selects the row).</summary>
             Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
                 Dim g = DirectCast(Parent, GridControl)
-                Dim picked = If(e.Button = MouseButtons.Right AndAlso g.View IsNot Nothing AndAlso g.View.IsRowSelected(g.HandleAt(HitTest(e.X, e.Y).RowIndex)), g.View.GetSelectedRows(), Nothing)
+                Dim hit = HitTest(e.X, e.Y)
+                Dim picked = If(e.Button = MouseButtons.Right AndAlso g.View IsNot Nothing AndAlso g.View.IsRowSelected(g.HandleAt(hit.RowIndex)), g.View.GetSelectedRows(), Nothing)
                 MyBase.OnMouseDown(e)
+                If e.Button = MouseButtons.Left AndAlso hit.Type = DataGridViewHitTestType.RowHeader AndAlso hit.RowIndex >= 0 AndAlso If(CurrentCell?.RowIndex, -1) <> hit.RowIndex Then
+                    ' Mono's grid selects the row of a cell made current alone: a click with Ctrl or Shift keeps the rows it picked
+                    If g.View IsNot Nothing AndAlso (ModifierKeys And (Keys.Control Or Keys.Shift)) <> Keys.None Then picked = g.View.GetSelectedRows()
+                    CurrentCell = Me(If(CurrentCell?.ColumnIndex, Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index), hit.RowIndex)
+                End If
                 If picked Is Nothing Then Return
                 g.View.SetSelectionFromGrid(picked)
                 g.OnSelectionChanged()
