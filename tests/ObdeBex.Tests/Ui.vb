@@ -90,6 +90,12 @@ Public Module Ui
             Sub()
                 If mine <> _depth Then Return
                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not x.IsDisposed AndAlso Not seen.Contains(x)).ToList()
+                    ' a window manager activates a window a moment after it shows, and Mono's Close passes over a window while another modal one is active
+                    Dim active = Form.ActiveForm
+                    If active IsNot Nothing AndAlso active IsNot f AndAlso active.Modal Then
+                        If Not first.ContainsKey(f) Then first(f) = DateTime.Now
+                        If DateTime.Now - first(f) < TimeSpan.FromSeconds(5) Then Continue For
+                    End If
                     Dim buttons = AllControls(f).OfType(Of Button)().ToList()
                     Dim info = TryCast(f, ObdeBex.F_InfoOkno)
                     If failure IsNot Nothing Then

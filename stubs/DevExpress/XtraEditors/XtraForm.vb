@@ -34,6 +34,20 @@ Namespace DevExpress.XtraEditors
             End If
             MyBase.OnLoad(e)
         End Sub
+
+        ''' <summary>Above 0 while a window takes its activation or focus (a window manager gives it back as a box over it closes), which Mono passes on to the control that had the focus.</summary>
+        Friend Shared Activating As Integer
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_ACTIVATE = &H6, WM_SETFOCUS = &H7
+            Dim activation = m.Msg = WM_ACTIVATE OrElse m.Msg = WM_SETFOCUS
+            If activation Then Activating += 1
+            Try
+                MyBase.WndProc(m)
+            Finally
+                If activation Then Activating -= 1
+            End Try
+        End Sub
     End Class
 
 End Namespace

@@ -578,8 +578,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
         End Sub
 
-        ''' <summary>Validates (ValidateRow, InvalidRowException) and commits the focused row when it was edited; False keeps it focused.</summary>
-        Friend Function CommitRow() As Boolean
+        ''' <summary>Validates (ValidateRow, InvalidRowException) and commits the focused row when it was edited; False keeps it focused (with no box for it when showError is False).</summary>
+        Friend Function CommitRow(Optional showError As Boolean = True) As Boolean
             If Not rowModified OrElse validatingRow OrElse focusedItem Is Nothing Then Return True
             validatingRow = True
             Try
@@ -600,7 +600,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Dim ie As New InvalidRowExceptionEventArgs(focusedHandle, focusedItem, If(String.IsNullOrEmpty(errorText), "Invalid row.", errorText))
                     RaiseEvent InvalidRowException(Me, ie)
                     If ie.ExceptionMode = ExceptionMode.ThrowException Then Throw New InvalidOperationException(ie.ErrorText)
-                    If ie.ExceptionMode = ExceptionMode.DisplayError Then
+                    If ie.ExceptionMode = ExceptionMode.DisplayError AndAlso showError Then
                         DevExpress.XtraEditors.XtraMessageBox.Show(ie.ErrorText, ie.WindowCaption, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                     If ie.ExceptionMode <> ExceptionMode.Ignore Then Return False
