@@ -169,7 +169,7 @@ Public Class SettingsTests
         Dim typ = Ui.Mark("J47")
         Dim kodModul = 1000 + New Random().Next(100000), druhyModul = kodModul + 200000
         Dim f As F_Moduly = Nothing, a = 0, b = 0, hotovo As Threading.ManualResetEvent = Nothing, otvoreny = True, hlasenia As List(Of String) = Nothing
-        Dim tretiModul = kodModul + 400000, bezKodu As List(Of String) = Nothing, sKodom As List(Of String) = Nothing, znova As List(Of String) = Nothing, poEscape As List(Of String) = Nothing, zhoda = False, chyba As Exception = Nothing
+        Dim tretiModul = kodModul + 400000, bezKodu As List(Of String) = Nothing, sKodom As List(Of String) = Nothing, znova As List(Of String) = Nothing, opat As List(Of String) = Nothing, poEscape As List(Of String) = Nothing, zhoda = False, chyba As Exception = Nothing
         Ui.Run(Sub()
                    f = CType(Nastavenia(Function(c) c.btmModuly), F_Moduly)
                    Ui.Answering(Sub() f.btnTypySuborov.PerformClick(),
@@ -217,14 +217,16 @@ Public Class SettingsTests
                    TypyModulu(f, druhyModul)
                    Dim bunky = Ui.AllControls(f.grTypySuborov).OfType(Of DataGridView)().Single()
                    Dim bunka = bunky.GetCellDisplayRectangle(bunky.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodTypSub).Index, 0, False)
-                   ' The user clicks the Kód modulu cell of the focused module row, types the code and clicks Uložiť; the windows shown meanwhile are answered (a failure is kept, as a step's own would end the run).
+                   ' The user clicks the Kód modulu cell of the focused module row, types the code (none: the cell is not clicked) and clicks Uložiť; the windows shown meanwhile are answered (a failure is kept, as a step's own would end the run).
                    Dim moduly = Ui.AllControls(f.grModuly).OfType(Of DataGridView)().Single()
                    Dim ulozit = Function(kod As String, odpovede As Object()) As List(Of String)
                                     Try
                                         Return Ui.Answering(Sub()
-                                                                UiInput.Click(moduly, moduly.GetCellDisplayRectangle(moduly.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodModul).Index, moduly.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
-                                                                Ui.Pump(300)
-                                                                UiInput.Press(kod.Select(Function(c) c.ToString()).ToArray())
+                                                                If kod IsNot Nothing Then
+                                                                    UiInput.Click(moduly, moduly.GetCellDisplayRectangle(moduly.Columns.Cast(Of DataGridViewColumn)().Single(Function(c) c.Tag Is f.colKodModul).Index, moduly.CurrentCell.RowIndex, False).Location + New Drawing.Size(5, 5))
+                                                                    Ui.Pump(300)
+                                                                    UiInput.Press(kod.Select(Function(c) c.ToString()).ToArray())
+                                                                End If
                                                                 UiInput.Click(f.BT_ulozit)
                                                                 Ui.Pump(1000)
                                                             End Sub, odpovede)
@@ -244,9 +246,11 @@ Public Class SettingsTests
                                           Sub() sKodom = ulozit(CStr(tretiModul), {}),
                                           Sub()
                                               f.btbPridatModul.PerformClick()
+                                              f.gwModuly.SetFocusedRowCellValue(f.colKodModul, tretiModul)
                                               f.gwModuly.SetFocusedRowCellValue(f.colModul, typ)
                                           End Sub,
                                           Sub() znova = ulozit("", {"OK"}),
+                                          Sub() opat = ulozit(Nothing, {"OK"}),
                                           Sub() UiInput.Press("Escape"),
                                           Sub()
                                               zhoda = Object.Equals(f.gwModuly.GetFocusedRowCellValue(f.colKodModul), CType(f.BS_Moduly.Current, DataRowView)("KodModul"))
@@ -260,8 +264,9 @@ Public Class SettingsTests
         Assert.Single(bezKodu)
         Assert.Empty(sKodom)
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_Moduly where KodModul = @p0 and Modul = @p1", tretiModul, typ))
-        ' another one without its code, its box closed, is dropped by Escape (the focus back on the module whose types are shown): Uložiť then shows nothing and stores the rest unchanged
+        ' another one with the code of the one saved shows its box once for each Uložiť; dropped by Escape (the focus back on the module whose types are shown), Uložiť then shows nothing and stores the rest unchanged
         Assert.Single(znova)
+        Assert.Single(opat)
         Assert.True(zhoda)
         Assert.Empty(poEscape)
         Assert.Equal(3, Ui.Sql("select count(*) from T_Cis_Moduly where Modul = @p0", typ))
