@@ -823,7 +823,7 @@ Namespace DevExpress.XtraGrid
                 g.OnSelectionChanged()
             End Sub
 
-            ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus (given back where its box took it, or made again the active control of its form where a window's activation gave it back, as Mono's left the form's containers without it), and the click that would have taken it goes no further (validated here, not on the grid control, whose focus Mono would pass on to this grid and so let the click through). The focus that a window's activation moves is no try to leave: such a row keeps it with no box.</summary>
+            ''' <summary>The focus leaving the grid for a control outside it posts the focused row, as focusing another row does; a row that is not valid keeps the focus (given back where its box took it, or made again the active control of its form where a window's activation gave it back, as Mono's activation left the form's containers without it), and the click that would have taken it goes no further (validated here, not on the grid control, whose focus Mono would pass on to this grid and so let the click through). The focus that a window's activation moves is no try to leave: such a row keeps it with no box.</summary>
             Protected Overrides Sub OnValidating(e As CancelEventArgs)
                 MyBase.OnValidating(e)
                 Dim v = DirectCast(Parent, GridControl).View
