@@ -27,8 +27,11 @@ Public Class F_DatovaZostava_Nahratie
 
             ' Otevřete soubor Excel pomocí Interop Excel
             Dim excelApp As New Microsoft.Office.Interop.Excel.Application()
-            Dim workbook As Microsoft.Office.Interop.Excel.Workbook = excelApp.Workbooks.Open(filePath)
-            Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = workbook.Sheets(1)
+            Dim workbook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+            Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
+            Try
+            workbook = excelApp.Workbooks.Open(filePath)
+            worksheet = workbook.Sheets(1)
             Using connection As New SqlConnection(My.Settings.ConnString)
                 connection.Open()
 
@@ -49,8 +52,9 @@ Public Class F_DatovaZostava_Nahratie
             ' Načtení a zobrazení dat z buněk listu
             Dim i As Integer = 1
             ' Column A must contain "Koniec" somewhere; every row above it is scanned, and the
-            ' loop stops only at that marker.
-            Do While Not worksheet.Cells(i, 1).Value = "Koniec"
+            ' loop stops at that marker or after the last used row.
+            Dim posledny As Integer = worksheet.UsedRange.Row + worksheet.UsedRange.Rows.Count - 1
+            Do While i <= posledny AndAlso Not worksheet.Cells(i, 1).Value = "Koniec"
                 Try
                     Dim hodnota As String = worksheet.Cells(i, 1).Value
                     Dim hodnota2 As String = worksheet.Cells(i, 2).Value
@@ -66,15 +70,11 @@ Public Class F_DatovaZostava_Nahratie
                         Dim Napatie As String = worksheet.Cells(i, 6).Value.ToString().Replace("V", "").Replace(" ", "")
 
                         Dim Energia As Object
-                        If worksheet.Cells(i, 9).Value.ToString().Replace(" kJ", "") Is Nothing Then
+                        If worksheet.Cells(i, 9).Value Is Nothing Then
                             Energia = 0
                         Else
                             Energia = worksheet.Cells(i, 9).Value.ToString().Replace(" kJ", "")
                         End If
-
-                        ' The grid copy gets comma decimals, while the insert below sends the
-                        ' unchanged dot strings.
-                        dataTableZvaracky.Rows.Add(StartovaciCas, CasSvarania.Replace(".", ","), Prud.Replace(".", ","), Napatie.Replace(".", ","))
 
 
                         Using connection As New SqlConnection(My.Settings.ConnString)
@@ -103,6 +103,10 @@ Public Class F_DatovaZostava_Nahratie
                             cmd.ExecuteNonQuery()
                             connection.Close()
                         End Using
+
+                        ' The grid copy gets comma decimals, while the insert above sends the
+                        ' unchanged dot strings.
+                        dataTableZvaracky.Rows.Add(StartovaciCas, CasSvarania.Replace(".", ","), Prud.Replace(".", ","), Napatie.Replace(".", ","))
                     End If
                 Catch ex As Exception
                 Finally
@@ -112,9 +116,11 @@ Public Class F_DatovaZostava_Nahratie
                 End Try
             Loop
             GridControl1.DataSource = dataTableZvaracky
-            workbook.Close()
+            Finally
+            If workbook IsNot Nothing Then workbook.Close()
             excelApp.Quit()
             excelApp = Nothing
+            End Try
             DevExpress.XtraEditors.XtraMessageBox.Show("Koniec")
 
         End If

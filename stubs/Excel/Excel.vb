@@ -64,16 +64,44 @@ Namespace Microsoft.Office.Interop.Excel
                     value = _table.Rows(row - 1)(column - 1)
                     If value Is DBNull.Value Then value = Nothing
                 End If
-                Return New Range(value)
+                Return New Range(value, row)
+            End Get
+        End Property
+
+        ' The rows from the first to the last that hold a value; an empty sheet uses its first row.
+        Public ReadOnly Property UsedRange As Range
+            Get
+                Dim first = 0, last = 0
+                For r = 1 To _table.Rows.Count
+                    For Each v In _table.Rows(r - 1).ItemArray
+                        If v IsNot DBNull.Value AndAlso v IsNot Nothing Then
+                            If first = 0 Then first = r
+                            last = r
+                        End If
+                    Next
+                Next
+                If first = 0 Then Return New Range(Nothing, 1, 1)
+                Return New Range(Nothing, first, last - first + 1)
             End Get
         End Property
     End Class
 
     Public Class Range
         Public ReadOnly Property Value As Object
+        ' The first row of the range and how many rows it spans.
+        Public ReadOnly Property Row As Integer
+        Public ReadOnly Property Count As Integer
 
-        Friend Sub New(value As Object)
+        Friend Sub New(value As Object, Optional row As Integer = 0, Optional count As Integer = 1)
             Me.Value = value
+            Me.Row = row
+            Me.Count = count
         End Sub
+
+        Public ReadOnly Property Rows As Range
+            Get
+                Return New Range(Nothing, Row, Count)
+            End Get
+        End Property
     End Class
 End Namespace
