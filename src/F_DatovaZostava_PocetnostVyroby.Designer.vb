@@ -491,7 +491,7 @@ Partial Class F_DatovaZostava_PocetnostVyroby
         '
         'vpTyp
         '
-        Me.vpTyp.EditValue = CType(1, Short)
+        Me.vpTyp.EditValue = 1
         Me.vpTyp.Location = New System.Drawing.Point(311, 11)
         Me.vpTyp.Name = "vpTyp"
         Me.vpTyp.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
