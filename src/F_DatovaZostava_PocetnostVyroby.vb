@@ -49,11 +49,12 @@ Public Class F_DatovaZostava_PocetnostVyroby
             If vpDatumOd.EditValue = Nothing Or vpDatumDo.EditValue = Nothing Then
                 vsWhereDatum = " "
             Else
-                ' The time parts are dropped, so each bound is midnight of the chosen date.
+                ' The time parts are dropped; the lower bound is midnight of the start date and the
+                ' upper bound is midnight after the end date, so the whole last day is included.
                 dDatumOd = New Date(CInt(vpDatumOd.EditValue.year), CInt(vpDatumOd.EditValue.month), CInt(vpDatumOd.EditValue.day))
-                dDatumDo = New Date(CInt(vpDatumDo.EditValue.Year), CInt(vpDatumDo.EditValue.month), CInt(vpDatumDo.EditValue.day))
+                dDatumDo = New Date(CInt(vpDatumDo.EditValue.Year), CInt(vpDatumDo.EditValue.month), CInt(vpDatumDo.EditValue.day)).AddDays(1)
 
-                vsWhereDatum = " and StartovaciCas >= @DatumOd and StartovaciCas <= @DatumDo"
+                vsWhereDatum = " and StartovaciCas >= @DatumOd and StartovaciCas < @DatumDo"
             End If
 
             ' Fill appends rows, so clearing first keeps rows from the previous selection out.
@@ -204,7 +205,7 @@ Public Class F_DatovaZostava_PocetnostVyroby
         End If
 
         If _CoZobrazit = 5 Then
-            fieldDobaChoduStrojaHod.Visible = True
+            fieldDobaChoduStroja.Visible = True
             fieldDobaChoduStrojaHod.Visible = True
             fieldDobaChoduStrojaMin.Visible = True
             fieldDobaChoduStrojaHod.Area = PivotArea.DataArea
