@@ -6,8 +6,10 @@ Public Class F_DatovaZostava_StavZariadenia
     Private Function IPAktivna(ip As String) As Boolean
         Dim takeIP As String
         takeIP = ip
-        Dim ping As Ping = New Ping()
-        Dim reply As PingReply = ping.Send(takeIP)
+        Dim reply As PingReply
+        Using ping As Ping = New Ping()
+            reply = ping.Send(takeIP)
+        End Using
 
         ' Any other status, including TimedOut, counts as switched off.
         If reply.Status = IPStatus.Success Then
