@@ -164,28 +164,23 @@ Public Class F_FakturyVsetky
     End Sub
 
     ''' <summary>
-    ''' Writes the exclusion flag straight to T_Fa. Errors are shown here and are not passed back to
-    ''' the caller.
+    ''' Writes the exclusion flag straight to T_Fa. Errors are passed back to the caller, which shows
+    ''' them and leaves the grid's flag unchanged.
     ''' </summary>
     Private Sub VylAkcia(KodFa As Integer, Hodn As Boolean)
 
-        Try
-            Using cn As New SqlConnection(My.Settings.ConnString)
-                cn.Open()
+        Using cn As New SqlConnection(My.Settings.ConnString)
+            cn.Open()
 
-                Dim sSql As String = "update T_Fa set VylucitZFa = @VylucitZFa where KodFa = @KodFa"
-                Dim cmd = New SqlCommand(sSql, cn)
-                cmd.Parameters.AddWithValue("@KodFa", KodFa)
-                cmd.Parameters.AddWithValue("@VylucitZFa", Hodn)
+            Dim sSql As String = "update T_Fa set VylucitZFa = @VylucitZFa where KodFa = @KodFa"
+            Dim cmd = New SqlCommand(sSql, cn)
+            cmd.Parameters.AddWithValue("@KodFa", KodFa)
+            cmd.Parameters.AddWithValue("@VylucitZFa", Hodn)
 
-                cmd.CommandType = CommandType.Text
-                cmd.ExecuteNonQuery()
-                cn.Close()
-            End Using
-
-        Catch ex As Exception
-            zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
-        End Try
+            cmd.CommandType = CommandType.Text
+            cmd.ExecuteNonQuery()
+            cn.Close()
+        End Using
     End Sub
     Private Sub BarButtonItem2_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         'Zruš vylúčenie
