@@ -83,7 +83,7 @@ Partial Public Class F_FirmaKontakt
     Private Sub eKodFirmy_EditValueChanging(sender As System.Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles eKodFirmy.EditValueChanging
         ' Picking the same company again is cancelled, so EditValueChanged and LoadOsoby do not
         ' run again.
-        If e.NewValue.Equals(e.OldValue) Then e.Cancel = True
+        If Object.Equals(e.NewValue, e.OldValue) Then e.Cancel = True
     End Sub
 
     Private Sub eKodFirmy_EditValueChanged(sender As Object, e As EventArgs) Handles eKodFirmy.EditValueChanged
