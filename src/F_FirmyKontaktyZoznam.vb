@@ -386,7 +386,7 @@ Public Class F_FirmyKontaktyZoznam
         Try
             Dim View1 As DevExpress.XtraGrid.Views.Grid.GridView = sender
             ' Marks rows that have a reminder set and are not completed.
-            If Not e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle And View1.GetRowCellValue(e.RowHandle, colPripominat) = True And View1.GetRowCellValue(e.RowHandle, colUkoncene) = False Then
+            If Not e.RowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle AndAlso Object.Equals(View1.GetRowCellValue(e.RowHandle, colPripominat), True) AndAlso Not Object.Equals(View1.GetRowCellValue(e.RowHandle, colUkoncene), True) Then
                 ' The focused row keeps the grid's own focus colours.
                 If Not e.RowHandle = View1.FocusedRowHandle Then
                     e.Appearance.BackColor = System.Drawing.Color.MistyRose
