@@ -256,10 +256,10 @@ Public Class F_FirmyZoznam
             ' code is not among the loaded rows.
             If Not Row = System.Int32.MinValue Then
                 gwFirmy.FocusedRowHandle = Row
-                ' Turning multi-select off and back on drops the earlier selection, so only the
-                ' refocused row stays selected.
+                ' Turning multi-select off and, outside selection mode, back on drops the earlier
+                ' selection, so only the refocused row stays selected.
                 gwFirmy.OptionsSelection.MultiSelect = False
-                gwFirmy.OptionsSelection.MultiSelect = True
+                gwFirmy.OptionsSelection.MultiSelect = Not _rezimVyberu
                 gwFirmy.Focus()
                 gwFirmy.SelectRow(gwFirmy.FocusedRowHandle)
             End If
@@ -439,10 +439,14 @@ Public Class F_FirmyZoznam
                             DBCommand.CommandText = "update T_Firmy set Vymazane = 'true' where KODFirmy=@KODFirmy"
 
                             DBCommand.Parameters.AddWithValue("@KODFirmy", gwFirmy.GetRowCellValue(gwFirmy.FocusedRowHandle, colKodFirmy))
-                            DBConnection.Open()
-                            DBCommand.ExecuteNonQuery()
-                            DBCommand.Dispose()
-                            DBConnection.Close()
+                            Try
+                                DBConnection.Open()
+                                DBCommand.ExecuteNonQuery()
+                            Finally
+                                DBCommand.Dispose()
+                                DBConnection.Close()
+                                DBConnection.Dispose()
+                            End Try
 
                             ' Setting the cell repaints the row at once. The reload below then
                             ' replaces it, and with "Iba aktívne" on, a deactivated company drops
@@ -464,10 +468,14 @@ Public Class F_FirmyZoznam
                             DBCommand.CommandText = "update T_Firmy set Vymazane = 'false' where KODFirmy=@KODFirmy"
 
                             DBCommand.Parameters.AddWithValue("@KODFirmy", gwFirmy.GetRowCellValue(gwFirmy.FocusedRowHandle, colKodFirmy))
-                            DBConnection.Open()
-                            DBCommand.ExecuteNonQuery()
-                            DBCommand.Dispose()
-                            DBConnection.Close()
+                            Try
+                                DBConnection.Open()
+                                DBCommand.ExecuteNonQuery()
+                            Finally
+                                DBCommand.Dispose()
+                                DBConnection.Close()
+                                DBConnection.Dispose()
+                            End Try
 
                             gwFirmy.SetRowCellValue(gwFirmy.FocusedRowHandle, colVymazane, False)
                         End If
