@@ -1053,7 +1053,7 @@ Partial Class F_ObjD
         '
         Me.gwPrij.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colid1, Me.colRefAg, Me.colRefSKz, Me.colMnozstvi1, Me.colKcJedn, Me.colKc, Me.colKcDPH, Me.colCisloZAK1, Me.colCislo1, Me.colCreator, Me.colSText1, Me.colkod, Me.colrok, Me.colSpol1})
         Me.gwPrij.GridControl = Me.GridControl3
-        Me.gwPrij.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "KcJedn", Me.colKcJedn, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "KcDPH", Me.colKcDPH, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Mnozstvi", Me.colMnozstvi1, "")})
+        Me.gwPrij.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Kc", Me.colKc, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "KcDPH", Me.colKcDPH, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Mnozstvi", Me.colMnozstvi1, "")})
         Me.gwPrij.Name = "gwPrij"
         Me.gwPrij.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.gwPrij.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
@@ -1484,7 +1484,7 @@ Partial Class F_ObjD
         '
         Me.gwFaktury.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colKodFa, Me.colID, Me.colCisloZak, Me.colCislo, Me.colVarSym, Me.colStext, Me.colDatum, Me.colDatUcP, Me.colDatSplat, Me.colDatStorn, Me.colDatLikv, Me.colDatZdPln, Me.colKc0, Me.colKc1, Me.colKcDPH1, Me.colKc2, Me.colKcDPH2, Me.colKc3, Me.colKcDPH3, Me.colKcZaloha, Me.colKcCelkem, Me.colKcLikv, Me.colCisloObj, Me.colRefAD, Me.colRefADDod, Me.colFirma, Me.colDatCreate, Me.colDatSave, Me.colPozn, Me.colDruhAgendy, Me.colAgenda, Me.colSpoluBezDPH, Me.colSpoluDph, Me.colSpoluSDph, Me.colVylucitZFa, Me.colDatumRokMes, Me.colDatumRok, Me.colDatumRokTyzd, Me.colDatumRokQ, Me.colPocet, Me.colMesiac, Me.colSpolSkratka, Me.colSpolCelyNazov, Me.colSpol})
         Me.gwFaktury.GridControl = Me.grFaktury
-        Me.gwFaktury.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cena_oper", Nothing, ""), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "cas_odvodu_hod", Nothing, "")})
+        Me.gwFaktury.GroupSummary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "SpoluBezDPH", Me.colSpoluBezDPH, "{0:n2}"), New DevExpress.XtraGrid.GridGroupSummaryItem(DevExpress.Data.SummaryItemType.Sum, "SpoluSDph", Me.colSpoluSDph, "{0:n2}")})
         Me.gwFaktury.Name = "gwFaktury"
         Me.gwFaktury.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.[False]
         Me.gwFaktury.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.[False]
