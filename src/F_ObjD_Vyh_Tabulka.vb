@@ -96,8 +96,8 @@ Public Class F_ObjD_Vyh_Tabulka
             ' margin of 500.
             Dim sql As String = "select *,(isnull(FaSpoluBezDPH,0)-isnull(SumPrijemky,0)-isnull(SumaOper,0)) as HrubaMarza,"
             ' Equals (FaSpoluBezDPH - SumPrijemky) / HodinyOper, e.g. (1000 - 300 - 200 + 200) /
-            ' 20 = 35. A null SumaOper or HodinyOper makes it null.
-            sql += " (isnull(FaSpoluBezDPH,0)-isnull(SumPrijemky,0)-isnull(SumaOper,0) + SumaOper)/HodinyOper  as PriemHodSadzba,  "
+            ' 20 = 35. A null SumaOper, or a null or zero HodinyOper, makes it null.
+            sql += " (isnull(FaSpoluBezDPH,0)-isnull(SumPrijemky,0)-isnull(SumaOper,0) + SumaOper)/nullif(HodinyOper,0)  as PriemHodSadzba,  "
             sql += " month(DatDodFakt) as MesiacDodFakt "
             ' "1=1" lets every optional clause start with " and". Only fixed text is concatenated;
             ' user values reach the query through parameters.

@@ -193,6 +193,9 @@ Public Class Translator
             Dim c = DirectCast(e, SimpleCaseExpression)
             Return "CASE " & Collated(c.InputExpression) & String.Concat(c.WhenClauses.Select(Function(w) " WHEN " & Expr(w.WhenExpression) & " THEN " & Expr(w.ThenExpression))) &
                 If(c.ElseExpression Is Nothing, "", " ELSE " & Expr(c.ElseExpression)) & " END"
+        ElseIf TypeOf e Is NullIfExpression Then
+            Dim n = DirectCast(e, NullIfExpression)
+            Return "nullif(" & Expr(n.FirstExpression) & ", " & Expr(n.SecondExpression) & ")"
         ElseIf TypeOf e Is ScalarSubquery Then
             Return "(" & Query(DirectCast(e, ScalarSubquery).QueryExpression) & ")"
         End If
