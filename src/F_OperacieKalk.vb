@@ -3,9 +3,8 @@ Public Class F_OperacieKalk
     Private Sub F_Operacie_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             eOd.DateTime = FirstDayOfMonth(datetime_server)
-            ' CDate reads this string in the current culture, so it gives the last day of the year
-            ' only where day.month.year order is expected.
-            eDo.DateTime = CDate("31.12." & datetime_server.Year)
+            ' The last day of the year is built from its parts, so it does not depend on the current culture.
+            eDo.DateTime = New DateTime(datetime_server.Year, 12, 31)
             Call filtruj()
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
