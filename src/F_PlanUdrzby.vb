@@ -44,7 +44,7 @@ Public Class F_PlanUdrzby
 
             sWhere = sWhere & sWhere1 & sWhereDatum
 
-            Dim conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            Using conn As New SqlClient.SqlConnection(My.Settings.ConnString)
             ' Clearing first keeps rows from the previous filter out of the refilled table.
             SQLDataDS.T_DatovaZostavaPlanUdrzby.Clear()
 
@@ -65,6 +65,7 @@ Public Class F_PlanUdrzby
             End If
             dataAdapterT_ZisluZdroje.Fill(SQLDataDS, "T_DatovaZostavaPlanUdrzby")
             conn.Close()
+            End Using
 
         Catch ex As Exception
             zobr_chybu(System.Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
