@@ -42,10 +42,10 @@ Public Class F_UctDennik_Zdroj
                 Filtrovanie = " "
             Else
                 Dat1 = eOd.DateTime.Date
-                ' Moves the end to 23:59:59 of the Do day so entries with a time part on that day
-                ' are still included, e.g. Do 31.12. gives 31.12. 23:59:59.
-                Dat2 = eDo.DateTime.Date.AddSeconds(86399)
-                Filtrovanie = " and Datum >= @Dat1 and Datum <= @Dat2"
+                ' Moves the end to the start of the day after Do, compared with "<", so entries with a
+                ' time part on that day are still included, e.g. Do 31.12. gives < 1.1. 00:00:00.
+                Dat2 = eDo.DateTime.Date.AddDays(1)
+                Filtrovanie = " and Datum >= @Dat1 and Datum < @Dat2"
             End If
             ' Unchecked leaves out intercompany entries.
             If eMedziSpol.Checked = False Then
