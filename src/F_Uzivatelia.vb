@@ -1,8 +1,8 @@
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
-''' Lists user accounts in a read-only grid and opens the add, edit and password forms for the
-''' focused row.
+''' Lists user accounts in a read-only grid and opens the add form, and the edit and password forms
+''' for the focused row.
 ''' </summary>
 Public Class F_Uzivatelia
     Private Sub F_Uzivatelia_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -27,7 +27,7 @@ Public Class F_Uzivatelia
             ' Appended after "where 1=1" so the condition can begin with "and"; when unchecked,
             ' every row of V_Uzivatelia is loaded.
             Dim iba_platne_sql As String = If(eIbaPlatne.Checked = True, " and (Aktiv = 'true')", "")
-            Dim myConn As New SqlClient.SqlConnection(My.Settings.ConnString)
+            Using myConn As New SqlClient.SqlConnection(My.Settings.ConnString)
 
 
             ' Cleared first so a refresh replaces the rows rather than merging them with those
@@ -43,6 +43,7 @@ Public Class F_Uzivatelia
             Dim da = New SqlClient.SqlDataAdapter(strSQL & iba_platne_sql, myConn)
             da.Fill(SQLDataDS, "V_Uzivatelia")
             myConn.Close()
+            End Using
 
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
@@ -61,16 +62,14 @@ Public Class F_Uzivatelia
 
     Private Sub PridatUziv()
         Try
-            ' Adding needs a focused row with a non-empty KodUziv, so nothing opens while the grid
+            ' Adding does not depend on the focused row, so the form opens even while the grid
             ' is empty. The form gets n = 1 and no KodUziv.
-            If prazdna(gwUzivatelia.GetFocusedRowCellValue(colKodUziv)) = False Then
                 Me.Cursor = Cursors.WaitCursor
                 Dim produkt_Form As New F_Uzivatel With {.n = 1}
                 produkt_Form.StartPosition = FormStartPosition.CenterParent
                 produkt_Form.ShowDialog()
                 produkt_Form = Nothing
 
-            End If
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
         Finally
