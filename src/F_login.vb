@@ -53,7 +53,7 @@ Public Class F_login
             server = T_server.EditValue
             databaza = T_databaza.EditValue
             user_login = T_login.EditValue
-            _ConnString = "Data Source=" & server & ";Initial Catalog=" & databaza & ";Persist Security Info=True;User ID=sa;Password='<password>';Connect Timeout=0"
+            _ConnString = "Data Source=" & server & ";Initial Catalog=" & databaza & ";Persist Security Info=True;User ID=sa;Password='<password>'"
             Using cn As New SqlClient.SqlConnection(_ConnString)
                 Dim ExecSQL As New SqlClient.SqlCommand("SELECT T_Uzivatelia.* FROM  T_Uzivatelia  where login=@login and aktiv = 'True' and PristProgram = 'true' and Heslo = @heslo", cn)
                 ExecSQL.Parameters.AddWithValue("@login", user_login)
