@@ -52,11 +52,9 @@ Module M_Roletky
             G.OptionsView.ShowFooter = False
             ' Headers are hidden because only one column is visible.
             G.OptionsView.ShowColumnHeaders = False
-            ' Only IbaPlat = 1 sets a filter, [Aktiv] = True, and it is looked up through a column
-            ' named Aktiv in G's columns. Any other value, including 0, leaves the list
-            ' unfiltered. The filter is set after the columns are built because it is found by
-            ' column name.
-            If IbaPlat = 1 Then G.Columns("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
+            ' Only IbaPlat = 1 sets a filter, [Aktiv] = True, on a hidden column added to G for
+            ' the Aktiv field. Any other value, including 0, leaves the list unfiltered.
+            If IbaPlat = 1 Then G.Columns.AddField("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
             G.OptionsView.ColumnAutoWidth = True
             ' Column widths are fitted after the columns and filter are in place, so they match
             ' the rows actually shown.
@@ -234,8 +232,8 @@ Module M_Roletky
             g.View.OptionsView.ShowColumnHeaders = False
 
             ' Same rule as the standalone picker: only IbaPlat = 1 sets the [Aktiv] = True filter,
-            ' through a column named Aktiv in the view. Any other value shows every user.
-            If IbaPlat = 1 Then g.View.Columns("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
+            ' on a hidden column added to the view for Aktiv. Any other value shows every user.
+            If IbaPlat = 1 Then g.View.Columns.AddField("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
             g.View.OptionsView.ColumnAutoWidth = True
             g.View.BestFitColumns()
         Catch ex As Exception
@@ -281,7 +279,7 @@ Module M_Roletky
             ' Only IbaPlat = 1 filters, and here it uses the Aktiv field, while
             ' ciGridLookUpFirmyOsoby uses Vymazane for the same table. Any other IbaPlat value
             ' shows every person.
-            If IbaPlat = 1 Then G.Columns("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
+            If IbaPlat = 1 Then G.Columns.AddField("Aktiv").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Aktiv] = True")
             G.OptionsView.ColumnAutoWidth = True
             G.BestFitColumns()
         Catch ex As Exception
@@ -424,9 +422,9 @@ Module M_Roletky
             C.View.OptionsView.ShowColumnHeaders = False
 
             ' Only IbaPlat = 1 hides rows whose Vymazane is True. Any other value, not just 0,
-            ' shows all rows, deleted ones included. The filter goes through a column named
-            ' Vymazane in the view.
-            If IbaPlat = 1 Then C.View.Columns("Vymazane").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Vymazane] = False")
+            ' shows all rows, deleted ones included. The filter goes on a hidden column added to
+            ' the view for Vymazane.
+            If IbaPlat = 1 Then C.View.Columns.AddField("Vymazane").FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Vymazane] = False")
             C.View.OptionsView.ColumnAutoWidth = True
             C.View.BestFitColumns()
         Catch ex As Exception

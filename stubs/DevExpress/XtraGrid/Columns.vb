@@ -232,6 +232,13 @@ Namespace DevExpress.XtraGrid.Columns
             Return c
         End Function
 
+        ''' <summary>Adds a column, not shown, for the field and returns it.</summary>
+        Public Function AddField(fieldName As String) As GridColumn
+            Dim c As New GridColumn With {.FieldName = fieldName}
+            Add(c)
+            Return c
+        End Function
+
         Public Sub AddRange(columns As GridColumn())
             For Each c In columns
                 Add(c)
