@@ -13,8 +13,7 @@ Module M_Rozne
             f.labPopis.Text = "V programe sa vyskytla chyba:"
             f.ShowDialog()
         Catch ex As Exception
-            zobr_chybu(System.Reflection.MethodBase.GetCurrentMethod.Name + vbNewLine + vbNewLine +
-                       ex.ToString)
+            System.Diagnostics.Trace.WriteLine(chyba + vbNewLine + vbNewLine + ex.ToString)
         End Try
     End Sub
 
@@ -174,6 +173,8 @@ Module M_Rozne
                        ex.ToString)
             ' Nothing converts to DateTime.MinValue, whose year is 1.
             Return Nothing
+        Finally
+            con.Dispose()
         End Try
 
     End Function
