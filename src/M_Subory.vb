@@ -148,6 +148,7 @@ Module M_Subory
             End If
             Dim AdresarDst = VytvAdrPreSubor(KodSbor)
             If prazdna(AdresarDst) Then
+                DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
                 Return -1
             End If
             ' The directory from the database is joined to the file name with no separator, so it
@@ -159,7 +160,12 @@ Module M_Subory
                 DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
                 Return -1
             End If
-            My.Computer.FileSystem.CopyFile(SuborCesta, AdresarDst & NazovSuboru)
+            Try
+                My.Computer.FileSystem.CopyFile(SuborCesta, AdresarDst & NazovSuboru)
+            Catch
+                DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
+                Throw
+            End Try
             Return 1
         Catch ex As Exception
             zobr_chybu(System.Reflection.MethodBase.GetCurrentMethod.Name + vbCrLf + vbCrLf + ex.ToString)
@@ -180,6 +186,7 @@ Module M_Subory
             End If
             Dim AdresarDst = VytvAdrPreSubor(KodSbor)
             If prazdna(AdresarDst) Then
+                DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
                 Return -1
             End If
             If SuborExist(AdresarDst & NazovSuboru) Then
@@ -187,7 +194,12 @@ Module M_Subory
                 DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
                 Return -1
             End If
-            My.Computer.FileSystem.CopyFile(Subor, AdresarDst & NazovSuboru)
+            Try
+                My.Computer.FileSystem.CopyFile(Subor, AdresarDst & NazovSuboru)
+            Catch
+                DeleteZazn("T_Subory", "KodSubor=" & KodSbor, False)
+                Throw
+            End Try
             Return 1
         Catch ex As Exception
             zobr_chybu(System.Reflection.MethodBase.GetCurrentMethod.Name + vbCrLf + vbCrLf + ex.ToString)
