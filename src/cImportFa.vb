@@ -18,6 +18,7 @@ Public Class cImportFa
     Dim temp As Object
 
     Public Function StartImportFa(ByVal r As Integer) As Integer
+        ZapI = 0
         Try
             ' The user may override a running import. Its flag is then cleared and replaced with
             ' this run's.
@@ -59,7 +60,7 @@ Public Class cImportFa
             End If
 
             If Not prazdna(iString2) Then
-                ImpFa(iString2, 2, r) 'koniec
+                If ImpFa(iString2, 2, r) = -1 Then Return -1 'koniec
             Else
                 XtraMessageBox.Show("Nepodarilo sa zistiť akt. prip. retazec do pohody pre Beta s.r.o.", "Chyba", MessageBoxButtons.OK)
                 Return -1
