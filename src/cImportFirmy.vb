@@ -14,6 +14,7 @@ Public Class cImportFirmy
     ''' failure.
     ''' </summary>
     Public Function StartImportFirmy(ByVal r As Integer) As Integer
+        ZapI = 0
 
         Try
 
@@ -38,7 +39,9 @@ Public Class cImportFirmy
             ' Each source needs a connection string. If either is empty, a message is shown and -1
             ' is returned, and the Finally still releases the lock.
             If prazdna(CestaKPOhodeJoch) = False Then
-                ImpFirmy(CestaKPOhodeJoch, 2, r)
+                If ImpFirmy(CestaKPOhodeJoch, 2, r) = -1 Then
+                    Return -1
+                End If
             Else
                 XtraMessageBox.Show("Nepodarilo sa zistiť akt. prip. retazec do pohody pre Beta s.r.o.", "Chyba", MessageBoxButtons.OK)
                 Return -1
