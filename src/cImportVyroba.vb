@@ -97,15 +97,15 @@ Public Class cImportVyroba
             ' AdrKalk runs again here, so the lookup and directory check repeat. The data source
             ' is the folder itself, so the query below names a table file inside it.
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
-            Dim connection As New OleDb.OleDbConnection(connString)
-            connection.ConnectionString = connString
-            connection.Open()
-            Dim query As String = "select * from Ods"
-            Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
-            Dim command As New OleDb.OleDbCommand(query, connection)
-            ' The whole source table is loaded into memory before any insert.
-            dataAdapter.Fill(dssezop, "Ods")
-            connection.Close()
+            Using connection As New OleDb.OleDbConnection(connString)
+                connection.ConnectionString = connString
+                connection.Open()
+                Dim query As String = "select * from Ods"
+                Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
+                Dim command As New OleDb.OleDbCommand(query, connection)
+                ' The whole source table is loaded into memory before any insert.
+                dataAdapter.Fill(dssezop, "Ods")
+            End Using
             MachBase = 0
             _eProgress.Caption = "Import odpisané operácie, tabuľka Ods"
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -191,14 +191,14 @@ Public Class cImportVyroba
             End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
-            Dim connection As New OleDb.OleDbConnection(connString)
-            connection.ConnectionString = connString
-            connection.Open()
-            Dim query As String = "select * from sezop"
-            Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
-            Dim command As New OleDb.OleDbCommand(query, connection)
-            dataAdapter.Fill(dssezop, "sezop")
-            connection.Close()
+            Using connection As New OleDb.OleDbConnection(connString)
+                connection.ConnectionString = connString
+                connection.Open()
+                Dim query As String = "select * from sezop"
+                Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
+                Dim command As New OleDb.OleDbCommand(query, connection)
+                dataAdapter.Fill(dssezop, "sezop")
+            End Using
             MachBase = 0
             _eProgress.Caption = "Import operácii, tabuľka: sezop"
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -287,14 +287,14 @@ Public Class cImportVyroba
             End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
-            Dim connection As New OleDb.OleDbConnection(connString)
-            connection.ConnectionString = connString
-            connection.Open()
-            Dim query As String = "select * from Sezpr"
-            Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
-            Dim command As New OleDb.OleDbCommand(query, connection)
-            dataAdapter.Fill(dssezop, "Sezpr")
-            connection.Close()
+            Using connection As New OleDb.OleDbConnection(connString)
+                connection.ConnectionString = connString
+                connection.Open()
+                Dim query As String = "select * from Sezpr"
+                Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
+                Dim command As New OleDb.OleDbCommand(query, connection)
+                dataAdapter.Fill(dssezop, "Sezpr")
+            End Using
             MachBase = 0
             _eProgress.Caption = "Import postupov, tabuľka: Sezpr"
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -371,14 +371,14 @@ Public Class cImportVyroba
             End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
-            Dim connection As New OleDb.OleDbConnection(connString)
-            connection.ConnectionString = connString
-            connection.Open()
-            Dim query As String = "select * from Prikaz"
-            Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
-            Dim command As New OleDb.OleDbCommand(query, connection)
-            dataAdapter.Fill(dssezop, "Prikaz")
-            connection.Close()
+            Using connection As New OleDb.OleDbConnection(connString)
+                connection.ConnectionString = connString
+                connection.Open()
+                Dim query As String = "select * from Prikaz"
+                Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
+                Dim command As New OleDb.OleDbCommand(query, connection)
+                dataAdapter.Fill(dssezop, "Prikaz")
+            End Using
             If dssezop.Tables.Contains("T_Prikazy") Then dssezop.Tables("T_Prikazy").Clear()
             Using conn As SqlClient.SqlConnection = New SqlClient.SqlConnection(My.Settings.ConnString)
                 Dim my_sql As String = ""
@@ -540,14 +540,14 @@ Public Class cImportVyroba
             End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
-            Dim connection As New OleDb.OleDbConnection(connString)
-            connection.ConnectionString = connString
-            connection.Open()
-            Dim query As String = "select * from Pracovis"
-            Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
-            Dim command As New OleDb.OleDbCommand(query, connection)
-            dataAdapter.Fill(dssezop, "Pracovis")
-            connection.Close()
+            Using connection As New OleDb.OleDbConnection(connString)
+                connection.ConnectionString = connString
+                connection.Open()
+                Dim query As String = "select * from Pracovis"
+                Dim dataAdapter As New OleDb.OleDbDataAdapter(query, connString)
+                Dim command As New OleDb.OleDbCommand(query, connection)
+                dataAdapter.Fill(dssezop, "Pracovis")
+            End Using
             MachBase = 0
             _eProgress.Caption = "Import pracovísk, tabuľka: Pracovis"
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
