@@ -17,6 +17,7 @@ Public Class cObjImport
     ''' </summary>
     Public Function StartImportObj(ByVal r As Integer, ByVal Spol As Integer, ByVal PripRet As String) As Integer
         Try
+            ZapI = 0
             ' Rows(0) is read directly, so the check expects at least one row back.
             If KontrBeziImport().Rows(0).Item("Bezi") = True Then
                 Dim v As Boolean = XtraMessageBox.Show("Už beží nejaký import. Kto začal import: " & KontrBeziImport().Rows(0).Item("Kto") & ", začaté: " & KontrBeziImport().Rows(0).Item("Kedy") & " Chcete pokračovať? Je to nebezpečné", "Upozornenie", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
@@ -169,7 +170,7 @@ Public Class cObjImport
                 sqlComm.Parameters.AddWithValue("@RokPohoda", rok)
 
 
-                If Spol = 2 Then
+                If Spol <> 1 Then
                     ' Values that prazdna treats as empty are stored as NULL.
                     sqlComm.Parameters.AddWithValue("@VPrHMZ", IIf(prazdna(r.Item("VPrHMZ")), DBNull.Value, r.Item("VPrHMZ")))
                     sqlComm.Parameters.AddWithValue("@VPrMJ", IIf(prazdna(r.Item("VPrMJ")), DBNull.Value, r.Item("VPrMJ")))
