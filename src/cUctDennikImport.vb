@@ -12,6 +12,7 @@ Public Class cUctDennikImport
     ''' PridajPohyb, so they still end in 1.
     ''' </summary>
     Public Function StartImportUD(r As Integer) As Integer
+        ZapI = 0
         Try
             ' The lock is the single row of KontrBeziImport. Choosing Yes clears the other run's
             ' lock and this run then takes it over.
