@@ -427,6 +427,7 @@ Public Class fZariadenia
 
             f_01.StartPosition = FormStartPosition.CenterParent
             f_01.ShowDialog()
+            f_01.Dispose()
             f_01 = Nothing
 
 
@@ -456,6 +457,7 @@ Public Class fZariadenia
 
                 f_01.StartPosition = FormStartPosition.CenterParent
                 f_01.ShowDialog()
+                f_01.Dispose()
                 f_01 = Nothing
 
                 ' The list is reloaded after the dialog closes so changes made there appear. Focus
