@@ -214,8 +214,8 @@ Public Class F_FakturyVsetky
         ' Handlers are detached for the same reason as in btnRokHore_Click, so only one query
         ' runs.
         RemoveHandler eDo.EditValueChanged, AddressOf datum_EditValueChanged
-        eOd.DateTime = eOd.DateTime.AddYears(-1)
-        eDo.DateTime = eDo.DateTime.AddYears(-1)
+        If eOd.EditValue IsNot Nothing Then eOd.DateTime = eOd.DateTime.AddYears(-1)
+        If eDo.EditValue IsNot Nothing Then eDo.DateTime = eDo.DateTime.AddYears(-1)
         filtruj()
         AddHandler eOd.EditValueChanged, AddressOf datum_EditValueChanged
         AddHandler eDo.EditValueChanged, AddressOf datum_EditValueChanged

@@ -251,8 +251,8 @@ Public Class F_ObjD_Vyhodnotenie
         RemoveHandler eOd.EditValueChanged, AddressOf datum_EditValueChanged
         RemoveHandler eDo.EditValueChanged, AddressOf datum_EditValueChanged
 
-        eOd.DateTime = eOd.DateTime.AddYears(-1)
-        eDo.DateTime = eDo.DateTime.AddYears(-1)
+        If eOd.EditValue IsNot Nothing Then eOd.DateTime = eOd.DateTime.AddYears(-1)
+        If eDo.EditValue IsNot Nothing Then eDo.DateTime = eDo.DateTime.AddYears(-1)
 
         filtruj()
 

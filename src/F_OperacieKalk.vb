@@ -64,8 +64,8 @@ Public Class F_OperacieKalk
     Private Sub btnRokDole_Click(sender As System.Object, e As System.EventArgs) Handles btnRokDole.Click
         RemoveHandler eOd.EditValueChanged, AddressOf datum_EditValueChanged
         RemoveHandler eDo.EditValueChanged, AddressOf datum_EditValueChanged
-        eOd.DateTime = eOd.DateTime.AddYears(-1)
-        eDo.DateTime = eDo.DateTime.AddYears(-1)
+        If eOd.EditValue IsNot Nothing Then eOd.DateTime = eOd.DateTime.AddYears(-1)
+        If eDo.EditValue IsNot Nothing Then eDo.DateTime = eDo.DateTime.AddYears(-1)
         Call filtruj()
 
         AddHandler eOd.EditValueChanged, AddressOf datum_EditValueChanged
