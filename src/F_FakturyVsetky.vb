@@ -6,7 +6,7 @@ Public Class F_FakturyVsetky
 
     Private Sub F_Faktury_Load(sender As Object, e As EventArgs) Handles Me.Load
         eOd.DateTime = FirstDayOfMonth(datetime_server())
-        eDo.DateTime = "31.12." & datetime_server.Year
+        eDo.DateTime = New DateTime(datetime_server.Year, 12, 31)
         filtruj()
         ' These handlers are attached only after the first load, so setting both dates above does
         ' not run filtruj two more times.

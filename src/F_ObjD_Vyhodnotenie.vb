@@ -16,10 +16,8 @@ Public Class F_ObjD_Vyhodnotenie
     Private Sub F_DosleObjPoObd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '-- nastavenie dat defa
         eOd.DateTime = FirstDayOfMonth(datetime_server())
-        ' Parsed with the current culture as day.month.year, e.g. server year 2024 gives
-        ' "31.12.2024". The default range runs from the first day of the current month to the end
-        ' of the year.
-        eDo.DateTime = CDate("31.12." & datetime_server().Year)
+        ' The default range runs from the first day of the current month to the end of the year.
+        eDo.DateTime = New DateTime(datetime_server().Year, 12, 31)
         ' Any other TypZobr keeps the layout set in the designer.
         If Me.TypZobr = 1 Then
             ZobrazPoObdobiach()

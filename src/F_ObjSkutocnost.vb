@@ -22,9 +22,7 @@ Public Class F_ObjSkutocnost
 
         'Nastavim prishtotne hodnoty datumu OD - Do
         eOd.DateTime = FirstDayOfMonth(datetime_server())
-        ' The string is converted to a date under the current culture, which must read it as
-        ' day.month.year.
-        eDo.DateTime = "31.12." & datetime_server.Year
+        eDo.DateTime = New DateTime(datetime_server.Year, 12, 31)
         If _TypZobr = 1 Then
             'Zobrazenie statistiky PoObdobiach
             ZobrazPoObdobiach()

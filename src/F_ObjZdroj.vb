@@ -10,9 +10,7 @@ Public Class F_ObjZdroj
     Private Sub F_Objednavky_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         eOd.DateTime = FirstDayOfMonth(datetime_server)
 
-        ' The string is converted to a date with the current culture, which must read it as
-        ' day.month.
-        eDo.DateTime = "31.12." & datetime_server.Year
+        eDo.DateTime = New DateTime(datetime_server.Year, 12, 31)
 
         filtruj()
 

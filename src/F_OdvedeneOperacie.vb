@@ -8,8 +8,7 @@ Public Class F_OdvedeneOperacie
 
     Private Sub F_OperacieOdvPrac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         eOd.DateTime = M_Rozne.FirstDayOfMonth( M_Rozne.datetime_server())
-        ' CDate parses with the current culture, so this relies on day-first date order.
-        eDo.DateTime = CDate("31.12." & M_Rozne.datetime_server().Year)
+        eDo.DateTime = New DateTime(M_Rozne.datetime_server().Year, 12, 31)
         filtruj()
         ' The handlers are attached only after both dates are set and the first query has run.
         ' Attaching them earlier would run the query once per assignment.

@@ -18,18 +18,18 @@ Public Class F_TrzbySkutocnost
 		' spracuj zobrazenie
 		Select Case _TypZobr
 			Case 1 ' default
-				eOd.EditValue = CDate("1.1." & Year(Today))
-				eDo.EditValue = CDate("31.12." & Year(Today))
+				eOd.EditValue = New DateTime(Year(Today), 1, 1)
+				eDo.EditValue = New DateTime(Year(Today), 12, 31)
 				' podľa obdobi
 				ZobrazPoObdobiach()
 			Case 2 ' Obdobie od - do
-				eOd.EditValue = CDate("1.1." & Year(Today) - 3)
-				eDo.EditValue = CDate("31.12." & Year(Today))
+				eOd.EditValue = New DateTime(Year(Today) - 3, 1, 1)
+				eDo.EditValue = New DateTime(Year(Today), 12, 31)
 				' podľa odberateľov
 				ZobrazPoOdberateloch()
 			Case 3 ' podľa Druhov tržby
-				eOd.EditValue = CDate("1.1." & Year(Today) - 3)
-				eDo.EditValue = CDate("31.12." & Year(Today))
+				eOd.EditValue = New DateTime(Year(Today) - 3, 1, 1)
+				eDo.EditValue = New DateTime(Year(Today), 12, 31)
 				' podľa druhov
 				ZobrazPoDruhoch()
 		End Select

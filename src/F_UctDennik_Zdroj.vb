@@ -2,7 +2,7 @@ Public Class F_UctDennik_Zdroj
 
     Private Sub F_UctDennik_Zdroj_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         eOd.DateTime = M_Rozne.FirstDayOfMonth(M_Rozne.datetime_server())
-        eDo.DateTime = CDate("31.12." & M_Rozne.datetime_server().Year)
+        eDo.DateTime = New DateTime(M_Rozne.datetime_server().Year, 12, 31)
 
         filtruj()
 

@@ -1,10 +1,8 @@
 Public Class F_Vykony
     Private Sub F_OperacieOdvPrac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' The date text is day-first and goes through CDate, so it is parsed with the current
-            ' culture's date order.
-            eOd.EditValue = CDate("1.1." & Year(Today))
-            eDo.EditValue = CDate("31.12." & Year(Today))
+            eOd.EditValue = New DateTime(Year(Today), 1, 1)
+            eDo.EditValue = New DateTime(Year(Today), 12, 31)
             filtruj()
             ' The handlers are attached only after the first load, so setting both default dates
             ' does not run the query two more times.
