@@ -36,7 +36,7 @@ Public Module Ui
 
     Private Sub Start()
         _thread = New Threading.Thread(Sub()
-                                 ' The program is written for a Slovak Windows (dates such as "31.12." & year).
+                                 ' The program is written for a Slovak Windows (numbers such as "35,00 %").
                                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("sk-SK")
                                  ' Invoke runs the action in the test thread's context, whose culture flows with it.
                                  Globalization.CultureInfo.DefaultThreadCurrentCulture = Threading.Thread.CurrentThread.CurrentCulture
