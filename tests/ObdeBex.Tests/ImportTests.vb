@@ -315,6 +315,33 @@ Public Class ImportTests
         End Try
     End Sub
 
+    ' J48: a workbook without "Koniec" is read up to its last used row, and a row without energy is
+    ' stored with energy 0.
+    <Fact>
+    Public Sub Nahratie_WorkbookWithoutKoniec_StoresRowsUpToTheLast()
+        Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), "J48-" & Ui.Mark() & ".xlsx")
+        Dim t As New DataTable
+        For i = 1 To 9
+            t.Columns.Add("c" & i, GetType(String))
+        Next
+        t.Rows.Add("^", "1", "07. 03. 2042 08:15:00", "12.5 s", "150.5 A", "22.5 V", "", "", "3.2 kJ")
+        t.Rows.Add("^", "2", "07. 03. 2042 09:00:00", "20 s", "160 A", "23 V")
+        MiniExcelLibs.MiniExcel.SaveAs(subor, t, printHeader:=False)
+        Dim predtym = Ui.Sql("select isnull(max(CisloImportu), 0) from T_ZvarackyZaznamy")
+        Try
+            Ui.Run(Sub()
+                       Dim f = Ui.OpenScreen(Of F_DatovaZostava_Nahratie)(Function(m) m.BarButtonItem26)
+                       f.vpZariadenie.EditValue = "04180"
+                       Assert.Contains("Koniec", Ui.Answering(Sub() f.btnNahrajZvarackyDoGridu.PerformClick(), subor, "OK").Last())
+                       f.Close()
+                   End Sub)
+            Assert.Equal({"2042-03-07 08:15:00|3.2", "2042-03-07 09:00:00|0"},
+                         Riadky("select StartovaciCas, RealnaEnergia from T_ZvarackyZaznamy where CisloImportu = @p0 order by StartovaciCas", CInt(predtym) + 1))
+        Finally
+            IO.File.Delete(subor)
+        End Try
+    End Sub
+
     Private Shared Sub Zvaranie(zvaracka As String, cas As Date, dielcov As Integer)
         Ui.Sql("insert into T_ZvarackyZaznamy (Zvaracka, StartovaciCas, VyrobenyDielec, CasZvarania) values (@p0, @p1, @p2, 60)", zvaracka, cas, dielcov)
     End Sub
