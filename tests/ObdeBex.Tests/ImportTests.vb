@@ -353,6 +353,7 @@ Public Class ImportTests
         Zvaranie("33242321", #3/2/2041 3:00:00 PM#, 2)
         Zvaranie("33242321", #3/2/2041 3:00:01 PM#, 4)
         Zvaranie("33242321", #3/5/2041 10:00:00 AM#, 1)
+        Zvaranie("33242321", #3/31/2041 10:00:00 PM#, 6)
         Zvaranie("33242320", #3/2/2041 9:00:00 AM#, 10)
         Zvaranie("33242321", #4/1/2041 9:00:00 AM#, 7)
         Ui.Run(Sub()
@@ -366,6 +367,8 @@ Public Class ImportTests
                    Assert.Equal("Početnosť výroby", d.lPopis.Text)
                    Assert.Equal(9D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "3", "2")))
                    Assert.Equal(1D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "3", "5")))
+                   ' the last day counts whole, up to its end
+                   Assert.Equal(6D, CDec(Bunka(d.grZvarackyZaznamy, "Vyrobených dielcov [ks]", "2041", "3", "31")))
                    Dim body = d.ChartControl1.Series.Cast(Of DevExpress.XtraCharts.Series).SelectMany(Function(s) s.Points).Select(Function(p) CDec(p.Value)).ToList()
                    Assert.Contains(9D, body)
                    Assert.DoesNotContain(10D, body)
