@@ -406,7 +406,7 @@ Public Class FinanceTests
     Public Sub JournalSource_Period_ListsTheEntries()
         Dim z = Ui.Mark("J35")
         Pohyb(1, #1/1/2072#, "311000", "602000", 100, text:=z)
-        Pohyb(2, #12/31/2072 3:00:00 PM#, "501000", "321000", 40, text:=z)
+        Pohyb(2, New Date(2072, 12, 31, 23, 59, 59, 500), "501000", "321000", 40, text:=z)
         Pohyb(1, #6/1/2072#, "311000", "602000", 900, refAD:=2, text:=z)
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of F_UctDennik_Zdroj)(Function(m) m.btnUctDenZdroj)
