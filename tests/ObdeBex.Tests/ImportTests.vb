@@ -278,6 +278,25 @@ Public Class ImportTests
             Ui.Sql("delete from T_Cis_PripRet where Rok = 2018")
         End Try
     End Sub
+
+    ' J38 rule: when the second company's database fails, the first company's invoices stay, and
+    ' the last import time that the invoice screens show is not moved.
+    <Fact>
+    Public Sub ImportTrzby_SecondCompanyFails_KeepsLastImportTime()
+        Dim z = Ui.Mark()
+        Pripojenie(2011, katalog2:="TPV2000")
+        Try
+            Faktura("Pohoda1", "DR" & z, #4/4/2011#, 10)
+            Ui.Sql("update T_CasAktualizacie set Fakt = null where KodAkt = 0")
+            Dim okna = VImporte("2011", Function(f) f.btnImportTrzby)
+            Assert.True(okna.Any(Function(o) o.StartsWith("Chyba: ")), String.Join(vbLf, okna))
+            Assert.False(Zamknute())
+            Assert.Equal(1, Ui.Sql("select count(*) from T_Fa where Cislo = @p0", "DR" & z))
+            Assert.Equal(DBNull.Value, Ui.Sql("select Fakt from T_CasAktualizacie where KodAkt = 0"))
+        Finally
+            Ui.Sql("delete from T_Cis_PripRet where Rok = 2011")
+        End Try
+    End Sub
 #End Region
 
 #Region "Welding machines (J48-J51)"
