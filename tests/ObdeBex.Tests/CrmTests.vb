@@ -551,18 +551,21 @@ Public Class CrmTests
     End Sub
 
     ' J11: the contacts list filters by firm and by state (finished or not), and shows a contact's date
-    ' without its time.
+    ' without its time; an open contact with a reminder and no value in Ukončené is painted without an
+    ' error window.
     <Fact>
     Public Sub ContactsList_FilterByFirmAndState_ShowsMatchingContacts()
         Dim z = Ui.Mark("J11")
         Dim kod = NovaFirma(z)
-        NovyKontakt(kod, z & " otvorený")
+        Dim otvoreny = NovyKontakt(kod, z & " otvorený")
+        Ui.Sql("update T_Firmy_Kontakty set Pripominat = 1, Ukoncene = null where KodKont = @p0", otvoreny)
         Dim ukonceny = NovyKontakt(kod, z & " ukončený", ukoncene:=True)
         Ui.Sql("update T_Firmy_Kontakty set Datum = @p0 where KodKont = @p1", Today.AddHours(10), ukonceny)
         Spusti(Sub()
                    Dim f = Ui.OpenScreen(Of F_FirmyKontaktyZoznam)(Function(m) m.btnKontakty)
                    f.vpNazovFirmy.EditValue = z
                    f.BT_obnovit.PerformClick()
+                   Ui.Pump()
                    Assert.Equal(2, f.gwKontakty.RowCount)
                    f.vpStav.EditValue = 2
                    Assert.Equal(1, f.gwKontakty.RowCount)
