@@ -113,6 +113,28 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
+    ' J27: with both dates cleared, a year back leaves them empty, and the next dates typed reload the orders.
+    <Fact>
+    Public Sub OrdersSource_YearBackWithoutDates_KeepsReloading()
+        Dim z = Ui.Mark("J27")
+        Dim tento = Objednavka(z & "a", 1, #3/5/2062#, 100)
+        Dim buduci = Objednavka(z & "b", 1, #3/5/2063#, 100)
+        Ui.Run(Sub()
+                   Dim f = Ui.OpenScreen(Of F_ObjZdroj)(Function(m) m.btmObjednavkyZdroj)
+                   Dim kody = Function() Enumerable.Range(0, f.gwObjednavky.RowCount).Select(Function(i) CLng(f.gwObjednavky.GetRowCellValue(i, "KodObj"))).Where(Function(k) k = tento OrElse k = buduci).OrderBy(Function(k) k).ToArray()
+                   Ui.Answering(Sub()
+                                    f.eOd.EditValue = Nothing
+                                    f.eDo.EditValue = Nothing
+                                    f.btnRokDole.PerformClick()
+                                End Sub)
+                   Assert.Null(f.eDo.EditValue)
+                   Assert.Equal({tento, buduci}, kody())
+                   Obdobie(f.eOd, f.eDo, 2062)
+                   Assert.Equal({tento}, kody())
+                   f.Close()
+               End Sub)
+    End Sub
+
     ' J28: orders by period (TypZobr 1) sum the received orders per month and company, the chart
     ' holds the same sums; by customer (TypZobr 2) the rows are the customers, largest first.
     <Fact>
