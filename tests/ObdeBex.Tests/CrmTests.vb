@@ -438,7 +438,7 @@ Public Class CrmTests
     End Function
 
     ' J10: a file dropped on the firm's files is copied into the firm's folder and recorded; deleting
-    ' it removes both.
+    ' it removes both. While no root folder is set, the drop is refused and leaves no record.
     <Fact>
     Public Sub FirmFiles_DropAndDelete_StoresAndRemovesTheFile()
         Dim z = Ui.Mark("J10")
@@ -451,7 +451,12 @@ Public Class CrmTests
                                  Dim f = OtvorFirmu(zoznam, kod)
                                  Zalozka(f.grSubory)
                                  Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {zdroj}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-                                 GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grSubory, {drop})
+                                 Dim pusti = Sub() GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.grSubory, {drop})
+                                 Ui.Sql("update T_Cis_Ini set RootAdresar = null where KodCisIni = 0")
+                                 Ui.Answering(pusti, "OK")
+                                 Assert.Equal(0, f.gwSubory.RowCount)
+                                 Ui.Sql("update T_Cis_Ini set RootAdresar = @p0 where KodCisIni = 0", root)
+                                 pusti()
                                  Assert.Equal(1, f.gwSubory.RowCount)
                                  Dim kodSubor = CInt(Ui.Sql("select KodSubor from T_Subory where KodFirmy = @p0", kod))
                                  Dim ulozeny = CestaSuboru(kodSubor)
