@@ -41,6 +41,32 @@ Public Class SessionTests
                End Sub)
     End Sub
 
+    ' J01 rule: a server that takes the connection but never answers ends the login with an error
+    ' within the connect timeout, rather than holding the login form.
+    <Fact>
+    Public Sub Login_ServerNotAnswering_ShowsError()
+        Dim tichy As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        tichy.Start()
+        ' After 40 s the listener closes, which resets the waiting connection, so a login that waits without end returns.
+        Using koniec As New Threading.Timer(Sub(s) tichy.Stop(), Nothing, 40000, Threading.Timeout.Infinite)
+            Ui.Run(Sub()
+                       Dim f As New F_login()
+                       f.Show()
+                       f.T_server.EditValue = "127.0.0.1," & CType(tichy.LocalEndpoint, Net.IPEndPoint).Port
+                       f.T_databaza.EditValue = "ObdeBex"
+                       f.T_login.EditValue = "admin"
+                       f.T_heslo.EditValue = "admin"
+                       Dim chyby As New List(Of String)
+                       Dim cas = Diagnostics.Stopwatch.StartNew()
+                       Ui.Answering(Sub() f.B_ok.PerformClick(), {}, errors:=chyby)
+                       Assert.True(cas.Elapsed < TimeSpan.FromSeconds(40), "The login waited " & cas.Elapsed.ToString())
+                       Assert.Single(chyby)
+                       f.Dispose()
+                   End Sub)
+        End Using
+        tichy.Stop()
+    End Sub
+
     ' J01 rule: F_Main.NastavFormPristup enables each ribbon part from the logged-in user's rights.
     <Fact>
     Public Sub Login_RightsOfTheUser_EnableTheirRibbonParts()
