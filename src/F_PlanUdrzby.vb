@@ -45,26 +45,26 @@ Public Class F_PlanUdrzby
             sWhere = sWhere & sWhere1 & sWhereDatum
 
             Using conn As New SqlClient.SqlConnection(My.Settings.ConnString)
-            ' Clearing first keeps rows from the previous filter out of the refilled table.
-            SQLDataDS.T_DatovaZostavaPlanUdrzby.Clear()
+                ' Clearing first keeps rows from the previous filter out of the refilled table.
+                SQLDataDS.T_DatovaZostavaPlanUdrzby.Clear()
 
-            Dim dataAdapterT_ZisluZdroje As SqlClient.SqlDataAdapter
-            Dim sSQL As String = "SELECT   * "
-            sSQL = sSQL & " FROM T_DatovaZostavaPlanUdrzby  "
-            ' "1=1" lets each optional condition start with " and".
-            sSQL = sSQL & " where 1=1 " & sWhere
-            conn.Open()
+                Dim dataAdapterT_ZisluZdroje As SqlClient.SqlDataAdapter
+                Dim sSQL As String = "SELECT   * "
+                sSQL = sSQL & " FROM T_DatovaZostavaPlanUdrzby  "
+                ' "1=1" lets each optional condition start with " and".
+                sSQL = sSQL & " where 1=1 " & sWhere
+                conn.Open()
 
-            dataAdapterT_ZisluZdroje = New SqlClient.SqlDataAdapter(sSQL & sWhere, conn)
-            If sWhere1 <> "" Then dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@Zariadenie", CStr(vpZariadenie.EditValue))
-            If sWhereDatum <> " " Then
-                ' The bounds are passed as dates at midnight, and both ends are inclusive. A
-                ' PlanDatum with a time later on the DatumDo day falls outside the range.
-                dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@DatumOd", CDate(vpDatumOd.EditValue).Date)
-                dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@DatumDo", CDate(vpDatumDo.EditValue).Date)
-            End If
-            dataAdapterT_ZisluZdroje.Fill(SQLDataDS, "T_DatovaZostavaPlanUdrzby")
-            conn.Close()
+                dataAdapterT_ZisluZdroje = New SqlClient.SqlDataAdapter(sSQL & sWhere, conn)
+                If sWhere1 <> "" Then dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@Zariadenie", CStr(vpZariadenie.EditValue))
+                If sWhereDatum <> " " Then
+                    ' The bounds are passed as dates at midnight, and both ends are inclusive. A
+                    ' PlanDatum with a time later on the DatumDo day falls outside the range.
+                    dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@DatumOd", CDate(vpDatumOd.EditValue).Date)
+                    dataAdapterT_ZisluZdroje.SelectCommand.Parameters.AddWithValue("@DatumDo", CDate(vpDatumDo.EditValue).Date)
+                End If
+                dataAdapterT_ZisluZdroje.Fill(SQLDataDS, "T_DatovaZostavaPlanUdrzby")
+                conn.Close()
             End Using
 
         Catch ex As Exception

@@ -30,19 +30,19 @@ Public Class F_Uzivatelia
             Using myConn As New SqlClient.SqlConnection(My.Settings.ConnString)
 
 
-            ' Cleared first so a refresh replaces the rows rather than merging them with those
-            ' already loaded.
-            SQLDataDS.V_Uzivatelia.Clear()
+                ' Cleared first so a refresh replaces the rows rather than merging them with those
+                ' already loaded.
+                SQLDataDS.V_Uzivatelia.Clear()
 
-            Dim strSQL As String = "SELECT   * "
-            strSQL &= " FROM V_Uzivatelia  "
-            strSQL &= " where 1=1 "
+                Dim strSQL As String = "SELECT   * "
+                strSQL &= " FROM V_Uzivatelia  "
+                strSQL &= " where 1=1 "
 
-            myConn.Open()
+                myConn.Open()
 
-            Dim da = New SqlClient.SqlDataAdapter(strSQL & iba_platne_sql, myConn)
-            da.Fill(SQLDataDS, "V_Uzivatelia")
-            myConn.Close()
+                Dim da = New SqlClient.SqlDataAdapter(strSQL & iba_platne_sql, myConn)
+                da.Fill(SQLDataDS, "V_Uzivatelia")
+                myConn.Close()
             End Using
 
         Catch ex As Exception
@@ -64,11 +64,11 @@ Public Class F_Uzivatelia
         Try
             ' Adding does not depend on the focused row, so the form opens even while the grid
             ' is empty. The form gets n = 1 and no KodUziv.
-                Me.Cursor = Cursors.WaitCursor
-                Dim produkt_Form As New F_Uzivatel With {.n = 1}
-                produkt_Form.StartPosition = FormStartPosition.CenterParent
-                produkt_Form.ShowDialog()
-                produkt_Form = Nothing
+            Me.Cursor = Cursors.WaitCursor
+            Dim produkt_Form As New F_Uzivatel With {.n = 1}
+            produkt_Form.StartPosition = FormStartPosition.CenterParent
+            produkt_Form.ShowDialog()
+            produkt_Form = Nothing
 
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
