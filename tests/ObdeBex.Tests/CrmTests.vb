@@ -35,8 +35,8 @@ Public Class CrmTests
     End Sub
 #End Region
 
-#Region "Firms list (J06, J07)"
-    ' J06: the firm list filters by text and by "active only", and by text typed after a click into its
+#Region "Firms list"
+    ' The firm list filters by text and by "active only", and by text typed after a click into its
     ' auto-filter row, which keeps the focus after Return; a click on a row's indicator focuses that row.
     <Fact>
     Public Sub FirmList_FilterByTextAndActive_ShowsMatchingFirms()
@@ -82,7 +82,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J07: deactivate and activate a firm from the list's menu, then delete it and a second one picked with
+    ' Deactivate and activate a firm from the list's menu, then delete it and a second one picked with
     ' a click and a Ctrl+click through "Zmazať firmu" clicked in the menu of a right click, which closes.
     <Fact>
     Public Sub FirmList_DeactivateActivateDelete_ChangesTheFirm()
@@ -132,7 +132,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J07: a firm that still has contacts cannot be deleted (error 547); the list offers to deactivate it instead.
+    ' A firm that still has contacts cannot be deleted (error 547); the list offers to deactivate it instead.
     <Theory>
     <InlineData("Yes", True)>
     <InlineData("No", False)>
@@ -157,7 +157,7 @@ Public Class CrmTests
     End Sub
 #End Region
 
-#Region "Import from the accounting program (J08)"
+#Region "Import from the accounting program"
     Private Const RokImportu As String = "2091"
 
     ''' <summary>Points the import year at the two accounting databases, runs the test, and puts the settings back.</summary>
@@ -181,7 +181,7 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select max(ID) from Pohoda" & spol & ".dbo.AD where Firma = @p0", firma))
     End Function
 
-    ' J08: the import adds the accounting program's new partners, marks a firm it matches by IČO and
+    ' The import adds the accounting program's new partners, marks a firm it matches by IČO and
     ' name, and a second run adds nothing.
     <Fact>
     Public Sub ImportFirms_FromBothCompanies_AddsNewAndLinksExisting()
@@ -205,7 +205,7 @@ Public Class CrmTests
                   End Sub)
     End Sub
 
-    ' J08: while another import holds the lock, the import asks first; No leaves the lock and imports
+    ' While another import holds the lock, the import asks first; No leaves the lock and imports
     ' nothing, Yes takes the lock over, imports, and frees it.
     <Theory>
     <InlineData("No", False)>
@@ -227,7 +227,7 @@ Public Class CrmTests
     End Sub
 #End Region
 
-#Region "The firm (J09)"
+#Region "The firm"
     ''' <summary>The firm list showing only this test's firms.</summary>
     Private Shared Function ZoznamFiriem(z As String) As F_FirmyZoznam
         Dim f = Ui.OpenScreen(Of F_FirmyZoznam)(Function(m) m.btmZoznamFiriem)
@@ -248,7 +248,7 @@ Public Class CrmTests
         Return firma
     End Function
 
-    ' J09: a new firm with two persons, typed one after the other into the persons grid's new item row
+    ' A new firm with two persons, typed one after the other into the persons grid's new item row
     ' (the first from its title, taken by Tab, then Down; Tab past the last column after the second), is
     ' saved from the list's "Pridať"; the list then shows it.
     <Fact>
@@ -282,7 +282,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: an existing firm opened from the list is edited and saved.
+    ' An existing firm opened from the list is edited and saved.
     <Fact>
     Public Sub Firm_EditExisting_SavesChange()
         Dim z = Ui.Mark("J09e")
@@ -299,7 +299,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: without a name the firm is not saved; the form stays open and says what is missing.
+    ' Without a name the firm is not saved; the form stays open and says what is missing.
     <Fact>
     Public Sub Firm_EmptyName_IsNotSaved()
         Dim z = Ui.Mark("J09n")
@@ -319,7 +319,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: a person row without a surname is not accepted: Down keeps it focused, a click on OK then neither saves
+    ' A person row without a surname is not accepted: Down keeps it focused, a click on OK then neither saves
     ' nor closes, and its surname cell shows "Nesmie byť prázdne" until it has one (Escape in its open editor leaves
     ' the mark). A title picked with Down in the new item row adds a row, and Escape then drops it: no nameless
     ' person is stored.
@@ -396,7 +396,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J09: a firm changed by someone else since it was opened is not overwritten: the save fails
+    ' A firm changed by someone else since it was opened is not overwritten: the save fails
     ' with an error and the other change stays.
     <Fact>
     Public Sub Firm_ChangedMeanwhile_SaveIsRefused()
@@ -418,7 +418,7 @@ Public Class CrmTests
     End Sub
 #End Region
 
-#Region "Files (J10, J15, J16)"
+#Region "Files"
     ''' <summary>Points the stored files' root folder at a new folder, runs the test, and puts the setting back.</summary>
     Private Shared Sub SoSubormi(test As Action(Of String))
         Dim root = IO.Path.Combine(IO.Path.GetTempPath(), "obdebex-" & Guid.NewGuid().ToString("N"))
@@ -437,7 +437,7 @@ Public Class CrmTests
         Return CStr(Ui.Sql("select SuborFull from V_Subory where KodSubor = @p0", kodSubor)).Replace("\", "/")
     End Function
 
-    ' J10: a file dropped on the firm's files is copied into the firm's folder and recorded; deleting
+    ' A file dropped on the firm's files is copied into the firm's folder and recorded; deleting
     ' it removes both. While no root folder is set, the drop is refused and leaves no record.
     <Fact>
     Public Sub FirmFiles_DropAndDelete_StoresAndRemovesTheFile()
@@ -478,7 +478,7 @@ Public Class CrmTests
         Return CInt(Ui.Sql("select max(KodSubor) from T_Subory where Popis = @p0", popis))
     End Function
 
-    ' J15: the list of all stored files searches in their descriptions and names, and lists the files
+    ' The list of all stored files searches in their descriptions and names, and lists the files
     ' of the chosen type only.
     <Fact>
     Public Sub FilesList_Search_ShowsMatchingFiles()
@@ -503,7 +503,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J16: a file record opened from the files list puts its file on the clipboard, is edited and saved;
+    ' A file record opened from the files list puts its file on the clipboard, is edited and saved;
     ' the list shows the change.
     <Fact>
     Public Sub FileRecord_EditDescription_SavesAndRefreshesList()
@@ -533,8 +533,8 @@ Public Class CrmTests
     End Sub
 #End Region
 
-#Region "Persons and contacts (J11-J14)"
-    ' J14: the persons list shows the firms' persons; "Zobraziť" opens the person's firm.
+#Region "Persons and contacts"
+    ' The persons list shows the firms' persons; "Zobraziť" opens the person's firm.
     <Fact>
     Public Sub PersonsList_ShowFirm_OpensThePersonsFirm()
         Dim z = Ui.Mark("J14")
@@ -555,7 +555,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J11: the contacts list filters by firm and by state (finished or not), and shows a contact's date
+    ' The contacts list filters by firm and by state (finished or not), and shows a contact's date
     ' without its time; an open contact with a reminder and no value in Ukončené is painted without an
     ' error window.
     <Fact>
@@ -580,7 +580,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a new contact whose firm's first letters are typed (in small letters, after its list opened with F4
+    ' A new contact whose firm's first letters are typed (in small letters, after its list opened with F4
     ' was closed with Escape), whose person is then picked in its drop-down, which offers that firm's
     ' persons, whose type is picked in its list opened with F4, and whose date and time are
     ' typed (today's date, with dots, into the empty date that shows today), with a reminder two hours
@@ -645,7 +645,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J12: a contact reopened from its firm shows its reminder's lead; an edit is saved and the
+    ' A contact reopened from its firm shows its reminder's lead; an edit is saved and the
     ' reminder stays.
     <Fact>
     Public Sub Contact_EditFromFirm_KeepsReminderAndSavesChange()
@@ -674,7 +674,7 @@ Public Class CrmTests
                End Sub)
     End Sub
 
-    ' J13: the reminder window lists the user's due contacts; "Odložiť 1 hod." moves one an hour on,
+    ' The reminder window lists the user's due contacts; "Odložiť 1 hod." moves one an hour on,
     ' "Hotovo" finishes another.
     <Fact>
     Public Sub Reminders_SnoozeAndDone_UpdateTheContacts()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Orders, revenue, the accounting journal and added value (J27-J37): the rows are written into the
+''' Orders, revenue, the accounting journal and added value: the rows are written into the
 ''' program's tables, and the forms, opened as F_Main opens them, show what their views, pivots
 ''' and charts compute from them. Each test uses years of its own, so rows of other tests stay out.
 ''' </summary>
@@ -84,8 +84,8 @@ Public Class FinanceTests
     End Function
 #End Region
 
-#Region "Orders (J27-J31)"
-    ' J27: the orders source lists received and sent orders of the period, cancelled and
+#Region "Orders"
+    ' The orders source lists received and sent orders of the period, cancelled and
     ' intercompany ones only when asked.
     <Fact>
     Public Sub OrdersSource_Filters_ShowTheChosenOrders()
@@ -113,7 +113,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J27: with both dates cleared, a year back leaves them empty, and the next dates typed reload the orders.
+    ' With both dates cleared, a year back leaves them empty, and the next dates typed reload the orders.
     <Fact>
     Public Sub OrdersSource_YearBackWithoutDates_KeepsReloading()
         Dim z = Ui.Mark("J27")
@@ -135,7 +135,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J28: orders by period (TypZobr 1) sum the received orders per month and company, the chart
+    ' Orders by period (TypZobr 1) sum the received orders per month and company, the chart
     ' holds the same sums; by customer (TypZobr 2) the rows are the customers, largest first.
     <Fact>
     Public Sub OrdersActual_ByPeriodAndByCustomer_SumsTheOrders()
@@ -167,7 +167,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J29: orders compared by years: the month rows of each year's column sum that year's received orders;
+    ' Orders compared by years: the month rows of each year's column sum that year's received orders;
     ' the chart shows the months in the pivot's order, though a later year brings a month between earlier ones.
     <Fact>
     Public Sub OrdersCompareYears_SumsEachYearByMonth()
@@ -187,7 +187,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J30: the incoming orders evaluation sums the received orders of the period per month and company.
+    ' The incoming orders evaluation sums the received orders of the period per month and company.
     <Fact>
     Public Sub IncomingOrdersEvaluation_SumsPerMonthAndCompany()
         Dim z = Ui.Mark("J30")
@@ -208,7 +208,7 @@ Public Class FinanceTests
         Ui.Sql("insert into T_TPV2000_OdvOper_Full (klic_zakazky, id_zakazky, stav_zakazky, objednavka, cena_oper, cas_odvodu_hod) values (1, @p0, 'A', @p0, @p1, @p2)", zakazka, cena, hodiny)
     End Sub
 
-    ' J31: the margin table takes the invoices of each order less its production costs, and the
+    ' The margin table takes the invoices of each order less its production costs, and the
     ' average hourly rate over the production hours; an order with no hours has no rate (no
     ' division by zero); the related orders of the other company show. Zobraziť opens the
     ' order's detail with its invoices and profit.
@@ -253,8 +253,8 @@ Public Class FinanceTests
     End Sub
 #End Region
 
-#Region "Revenue (J32-J34)"
-    ' J32: the invoices source lists the period's sent invoices, not the cancelled, advance or
+#Region "Revenue"
+    ' The invoices source lists the period's sent invoices, not the cancelled, advance or
     ' intercompany ones; "Vylúč Fa" marks an invoice excluded, the refresh hides it unless
     ' "Zobr. vylúčené" is on, "Zruš vylúčenie" takes it back.
     <Fact>
@@ -285,7 +285,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J32/J33: an invoice excluded in the invoices source leaves the revenue sums, and comes back when included.
+    ' An invoice excluded in the invoices source leaves the revenue sums, and comes back when included.
     <Fact>
     Public Sub Revenue_ExcludedInvoice_LeavesTheSumsUntilIncluded()
         Dim z = Ui.Mark("J33v")
@@ -312,7 +312,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J33: revenue by period sums the invoices per month and company with totals; the chart holds
+    ' Revenue by period sums the invoices per month and company with totals; the chart holds
     ' the same sums, and Export writes the pivot to an .xlsx file.
     <Fact>
     Public Sub RevenueByPeriod_PivotChartAndExport_HoldTheInvoiceSums()
@@ -351,7 +351,7 @@ Public Class FinanceTests
         IO.File.Delete(subor)
     End Sub
 
-    ' J33: switching the period (week, month, quarter, year) regroups the same invoices.
+    ' Switching the period (week, month, quarter, year) regroups the same invoices.
     <Theory>
     <InlineData(1, "2074-W01", 100, 4)>
     <InlineData(2, "2075-01", 300, 3)>
@@ -374,7 +374,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J33: revenue by customer (TypZobr 2) and by type (TypZobr 3): the rows are the customers or
+    ' Revenue by customer (TypZobr 2) and by type (TypZobr 3): the rows are the customers or
     ' the invoice types, the largest sum first, the columns the years.
     <Theory>
     <InlineData(2, 2078, "J33 Veľká", "J33 Malá")>
@@ -396,7 +396,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J34: revenue compared by years: each year's column sums that year's counted invoices per month;
+    ' Revenue compared by years: each year's column sums that year's counted invoices per month;
     ' the chart shows the months in the pivot's order.
     <Fact>
     Public Sub RevenueCompareYears_SumsEachYearByMonth()
@@ -417,12 +417,12 @@ Public Class FinanceTests
     End Sub
 #End Region
 
-#Region "Accounting journal and added value (J35-J37)"
+#Region "Accounting journal and added value"
     Private Shared Sub Pohyb(spol As Integer, datum As Date, md As String, dal As String, suma As Decimal, Optional refAD As Integer = 100, Optional text As String = Nothing)
         Ui.Sql("insert into T_UctDennik (Spolocnost, Datum, DatZdPln, UMD, UD, Kc, RefAD, SText) values (@p0, @p1, @p1, @p2, @p3, @p4, @p5, @p6)", spol, datum, md, dal, suma, refAD, text)
     End Sub
 
-    ' J35: the journal source lists the period's entries, the last day's to its end, each with its
+    ' The journal source lists the period's entries, the last day's to its end, each with its
     ' company, year and month, and the intercompany ones only when asked.
     <Fact>
     Public Sub JournalSource_Period_ListsTheEntries()
@@ -443,7 +443,7 @@ Public Class FinanceTests
                End Sub)
     End Sub
 
-    ' J36: "Vytvoriť plán" adds only the year's missing months (zero plans), keeps the months
+    ' "Vytvoriť plán" adds only the year's missing months (zero plans), keeps the months
     ' already planned, and a plan typed month under month (Return, then Down) is saved; a value
     ' mistyped and dropped with Escape is typed again into the same cell.
     <Fact>
@@ -483,7 +483,7 @@ Public Class FinanceTests
         Assert.Equal({12000D, 8000D, 9500D, 0D, 0D}, Enumerable.Range(1, 5).Select(Function(m) CDec(Ui.Sql("select PlanVynosy from T_PridHodnPlan where Rok = 2013 and Mesiac = @p0", m))).ToArray())
     End Sub
 
-    ' J36: without a year no plan is made; the user is told to choose one.
+    ' Without a year no plan is made; the user is told to choose one.
     <Fact>
     Public Sub AddedValuePlan_NoYear_AddsNothing()
         Dim pred = CInt(Ui.Sql("select count(*) from T_PridHodnPlan"))
@@ -497,7 +497,7 @@ Public Class FinanceTests
         Assert.Equal(pred, CInt(Ui.Sql("select count(*) from T_PridHodnPlan")))
     End Sub
 
-    ' J37: actual added value (revenues less material from the journal, intercompany entries left
+    ' Actual added value (revenues less material from the journal, intercompany entries left
     ' out) beside the plan, month by month and cumulated; a zero plan leaves the percentage empty,
     ' and the months after the chosen one show no actual values.
     <Fact>

@@ -1,7 +1,7 @@
 ''' <summary>
-''' The imports of F_Import (J38-J42, Nastavenia › Importy) over the stand-ins of the accounting
-''' databases (Pohoda1, Pohoda2) and the production database (TPV2000), and the welding machines
-''' (J48-J51). Each test keeps to its own years, numbers and machine dates, since all tests share one
+''' The imports of F_Import (Nastavenia › Importy) over the stand-ins of the accounting
+''' databases (Pohoda1, Pohoda2) and the production database (TPV2000), and the welding machines.
+''' Each test keeps to its own years, numbers and machine dates, since all tests share one
 ''' database.
 ''' </summary>
 Public Class ImportTests
@@ -90,8 +90,8 @@ Public Class ImportTests
     End Function
 #End Region
 
-#Region "Imports (J38-J42)"
-    ' J38: the invoices of the chosen year come from both companies' databases into T_Fa, with the
+#Region "Imports"
+    ' The invoices of the chosen year come from both companies' databases into T_Fa, with the
     ' invoice type found from the number series; the year's old rows go, other years stay.
     <Fact>
     Public Sub ImportTrzby_ChosenYear_CopiesInvoicesOfBothCompanies()
@@ -112,7 +112,7 @@ Public Class ImportTests
         Assert.False(Zamknute())
     End Sub
 
-    ' J39: the journal entries of the chosen year come from both companies into T_UctDennik, under a
+    ' The journal entries of the chosen year come from both companies into T_UctDennik, under a
     ' progress caption that names the journal and is hidden at the end; the journal view marks the
     ' entries between the two companies.
     <Fact>
@@ -137,7 +137,7 @@ Public Class ImportTests
         Assert.False(Zamknute())
     End Sub
 
-    ' J40: the orders of every year that has a connection row come from both companies into T_Obj,
+    ' The orders of every year that has a connection row come from both companies into T_Obj,
     ' which is built again (orders typed in by hand and years without a connection stay out).
     <Fact>
     Public Sub ImportObjednavok_YearsWithConnection_RebuildOrders()
@@ -155,7 +155,7 @@ Public Class ImportTests
                      Riadky("select Cislo, Spol, RelTPObj, SpoluBezDPH, DatumRokMes, Mesiac from T_Obj where Cislo like @p0 order by Cislo", "%" & z))
     End Sub
 
-    ' J41: production data from TPV2000: the job becomes an order with its production orders,
+    ' Production data from TPV2000: the job becomes an order with its production orders,
     ' planned and reported operations and the workplace.
     <Fact>
     Public Sub ImportVyroba_CopiesJobsOperationsAndWorkplaces()
@@ -179,7 +179,7 @@ Public Class ImportTests
         Assert.NotEqual(DBNull.Value, Ui.Sql("select Kalk from T_CasAktualizacie where KodAkt = 0"))
     End Sub
 
-    ' J42: "import everything" runs the orders, the invoices and the journal of the year, not the
+    ' "import everything" runs the orders, the invoices and the journal of the year, not the
     ' production data.
     <Fact>
     Public Sub ImportVsetko_RunsOrdersInvoicesAndJournal_NotProduction()
@@ -200,7 +200,7 @@ Public Class ImportTests
 
     Private Shared klic As Integer = 5000
 
-    ' J38-J41 rule: importing again replaces the rows with the source's current ones, never doubles them.
+    ' Rule: importing again replaces the rows with the source's current ones, never doubles them.
     <Theory>
     <InlineData("Trzby", "update Pohoda1.dbo.FA set Kc0 = 300 where Cislo = @p0", "select sum(Kc0) from T_Fa where Cislo = @p0")>
     <InlineData("UctDennik", "update Pohoda1.dbo.pUD set Kc = 300 where Cislo = @p0", "select sum(Kc) from T_UctDennik where Cislo = @p0")>
@@ -221,7 +221,7 @@ Public Class ImportTests
         Assert.Equal(300D, CDec(Ui.Sql(vysledok, z)))
     End Sub
 
-    ' J38 rule: a year without its own connection row reads through the previous year's; with
+    ' Rule: a year without its own connection row reads through the previous year's; with
     ' neither, nothing is imported and the user is told.
     <Theory>
     <InlineData(2023, True)>
@@ -237,7 +237,7 @@ Public Class ImportTests
         Assert.False(Zamknute())
     End Sub
 
-    ' J39 rule: while another import holds the lock in T_Cis_Ini, the journal import asks first;
+    ' Rule: while another import holds the lock in T_Cis_Ini, the journal import asks first;
     ' declining leaves the year's rows and the other run's lock alone.
     <Fact>
     Public Sub ImportUctDennik_WhileAnotherImportRuns_IsRefused()
@@ -259,7 +259,7 @@ Public Class ImportTests
         End Try
     End Sub
 
-    ' J38/J39 rule: when the first company's database fails, the error is shown and the lock is
+    ' Rule: when the first company's database fails, the error is shown and the lock is
     ' released; invoices stop there, the journal still reads the second company.
     <Theory>
     <InlineData("Trzby", "T_Fa", 0)>
@@ -279,7 +279,7 @@ Public Class ImportTests
         End Try
     End Sub
 
-    ' J38 rule: when the second company's database fails, the first company's invoices stay, and
+    ' Rule: when the second company's database fails, the first company's invoices stay, and
     ' the last import time that the invoice screens show is not moved.
     <Fact>
     Public Sub ImportTrzby_SecondCompanyFails_KeepsLastImportTime()
@@ -299,8 +299,8 @@ Public Class ImportTests
     End Sub
 #End Region
 
-#Region "Welding machines (J48-J51)"
-    ' J48: the rows marked "^" of the workbook, up to "Koniec", are stored for the chosen machine
+#Region "Welding machines"
+    ' The rows marked "^" of the workbook, up to "Koniec", are stored for the chosen machine
     ' under a new import number and shown in the grid.
     <Fact>
     Public Sub Nahratie_Workbook_StoresMarkedRowsUpToKoniec()
@@ -334,7 +334,7 @@ Public Class ImportTests
         End Try
     End Sub
 
-    ' J48: a workbook without "Koniec" is read up to its last used row, and a row without energy is
+    ' A workbook without "Koniec" is read up to its last used row, and a row without energy is
     ' stored with energy 0.
     <Fact>
     Public Sub Nahratie_WorkbookWithoutKoniec_StoresRowsUpToTheLast()
@@ -365,7 +365,7 @@ Public Class ImportTests
         Ui.Sql("insert into T_ZvarackyZaznamy (Zvaracka, StartovaciCas, VyrobenyDielec, CasZvarania) values (@p0, @p1, @p2, 60)", zvaracka, cas, dielcov)
     End Sub
 
-    ' J49: the production count of a machine for the chosen dates, per day in the pivot and the chart.
+    ' The production count of a machine for the chosen dates, per day in the pivot and the chart.
     <Fact>
     Public Sub PocetnostVyroby_MachineAndDates_CountsPartsPerDay()
         Zvaranie("33242321", #3/2/2041 8:00:00 AM#, 3)
@@ -395,7 +395,7 @@ Public Class ImportTests
                End Sub)
     End Sub
 
-    ' J49 rule: "Po zmenách" splits each day into the shift up to 15:00:00 and the one after it.
+    ' Rule: "Po zmenách" splits each day into the shift up to 15:00:00 and the one after it.
     <Fact>
     Public Sub PocetnostVyroby_PoZmenach_SplitsDaysAtThreeOClock()
         Zvaranie("33074193", #6/2/2041 8:00:00 AM#, 3)
@@ -415,7 +415,7 @@ Public Class ImportTests
                End Sub)
     End Sub
 
-    ' J50: the maintenance plan of a machine for the dates typed with digits and dots into the empty date
+    ' The maintenance plan of a machine for the dates typed with digits and dots into the empty date
     ' fields, the first taken as the second is clicked, the second with Return; a new entry is saved for the
     ' chosen machine, a deleted one is gone from the table.
     <Fact>
@@ -500,7 +500,7 @@ Public Class ImportTests
                End Sub)
     End Sub
 
-    ' J51: the machines whose addresses answer (the settings point at this machine) show green.
+    ' The machines whose addresses answer (the settings point at this machine) show green.
     <Fact>
     Public Sub StavZariadenia_AnsweringMachines_ShowGreen()
         Ui.Run(Sub()

@@ -1,11 +1,11 @@
 ''' <summary>
-''' The production part (J17-J25) and the devices (J26): forms opened from the ribbon as F_Main opens
+''' The production part and the devices: forms opened from the ribbon as F_Main opens
 ''' them, over rows written into the base tables that TPV2000_Import fills. Each test keeps to its own
 ''' years, workplaces and orders, since all tests share one database.
 ''' </summary>
 Public Class ProductionTests
 
-    ' J17: source operations, summed per month and order for the chosen dates; the exclusion rule shown.
+    ' Source operations, summed per month and order for the chosen dates; the exclusion rule shown.
     <Fact>
     Public Sub OdvedeneOperacie_GroupedByMonthAndOrder_SumsHoursAndOutput()
         Prac(9171, "Lis J17")
@@ -35,7 +35,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J18: costing operations with their workplace, order and procedure joined.
+    ' Costing operations with their workplace, order and procedure joined.
     <Fact>
     Public Sub OperacieKalk_Open_ShowsOperationWithWorkplace()
         Prac(9181, "Zváranie J18")
@@ -52,7 +52,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J19: the workplaces with their costing workplace.
+    ' The workplaces with their costing workplace.
     <Fact>
     Public Sub Pracoviska_Open_ListsWorkplaceWithCostingName()
         Prac(9191, "Lakovňa J19")
@@ -68,7 +68,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J20: the monthly plan hours from the average (F_VypPlanHodZPriemVyk confirmed) for the rows picked
+    ' The monthly plan hours from the average (F_VypPlanHodZPriemVyk confirmed) for the rows picked
     ' with a click and a Ctrl+click, saved; the year's other row is left as it was. January's coefficient,
     ' typed with Return and left by clicking the button, is saved and used.
     <Fact>
@@ -113,7 +113,7 @@ Public Class ProductionTests
         End Try
     End Sub
 
-    ' J20 rule: "Vytvoriť plán" adds a zero row for each workplace that has none for the year, only once.
+    ' Rule: "Vytvoriť plán" adds a zero row for each workplace that has none for the year, only once.
     <Fact>
     Public Sub PracoviskaPlan_VytvoritPlan_AddsOnlyMissingWorkplaces()
         Prac(9202, "Píla J20")
@@ -134,7 +134,7 @@ Public Class ProductionTests
         Assert.Equal(0, CInt(Ui.Sql("SELECT PlanMes12 + Sadzba FROM T_Pracoviska_Plan_Rocny WHERE Rok = 2015 AND KodPrac = 9203")))
     End Sub
 
-    ' J21: output by operations in the chosen dates, each row marked whether the exclusion rule hits it.
+    ' Output by operations in the chosen dates, each row marked whether the exclusion rule hits it.
     <Fact>
     Public Sub VykonyPoOperPoSprac_Dates_ShowRowsOfRangeOnly()
         Prac(9211, "Sústruh J21")
@@ -156,7 +156,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J21 rule "Vylúčiť" (on when the form opens): overhead orders (REA/ZRA/ZRJ at 3rd place, Réžia,
+    ' Rule "Vylúčiť" (on when the form opens): overhead orders (REA/ZRA/ZRJ at 3rd place, Réžia,
     ' Messer) and the overhead workplaces are marked, and dropped when it is on; "Čo je vylúčené" shows the rule.
     <Fact>
     Public Sub VykonyPoOperPoSprac_Vyluc_DropsOverheadOrdersAndWorkplaces()
@@ -188,7 +188,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J22: plan against actual per workplace and month; "Čo je vylúčené" tells the rule.
+    ' Plan against actual per workplace and month; "Čo je vylúčené" tells the rule.
     <Fact>
     Public Sub VykonyPoPracMes_Year_PlanAgainstActualPerMonth()
         Prac(9221, "Brúska J22")
@@ -212,7 +212,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J23: monthly output of the year, 12 months with the empty ones as 0, in the grid and the chart;
+    ' Monthly output of the year, 12 months with the empty ones as 0, in the grid and the chart;
     ' a month without plan has no percentage (no division by zero).
     <Fact>
     Public Sub VykonyMesacne_Year_SumsWorkplacesPerMonth_EmptyPercentWithoutPlan()
@@ -238,7 +238,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J24: cumulative output from January to each month; with no plan yet the percentage is 0, so the
+    ' Cumulative output from January to each month; with no plan yet the percentage is 0, so the
     ' form's dial and the print form can read it.
     <Fact>
     Public Sub VykonyMesacneKum_Year_AddsUpMonths()
@@ -261,7 +261,7 @@ Public Class ProductionTests
         Assert.Equal(0D, CDec(Ui.Sql("SELECT PercVyk FROM V_VykVyrMes_Kumul_Dopl WHERE Rok = 2012 AND Mesiac = 1")))
     End Sub
 
-    ' J25: the printed report of the chosen year and month: monthly and cumulative subreports with
+    ' The printed report of the chosen year and month: monthly and cumulative subreports with
     ' the actuals up to that month and the cumulative percentage.
     <Fact>
     Public Sub VykonyTlac_Tlac_PreviewShowsChosenYearMonths()
@@ -301,7 +301,7 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' J26: the device list filtered by a search text, a device deleted, and one changed on its card,
+    ' The device list filtered by a search text, a device deleted, and one changed on its card,
     ' its customer picked in the drop-down.
     <Fact>
     Public Sub Zariadenia_FilterDeleteAndCard_UpdateTheDevices()
@@ -345,7 +345,7 @@ Public Class ProductionTests
         Assert.Equal(zakaznik, CInt(Ui.Sql("SELECT kodZakaznik FROM T_Zariadenia WHERE kodZariadenia = @p0", kodB)))
     End Sub
 
-    ' J26 error path: a device that other rows still refer to is not deleted (SQL error 547 told as a warning).
+    ' Error path: a device that other rows still refer to is not deleted (SQL error 547 told as a warning).
     <Fact>
     Public Sub Zariadenia_ZmazatPouzite_WarnsAndKeepsDevice()
         Dim kod = Ui.Sql("INSERT INTO T_Zariadenia (typZariadenia, serioveCislo) VALUES ('Kompresor', 'J26B-SN-C'); SELECT SCOPE_IDENTITY()")

@@ -1,5 +1,5 @@
 Public Class SessionTests
-    ' J01: log in through F_login; F_Main opens for that user.
+    ' Log in through F_login; F_Main opens for that user.
     <Fact>
     Public Sub Login_OpensMainWindowForTheUser()
         Ui.Run(Sub()
@@ -18,7 +18,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' J01 rule: an account without PristProgram, a wrong password or an empty password opens no main window.
+    ' Rule: an account without PristProgram, a wrong password or an empty password opens no main window.
     <Theory>
     <InlineData(False, "pw", "Neúspešné prihlásenie")>
     <InlineData(True, "wrong", "Neúspešné prihlásenie")>
@@ -41,7 +41,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' J01 rule: a server that takes the connection but never answers ends the login with an error
+    ' Rule: a server that takes the connection but never answers ends the login with an error
     ' within the connect timeout, rather than holding the login form.
     <Fact>
     Public Sub Login_ServerNotAnswering_ShowsError()
@@ -67,7 +67,7 @@ Public Class SessionTests
         tichy.Stop()
     End Sub
 
-    ' J01 rule: F_Main.NastavFormPristup enables each ribbon part from the logged-in user's rights.
+    ' Rule: F_Main.NastavFormPristup enables each ribbon part from the logged-in user's rights.
     <Fact>
     Public Sub Login_RightsOfTheUser_EnableTheirRibbonParts()
         Dim login = NewUser(vyroba:=0, trzby:=1, obj:=0, uctDennik:=2)
@@ -84,7 +84,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' J02: "Nastavenie" tab of F_login saves server and database; the next login form starts with them.
+    ' "Nastavenie" tab of F_login saves server and database; the next login form starts with them.
     <Fact>
     Public Sub LoginSettings_Save_NextLoginFormShowsThem()
         Dim databaza = "J02_" & Ui.Mark()
@@ -109,7 +109,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' J03: status bar "Zmena hesla" changes the logged-in user's password.
+    ' Status bar "Zmena hesla" changes the logged-in user's password.
     <Fact>
     Public Sub ChangePassword_FromStatusBar_StoresNewPassword()
         Dim login = NewUser(admin:=True)
@@ -124,7 +124,7 @@ Public Class SessionTests
         Assert.Equal("nove", Ui.Sql("select Heslo from T_Uzivatelia where Login = @p0", login))
     End Sub
 
-    ' J03 rule: a user who is not an administrator must give the right old password, and the new one twice alike; else the password stays.
+    ' Rule: a user who is not an administrator must give the right old password, and the new one twice alike; else the password stays.
     <Fact>
     Public Sub ChangePassword_WrongOldOrUnequalNew_KeepsPassword()
         Dim login = NewUser()
@@ -146,7 +146,7 @@ Public Class SessionTests
         Assert.Equal("nove", Ui.Sql("select Heslo from T_Uzivatelia where Login = @p0", login))
     End Sub
 
-    ' J04: status bar "Záložky hore", "Kopírovať iba bunku" and the skin are kept in the settings, which the
+    ' Status bar "Záložky hore", "Kopírovať iba bunku" and the skin are kept in the settings, which the
     ' program saves as it ends (My.Application's Shutdown): the next start has them, its login form the last
     ' login, and a setting still at its default (the server) keeps it.
     <Fact>
@@ -191,7 +191,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' J05: Nastavenia > "O programe" opens the About window on its own, not as a tab.
+    ' Nastavenia > "O programe" opens the About window on its own, not as a tab.
     <Fact>
     Public Sub About_Opens_AsSeparateWindow()
         Ui.Run(Sub()
@@ -205,7 +205,7 @@ Public Class SessionTests
                End Sub)
     End Sub
 
-    ' B1: F_Main's reminder timer opens F_Pripomienka with the user's due contacts.
+    ' F_Main's reminder timer opens F_Pripomienka with the user's due contacts.
     <Fact>
     Public Sub Reminders_Due_OpenReminderWindow()
         Dim login = NewUser()
@@ -222,7 +222,7 @@ Public Class SessionTests
                       End Sub)
     End Sub
 
-    ' B1 rule: closing the reminder window snoozes reminders; a window that closes itself when its list empties does not.
+    ' Rule: closing the reminder window snoozes reminders; a window that closes itself when its list empties does not.
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
@@ -247,7 +247,7 @@ Public Class SessionTests
         Ui.Sql("update T_Firmy_Kontakty set Pripominat = 0 where KontaktKto = @p0", kod)
     End Sub
 
-    ' B2: at the time set in T_Cis_Ini, F_Main's Timer1 imports the invoices of AutoImportRok1.
+    ' At the time set in T_Cis_Ini, F_Main's Timer1 imports the invoices of AutoImportRok1.
     <Fact>
     Public Sub AutoImport_AtScheduledTime_ImportsYear1()
         Dim cislo = "B2" & Ui.Mark()
@@ -267,7 +267,7 @@ Public Class SessionTests
         Assert.Equal(False, Ui.Sql("select BeziImport from T_Cis_Ini where KodCisIni = 0"))
     End Sub
 
-    ' B2 rule: a start after the scheduled time moves the run to the next day instead of importing at once.
+    ' Rule: a start after the scheduled time moves the run to the next day instead of importing at once.
     <Fact>
     Public Sub AutoImport_StartAfterScheduledTime_WaitsForNextDay()
         Dim cislo = "B2" & Ui.Mark()
@@ -284,7 +284,7 @@ Public Class SessionTests
         Assert.Equal(0, Ui.Sql("select count(*) from T_Fa where Cislo = @p0", cislo))
     End Sub
 
-    ' B2 rule: the import lock in T_Cis_Ini. Declining leaves the other run's lock and data alone; continuing takes the lock over and releases it at the end.
+    ' Rule: the import lock in T_Cis_Ini. Declining leaves the other run's lock and data alone; continuing takes the lock over and releases it at the end.
     <Theory>
     <InlineData("No")>
     <InlineData("Yes")>

@@ -1,5 +1,5 @@
 Public Class SettingsTests
-    ' J43: "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account.
+    ' "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account.
     <Fact>
     Public Sub Users_AddThroughDialog_SavedAndListed()
         Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
@@ -21,7 +21,7 @@ Public Class SettingsTests
         Assert.Equal(1, Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0 and Meno = @p1 and PristProgram = 1 and Aktiv = 1 and PristTrzby = 1", login, "Nový " & login))
     End Sub
 
-    ' J43 rule: F_Uzivatel refuses to save without a name; leaving it then drops the new account.
+    ' Rule: F_Uzivatel refuses to save without a name; leaving it then drops the new account.
     <Fact>
     Public Sub Users_WithoutName_NotSaved()
         Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
@@ -43,7 +43,7 @@ Public Class SettingsTests
         Assert.Equal(0, Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0", login))
     End Sub
 
-    ' J43 rule: Zmazať deletes the focused account after asking; one that other rows refer to stays, and the user is told to deactivate it.
+    ' Rule: Zmazať deletes the focused account after asking; one that other rows refer to stays, and the user is told to deactivate it.
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
@@ -63,7 +63,7 @@ Public Class SettingsTests
         Assert.Equal(If(naviazany, 1, 0), Ui.Sql("select count(*) from T_Uzivatelia where Login = @p0", login))
     End Sub
 
-    ' J44: Nastavenia > "Rôzne" (F_Cis_Ini) saves the automatic import schedule and folders in T_Cis_Ini.
+    ' Nastavenia > "Rôzne" (F_Cis_Ini) saves the automatic import schedule and folders in T_Cis_Ini.
     <Fact>
     Public Sub ProgramSettings_Save_StoresScheduleInCisIni()
         Try
@@ -82,7 +82,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' J44 rule: the costing folder is always required; hour, minute and year 1 only while the automatic import is on.
+    ' Rule: the costing folder is always required; hour, minute and year 1 only while the automatic import is on.
     <Theory>
     <InlineData(False, 5, Nothing)>
     <InlineData(True, Nothing, "/tmp/kalk")>
@@ -100,7 +100,7 @@ Public Class SettingsTests
         Assert.Equal(povodne, Ui.Sql("select AutoImportMinuta from T_Cis_Ini where KodCisIni = 0"))
     End Sub
 
-    ' J44 rule: saving the settings is optimistic; a row changed meanwhile (an import took the lock) is not overwritten.
+    ' Rule: saving the settings is optimistic; a row changed meanwhile (an import took the lock) is not overwritten.
     <Fact>
     Public Sub ProgramSettings_RowChangedMeanwhile_NotOverwritten()
         Dim povodne = Ui.Sql("select KalkAdr from T_Cis_Ini where KodCisIni = 0")
@@ -120,7 +120,7 @@ Public Class SettingsTests
         End Try
     End Sub
 
-    ' J45: "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year;
+    ' "Pripojovacie reťazce POHODA" (F_PripRetazce) adds a company's connection string for a year;
     ' Tab goes from Pridať (past Uložiť) to the new row's drop-down company cell, whose first typed key opens
     ' its editor; the company is typed there and Tab goes on to the year, as a user types them.
     <Fact>
@@ -141,7 +141,7 @@ Public Class SettingsTests
         Assert.Equal(1, Ui.Sql("select count(*) from T_Cis_PripRet where Spol = 2 and Rok = 1999 and PripRetazec = @p0", retazec))
     End Sub
 
-    ' J46: "Typy firmy" (F_Cis_TypyFirmy) adds a firm type and deletes it again.
+    ' "Typy firmy" (F_Cis_TypyFirmy) adds a firm type and deletes it again.
     <Fact>
     Public Sub FirmTypes_AddThenDelete_Saved()
         Dim typ = Ui.Mark("J46")
@@ -159,7 +159,7 @@ Public Class SettingsTests
         Assert.Equal(0, Ui.Sql("select count(*) from T_Cis_TypyFirmy where TypFirmy = @p0", typ))
     End Sub
 
-    ' J47: "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
+    ' "Moduly a typy súborov": new file types from the Typy súborov dialog (saved and reloaded into the
     ' program's lists), then two new modules, the first with two of them and the second with one, whose first
     ' letters (in small letters) are typed into its cell and taken by a click below the rows, which closes the
     ' cell's editor; saved by Uložiť. Opened again, each module lists its own types, Vymazať deletes a type,
