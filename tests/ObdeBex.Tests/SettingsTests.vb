@@ -1,12 +1,14 @@
 Public Class SettingsTests
-    ' "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account.
+    ' "Užívatelia" lists the accounts; Pridať opens F_Uzivatel, whose OK saves the new account, also while
+    ' the list filtered by the new login is still empty.
     <Fact>
     Public Sub Users_AddThroughDialog_SavedAndListed()
         Dim login = "u" & Guid.NewGuid().ToString("N").Substring(0, 10)
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of F_Uzivatelia)(Function(m) m.btnUzivatelia)
                    Assert.True(f.gwUzivatelia.RowCount > 0)
-                   f.gwUzivatelia.FocusedRowHandle = 0
+                   f.colLogin.FilterInfo = New DevExpress.XtraGrid.Columns.ColumnFilterInfo("[Login] = '" & login & "'")
+                   Assert.Equal(0, f.gwUzivatelia.RowCount)
                    Ui.Answering(Sub() f.B_pridat.PerformClick(),
                                 Ui.InDialog(Of F_Uzivatel)(Sub(d)
                                                                d.eMeno.EditValue = "Nový " & login
