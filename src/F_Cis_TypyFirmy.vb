@@ -46,7 +46,7 @@ Public Class F_Cis_TypyFirmy
         ' Push pending edits of the current row before a new row is started.
         Me.TCisTypyFirmyBindingSource.EndEdit()
         Me.gwTypyFirmy.AddNewRow()
-        Me.gwTypyFirmy.SelectRow(-2147483647)
+        Me.gwTypyFirmy.SelectRow(DevExpress.XtraGrid.GridControl.NewItemRowHandle)
     End Sub
 
 

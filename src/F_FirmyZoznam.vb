@@ -291,9 +291,9 @@ Public Class F_FirmyZoznam
         Try
             aView = CType(sender, GridView)
 
-            ' -999997 is the auto-filter row handle, which has no data row. The focused row keeps
-            ' its normal highlight so focus stays visible.
-            If (e.RowHandle <> -999997) And (aView.GetRowCellValue(e.RowHandle, colVymazane) = True) Then
+            ' The auto-filter row has no data row. The focused row keeps its normal highlight so
+            ' focus stays visible.
+            If (e.RowHandle <> GridControl.AutoFilterRowHandle) And (aView.GetRowCellValue(e.RowHandle, colVymazane) = True) Then
                 If e.RowHandle <> aView.FocusedRowHandle Then
                     e.Appearance.BackColor = Color.Silver
                     e.Appearance.ForeColor = Color.Black
@@ -373,7 +373,7 @@ Public Class F_FirmyZoznam
     Private Sub VybratFirmu()
         Dim r As Object
 
-        r = CType(gwFirmy.GetFocusedRowCellValue(colKodFirmy), Object)
+        r = gwFirmy.GetFocusedRowCellValue(colKodFirmy)
 
         If prazdna(r) Then Return
 
