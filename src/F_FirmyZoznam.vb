@@ -385,13 +385,13 @@ Public Class F_FirmyZoznam
 
     Private Sub EC_fulltext_KeyDown(sender As Object, e As KeyEventArgs) Handles EC_fulltext.KeyDown
         Try
-            ' 13 is Enter and reruns the search. 46 is Delete and clears the whole search text,
-            ' not one character, then reloads.
-            If e.KeyCode = 13 Then 'Enter
+            ' Enter reruns the search. Delete clears the whole search text, not one character,
+            ' then reloads.
+            If e.KeyCode = Keys.Enter Then
                 filtruj()
             End If
 
-            If e.KeyCode = 46 Then 'Del
+            If e.KeyCode = Keys.Delete Then
                 sender.editvalue = Nothing
                 filtruj()
             End If

@@ -507,13 +507,13 @@ Public Class fZariadenia
                                                                         vpNazovPartnera.KeyDown, vpMiestoZariadenia.KeyDown
 
         Try
-            ' 13 is Enter and re-queries with the current text. 46 is Delete, which clears the
-            ' whole field rather than a single character, then re-queries.
-            If e.KeyCode = 13 Then
+            ' Enter re-queries with the current text. Delete clears the whole field rather than a
+            ' single character, then re-queries.
+            If e.KeyCode = Keys.Enter Then
                 Call filtruj()
             End If
 
-            If e.KeyCode = 46 Then
+            If e.KeyCode = Keys.Delete Then
                 ' sender is Object here, so this assignment is late-bound. Every control in the
                 ' Handles list must expose EditValue.
                 sender.editvalue = Nothing
