@@ -206,7 +206,7 @@ Partial Public Class F_FirmaKontakt
                 obyčajnýText = T_Firmy_KontaktyBindingSource.Current("Popis").ToString
             End If
 
-            Dim rtf = CType(Nothing, String)
+            Dim rtf As String = Nothing
             ' A key above zero is needed because a record not yet saved has no PopisRtf.
             If n = 0 AndAlso _KodKont > 0 Then
                 Using con As New SqlConnection(My.Settings.ConnString)
