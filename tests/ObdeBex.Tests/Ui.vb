@@ -191,9 +191,9 @@ Public Module Ui
         Return f
     End Function
 
-    ''' <summary>Marks a test's rows (the job and 8 random characters), so tests that share the database see only their own.</summary>
-    Public Function Mark(Optional job As String = "") As String
-        Return If(job = "", "", job & " ") & Guid.NewGuid().ToString("N").Substring(0, 8)
+    ''' <summary>Marks a test's rows (the prefix and 8 random characters), so tests that share the database see only their own.</summary>
+    Public Function Mark(Optional prefix As String = "") As String
+        Return If(prefix = "", "", prefix & " ") & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
     Public Function AllControls(parent As Control) As IEnumerable(Of Control)
