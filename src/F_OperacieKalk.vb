@@ -6,6 +6,8 @@ Public Class F_OperacieKalk
             ' The last day of the year is built from its parts, so it does not depend on the current culture.
             eDo.DateTime = New DateTime(datetime_server.Year, 12, 31)
             Call filtruj()
+            AddHandler eOd.EditValueChanged, AddressOf datum_EditValueChanged
+            AddHandler eDo.EditValueChanged, AddressOf datum_EditValueChanged
         Catch ex As Exception
             zobr_chybu(Reflection.MethodBase.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
         Finally
@@ -21,6 +23,11 @@ Public Class F_OperacieKalk
 
             Dim str As String = "SELECT  * "
             str += " FROM V_Operacie "
+            ' The dates are those on which the operation was done (T_OperacieOdpis.Kdy), as the date
+            ' fields' tooltips say; the whole last day counts.
+            If eOd.EditValue IsNot Nothing AndAlso eDo.EditValue IsNot Nothing Then
+                str_filter = " and exists (select * from T_OperacieOdpis od where od.Prikaz = V_Operacie.Prikaz and od.Ip = V_Operacie.ip and od.Co = V_Operacie.Co and od.Kdy >= @od and od.Kdy < @do) "
+            End If
 
             str += " where 1=1 " & str_filter
 
@@ -30,6 +37,10 @@ Public Class F_OperacieKalk
             Using objSqlConnection As New SqlClient.SqlConnection(My.Settings.ConnString)
                 objSqlConnection.Open()
                 da = New SqlClient.SqlDataAdapter(str, objSqlConnection)
+                If str_filter <> "" Then
+                    da.SelectCommand.Parameters.AddWithValue("@od", eOd.DateTime.Date)
+                    da.SelectCommand.Parameters.AddWithValue("@do", eDo.DateTime.Date.AddDays(1))
+                End If
                 da.Fill(SQLDataDS, "V_Operacie")
                 objSqlConnection.Close()
             End Using

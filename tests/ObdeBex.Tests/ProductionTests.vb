@@ -35,14 +35,20 @@ Public Class ProductionTests
                End Sub)
     End Sub
 
-    ' Costing operations with their workplace, order and procedure joined.
+    ' Costing operations with their workplace, order and procedure joined, for the operations
+    ' done between the dates (the whole last day counts).
     <Fact>
     Public Sub OperacieKalk_Open_ShowsOperationWithWorkplace()
         Prac(9181, "Zváranie J18")
-        Odpis("J18-A", 9181, #5/5/2013#, 1D, 1D)
+        Odpis("J18-A", 9181, #5/5/2013 10:00:00 PM#, 1D, 1D)
         Ui.Run(Sub()
                    Dim f = Ui.OpenScreen(Of F_OperacieKalk)(Function(m) m.btnOperacie)
                    Try
+                       Assert.Empty(f.SQLDataDS.Tables("V_Operacie").Select("Prikaz = 'J18-A'"))
+                       Ui.Answering(Sub()
+                                        f.eOd.EditValue = #5/5/2013#
+                                        f.eDo.EditValue = #5/5/2013#
+                                    End Sub)
                        Dim r = f.SQLDataDS.Tables("V_Operacie").Select("Prikaz = 'J18-A'").Single()
                        Assert.Equal("Zváranie J18", r("NazovPracoviska"))
                        Assert.Same(f.BS_Operacie, f.PivotGridControl1.DataSource)
