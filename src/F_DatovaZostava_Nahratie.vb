@@ -109,9 +109,10 @@ Public Class F_DatovaZostava_Nahratie
                             dataTableZvaracky.Rows.Add(StartovaciCas, CasSvarania.Replace(".", ","), Prud.Replace(".", ","), Napatie.Replace(".", ","))
                         End If
                     Catch ex As Exception
+                        zobr_chybu(System.Reflection.MethodBase.GetCurrentMethod().Name + vbNewLine + vbNewLine + ex.ToString)
                     Finally
                         ' Runs even when a row throws, so the scan always moves on; a failing row is
-                        ' skipped without a message.
+                        ' skipped once its error is shown.
                         i += 1
                     End Try
                 Loop
