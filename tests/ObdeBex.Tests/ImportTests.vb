@@ -301,7 +301,8 @@ Public Class ImportTests
 
 #Region "Welding machines"
     ' The rows marked "^" of the workbook, up to "Koniec", are stored for the chosen machine
-    ' under a new import number and shown in the grid.
+    ' under a new import number and shown in the grid; a marked row that cannot be read shows
+    ' its error and is left out.
     <Fact>
     Public Sub Nahratie_Workbook_StoresMarkedRowsUpToKoniec()
         Dim subor = IO.Path.Combine(IO.Path.GetTempPath(), "J48-" & Ui.Mark() & ".xlsx")
@@ -312,6 +313,7 @@ Public Class ImportTests
         t.Rows.Add("Záznamy zvárania")
         t.Rows.Add("^", "Číslo", "Štart", "Čas", "Prúd", "Napätie", "", "", "Energia")
         t.Rows.Add("^", "1", "05. 03. 2042 08:15:00", "12.5 s", "150.5 A", "22.5 V", "", "", "3.2 kJ")
+        t.Rows.Add("^", "5", "05. 03. 2042 8:20", "1 s", "1 A", "1 V", "", "", "1 kJ")
         t.Rows.Add("x", "2", "05. 03. 2042 09:00:00", "1 s", "1 A", "1 V", "", "", "1 kJ")
         t.Rows.Add("^", "3", "05. 03. 2042 16:30:10", "20 s", "160 A", "23 V", "", "", "4 kJ")
         t.Rows.Add("Koniec")
@@ -322,8 +324,10 @@ Public Class ImportTests
             Ui.Run(Sub()
                        Dim f = Ui.OpenScreen(Of F_DatovaZostava_Nahratie)(Function(m) m.BarButtonItem26)
                        f.vpZariadenie.EditValue = "04180"
-                       Dim okna = Ui.Answering(Sub() f.btnNahrajZvarackyDoGridu.PerformClick(), subor, "OK")
+                       Dim chyby As New List(Of String)
+                       Dim okna = Ui.Answering(Sub() f.btnNahrajZvarackyDoGridu.PerformClick(), {subor, "OK"}, chyby)
                        Assert.Contains("Koniec", okna.Last())
+                       Assert.Contains("NahrajZvarackyDoGriduZXLS", Assert.Single(chyby))
                        Assert.Equal(2, CType(f.GridControl1.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount)
                        f.Close()
                    End Sub)
