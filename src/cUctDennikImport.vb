@@ -3,13 +3,16 @@ Public Class cUctDennikImport
     Dim _eProgress As DevExpress.XtraBars.BarEditItem
     Dim _RepositoryItemProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
     Dim ZapI As Integer = 0
+    Dim _conn As SqlConnection
+    Dim _tran As SqlTransaction
 
 
 
     ''' <summary>
     ''' Returns 1 when the run finished, 0 when the user declined to run alongside another import,
-    ''' and -1 on an exception. Per-row and per-company errors are shown inside ImpUctDennik and
-    ''' PridajPohyb, so they still end in 1.
+    ''' and -1 when a company's connection string is missing or its import fails, or on another
+    ''' exception; only 1 commits the run. Per-row errors are shown inside PridajPohyb, so they
+    ''' still end in 1.
     ''' </summary>
     Public Function StartImportUD(r As Integer) As Integer
         ZapI = 0
@@ -34,50 +37,52 @@ Public Class cUctDennikImport
             ' Codes 1 and 2 are the same values passed as Spol and stored in Spolocnost.
             Dim master As String = M_Rozne.GetPripRetPohoda(1, r)
             Dim agacr As String = M_Rozne.GetPripRetPohoda(2, r)
-            Using conn As SqlConnection = New SqlConnection(My.Settings.ConnString)
-                Dim vystup As String
-                ' The whole year is removed before any copy and outside a transaction. If a copy
-                ' fails, the year stays partly filled until the next run.
-                vystup = "delete T_UctDennik where year(datum)=@rok "
-                conn.Open()
-                Dim cmd As New SqlCommand(vystup, conn)
-                cmd.Parameters.AddWithValue("@rok", r)
-                cmd.CommandType = Data.CommandType.Text
-                cmd.ExecuteNonQuery()
-            End Using
+            Dim vystup As String
+            ' The whole year is removed in the run's transaction, which is committed only after
+            ' both companies and the update time are written; any other way out rolls it back.
+            vystup = "delete T_UctDennik where year(datum)=@rok "
+            _conn = New SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
+            Dim cmd As New SqlCommand(vystup, _conn, _tran)
+            cmd.Parameters.AddWithValue("@rok", r)
+            cmd.CommandType = Data.CommandType.Text
+            cmd.ExecuteNonQuery()
 
-            ' An empty connection string skips only that company. The other company is still
-            ' imported and the update time is still written.
+            ' An empty connection string stops the run, so neither company is imported and the
+            ' year's rows stay as they were.
             If Not M_Rozne.prazdna(master) Then
                 ImpUctDennik(master, 1, r)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show("Nepodarilo sa zistiť akt. prip. retazec do pohody pre Bravelix s.r.o.", "Chyba", MessageBoxButtons.OK)
+                Return -1
             End If
 
             If Not M_Rozne.prazdna(agacr) Then
                 ImpUctDennik(agacr, 2, r)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show("Nepodarilo sa zistiť akt. prip. retazec do pohody pre ZALTEZA s.r.o.", "Chyba", MessageBoxButtons.OK)
+                Return -1
             End If
 
-            Using conn As SqlConnection = New SqlConnection(My.Settings.ConnString)
-                Dim vystup1 As String
-                ' Only the row with KodAkt = 0 is updated. If that row is missing, nothing is
-                ' recorded.
-                vystup1 = "update T_CasAktualizacie set UctDennik = @UctDennik where KodAkt = 0 "
-                conn.Open()
-                Dim cmd As New SqlCommand(vystup1, conn)
-                ' Uses server time rather than the workstation clock, matching the time written
-                ' with the lock.
-                cmd.Parameters.AddWithValue("@UctDennik", M_Rozne.datetime_server)
-                cmd.CommandType = Data.CommandType.Text
-                cmd.ExecuteNonQuery()
-            End Using
+            Dim vystup1 As String
+            ' Only the row with KodAkt = 0 is updated. If that row is missing, nothing is
+            ' recorded.
+            vystup1 = "update T_CasAktualizacie set UctDennik = @UctDennik where KodAkt = 0 "
+            cmd = New SqlCommand(vystup1, _conn, _tran)
+            ' Uses server time rather than the workstation clock, matching the time written
+            ' with the lock.
+            cmd.Parameters.AddWithValue("@UctDennik", M_Rozne.datetime_server)
+            cmd.CommandType = Data.CommandType.Text
+            cmd.ExecuteNonQuery()
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
             Return -1
         Finally
+            ' Disposing the connection rolls back a run that was not committed.
+            If _conn IsNot Nothing Then _conn.Dispose()
             If ZapI = 1 Then
                 M_Rozne.VymazBeziImport()
             End If
@@ -85,8 +90,8 @@ Public Class cUctDennikImport
     End Function
 
     ''' <summary>
-    ''' r arrives as an Integer year and is converted to String here. Errors are shown and
-    ''' swallowed, so the caller carries on with the next company.
+    ''' r arrives as an Integer year and is converted to String here. Errors go up to
+    ''' StartImportUD, which shows them and rolls the run back.
     ''' </summary>
     Private Sub ImpUctDennik(ByVal sstring As String, ByVal Spol As Integer, r As String)
         Try
@@ -128,49 +133,45 @@ Public Class cUctDennikImport
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Catch ex As Exception
-            M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
+            Throw
         End Try
     End Sub
 
 
     ''' <summary>
-    ''' Opens a new connection for every row. Spolocnost is stored with ID so that equal IDs from
-    ''' the two companies can coexist.
+    ''' Inserts on the run's connection and transaction. Spolocnost is stored with ID so that equal
+    ''' IDs from the two companies can coexist.
     ''' </summary>
     Private Function PridajPohyb(ByVal r As DataRow, ByVal Spol As Integer) As Integer
         Try
 
 
-            Using conn As SqlConnection = New SqlConnection(My.Settings.ConnString)
-                conn.Open()
+            Dim vystup As String
+            vystup = "insert into T_UctDennik "
+            vystup &= "( Spolocnost ,ID, Datum,DAtZdPln,Cislo, SText, UMD,UD, Kc, CisloZAK, ParSym,ParSym2,RefAD,Firma,ParICO,DatCreate,DatSave)"
+            vystup &= " values (@Spolocnost,@ID, @Datum,@DAtZdPln,@Cislo, @SText, @UMD,@UD, @Kc, @CisloZAK, @ParSym,@ParSym2,@RefAD,@Firma,@ParICO,@DatCreate,@DatSave)"
 
-                Dim vystup As String
-                vystup = "insert into T_UctDennik "
-                vystup &= "( Spolocnost ,ID, Datum,DAtZdPln,Cislo, SText, UMD,UD, Kc, CisloZAK, ParSym,ParSym2,RefAD,Firma,ParICO,DatCreate,DatSave)"
-                vystup &= " values (@Spolocnost,@ID, @Datum,@DAtZdPln,@Cislo, @SText, @UMD,@UD, @Kc, @CisloZAK, @ParSym,@ParSym2,@RefAD,@Firma,@ParICO,@DatCreate,@DatSave)"
+            Dim cmd As New SqlCommand(vystup, _conn, _tran)
+            cmd.CommandType = Data.CommandType.Text
+            cmd.Parameters.AddWithValue("@Spolocnost", Spol)
+            cmd.Parameters.AddWithValue("@ID", r.Item("ID"))
+            cmd.Parameters.AddWithValue("@Datum", r.Item("Datum"))
+            cmd.Parameters.AddWithValue("@DAtZdPln", r.Item("DAtZdPln"))
+            cmd.Parameters.AddWithValue("@Cislo", r.Item("Cislo"))
+            cmd.Parameters.AddWithValue("@SText", r.Item("SText"))
+            cmd.Parameters.AddWithValue("@UMD", r.Item("UMD"))
+            cmd.Parameters.AddWithValue("@UD", r.Item("UD"))
+            cmd.Parameters.AddWithValue("@Kc", r.Item("Kc"))
+            cmd.Parameters.AddWithValue("@CisloZAK", r.Item("CisloZAK"))
+            cmd.Parameters.AddWithValue("@ParSym", r.Item("ParSym"))
+            cmd.Parameters.AddWithValue("@ParSym2", r.Item("ParSym2"))
+            cmd.Parameters.AddWithValue("@RefAD", r.Item("RefAD"))
+            cmd.Parameters.AddWithValue("@Firma", r.Item("Firma"))
+            cmd.Parameters.AddWithValue("@ParICO", r.Item("ParICO"))
+            cmd.Parameters.AddWithValue("@DatCreate", r.Item("DatCreate"))
+            cmd.Parameters.AddWithValue("@DatSave", r.Item("DatSave"))
 
-                Dim cmd As New SqlCommand(vystup, conn)
-                cmd.CommandType = Data.CommandType.Text
-                cmd.Parameters.AddWithValue("@Spolocnost", Spol)
-                cmd.Parameters.AddWithValue("@ID", r.Item("ID"))
-                cmd.Parameters.AddWithValue("@Datum", r.Item("Datum"))
-                cmd.Parameters.AddWithValue("@DAtZdPln", r.Item("DAtZdPln"))
-                cmd.Parameters.AddWithValue("@Cislo", r.Item("Cislo"))
-                cmd.Parameters.AddWithValue("@SText", r.Item("SText"))
-                cmd.Parameters.AddWithValue("@UMD", r.Item("UMD"))
-                cmd.Parameters.AddWithValue("@UD", r.Item("UD"))
-                cmd.Parameters.AddWithValue("@Kc", r.Item("Kc"))
-                cmd.Parameters.AddWithValue("@CisloZAK", r.Item("CisloZAK"))
-                cmd.Parameters.AddWithValue("@ParSym", r.Item("ParSym"))
-                cmd.Parameters.AddWithValue("@ParSym2", r.Item("ParSym2"))
-                cmd.Parameters.AddWithValue("@RefAD", r.Item("RefAD"))
-                cmd.Parameters.AddWithValue("@Firma", r.Item("Firma"))
-                cmd.Parameters.AddWithValue("@ParICO", r.Item("ParICO"))
-                cmd.Parameters.AddWithValue("@DatCreate", r.Item("DatCreate"))
-                cmd.Parameters.AddWithValue("@DatSave", r.Item("DatSave"))
-
-                cmd.ExecuteNonQuery()
-            End Using
+            cmd.ExecuteNonQuery()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbCrLf & vbCrLf & ex.ToString)
