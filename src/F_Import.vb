@@ -67,9 +67,11 @@ Public Class F_Import
                 cmd.CommandTimeout = 600
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.Connection = conn
+                cmd.Transaction = conn.BeginTransaction()
 
 
                 cmd.ExecuteNonQuery()
+                cmd.Transaction.Commit()
 
 
                 conn.Close()

@@ -20,12 +20,13 @@ Public Class cImportVyroba
                 Dim sql As String = "TPV2000_Import "
 
                 conn.Open()
-                Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, conn)
+                Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, conn, conn.BeginTransaction())
                 dbComm.CommandType = CommandType.StoredProcedure
                 ' The limit is 120 seconds, not the 30-second default. A longer run fails here and
                 ' returns -1.
                 dbComm.CommandTimeout = 120
                 dbComm.ExecuteNonQuery()
+                dbComm.Transaction.Commit()
             End Using
             Return 1
         Catch ex As Exception

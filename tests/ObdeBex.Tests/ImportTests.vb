@@ -179,6 +179,21 @@ Public Class ImportTests
         Assert.NotEqual(DBNull.Value, Ui.Sql("select Kalk from T_CasAktualizacie where KodAkt = 0"))
     End Sub
 
+    ' Two workplaces with one number make a later statement of the import fail: the reported
+    ' operations it had already read again stay as they were.
+    <Fact>
+    Public Sub ImportVyroba_LaterStatementFails_EarlierTablesKept()
+        Dim z = Ui.Mark()
+        Ui.Sql("insert into T_TPV2000_OdvOper_Full (klic_zakazky, id_zakazky, stav_zakazky, objednavka) values (4801, @p0, 'A', 'OBJ')", z)
+        Ui.Sql("insert into TPV2000.dbo.pracoviste (klic_pracoviste, cislo_pracoviste, nazev_pracoviste, hod_naklady) values (4801, @p0, N'Lis A', 50), (4802, @p0, N'Lis B', 60)", "D" & z)
+        Try
+            Assert.Contains(VImporte("2024", Function(f) f.btnImportKalk), Function(o) o.StartsWith("Chyba: "))
+        Finally
+            Ui.Sql("delete from TPV2000.dbo.pracoviste where cislo_pracoviste = @p0", "D" & z)
+        End Try
+        Assert.Equal(1, Ui.Sql("select count(*) from T_TPV2000_OdvOper_Full where id_zakazky = @p0", z))
+    End Sub
+
     ' "import everything" runs the orders, the invoices and the journal of the year, not the
     ' production data.
     <Fact>
