@@ -5,6 +5,8 @@
 Public Class cImportVyroba
     Private _eProgress As DevExpress.XtraBars.BarEditItem
     Private _RepositoryItemProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Private _conn As SqlClient.SqlConnection
+    Private _tran As SqlClient.SqlTransaction
     Public Sub New(ByVal ep As DevExpress.XtraBars.BarEditItem, rp As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar)
         _eProgress = ep
         _RepositoryItemProgressBar1 = rp
@@ -82,18 +84,16 @@ Public Class cImportVyroba
 
             ' pred vyplnenim kontrola - mazanie  
 
-            Using conn As SqlClient.SqlConnection = _
-                            New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
                 ' The delete comes before the FoxPro read. If the read or any insert fails, the
-                ' table is left empty or only partly filled, because no transaction spans the
-                ' steps.
+                ' transaction is not committed, so the table keeps its rows.
                 Dim sql As String = "delete T_OperacieOdpis "
-                conn.Open()
                 Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, conn)
+                    New SqlClient.SqlCommand(sql, _conn, _tran)
                 dbComm.CommandType = CommandType.Text
                 dbComm.ExecuteNonQuery()
-            End Using
 
             ' AdrKalk runs again here, so the lookup and directory check repeat. The data source
             ' is the folder itself, so the query below names a table file inside it.
@@ -122,15 +122,12 @@ Public Class cImportVyroba
                 MachBase += 1
                 ' Lets the form repaint the progress bar during the long loop on the UI thread.
                 Application.DoEvents()
-                Using conn2 As SqlClient.SqlConnection = _
-                New SqlClient.SqlConnection(My.Settings.ConnString)
 
                     my_sql = "insert into T_OperacieOdpis "
                     my_sql += " ( Prikaz,Ip,Co,Pr,Prac,Tts,Cas,Kss,Kdy,Kon,Mzda,Por,Cislo,Program)"
                     my_sql += " VALUES "
                     my_sql += " (@Prikaz,@Ip,@Co,@Pr,@Prac,@Tts,@Cas,@Kss,@Kdy,@Kon,@Mzda,@Por,@Cislo,@Program)"
-                    conn2.Open()
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, conn2)
+                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
                     dbComm2.CommandType = CommandType.Text
                     dbComm2.Parameters.AddWithValue("@Prikaz", dtOds("Prikaz"))
                     dbComm2.Parameters.AddWithValue("@Ip", dtOds("Ip"))
@@ -150,17 +147,19 @@ Public Class cImportVyroba
 
 
                     dbComm2.ExecuteNonQuery()
-                End Using
             Next dtOds
             ' This reset runs only on success. After an exception the bar stays visible with its
             ' last value.
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
 
             Return -1
+        Finally
+            If _conn IsNot Nothing Then _conn.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -179,17 +178,16 @@ Public Class cImportVyroba
 
             ' pred vyplnenim kontrola - mazanie  
 
-            Using conn As SqlClient.SqlConnection = _
-                            New SqlClient.SqlConnection(My.Settings.ConnString)
-                ' As in ImportOds, the delete happens before the source is read, so a later
-                ' failure leaves T_Operacie empty or partial.
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
+                ' As in ImportOds, the delete happens before the source is read, and a later
+                ' failure leaves T_Operacie as it was.
                 Dim sql As String = "delete T_Operacie "
-                conn.Open()
                 Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, conn)
+                    New SqlClient.SqlCommand(sql, _conn, _tran)
                 dbComm.CommandType = CommandType.Text
                 dbComm.ExecuteNonQuery()
-            End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -210,15 +208,12 @@ Public Class cImportVyroba
                 _eProgress.EditValue = MachBase
                 MachBase += 1
                 Application.DoEvents()
-                Using conn2 As SqlClient.SqlConnection = _
-                New SqlClient.SqlConnection(My.Settings.ConnString)
 
                     my_sql = "insert into T_Operacie "
                     my_sql += " ( Primary_id,Prikaz,Ip,Co,dop,str,pr,tym,tt,casn,mzdyn,cass,mzdys,naz,ukon,pozn,kh,tac,tbc,mac,mbc,tp)"
                     my_sql += " VALUES "
                     my_sql += " (@Primary_id,@Prikaz,@Ip,@Co,@dop,@str,@pr,@tym,@tt,@casn,@mzdyn,@cass,@mzdys,@naz,@ukon,@pozn,@kh,@tac,@tbc,@mac,@mbc,@tp)"
-                    conn2.Open()
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, conn2)
+                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
                     dbComm2.CommandType = CommandType.Text
                     dbComm2.Parameters.AddWithValue("@Primary_id", dtSezop("Primary_id"))
                     dbComm2.Parameters.AddWithValue("@Prikaz", dtSezop("Prikaz"))
@@ -245,15 +240,17 @@ Public Class cImportVyroba
 
 
                     dbComm2.ExecuteNonQuery()
-                End Using
             Next dtSezop
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
 
             Return -1
+        Finally
+            If _conn IsNot Nothing Then _conn.Dispose()
         End Try
 
 
@@ -275,17 +272,16 @@ Public Class cImportVyroba
 
             ' pred vyplnenim kontrola - mazanie  
 
-            Using conn As SqlClient.SqlConnection = _
-                            New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
                 ' Same order as the other imports: clear the target first, then read the source
                 ' and insert row by row.
                 Dim sql As String = "delete T_Postupy "
-                conn.Open()
                 Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, conn)
+                    New SqlClient.SqlCommand(sql, _conn, _tran)
                 dbComm.CommandType = CommandType.Text
                 dbComm.ExecuteNonQuery()
-            End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -306,15 +302,12 @@ Public Class cImportVyroba
                 _eProgress.EditValue = MachBase
                 MachBase += 1
                 Application.DoEvents()
-                Using conn2 As SqlClient.SqlConnection = _
-                New SqlClient.SqlConnection(My.Settings.ConnString)
 
                     my_sql = "insert into T_Postupy "
                     my_sql += " ( prikaz,ip,ks,naz,cv,casn,cass,mzdyn,mzdys,roz,hot,ksh )"
                     my_sql += " VALUES "
                     my_sql += " (@prikaz,@ip,@ks,@naz,@cv,@casn,@cass,@mzdyn,@mzdys,@roz,@hot,@ksh)"
-                    conn2.Open()
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, conn2)
+                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
                     dbComm2.CommandType = CommandType.Text
                     dbComm2.Parameters.AddWithValue("@Prikaz", dtSezpr("Prikaz"))
                     dbComm2.Parameters.AddWithValue("@Ip", dtSezpr("Ip"))
@@ -331,15 +324,17 @@ Public Class cImportVyroba
 
 
                     dbComm2.ExecuteNonQuery()
-                End Using
             Next dtSezpr
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
 
             Return -1
+        Finally
+            If _conn IsNot Nothing Then _conn.Dispose()
         End Try
 
     End Function
@@ -360,16 +355,16 @@ Public Class cImportVyroba
 
             ' pred vyplnenim kontrola - mazanie  
 
-            Using conn As SqlClient.SqlConnection = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
                 ' This clears T_Prikazy before the snapshot below is read. The snapshot therefore
                 ' holds only rows that exist after the delete.
                 Dim sql As String = "delete T_Prikazy "
-                conn.Open()
                 Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, conn)
+                    New SqlClient.SqlCommand(sql, _conn, _tran)
                 dbComm.CommandType = CommandType.Text
                 dbComm.ExecuteNonQuery()
-            End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -381,18 +376,15 @@ Public Class cImportVyroba
                 dataAdapter.Fill(dssezop, "Prikaz")
             End Using
             If dssezop.Tables.Contains("T_Prikazy") Then dssezop.Tables("T_Prikazy").Clear()
-            Using conn As SqlClient.SqlConnection = New SqlClient.SqlConnection(My.Settings.ConnString)
                 Dim my_sql As String = ""
-                conn.Open()
                 Dim my_adapter As String = "SELECT * from T_Prikazy "
                 Dim dbAdapter As SqlClient.SqlDataAdapter = _
-                    New SqlClient.SqlDataAdapter(my_adapter, conn)
+                    New SqlClient.SqlDataAdapter(New SqlClient.SqlCommand(my_adapter, _conn, _tran))
 
                 ' The snapshot is taken once, before the loop. Rows inserted by PridajPrik are not
                 ' added to it, so later lookups in the same run do not see them.
                 dbAdapter.Fill(dssezop, "T_Prikazy")
 
-            End Using
 
             MachBase = 0
             _eProgress.Caption = "Import príkazov, tabuľka: Prikaz"
@@ -418,11 +410,14 @@ Public Class cImportVyroba
             Next rikklc
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
 
             Return -1
+        Finally
+            If _conn IsNot Nothing Then _conn.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -431,8 +426,6 @@ Public Class cImportVyroba
     ''' </summary>
     Private Function PridajPrik(ByVal r As DataRow) As Integer
         Try
-            Using conn As SqlClient.SqlConnection = _
-                    New SqlClient.SqlConnection(My.Settings.ConnString)
 
                 Dim sql As String
 
@@ -440,8 +433,7 @@ Public Class cImportVyroba
                 sql += " ( prikaz,ucet,termin,datv,datk,schv,hod,mzdyn,hods,mzdys,roz,cenam,pop)"
                 sql += " VALUES "
                 sql += " (@prikaz,@ucet,@termin,@datv,@datk,@schv,@hod,@mzdyn,@hods,@mzdys,@roz,@cenam,@pop)"
-                conn.Open()
-                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, conn)
+                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
                 iCom.CommandType = CommandType.Text
                 iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
                 iCom.Parameters.AddWithValue("@ucet", r("ucet"))
@@ -460,7 +452,6 @@ Public Class cImportVyroba
 
 
                 iCom.ExecuteNonQuery()
-            End Using
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
@@ -474,8 +465,6 @@ Public Class cImportVyroba
     ''' </summary>
     Private Function AktPrik(ByVal r As DataRow) As Integer
         Try
-            Using conn As SqlClient.SqlConnection = _
-                    New SqlClient.SqlConnection(My.Settings.ConnString)
 
                 Dim sql As String
 
@@ -484,8 +473,7 @@ Public Class cImportVyroba
                 ' prikaz is the match key. If no row matches, nothing is changed and no error is
                 ' raised.
                 sql += " where prikaz = @prikaz"
-                conn.Open()
-                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, conn)
+                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
                 iCom.CommandType = CommandType.Text
                 iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
                 iCom.Parameters.AddWithValue("@ucet", r("ucet"))
@@ -503,7 +491,6 @@ Public Class cImportVyroba
 
 
                 iCom.ExecuteNonQuery()
-            End Using
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
@@ -529,16 +516,15 @@ Public Class cImportVyroba
 
             ' pred vyplnenim kontrola - mazanie  
 
-            Using conn As SqlClient.SqlConnection = _
-                            New SqlClient.SqlConnection(My.Settings.ConnString)
-                ' The workplaces are cleared before the source is read, so a failure after this
-                ' point leaves the table empty or partial.
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
+                ' The workplaces are cleared before the source is read; a failure after this
+                ' point leaves the table as it was.
                 Dim sql As String = "delete T_Kalk_Pracoviska "
-                conn.Open()
-                Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, conn)
+                Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
                 dbComm.CommandType = CommandType.Text
                 dbComm.ExecuteNonQuery()
-            End Using
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -559,15 +545,12 @@ Public Class cImportVyroba
                 _eProgress.EditValue = MachBase
                 MachBase += 1
                 Application.DoEvents()
-                Using conn2 As SqlClient.SqlConnection = _
-                New SqlClient.SqlConnection(My.Settings.ConnString)
 
                     my_sql = "insert into T_Kalk_Pracoviska "
                     my_sql += " ( pr,nazov,por,tp)"
                     my_sql += " VALUES "
                     my_sql += " (@pr,@nazov,@por,@tp)"
-                    conn2.Open()
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, conn2)
+                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
                     dbComm2.CommandType = CommandType.Text
                     dbComm2.Parameters.AddWithValue("@pr", dtSezpr("pr"))
                     dbComm2.Parameters.AddWithValue("@nazov", dtSezpr("nazov"))
@@ -576,15 +559,17 @@ Public Class cImportVyroba
 
 
                     dbComm2.ExecuteNonQuery()
-                End Using
             Next dtSezpr
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+            _tran.Commit()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
 
             Return -1
+        Finally
+            If _conn IsNot Nothing Then _conn.Dispose()
         End Try
 
     End Function
