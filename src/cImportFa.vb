@@ -10,6 +10,8 @@ Public Class cImportFa
 
     Private _eProgress As BarEditItem
     Private _RepositoryItemProgressBar1 As RepositoryItemProgressBar
+    Private _conn As SqlClient.SqlConnection
+    Private _tran As SqlClient.SqlTransaction
     ''' <summary>
     ''' Set to 1 only after this run has written its own running flag. Finally clears the flag only
     ''' then, so declining the warning leaves the other run's flag in place.
@@ -39,20 +41,22 @@ Public Class cImportFa
             Dim iString As String = GetPripRetPohoda(1, r)
             Dim iString2 As String = GetPripRetPohoda(2, r)
 
-            Using sqlconn As New SqlClient.SqlConnection(My.Settings.ConnString)
-                ' There is no Spol filter, so this removes both companies' invoices for the year.
-                ' Both imports below refill them, filtered by the same year(DatZdPln).
-                Dim strsqldel As String = "delete T_Fa where year(DatZdPln)=@rok "
-                sqlconn.Open()
-                Dim sqlcommand As New SqlClient.SqlCommand(strsqldel, sqlconn)
-                sqlcommand.Parameters.AddWithValue("@rok", r)
-                sqlcommand.CommandType = CommandType.Text
-                sqlcommand.ExecuteNonQuery()
-            End Using
+            ' The delete, both companies' inserts and the import time are one transaction: a run
+            ' that does not reach Return 1 is rolled back when Finally disposes _conn.
+            _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
+            _conn.Open()
+            _tran = _conn.BeginTransaction()
+            ' There is no Spol filter, so this removes both companies' invoices for the year.
+            ' Both imports below refill them, filtered by the same year(DatZdPln).
+            Dim strsqldel As String = "delete T_Fa where year(DatZdPln)=@rok "
+            Dim sqlcommand As New SqlClient.SqlCommand(strsqldel, _conn, _tran)
+            sqlcommand.Parameters.AddWithValue("@rok", r)
+            sqlcommand.CommandType = CommandType.Text
+            sqlcommand.ExecuteNonQuery()
 
             If Not prazdna(iString) Then
-                ' A -1 from the first company stops the run before the second company is read and
-                ' before the import time is recorded.
+                ' A -1 from the first company stops the run before the second company is read, and
+                ' the year's deleted invoices come back with the rollback.
                 If ImpFa(iString, 1, r) = -1 Then Return -1
             Else
                 XtraMessageBox.Show("Nepodarilo sa zistiť akt. prip. retazec do pohody pre Alfa s.r.o.", "Chyba", MessageBoxButtons.OK)
@@ -67,27 +71,26 @@ Public Class cImportFa
             End If
 
             'Tu uložiť do Casov aktualizacii posledny datum importu pre faktury
-            Using sqlconn As New SqlClient.SqlConnection(My.Settings.ConnString)
-                ' Only the KodAkt = 0 row holds the last invoice import time. The value comes from
-                ' datetime_server, not the local clock.
-                Dim strsqleditdatum As String = "update T_CasAktualizacie set fakt = @fakt where KodAkt = 0 "
-                sqlconn.Open()
-                Dim sqlcmd As New SqlClient.SqlCommand(strsqleditdatum, sqlconn)
-                sqlcmd.Parameters.AddWithValue("@fakt", datetime_server())
-                sqlcmd.CommandType = CommandType.Text
-                sqlcmd.ExecuteNonQuery()
-            End Using
+            ' Only the KodAkt = 0 row holds the last invoice import time. The value comes from
+            ' datetime_server, not the local clock.
+            Dim strsqleditdatum As String = "update T_CasAktualizacie set fakt = @fakt where KodAkt = 0 "
+            Dim sqlcmd As New SqlClient.SqlCommand(strsqleditdatum, _conn, _tran)
+            sqlcmd.Parameters.AddWithValue("@fakt", datetime_server())
+            sqlcmd.CommandType = CommandType.Text
+            sqlcmd.ExecuteNonQuery()
 
 
             'konec tu ulozit
+            _tran.Commit()
             Return 1
 
         Catch ex As Exception
             zobr_chybu(Reflection.MethodInfo.GetCurrentMethod.Name + vbNewLine + vbNewLine + ex.ToString)
             Return -1
         Finally
-            ' Finally runs on every Return and on exceptions, so this run's flag is cleared
-            ' whichever way the method leaves.
+            ' Finally runs on every Return and on exceptions, so an uncommitted run is rolled back
+            ' and this run's flag is cleared whichever way the method leaves.
+            If _conn IsNot Nothing Then _conn.Dispose()
             If ZapI = 1 Then VymazBeziImport()
         End Try
     End Function
@@ -184,63 +187,60 @@ Public Class cImportFa
         Try
             ' Kept so the error message below can name the ID of the row that failed.
             temp = r.Item("ID")
-            Using sqlconn As New SqlClient.SqlConnection(My.Settings.ConnString)
-                sqlconn.Open()
-                Dim strsqlINsert As String = "insert into T_Fa "
+            Dim strsqlINsert As String = "insert into T_Fa "
 
-                strsqlINsert += "( Spol ,ID, CisloZak,Cislo,VarSym,Stext,Datum, DatUcP,DatSplat,DatStorn,DatLikv,DatZdPln,Kc0, Kc1,KcDPH1,Kc2,KcDPH2,Kc3,KcDPH3,KcZaloha,KcCelkem,KcLikv,CisloObj,RefAD,RefADDod,Firma,DatCreate,DatSave,Pozn,Agenda)"
-                ' Spol is an Integer, so concatenating it adds only digits to the SQL.
-                strsqlINsert += " values (" + CStr(Spol) + ",@ID,@CisloZak,@Cislo,@VarSym,@Stext,@Datum, @DatUcP,@DatSplat,@DatStorn,@DatLikv,@DatZdPln,@Kc0, @Kc1,@KcDPH1,@Kc2,@KcDPH2,@Kc3,@KcDPH3,@KcZaloha,@KcCelkem,@KcLikv,@CisloObj,@RefAD,@RefADDod,@Firma,@DatCreate,@DatSave,@Pozn,@Agenda)"
+            strsqlINsert += "( Spol ,ID, CisloZak,Cislo,VarSym,Stext,Datum, DatUcP,DatSplat,DatStorn,DatLikv,DatZdPln,Kc0, Kc1,KcDPH1,Kc2,KcDPH2,Kc3,KcDPH3,KcZaloha,KcCelkem,KcLikv,CisloObj,RefAD,RefADDod,Firma,DatCreate,DatSave,Pozn,Agenda)"
+            ' Spol is an Integer, so concatenating it adds only digits to the SQL.
+            strsqlINsert += " values (" + CStr(Spol) + ",@ID,@CisloZak,@Cislo,@VarSym,@Stext,@Datum, @DatUcP,@DatSplat,@DatStorn,@DatLikv,@DatZdPln,@Kc0, @Kc1,@KcDPH1,@Kc2,@KcDPH2,@Kc3,@KcDPH3,@KcZaloha,@KcCelkem,@KcLikv,@CisloObj,@RefAD,@RefADDod,@Firma,@DatCreate,@DatSave,@Pozn,@Agenda)"
 
-                Dim sqlcomman As New SqlClient.SqlCommand(strsqlINsert, sqlconn)
-                sqlcomman.CommandType = CommandType.Text
+            Dim sqlcomman As New SqlClient.SqlCommand(strsqlINsert, _conn, _tran)
+            sqlcomman.CommandType = CommandType.Text
 
-                sqlcomman.Parameters.AddWithValue("@ID", r.Item("ID"))
-                sqlcomman.Parameters.AddWithValue("@CisloZak", r.Item("CisloZak"))
-                ' Empty Cislo, VarSym and Stext are stored as NULL. The other columns are passed
-                ' as they come from the source.
-                sqlcomman.Parameters.AddWithValue("@Cislo", IIf(prazdna(r.Item("Cislo")), DBNull.Value, r.Item("Cislo")))
-                sqlcomman.Parameters.AddWithValue("@VarSym", IIf(prazdna(r.Item("VarSym")), DBNull.Value, r.Item("VarSym")))
-                sqlcomman.Parameters.AddWithValue("@Stext", IIf(prazdna(r.Item("Stext")), DBNull.Value, r.Item("Stext")))
-                sqlcomman.Parameters.AddWithValue("@Datum", r.Item("Datum"))
-                sqlcomman.Parameters.AddWithValue("@DatUcP", r.Item("DatUcP"))
-                sqlcomman.Parameters.AddWithValue("@DatSplat", r.Item("DatSplat"))
-                sqlcomman.Parameters.AddWithValue("@DatStorn", r.Item("DatStorn"))
-                sqlcomman.Parameters.AddWithValue("@DatLikv", r.Item("DatLikv"))
-                sqlcomman.Parameters.AddWithValue("@DatZdPln", r.Item("DatZdPln"))
-                sqlcomman.Parameters.AddWithValue("@Kc0", r.Item("Kc0"))
-                sqlcomman.Parameters.AddWithValue("@Kc1", r.Item("Kc1"))
-                sqlcomman.Parameters.AddWithValue("@KcDPH1", r.Item("KcDPH1"))
-                sqlcomman.Parameters.AddWithValue("@Kc2", r.Item("Kc2"))
-                sqlcomman.Parameters.AddWithValue("@KcDPH2", r.Item("KcDPH2"))
-                sqlcomman.Parameters.AddWithValue("@Kc3", r.Item("Kc3"))
-                sqlcomman.Parameters.AddWithValue("@KcDPH3", r.Item("KcDPH3"))
-                sqlcomman.Parameters.AddWithValue("@KcZaloha", r.Item("KcZaloha"))
-                sqlcomman.Parameters.AddWithValue("@KcCelkem", r.Item("KcCelkem"))
-                sqlcomman.Parameters.AddWithValue("@KcLikv", r.Item("KcLikv"))
-                sqlcomman.Parameters.AddWithValue("@CisloObj", r.Item("CisloObj"))
-                sqlcomman.Parameters.AddWithValue("@RefAD", r.Item("RefAD"))
-                sqlcomman.Parameters.AddWithValue("@RefADDod", r.Item("RefADDod"))
-                sqlcomman.Parameters.AddWithValue("@Firma", r.Item("Firma"))
-                sqlcomman.Parameters.AddWithValue("@DatCreate", r.Item("DatCreate"))
-                sqlcomman.Parameters.AddWithValue("@DatSave", r.Item("DatSave"))
-                sqlcomman.Parameters.AddWithValue("@Pozn", r.Item("Pozn"))
+            sqlcomman.Parameters.AddWithValue("@ID", r.Item("ID"))
+            sqlcomman.Parameters.AddWithValue("@CisloZak", r.Item("CisloZak"))
+            ' Empty Cislo, VarSym and Stext are stored as NULL. The other columns are passed
+            ' as they come from the source.
+            sqlcomman.Parameters.AddWithValue("@Cislo", IIf(prazdna(r.Item("Cislo")), DBNull.Value, r.Item("Cislo")))
+            sqlcomman.Parameters.AddWithValue("@VarSym", IIf(prazdna(r.Item("VarSym")), DBNull.Value, r.Item("VarSym")))
+            sqlcomman.Parameters.AddWithValue("@Stext", IIf(prazdna(r.Item("Stext")), DBNull.Value, r.Item("Stext")))
+            sqlcomman.Parameters.AddWithValue("@Datum", r.Item("Datum"))
+            sqlcomman.Parameters.AddWithValue("@DatUcP", r.Item("DatUcP"))
+            sqlcomman.Parameters.AddWithValue("@DatSplat", r.Item("DatSplat"))
+            sqlcomman.Parameters.AddWithValue("@DatStorn", r.Item("DatStorn"))
+            sqlcomman.Parameters.AddWithValue("@DatLikv", r.Item("DatLikv"))
+            sqlcomman.Parameters.AddWithValue("@DatZdPln", r.Item("DatZdPln"))
+            sqlcomman.Parameters.AddWithValue("@Kc0", r.Item("Kc0"))
+            sqlcomman.Parameters.AddWithValue("@Kc1", r.Item("Kc1"))
+            sqlcomman.Parameters.AddWithValue("@KcDPH1", r.Item("KcDPH1"))
+            sqlcomman.Parameters.AddWithValue("@Kc2", r.Item("Kc2"))
+            sqlcomman.Parameters.AddWithValue("@KcDPH2", r.Item("KcDPH2"))
+            sqlcomman.Parameters.AddWithValue("@Kc3", r.Item("Kc3"))
+            sqlcomman.Parameters.AddWithValue("@KcDPH3", r.Item("KcDPH3"))
+            sqlcomman.Parameters.AddWithValue("@KcZaloha", r.Item("KcZaloha"))
+            sqlcomman.Parameters.AddWithValue("@KcCelkem", r.Item("KcCelkem"))
+            sqlcomman.Parameters.AddWithValue("@KcLikv", r.Item("KcLikv"))
+            sqlcomman.Parameters.AddWithValue("@CisloObj", r.Item("CisloObj"))
+            sqlcomman.Parameters.AddWithValue("@RefAD", r.Item("RefAD"))
+            sqlcomman.Parameters.AddWithValue("@RefADDod", r.Item("RefADDod"))
+            sqlcomman.Parameters.AddWithValue("@Firma", r.Item("Firma"))
+            sqlcomman.Parameters.AddWithValue("@DatCreate", r.Item("DatCreate"))
+            sqlcomman.Parameters.AddWithValue("@DatSave", r.Item("DatSave"))
+            sqlcomman.Parameters.AddWithValue("@Pozn", r.Item("Pozn"))
 
 
-                '####### Zara x do Agendy#####
-                Dim q As Object = ZaradDoAgendy(r.Item("Cislo"), Year(r.Item("DatUcP")), Spol)
-                ' -1 means no number series was found, and Agenda is then stored as NULL. The
-                ' series year comes from DatUcP, not from the DatZdPln used to select the rows.
-                If q <> -1 Then 'vratil sa kod pohodacisloradu
-                    sqlcomman.Parameters.AddWithValue("@Agenda", q)
-                Else
-                    sqlcomman.Parameters.AddWithValue("@Agenda", DBNull.Value)
-                End If
-                '#######
+            '####### Zara x do Agendy#####
+            Dim q As Object = ZaradDoAgendy(r.Item("Cislo"), Year(r.Item("DatUcP")), Spol)
+            ' -1 means no number series was found, and Agenda is then stored as NULL. The
+            ' series year comes from DatUcP, not from the DatZdPln used to select the rows.
+            If q <> -1 Then 'vratil sa kod pohodacisloradu
+                sqlcomman.Parameters.AddWithValue("@Agenda", q)
+            Else
+                sqlcomman.Parameters.AddWithValue("@Agenda", DBNull.Value)
+            End If
+            '#######
 
 
-                sqlcomman.ExecuteNonQuery()
-            End Using
+            sqlcomman.ExecuteNonQuery()
 
             Return 1
 

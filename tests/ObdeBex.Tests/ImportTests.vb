@@ -279,19 +279,22 @@ Public Class ImportTests
         End Try
     End Sub
 
-    ' Rule: when the second company's database fails, the first company's invoices stay, and
-    ' the last import time that the invoice screens show is not moved.
+    ' Rule: when the second company's database fails, the whole run is undone: the year's
+    ' invoices stay as they were, the first company's new ones are not added, and the last
+    ' import time that the invoice screens show is not moved.
     <Fact>
     Public Sub ImportTrzby_SecondCompanyFails_KeepsLastImportTime()
         Dim z = Ui.Mark()
         Pripojenie(2011, katalog2:="TPV2000")
         Try
             Faktura("Pohoda1", "DR" & z, #4/4/2011#, 10)
+            Ui.Sql("insert into T_Fa (Cislo, Spol, DatZdPln) values (@p0, 2, '2011-01-05')", "ST" & z)
             Ui.Sql("update T_CasAktualizacie set Fakt = null where KodAkt = 0")
             Dim okna = VImporte("2011", Function(f) f.btnImportTrzby)
             Assert.True(okna.Any(Function(o) o.StartsWith("Chyba: ")), String.Join(vbLf, okna))
             Assert.False(Zamknute())
-            Assert.Equal(1, Ui.Sql("select count(*) from T_Fa where Cislo = @p0", "DR" & z))
+            Assert.Equal(0, Ui.Sql("select count(*) from T_Fa where Cislo = @p0", "DR" & z))
+            Assert.Equal(1, Ui.Sql("select count(*) from T_Fa where Cislo = @p0", "ST" & z))
             Assert.Equal(DBNull.Value, Ui.Sql("select Fakt from T_CasAktualizacie where KodAkt = 0"))
         Finally
             Ui.Sql("delete from T_Cis_PripRet where Rok = 2011")
