@@ -87,13 +87,13 @@ Public Class cImportVyroba
             _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
             _conn.Open()
             _tran = _conn.BeginTransaction()
-                ' The delete comes before the FoxPro read. If the read or any insert fails, the
-                ' transaction is not committed, so the table keeps its rows.
-                Dim sql As String = "delete T_OperacieOdpis "
-                Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, _conn, _tran)
-                dbComm.CommandType = CommandType.Text
-                dbComm.ExecuteNonQuery()
+            ' The delete comes before the FoxPro read. If the read or any insert fails, the
+            ' transaction is not committed, so the table keeps its rows.
+            Dim sql As String = "delete T_OperacieOdpis "
+            Dim dbComm As SqlClient.SqlCommand = _
+                New SqlClient.SqlCommand(sql, _conn, _tran)
+            dbComm.CommandType = CommandType.Text
+            dbComm.ExecuteNonQuery()
 
             ' AdrKalk runs again here, so the lookup and directory check repeat. The data source
             ' is the folder itself, so the query below names a table file inside it.
@@ -123,30 +123,30 @@ Public Class cImportVyroba
                 ' Lets the form repaint the progress bar during the long loop on the UI thread.
                 Application.DoEvents()
 
-                    my_sql = "insert into T_OperacieOdpis "
-                    my_sql += " ( Prikaz,Ip,Co,Pr,Prac,Tts,Cas,Kss,Kdy,Kon,Mzda,Por,Cislo,Program)"
-                    my_sql += " VALUES "
-                    my_sql += " (@Prikaz,@Ip,@Co,@Pr,@Prac,@Tts,@Cas,@Kss,@Kdy,@Kon,@Mzda,@Por,@Cislo,@Program)"
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
-                    dbComm2.CommandType = CommandType.Text
-                    dbComm2.Parameters.AddWithValue("@Prikaz", dtOds("Prikaz"))
-                    dbComm2.Parameters.AddWithValue("@Ip", dtOds("Ip"))
-                    dbComm2.Parameters.AddWithValue("@Co", dtOds("Co"))
-                    dbComm2.Parameters.AddWithValue("@Pr", dtOds("Pr"))
-                    dbComm2.Parameters.AddWithValue("@Prac", dtOds("Prac"))
-                    dbComm2.Parameters.AddWithValue("@Tts", dtOds("Tts"))
-                    dbComm2.Parameters.AddWithValue("@Cas", dtOds("Cas"))
-                    dbComm2.Parameters.AddWithValue("@Kss", dtOds("Kss"))
-                    dbComm2.Parameters.AddWithValue("@Kdy", dtOds("Kdy"))
-                    dbComm2.Parameters.AddWithValue("@Kon", dtOds("Kon"))
-                    dbComm2.Parameters.AddWithValue("@Mzda", dtOds("Mzda"))
-                    dbComm2.Parameters.AddWithValue("@Por", dtOds("Por"))
-                    dbComm2.Parameters.AddWithValue("@Cislo", dtOds("Cislo"))
-                    ' Every row imported from Ods gets Program = 0, whatever the source holds.
-                    dbComm2.Parameters.AddWithValue("@Program", 0)
+                my_sql = "insert into T_OperacieOdpis "
+                my_sql += " ( Prikaz,Ip,Co,Pr,Prac,Tts,Cas,Kss,Kdy,Kon,Mzda,Por,Cislo,Program)"
+                my_sql += " VALUES "
+                my_sql += " (@Prikaz,@Ip,@Co,@Pr,@Prac,@Tts,@Cas,@Kss,@Kdy,@Kon,@Mzda,@Por,@Cislo,@Program)"
+                Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
+                dbComm2.CommandType = CommandType.Text
+                dbComm2.Parameters.AddWithValue("@Prikaz", dtOds("Prikaz"))
+                dbComm2.Parameters.AddWithValue("@Ip", dtOds("Ip"))
+                dbComm2.Parameters.AddWithValue("@Co", dtOds("Co"))
+                dbComm2.Parameters.AddWithValue("@Pr", dtOds("Pr"))
+                dbComm2.Parameters.AddWithValue("@Prac", dtOds("Prac"))
+                dbComm2.Parameters.AddWithValue("@Tts", dtOds("Tts"))
+                dbComm2.Parameters.AddWithValue("@Cas", dtOds("Cas"))
+                dbComm2.Parameters.AddWithValue("@Kss", dtOds("Kss"))
+                dbComm2.Parameters.AddWithValue("@Kdy", dtOds("Kdy"))
+                dbComm2.Parameters.AddWithValue("@Kon", dtOds("Kon"))
+                dbComm2.Parameters.AddWithValue("@Mzda", dtOds("Mzda"))
+                dbComm2.Parameters.AddWithValue("@Por", dtOds("Por"))
+                dbComm2.Parameters.AddWithValue("@Cislo", dtOds("Cislo"))
+                ' Every row imported from Ods gets Program = 0, whatever the source holds.
+                dbComm2.Parameters.AddWithValue("@Program", 0)
 
 
-                    dbComm2.ExecuteNonQuery()
+                dbComm2.ExecuteNonQuery()
             Next dtOds
             ' This reset runs only on success. After an exception the bar stays visible with its
             ' last value.
@@ -181,13 +181,13 @@ Public Class cImportVyroba
             _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
             _conn.Open()
             _tran = _conn.BeginTransaction()
-                ' As in ImportOds, the delete happens before the source is read, and a later
-                ' failure leaves T_Operacie as it was.
-                Dim sql As String = "delete T_Operacie "
-                Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, _conn, _tran)
-                dbComm.CommandType = CommandType.Text
-                dbComm.ExecuteNonQuery()
+            ' As in ImportOds, the delete happens before the source is read, and a later
+            ' failure leaves T_Operacie as it was.
+            Dim sql As String = "delete T_Operacie "
+            Dim dbComm As SqlClient.SqlCommand = _
+                New SqlClient.SqlCommand(sql, _conn, _tran)
+            dbComm.CommandType = CommandType.Text
+            dbComm.ExecuteNonQuery()
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -209,37 +209,37 @@ Public Class cImportVyroba
                 MachBase += 1
                 Application.DoEvents()
 
-                    my_sql = "insert into T_Operacie "
-                    my_sql += " ( Primary_id,Prikaz,Ip,Co,dop,str,pr,tym,tt,casn,mzdyn,cass,mzdys,naz,ukon,pozn,kh,tac,tbc,mac,mbc,tp)"
-                    my_sql += " VALUES "
-                    my_sql += " (@Primary_id,@Prikaz,@Ip,@Co,@dop,@str,@pr,@tym,@tt,@casn,@mzdyn,@cass,@mzdys,@naz,@ukon,@pozn,@kh,@tac,@tbc,@mac,@mbc,@tp)"
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
-                    dbComm2.CommandType = CommandType.Text
-                    dbComm2.Parameters.AddWithValue("@Primary_id", dtSezop("Primary_id"))
-                    dbComm2.Parameters.AddWithValue("@Prikaz", dtSezop("Prikaz"))
-                    dbComm2.Parameters.AddWithValue("@Ip", dtSezop("Ip"))
-                    dbComm2.Parameters.AddWithValue("@Co", dtSezop("Co"))
-                    dbComm2.Parameters.AddWithValue("@dop", dtSezop("dop"))
-                    dbComm2.Parameters.AddWithValue("@str", dtSezop("str"))
-                    dbComm2.Parameters.AddWithValue("@pr", dtSezop("pr"))
-                    dbComm2.Parameters.AddWithValue("@tym", dtSezop("tym"))
-                    dbComm2.Parameters.AddWithValue("@tt", dtSezop("tt"))
-                    dbComm2.Parameters.AddWithValue("@casn", dtSezop("casn"))
-                    dbComm2.Parameters.AddWithValue("@mzdyn", dtSezop("mzdyn"))
-                    dbComm2.Parameters.AddWithValue("@cass", dtSezop("cass"))
-                    dbComm2.Parameters.AddWithValue("@mzdys", dtSezop("mzdys"))
-                    dbComm2.Parameters.AddWithValue("@naz", dtSezop("naz"))
-                    dbComm2.Parameters.AddWithValue("@ukon", dtSezop("ukon"))
-                    dbComm2.Parameters.AddWithValue("@pozn", dtSezop("pozn"))
-                    dbComm2.Parameters.AddWithValue("@kh", dtSezop("kh"))
-                    dbComm2.Parameters.AddWithValue("@tac", dtSezop("tac"))
-                    dbComm2.Parameters.AddWithValue("@tbc", dtSezop("tbc"))
-                    dbComm2.Parameters.AddWithValue("@mac", dtSezop("mac"))
-                    dbComm2.Parameters.AddWithValue("@mbc", dtSezop("mbc"))
-                    dbComm2.Parameters.AddWithValue("@tp", dtSezop("tp"))
+                my_sql = "insert into T_Operacie "
+                my_sql += " ( Primary_id,Prikaz,Ip,Co,dop,str,pr,tym,tt,casn,mzdyn,cass,mzdys,naz,ukon,pozn,kh,tac,tbc,mac,mbc,tp)"
+                my_sql += " VALUES "
+                my_sql += " (@Primary_id,@Prikaz,@Ip,@Co,@dop,@str,@pr,@tym,@tt,@casn,@mzdyn,@cass,@mzdys,@naz,@ukon,@pozn,@kh,@tac,@tbc,@mac,@mbc,@tp)"
+                Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
+                dbComm2.CommandType = CommandType.Text
+                dbComm2.Parameters.AddWithValue("@Primary_id", dtSezop("Primary_id"))
+                dbComm2.Parameters.AddWithValue("@Prikaz", dtSezop("Prikaz"))
+                dbComm2.Parameters.AddWithValue("@Ip", dtSezop("Ip"))
+                dbComm2.Parameters.AddWithValue("@Co", dtSezop("Co"))
+                dbComm2.Parameters.AddWithValue("@dop", dtSezop("dop"))
+                dbComm2.Parameters.AddWithValue("@str", dtSezop("str"))
+                dbComm2.Parameters.AddWithValue("@pr", dtSezop("pr"))
+                dbComm2.Parameters.AddWithValue("@tym", dtSezop("tym"))
+                dbComm2.Parameters.AddWithValue("@tt", dtSezop("tt"))
+                dbComm2.Parameters.AddWithValue("@casn", dtSezop("casn"))
+                dbComm2.Parameters.AddWithValue("@mzdyn", dtSezop("mzdyn"))
+                dbComm2.Parameters.AddWithValue("@cass", dtSezop("cass"))
+                dbComm2.Parameters.AddWithValue("@mzdys", dtSezop("mzdys"))
+                dbComm2.Parameters.AddWithValue("@naz", dtSezop("naz"))
+                dbComm2.Parameters.AddWithValue("@ukon", dtSezop("ukon"))
+                dbComm2.Parameters.AddWithValue("@pozn", dtSezop("pozn"))
+                dbComm2.Parameters.AddWithValue("@kh", dtSezop("kh"))
+                dbComm2.Parameters.AddWithValue("@tac", dtSezop("tac"))
+                dbComm2.Parameters.AddWithValue("@tbc", dtSezop("tbc"))
+                dbComm2.Parameters.AddWithValue("@mac", dtSezop("mac"))
+                dbComm2.Parameters.AddWithValue("@mbc", dtSezop("mbc"))
+                dbComm2.Parameters.AddWithValue("@tp", dtSezop("tp"))
 
 
-                    dbComm2.ExecuteNonQuery()
+                dbComm2.ExecuteNonQuery()
             Next dtSezop
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -275,13 +275,13 @@ Public Class cImportVyroba
             _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
             _conn.Open()
             _tran = _conn.BeginTransaction()
-                ' Same order as the other imports: clear the target first, then read the source
-                ' and insert row by row.
-                Dim sql As String = "delete T_Postupy "
-                Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, _conn, _tran)
-                dbComm.CommandType = CommandType.Text
-                dbComm.ExecuteNonQuery()
+            ' Same order as the other imports: clear the target first, then read the source
+            ' and insert row by row.
+            Dim sql As String = "delete T_Postupy "
+            Dim dbComm As SqlClient.SqlCommand = _
+                New SqlClient.SqlCommand(sql, _conn, _tran)
+            dbComm.CommandType = CommandType.Text
+            dbComm.ExecuteNonQuery()
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -303,27 +303,27 @@ Public Class cImportVyroba
                 MachBase += 1
                 Application.DoEvents()
 
-                    my_sql = "insert into T_Postupy "
-                    my_sql += " ( prikaz,ip,ks,naz,cv,casn,cass,mzdyn,mzdys,roz,hot,ksh )"
-                    my_sql += " VALUES "
-                    my_sql += " (@prikaz,@ip,@ks,@naz,@cv,@casn,@cass,@mzdyn,@mzdys,@roz,@hot,@ksh)"
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
-                    dbComm2.CommandType = CommandType.Text
-                    dbComm2.Parameters.AddWithValue("@Prikaz", dtSezpr("Prikaz"))
-                    dbComm2.Parameters.AddWithValue("@Ip", dtSezpr("Ip"))
-                    dbComm2.Parameters.AddWithValue("@ks", dtSezpr("ks"))
-                    dbComm2.Parameters.AddWithValue("@naz", dtSezpr("naz"))
-                    dbComm2.Parameters.AddWithValue("@cv", dtSezpr("cv"))
-                    dbComm2.Parameters.AddWithValue("@casn", dtSezpr("casn"))
-                    dbComm2.Parameters.AddWithValue("@cass", dtSezpr("cass"))
-                    dbComm2.Parameters.AddWithValue("@mzdyn", dtSezpr("mzdyn"))
-                    dbComm2.Parameters.AddWithValue("@mzdys", dtSezpr("mzdys"))
-                    dbComm2.Parameters.AddWithValue("@roz", dtSezpr("roz"))
-                    dbComm2.Parameters.AddWithValue("@hot", dtSezpr("hot"))
-                    dbComm2.Parameters.AddWithValue("@ksh", dtSezpr("ksh"))
+                my_sql = "insert into T_Postupy "
+                my_sql += " ( prikaz,ip,ks,naz,cv,casn,cass,mzdyn,mzdys,roz,hot,ksh )"
+                my_sql += " VALUES "
+                my_sql += " (@prikaz,@ip,@ks,@naz,@cv,@casn,@cass,@mzdyn,@mzdys,@roz,@hot,@ksh)"
+                Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
+                dbComm2.CommandType = CommandType.Text
+                dbComm2.Parameters.AddWithValue("@Prikaz", dtSezpr("Prikaz"))
+                dbComm2.Parameters.AddWithValue("@Ip", dtSezpr("Ip"))
+                dbComm2.Parameters.AddWithValue("@ks", dtSezpr("ks"))
+                dbComm2.Parameters.AddWithValue("@naz", dtSezpr("naz"))
+                dbComm2.Parameters.AddWithValue("@cv", dtSezpr("cv"))
+                dbComm2.Parameters.AddWithValue("@casn", dtSezpr("casn"))
+                dbComm2.Parameters.AddWithValue("@cass", dtSezpr("cass"))
+                dbComm2.Parameters.AddWithValue("@mzdyn", dtSezpr("mzdyn"))
+                dbComm2.Parameters.AddWithValue("@mzdys", dtSezpr("mzdys"))
+                dbComm2.Parameters.AddWithValue("@roz", dtSezpr("roz"))
+                dbComm2.Parameters.AddWithValue("@hot", dtSezpr("hot"))
+                dbComm2.Parameters.AddWithValue("@ksh", dtSezpr("ksh"))
 
 
-                    dbComm2.ExecuteNonQuery()
+                dbComm2.ExecuteNonQuery()
             Next dtSezpr
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
@@ -358,13 +358,13 @@ Public Class cImportVyroba
             _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
             _conn.Open()
             _tran = _conn.BeginTransaction()
-                ' This clears T_Prikazy before the snapshot below is read. The snapshot therefore
-                ' holds only rows that exist after the delete.
-                Dim sql As String = "delete T_Prikazy "
-                Dim dbComm As SqlClient.SqlCommand = _
-                    New SqlClient.SqlCommand(sql, _conn, _tran)
-                dbComm.CommandType = CommandType.Text
-                dbComm.ExecuteNonQuery()
+            ' This clears T_Prikazy before the snapshot below is read. The snapshot therefore
+            ' holds only rows that exist after the delete.
+            Dim sql As String = "delete T_Prikazy "
+            Dim dbComm As SqlClient.SqlCommand = _
+                New SqlClient.SqlCommand(sql, _conn, _tran)
+            dbComm.CommandType = CommandType.Text
+            dbComm.ExecuteNonQuery()
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -376,14 +376,14 @@ Public Class cImportVyroba
                 dataAdapter.Fill(dssezop, "Prikaz")
             End Using
             If dssezop.Tables.Contains("T_Prikazy") Then dssezop.Tables("T_Prikazy").Clear()
-                Dim my_sql As String = ""
-                Dim my_adapter As String = "SELECT * from T_Prikazy "
-                Dim dbAdapter As SqlClient.SqlDataAdapter = _
-                    New SqlClient.SqlDataAdapter(New SqlClient.SqlCommand(my_adapter, _conn, _tran))
+            Dim my_sql As String = ""
+            Dim my_adapter As String = "SELECT * from T_Prikazy "
+            Dim dbAdapter As SqlClient.SqlDataAdapter = _
+                New SqlClient.SqlDataAdapter(New SqlClient.SqlCommand(my_adapter, _conn, _tran))
 
-                ' The snapshot is taken once, before the loop. Rows inserted by PridajPrik are not
-                ' added to it, so later lookups in the same run do not see them.
-                dbAdapter.Fill(dssezop, "T_Prikazy")
+            ' The snapshot is taken once, before the loop. Rows inserted by PridajPrik are not
+            ' added to it, so later lookups in the same run do not see them.
+            dbAdapter.Fill(dssezop, "T_Prikazy")
 
 
             MachBase = 0
@@ -427,31 +427,31 @@ Public Class cImportVyroba
     Private Function PridajPrik(ByVal r As DataRow) As Integer
         Try
 
-                Dim sql As String
+            Dim sql As String
 
-                sql = "insert into T_Prikazy "
-                sql += " ( prikaz,ucet,termin,datv,datk,schv,hod,mzdyn,hods,mzdys,roz,cenam,pop)"
-                sql += " VALUES "
-                sql += " (@prikaz,@ucet,@termin,@datv,@datk,@schv,@hod,@mzdyn,@hods,@mzdys,@roz,@cenam,@pop)"
-                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
-                iCom.CommandType = CommandType.Text
-                iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
-                iCom.Parameters.AddWithValue("@ucet", r("ucet"))
-                iCom.Parameters.AddWithValue("@termin", r("termin"))
-                iCom.Parameters.AddWithValue("@datv", r("datv"))
-                iCom.Parameters.AddWithValue("@datk", r("datk"))
-                iCom.Parameters.AddWithValue("@schv", r("schv"))
-                iCom.Parameters.AddWithValue("@hod", r("hod"))
-                iCom.Parameters.AddWithValue("@mzdyn", r("mzdyn"))
-                iCom.Parameters.AddWithValue("@hods", r("hods"))
-                iCom.Parameters.AddWithValue("@mzdys", r("mzdys"))
-                iCom.Parameters.AddWithValue("@roz", r("roz"))
-                iCom.Parameters.AddWithValue("@cenam", r("cenam"))
-                iCom.Parameters.AddWithValue("@pop", r("pop"))
+            sql = "insert into T_Prikazy "
+            sql += " ( prikaz,ucet,termin,datv,datk,schv,hod,mzdyn,hods,mzdys,roz,cenam,pop)"
+            sql += " VALUES "
+            sql += " (@prikaz,@ucet,@termin,@datv,@datk,@schv,@hod,@mzdyn,@hods,@mzdys,@roz,@cenam,@pop)"
+            Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
+            iCom.CommandType = CommandType.Text
+            iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
+            iCom.Parameters.AddWithValue("@ucet", r("ucet"))
+            iCom.Parameters.AddWithValue("@termin", r("termin"))
+            iCom.Parameters.AddWithValue("@datv", r("datv"))
+            iCom.Parameters.AddWithValue("@datk", r("datk"))
+            iCom.Parameters.AddWithValue("@schv", r("schv"))
+            iCom.Parameters.AddWithValue("@hod", r("hod"))
+            iCom.Parameters.AddWithValue("@mzdyn", r("mzdyn"))
+            iCom.Parameters.AddWithValue("@hods", r("hods"))
+            iCom.Parameters.AddWithValue("@mzdys", r("mzdys"))
+            iCom.Parameters.AddWithValue("@roz", r("roz"))
+            iCom.Parameters.AddWithValue("@cenam", r("cenam"))
+            iCom.Parameters.AddWithValue("@pop", r("pop"))
 
 
 
-                iCom.ExecuteNonQuery()
+            iCom.ExecuteNonQuery()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
@@ -466,31 +466,31 @@ Public Class cImportVyroba
     Private Function AktPrik(ByVal r As DataRow) As Integer
         Try
 
-                Dim sql As String
+            Dim sql As String
 
-                sql = "update T_Prikazy "
-                sql += " set ucet=@ucet,termin=@termin,datv=@datv,datk=@datk,schv=@schv,hod=@hod,mzdyn=@mzdyn,hods=@hods,mzdys=@mzdys,roz=@roz,cenam=@cenam,pop=@pop "
-                ' prikaz is the match key. If no row matches, nothing is changed and no error is
-                ' raised.
-                sql += " where prikaz = @prikaz"
-                Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
-                iCom.CommandType = CommandType.Text
-                iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
-                iCom.Parameters.AddWithValue("@ucet", r("ucet"))
-                iCom.Parameters.AddWithValue("@termin", r("termin"))
-                iCom.Parameters.AddWithValue("@datv", r("datv"))
-                iCom.Parameters.AddWithValue("@datk", r("datk"))
-                iCom.Parameters.AddWithValue("@schv", r("schv"))
-                iCom.Parameters.AddWithValue("@hod", r("hod"))
-                iCom.Parameters.AddWithValue("@mzdyn", r("mzdyn"))
-                iCom.Parameters.AddWithValue("@hods", r("hods"))
-                iCom.Parameters.AddWithValue("@mzdys", r("mzdys"))
-                iCom.Parameters.AddWithValue("@roz", r("roz"))
-                iCom.Parameters.AddWithValue("@cenam", r("cenam"))
-                iCom.Parameters.AddWithValue("@pop", r("pop"))
+            sql = "update T_Prikazy "
+            sql += " set ucet=@ucet,termin=@termin,datv=@datv,datk=@datk,schv=@schv,hod=@hod,mzdyn=@mzdyn,hods=@hods,mzdys=@mzdys,roz=@roz,cenam=@cenam,pop=@pop "
+            ' prikaz is the match key. If no row matches, nothing is changed and no error is
+            ' raised.
+            sql += " where prikaz = @prikaz"
+            Dim iCom As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
+            iCom.CommandType = CommandType.Text
+            iCom.Parameters.AddWithValue("@Prikaz", r("Prikaz"))
+            iCom.Parameters.AddWithValue("@ucet", r("ucet"))
+            iCom.Parameters.AddWithValue("@termin", r("termin"))
+            iCom.Parameters.AddWithValue("@datv", r("datv"))
+            iCom.Parameters.AddWithValue("@datk", r("datk"))
+            iCom.Parameters.AddWithValue("@schv", r("schv"))
+            iCom.Parameters.AddWithValue("@hod", r("hod"))
+            iCom.Parameters.AddWithValue("@mzdyn", r("mzdyn"))
+            iCom.Parameters.AddWithValue("@hods", r("hods"))
+            iCom.Parameters.AddWithValue("@mzdys", r("mzdys"))
+            iCom.Parameters.AddWithValue("@roz", r("roz"))
+            iCom.Parameters.AddWithValue("@cenam", r("cenam"))
+            iCom.Parameters.AddWithValue("@pop", r("pop"))
 
 
-                iCom.ExecuteNonQuery()
+            iCom.ExecuteNonQuery()
             Return 1
         Catch ex As Exception
             M_Rozne.zobr_chybu(System.Reflection.MethodInfo.GetCurrentMethod.Name & vbNewLine & vbNewLine & ex.ToString)
@@ -519,12 +519,12 @@ Public Class cImportVyroba
             _conn = New SqlClient.SqlConnection(My.Settings.ConnString)
             _conn.Open()
             _tran = _conn.BeginTransaction()
-                ' The workplaces are cleared before the source is read; a failure after this
-                ' point leaves the table as it was.
-                Dim sql As String = "delete T_Kalk_Pracoviska "
-                Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
-                dbComm.CommandType = CommandType.Text
-                dbComm.ExecuteNonQuery()
+            ' The workplaces are cleared before the source is read; a failure after this
+            ' point leaves the table as it was.
+            Dim sql As String = "delete T_Kalk_Pracoviska "
+            Dim dbComm As SqlClient.SqlCommand = New SqlClient.SqlCommand(sql, _conn, _tran)
+            dbComm.CommandType = CommandType.Text
+            dbComm.ExecuteNonQuery()
 
             Dim connString As String = "Provider=VFPOLEDB;data source = " & AdrKalk() & ";"
             Using connection As New OleDb.OleDbConnection(connString)
@@ -546,19 +546,19 @@ Public Class cImportVyroba
                 MachBase += 1
                 Application.DoEvents()
 
-                    my_sql = "insert into T_Kalk_Pracoviska "
-                    my_sql += " ( pr,nazov,por,tp)"
-                    my_sql += " VALUES "
-                    my_sql += " (@pr,@nazov,@por,@tp)"
-                    Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
-                    dbComm2.CommandType = CommandType.Text
-                    dbComm2.Parameters.AddWithValue("@pr", dtSezpr("pr"))
-                    dbComm2.Parameters.AddWithValue("@nazov", dtSezpr("nazov"))
-                    dbComm2.Parameters.AddWithValue("@por", dtSezpr("por"))
-                    dbComm2.Parameters.AddWithValue("@tp", dtSezpr("tp"))
+                my_sql = "insert into T_Kalk_Pracoviska "
+                my_sql += " ( pr,nazov,por,tp)"
+                my_sql += " VALUES "
+                my_sql += " (@pr,@nazov,@por,@tp)"
+                Dim dbComm2 As SqlClient.SqlCommand = New SqlClient.SqlCommand(my_sql, _conn, _tran)
+                dbComm2.CommandType = CommandType.Text
+                dbComm2.Parameters.AddWithValue("@pr", dtSezpr("pr"))
+                dbComm2.Parameters.AddWithValue("@nazov", dtSezpr("nazov"))
+                dbComm2.Parameters.AddWithValue("@por", dtSezpr("por"))
+                dbComm2.Parameters.AddWithValue("@tp", dtSezpr("tp"))
 
 
-                    dbComm2.ExecuteNonQuery()
+                dbComm2.ExecuteNonQuery()
             Next dtSezpr
             _eProgress.EditValue = 0
             _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
