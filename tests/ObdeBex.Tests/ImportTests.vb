@@ -275,22 +275,24 @@ Public Class ImportTests
     End Sub
 
     ' Rule: when the first company's database fails, the error is shown and the lock is
-    ' released; invoices stop there, the journal is rolled back to the year's old rows.
+    ' released; the run is undone, so the year's old rows stay and the second company's are
+    ' not added.
     <Theory>
-    <InlineData("Trzby", "T_Fa", 0)>
-    <InlineData("UctDennik", "T_UctDennik", 0)>
-    Public Sub Import_FirstCompanyFails_ShowsErrorAndReleasesLock(import As String, tabulka As String, zDruhej As Integer)
+    <InlineData("Trzby", "T_Fa")>
+    <InlineData("UctDennik", "T_UctDennik")>
+    Public Sub Import_FirstCompanyFails_ShowsErrorAndReleasesLock(import As String, tabulka As String)
         Dim z = Ui.Mark()
         Pripojenie(2018, katalog1:="TPV2000")
         Try
             Faktura("Pohoda2", "CH" & z, #4/4/2018#, 10)
             Pohyb("Pohoda2", "CH" & z, #4/4/2018#, 10)
+            Ui.Sql("insert into T_Fa (Cislo, Spol, DatZdPln) values (@p0, 2, '2018-01-05')", "ST" & z)
             Ui.Sql("insert into T_UctDennik (Spolocnost, Cislo, Datum, Kc) values (2, @p0, '2018-01-01', 5)", "ST" & z)
             Dim okna = VImporte("2018", Function(f) If(import = "Trzby", f.btnImportTrzby, f.btmImpUctDennik))
             Assert.True(okna.Any(Function(o) o.StartsWith("Chyba: ")), String.Join(vbLf, okna))
             Assert.False(Zamknute())
-            Assert.Equal(zDruhej, Ui.Sql("select count(*) from " & tabulka & " where Cislo = @p0", "CH" & z))
-            Assert.Equal(1, Ui.Sql("select count(*) from T_UctDennik where Cislo = @p0", "ST" & z))
+            Assert.Equal(0, Ui.Sql("select count(*) from " & tabulka & " where Cislo = @p0", "CH" & z))
+            Assert.Equal(1, Ui.Sql("select count(*) from " & tabulka & " where Cislo = @p0", "ST" & z))
         Finally
             Ui.Sql("delete from T_Cis_PripRet where Rok = 2018")
         End Try
