@@ -65,55 +65,50 @@ Public Class cObjImport
     ''' commits; an error is left to StartImportObj.
     ''' </summary>
     Private Sub ImpObjPohoda(ByVal sstring As String, ByVal Spol As Integer, ByVal r As String)
-        Try
-            _conn = New SqlConnection(My.Settings.ConnString)
-            _conn.Open()
-            _tran = _conn.BeginTransaction()
-            Dim sqlStatement As String = "delete T_Obj_Pohoda where RokPohoda=@rok and Spol = @Spol"
-            Dim sqlComm As New SqlCommand(sqlStatement, _conn, _tran)
-            sqlComm.Parameters.AddWithValue("@rok", r)
-            sqlComm.Parameters.AddWithValue("@Spol", Spol)
-            sqlComm.CommandType = CommandType.Text
-            sqlComm.ExecuteNonQuery()
+        _conn = New SqlConnection(My.Settings.ConnString)
+        _conn.Open()
+        _tran = _conn.BeginTransaction()
+        Dim sqlStatement As String = "delete T_Obj_Pohoda where RokPohoda=@rok and Spol = @Spol"
+        Dim sqlComm As New SqlCommand(sqlStatement, _conn, _tran)
+        sqlComm.Parameters.AddWithValue("@rok", r)
+        sqlComm.Parameters.AddWithValue("@Spol", Spol)
+        sqlComm.CommandType = CommandType.Text
+        sqlComm.ExecuteNonQuery()
 
-            Dim vdataset As New DataSet
-            If vdataset.Tables.Contains("Obj") = True Then
-                vdataset.Tables("Obj").Clear()
-            End If
+        Dim vdataset As New DataSet
+        If vdataset.Tables.Contains("Obj") = True Then
+            vdataset.Tables("Obj").Clear()
+        End If
 
-            Using strcon As New SqlConnection(sstring)
-                strcon.Open()
-                Dim selst As String = "select * from Obj"
-                Dim Obj As New SqlDataAdapter(selst, strcon)
-                Obj.Fill(vdataset, "Obj")
-            End Using
+        Using strcon As New SqlConnection(sstring)
+            strcon.Open()
+            Dim selst As String = "select * from Obj"
+            Dim Obj As New SqlDataAdapter(selst, strcon)
+            Obj.Fill(vdataset, "Obj")
+        End Using
 
-            Dim pocet As Integer = vdataset.Tables("Obj").Rows.Count
-            ' EditValue is set before cti is incremented, so 3 rows show 0, 1, 2. The bar
-            ' hides before it reaches Maximum.
-            _RepositoryItemProgressBar1.Maximum = pocet
-            Dim cti As Integer = 0
-            _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            _eProgress.Caption = "Import objednávok z Pohody pre rok: " & r.ToString & ", " & SpolText(Spol)
-            For Each v As DataRow In vdataset.Tables("Obj").Rows
-                _eProgress.EditValue = cti
-                cti += 1
-                ' The loop runs on the UI thread. This lets the progress bar repaint between
-                ' rows.
-                Application.DoEvents()
+        Dim pocet As Integer = vdataset.Tables("Obj").Rows.Count
+        ' EditValue is set before cti is incremented, so 3 rows show 0, 1, 2. The bar
+        ' hides before it reaches Maximum.
+        _RepositoryItemProgressBar1.Maximum = pocet
+        Dim cti As Integer = 0
+        _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        _eProgress.Caption = "Import objednávok z Pohody pre rok: " & r.ToString & ", " & SpolText(Spol)
+        For Each v As DataRow In vdataset.Tables("Obj").Rows
+            _eProgress.EditValue = cti
+            cti += 1
+            ' The loop runs on the UI thread. This lets the progress bar repaint between
+            ' rows.
+            Application.DoEvents()
 
-                ' If a row fails, its error is shown and the loop carries on with the next
-                ' row.
-                PridajObjPohoda(v, Spol, r)
+            ' If a row fails, its error is shown and the loop carries on with the next
+            ' row.
+            PridajObjPohoda(v, Spol, r)
 
 
-            Next
-            _eProgress.EditValue = 0
-            _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-
-        Catch ex As Exception
-            Throw
-        End Try
+        Next
+        _eProgress.EditValue = 0
+        _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
 
     ''' <summary>

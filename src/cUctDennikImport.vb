@@ -94,47 +94,42 @@ Public Class cUctDennikImport
     ''' StartImportUD, which shows them and rolls the run back.
     ''' </summary>
     Private Sub ImpUctDennik(ByVal sstring As String, ByVal Spol As Integer, r As String)
-        Try
+        Dim ds As New DataSet
+        If ds.Tables.Contains("pUD") = True Then
+            ds.Tables("pUD").Clear()
+        End If
+        Using conn As SqlConnection = New SqlConnection(sstring)
+            Dim StrSql_U As String
+            conn.Open()
 
-            Dim ds As New DataSet
-            If ds.Tables.Contains("pUD") = True Then
-                ds.Tables("pUD").Clear()
-            End If
-            Using conn As SqlConnection = New SqlConnection(sstring)
-                Dim StrSql_U As String
-                conn.Open()
+            StrSql_U = "select * "
+            StrSql_U &= " from dbo.pUD where year(Datum) = @rok "
+            Dim da As New SqlDataAdapter(StrSql_U, conn)
+            da.SelectCommand.Parameters.AddWithValue("rok", r)
+            da.Fill(ds, "pUD")
+        End Using
+        Dim Pocitadlo As Integer
 
-                StrSql_U = "select * "
-                StrSql_U &= " from dbo.pUD where year(Datum) = @rok "
-                Dim da As New SqlDataAdapter(StrSql_U, conn)
-                da.SelectCommand.Parameters.AddWithValue("rok", r)
-                da.Fill(ds, "pUD")
-            End Using
-            Dim Pocitadlo As Integer
-
-            Dim pocet As Integer = ds.Tables("pUD").Rows.Count
-            ' The maximum is the row count. EditValue is set before the increment, so for 3 rows
-            ' the bar shows 0, 1 and 2, then resets to 0.
-            _RepositoryItemProgressBar1.Maximum = pocet
-            Dim r_sampInformPohoda As DataRow
-            Pocitadlo = 0
-            _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            _eProgress.Caption = "Import účtovného denníka pre rok: " & r.ToString & ", " & M_Rozne.SpolText(Spol)
-            For Each r_sampInformPohoda In ds.Tables("pUD").Rows
-                _eProgress.EditValue = Pocitadlo
-                Pocitadlo = Pocitadlo + 1
-                ' Keeps the form repainting during the loop. It also lets the user interact with
-                ' the form while rows are being inserted.
-                System.Windows.Forms.Application.DoEvents()
-                ' The return value is not checked. A failed row shows its error and the loop moves
-                ' on.
-                PridajPohyb(r_sampInformPohoda, Spol)
-            Next
-            _eProgress.EditValue = 0
-            _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim pocet As Integer = ds.Tables("pUD").Rows.Count
+        ' The maximum is the row count. EditValue is set before the increment, so for 3 rows
+        ' the bar shows 0, 1 and 2, then resets to 0.
+        _RepositoryItemProgressBar1.Maximum = pocet
+        Dim r_sampInformPohoda As DataRow
+        Pocitadlo = 0
+        _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+        _eProgress.Caption = "Import účtovného denníka pre rok: " & r.ToString & ", " & M_Rozne.SpolText(Spol)
+        For Each r_sampInformPohoda In ds.Tables("pUD").Rows
+            _eProgress.EditValue = Pocitadlo
+            Pocitadlo = Pocitadlo + 1
+            ' Keeps the form repainting during the loop. It also lets the user interact with
+            ' the form while rows are being inserted.
+            System.Windows.Forms.Application.DoEvents()
+            ' The return value is not checked. A failed row shows its error and the loop moves
+            ' on.
+            PridajPohyb(r_sampInformPohoda, Spol)
+        Next
+        _eProgress.EditValue = 0
+        _eProgress.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
 
 
